@@ -1,0 +1,2 @@
+Public Class Constantes
+End Class

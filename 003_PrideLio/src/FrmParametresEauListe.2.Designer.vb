@@ -1,0 +1,54 @@
+Partial Class FrmParametresEauListe
+    Inherits PrideLio.Presentation.FormBase
+
+    Friend WithEvents cbxAquarium As System.Windows.Forms.ComboBox
+    Friend WithEvents lblAquarium As System.Windows.Forms.Label
+    Friend WithEvents gbxListeMesures As System.Windows.Forms.GroupBox
+    Friend WithEvents dgvMesures As System.Windows.Forms.DataGridView
+    Friend WithEvents btnGraphique As System.Windows.Forms.Button
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsBtnAjouter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBtnModifier As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBtnDupliquer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBtnSupprimer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsBtnQuitter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnGraphCompatibilite As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents PlantesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PoissonsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnSeuils As System.Windows.Forms.Button
+    Friend WithEvents PanelHaut As System.Windows.Forms.Panel
+    Friend WithEvents PanelBas As System.Windows.Forms.Panel
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsmiAjouter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiModifier As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiDupliquer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiSupprimer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmiGraphiqueCompatibilite As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiPoissonsCompatibilite As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiPlantesCompatibilite As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents numIdParametreEau As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NumIdAquaDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tempDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PHDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GHDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colUniteGH As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KHDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colUniteKH As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NH3DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NO2DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NO3DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PO4DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents O2DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CO2DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colCuivre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colConductivite As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colSilicate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colChlore As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CommentaireDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StatutDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colAlcalin As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,55 @@
+Partial Class FrmParametresEauSeuils
+    Inherits PrideLio.Presentation.FormBase
+
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents txtSaliniteMin As NumericUpDown
+    Friend WithEvents lblUniteSalinite As Label
+    Friend WithEvents salinite As CheckBox
+    Friend WithEvents txtPHMin As NumericUpDown
+    Friend WithEvents lblUniteMagnesium As Label
+    Friend WithEvents lblUniteSilicate As Label
+    Friend WithEvents lblUniteCalcium As Label
+    Friend WithEvents lblUniteAlcalin As Label
+    Friend WithEvents lblUniteDensite As Label
+    Friend WithEvents lblUniteConductivite As Label
+    Friend WithEvents txtNO2Min As NumericUpDown
+    Friend WithEvents txtNH3Min As NumericUpDown
+    Friend WithEvents txtSilicateMin As NumericUpDown
+    Friend WithEvents silicate As CheckBox
+    Friend WithEvents lblUnitePO4 As Label
+    Friend WithEvents txtConductiviteMin As NumericUpDown
+    Friend WithEvents txtMagnesiumMin As NumericUpDown
+    Friend WithEvents conductivite As CheckBox
+    Friend WithEvents magnesium As CheckBox
+    Friend WithEvents lblUniteCuivre As Label
+    Friend WithEvents lblUniteFe As Label
+    Friend WithEvents lblUniteCO2 As Label
+    Friend WithEvents lblUniteO2 As Label
+    Friend WithEvents lblUniteNO3 As Label
+    Friend WithEvents txtCO2Min As NumericUpDown
+    Friend WithEvents lblUniteNO2 As Label
+    Friend WithEvents lblUniteNH3 As Label
+    Friend WithEvents txtCuivreMin As NumericUpDown
+    Friend WithEvents GH As CheckBox
+    Friend WithEvents txtKHMin As NumericUpDown
+    Friend WithEvents txtGHMin As NumericUpDown
+    Friend WithEvents KH As CheckBox
+    Friend WithEvents cuivre As CheckBox
+    Friend WithEvents PO4 As CheckBox
+    Friend WithEvents chkToutCocher As CheckBox
+    Friend WithEvents alcalin As CheckBox
+    Friend WithEvents txtPO4Min As NumericUpDown
+    Friend WithEvents calcium As CheckBox
+    Friend WithEvents densite As CheckBox
+    Friend WithEvents Fe As CheckBox
+    Friend WithEvents CO2 As CheckBox
+    Friend WithEvents O2 As CheckBox
+    Friend WithEvents NO3 As CheckBox
+    Friend WithEvents temp As CheckBox
+    Friend WithEvents NO2 As CheckBox
+    Friend WithEvents NH3 As CheckBox
+    Friend WithEvents PH As CheckBox
+    Friend WithEvents txtAlcalinMin As NumericUpDown
+End Class
