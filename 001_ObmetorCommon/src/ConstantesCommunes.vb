@@ -101,21 +101,98 @@ Public Class ConstantesCommunes
 #Region "Statuts de fiche"
 
     ''' <summary>
-    ''' Members start at 1, so an unassigned EventType (0) matches no event.
+    ''' Members start at 1, so an unassigned EventType (0, Undefined) matches no event.
+    ''' Each form names its own events: the names of a form's loading join Load, those of a change
+    ''' join Changed.
     ''' </summary>
     Public Enum EventType
+        Undefined = 0
         Load = 1
         Changed = 2
+        Population1 = Load
+        Chargement = Load
+        Loading = Load
+        Initialisation = Load
+        LoadScreen = Load
+        INIT = Load
+        FORM_LOAD = Load
+        FormLoad = Load
+        DisplayForm = Load
+        Activated = Load
+        Initializing = Load
+        StatusSeulementDesign = Load
+        Validating = Load
+        Aquarium = Load
+        Resize = Load
+        Quitter = Load
+        Display = Load
+        Population2 = Changed
+        ControlDesign = Changed
+        Change = Changed
+        ValueChanged = Changed
+        Modification = Changed
+        Click = Changed
+        materiel = Changed
+        ButtonClick = Changed
+        ChangementChamp = Changed
+        saisie = Changed
+        ControlChanged = Changed
+        Ecriture = Changed
+        FORM_FIELD_TEXTCHANGED = Changed
+        Input = Changed
+        ControlEvent = Changed
+        Changing = Changed
+        ControlTextChanged = Changed
+        FIELD_CHANGED = Changed
+        TextChanged = Changed
+        SelectedIndexChanged = Changed
+        Form = Changed
+        FieldUpdate = Changed
+        ChangementValeur = Changed
     End Enum
 
     ''' <summary>
     ''' Members start at 1, so an unassigned StatusType (0) matches no status.
+    ''' Each form names its own statuses: a good entry joins Valid, an empty mandatory field
+    ''' Incomplet and a wrong entry Invalid.
     ''' </summary>
     Public Enum StatusType
         Invalid = 1
         Valid = 2
         Incomplet = 3
         Indetermine = 4
+        Saisi = Valid
+        Valide = Valid
+        Correct = Valid
+        OK = Valid
+        Filled = Valid
+        Standard = Valid
+        [READONLY] = Valid
+        Initialised = Valid
+        StatusAvecValeur = Valid
+        IsValided = Valid
+        Erreur_Pas_Erreur = Valid
+        Modif = Valid
+        Modifie = Valid
+        Obligatoire = Incomplet
+        Mandatory = Incomplet
+        Request = Incomplet
+        Required = Incomplet
+        IsMandatory = Incomplet
+        MANDATORY_ERROR = Incomplet
+        Erreur_Obligatoire = Incomplet
+        E_Null = Incomplet
+        Null = Incomplet
+        None = Incomplet
+        Locked = Incomplet
+        Initial = Incomplet
+        StatusActif = Incomplet
+        KO = Incomplet
+        Invalide = Invalid
+        Erreur = Invalid
+        Incorrect = Invalid
+        NORMAL = Invalid
+        Warning = Invalid
     End Enum
 
     ''' <summary>
