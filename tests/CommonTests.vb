@@ -26,3 +26,83 @@ Public Class GzipTests
     End Sub
 
 End Class
+
+Public Class CompressedStringTests
+
+    <Fact>
+    Public Sub BaseDeDonneesFaitLAllerRetourAvecLaPhraseDePasseSeulement()
+        Dim xml As New System.Text.StringBuilder("<?xml version=""1.0"" standalone=""yes""?><Bdd>")
+        For i As Integer = 1 To 3000
+            xml.Append("<Poisson><numIdPoisson>" & i & "</numIdPoisson><nom>Néon bleu n°" & i & "</nom><commentaires>Eau douce, pH 6,5 à 7,5 ; très grégaire</commentaires></Poisson>")
+        Next
+        xml.Append("<Options><proxyAdr>127.0.0.1</proxyAdr></Options></Bdd>")
+        Dim texte = xml.ToString()
+        Dim fichier = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+
+        ' Comme PrideLio : écrit en utf-8, relu en utf-16.
+        Dim ecrit As New ClsCompressedString(System.Text.Encoding.GetEncoding("utf-8")) With {.Passphrase = "encrypt", .UnCompressed = texte}
+        File.WriteAllText(fichier, ecrit.Compressed, System.Text.Encoding.GetEncoding("utf-8"))
+        Dim contenu = File.ReadAllText(fichier, System.Text.Encoding.GetEncoding("utf-16"))
+        Assert.DoesNotContain("Poisson", contenu)
+        Assert.True(contenu.Length < texte.Length)
+
+        Dim lu As New ClsCompressedString(System.Text.Encoding.GetEncoding("utf-8")) With {.Passphrase = "encrypt", .Compressed = contenu}
+        Assert.Equal(texte, lu.UnCompressed)
+
+        Dim autre As New ClsCompressedString(System.Text.Encoding.GetEncoding("utf-8")) With {.Passphrase = "autre", .Compressed = contenu}
+        Assert.Equal(String.Empty, autre.UnCompressed)
+
+        ' Un bdd.xml en clair donne un texte vide : les appelants le relisent alors comme XML.
+        Dim clair As New ClsCompressedString(System.Text.Encoding.GetEncoding("utf-8")) With {.Passphrase = "encrypt", .Compressed = texte}
+        Assert.Equal(String.Empty, clair.UnCompressed)
+    End Sub
+
+End Class
+
+Public Class FonctionsCommunesTests
+
+    <Fact>
+    Public Sub DatesEnFormatFrancais()
+        Assert.Equal("05/03/2024", FonctionsCommunes.DateToString(New Date(2024, 3, 5)))
+        Assert.Equal(String.Empty, FonctionsCommunes.DateToString(Nothing))
+        Assert.Equal(New Date(2024, 3, 5), FonctionsCommunes.StringToDate("05/03/2024"))
+        Assert.Equal(New Date(2024, 3, 5), FonctionsCommunes.StringToDate("2024-03-05 00:00:00"))
+        Assert.Equal(New Date(1800, 1, 1), FonctionsCommunes.StringToDate("5/3/24"))
+        Assert.Equal(Date.Today, FonctionsCommunes.StringToDate("pas une date"))
+    End Sub
+
+    <Fact>
+    Public Sub DecoupChampsVersionLitLesChampsDuDonateur()
+        Dim nom = "", prenom = "", email = "", serial = "", montant = "", dt = ""
+        Assert.True(FonctionsCommunes.DecoupChampsVersion("P=ÉlodieN=MartinE=e@exemple.frS=A1B2M=15,50T=01/02/2024EOF", nom, prenom, email, serial, montant, dt))
+        Assert.Equal({"Martin", "Élodie", "e@exemple.fr", "A1B2", "15,50", "01/02/2024"}, {nom, prenom, email, serial, montant, dt})
+        Assert.False(FonctionsCommunes.DecoupChampsVersion(String.Empty, nom, prenom, email, serial, montant, dt))
+        Assert.Throws(Of ArgumentOutOfRangeException)(Function() FonctionsCommunes.DecoupChampsVersion("P=ÉlodieN=Martin", nom, prenom, email, serial, montant, dt))
+    End Sub
+
+    <Fact>
+    Public Sub SeulsLesControlesValidesOuIndeterminesValidentLaFiche()
+        Using fiche As New System.Windows.Forms.Form()
+            Dim groupe As New System.Windows.Forms.GroupBox()
+            Dim nom As New System.Windows.Forms.TextBox()
+            Dim aquarium As New System.Windows.Forms.ComboBox()
+            Dim inactif As New System.Windows.Forms.TextBox() With {.Enabled = False}
+            groupe.Controls.Add(nom)
+            fiche.Controls.AddRange({groupe, aquarium, inactif, New System.Windows.Forms.Label()})
+            FonctionsCommunes.SetStatus(inactif, ConstantesCommunes.StatusType.Erreur)
+            FonctionsCommunes.SetStatus(aquarium, ConstantesCommunes.StatusType.Saisi)
+
+            ' Champ obligatoire vide, puis saisie fausse, puis bonne saisie.
+            FonctionsCommunes.SetStatus(nom, ConstantesCommunes.StatusType.Obligatoire)
+            Assert.Equal(ConstantesCommunes.StatusType.Incomplet, FonctionsCommunes.SetStatus(nom))
+            Assert.False(FonctionsCommunes.AllControlsIsValid(fiche))
+            FonctionsCommunes.SetStatus(nom, ConstantesCommunes.StatusType.Invalide)
+            Assert.Equal(ConstantesCommunes.StatusType.Invalid, FonctionsCommunes.SetStatus(nom))
+            Assert.False(FonctionsCommunes.AllControlsIsValid(fiche))
+            FonctionsCommunes.SetStatus(nom, ConstantesCommunes.StatusType.Correct)
+            Assert.Equal(ConstantesCommunes.StatusType.Valid, FonctionsCommunes.SetStatus(nom))
+            Assert.True(FonctionsCommunes.AllControlsIsValid(fiche))
+        End Using
+    End Sub
+
+End Class

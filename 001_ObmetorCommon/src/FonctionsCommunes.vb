@@ -128,6 +128,23 @@ Public Class FonctionsCommunes
     End Function
 
     ''' <summary>
+    ''' Le control qui a le focus : ctrl lui-même ou l'un de ses enfants.
+    ''' </summary>
+    ''' <param name="ctrl">Le control où chercher</param>
+    ''' <returns>Le control qui a le focus, Nothing si aucun. </returns>
+    Public Shared Function ControlFocused(ByVal ctrl As Control) As Control
+        If ctrl.Focused Then
+            Return ctrl
+        End If
+        For Each subC As Control In ctrl.Controls
+            If subC.ContainsFocus Then
+                Return ControlFocused(subC)
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
     ''' Format Français d'une date, jj/mm/yyyy
     ''' </summary>
     ''' <param name="value">la date</param>
