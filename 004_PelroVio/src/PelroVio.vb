@@ -1,9 +1,9 @@
 Public Class PelroVio
 
-    Private Sub PelroVio_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub PelroVio_Load(sender As Object, e As EventArgs) Handles Me.Shown
         'Application va devenir minimisée de façon invisible
         Me.WindowState = FormWindowState.Minimized
-        ' Together with zero opacity and no taskbar entry, this keeps the form unseen while Load
+        ' Together with zero opacity and no taskbar entry, this keeps the form unseen while Shown
         ' does all the work.
         Me.Location = New Point(-10, -10)
         'On tente de fermer la maj toutes les 5 secondes si elle n'est pas encore fermée

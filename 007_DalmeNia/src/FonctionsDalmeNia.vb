@@ -8,8 +8,7 @@ Public Class FonctionsDalmeNia
     'VERIFA CONNECTION
     Public Shared Function IsConnected() As Boolean
         Try
-            GetFile("http://www.google.com", System.Text.Encoding.UTF8)
-            Return True
+            Return GetFile("http://www.google.com", System.Text.Encoding.UTF8) <> String.Empty
         Catch ex As Exception
             Return False
         End Try

@@ -118,7 +118,7 @@ Public Class FrmDalmeNia
     Public Sub ProcessFile(ByVal path As String, writer As XmlWriter)
         writer.WriteStartElement("fichier")
 
-        writer.WriteElementString("nom", path.Replace(CHEMIN_LOCAL_INSTALLATION & "\", String.Empty))
+        writer.WriteElementString("nom", path.Replace(CHEMIN_LOCAL_INSTALLATION & System.IO.Path.DirectorySeparatorChar, String.Empty))
         writer.WriteElementString("hash", FonctionsDalmeNia.GetMd5Hash(path))
 
         writer.WriteEndElement()
@@ -437,6 +437,11 @@ Public Class FrmDalmeNia
                 Catch ex As Exception
                     proxyPwd = String.Empty
                 End Try
+                'GetFile et IsConnected passent par le proxy des constantes communes
+                ConstantesCommunes.PROXY_ADR = proxyAdr
+                ConstantesCommunes.PROXY_PORT = proxyPort
+                ConstantesCommunes.PROXY_USER = proxyUser
+                ConstantesCommunes.PROXY_PWD = proxyPwd
             Catch ex As System.IO.FileNotFoundException
                 If ex.Message.Contains("Ionic.Zip") Then
                     MsgBox("PrideLio n'est pas installé correctement sur votre ordinateur. Il manque le fichier Ionic.Zip.dll." & vbCrLf & "Veuillez télécharger le programme d'installation d'PrideLio sur le site Obmetor et le réinstaller.", MsgBoxStyle.Critical, "Erreur technique")
