@@ -1,4 +1,4 @@
-Imports System.Collections.IDictionary
+Imports System.Collections
 
 Imports Obmetor.Common
 Imports Obmetor.Database

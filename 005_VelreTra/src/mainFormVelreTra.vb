@@ -23,6 +23,15 @@ Public Class mainFormVelreTra
         Coraux = 12
         Invertebres = 13
         Axolotls = 14
+        ' Noms passés par les fiches de PrideLio (bouton Détails). L'axolotl est lu dans la base des poissons.
+        AxolotlNomSci = Poissons
+        Poisson = Poissons
+        PoissonCestTropBeau = Poissons
+        NomSci = Plantes
+        Escargot = Escargots
+        Crustacés = Crustaces
+        maladie = Maladies
+        InvertebresMarins = Invertebres
     End Enum
     'Si l'input form utilise cet exe, alors le numéro de l'onglet sera initialisé
     Public inputOnglet As InputType = InputType.Poissons

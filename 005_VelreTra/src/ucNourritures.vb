@@ -5,7 +5,7 @@
 ''' Listage des Nourrituress
 '''*************************************************************************************************
 #Region "Importation des Namespace"
-Imports System.Collections.IDictionary
+Imports System.Collections
 Imports System.Drawing
 Imports System.Linq
 Imports System.Windows.Forms
@@ -122,10 +122,10 @@ Public Class ucNourritures
 
             Dim listerNodeList As XmlNodeList
 
-            ' Each element named Nourritures, at any depth, is one food, and its direct children
+            ' Each element named nourriture, at any depth, is one food, and its direct children
             ' supply the fields. This tag match is case-sensitive, while the child names below are
             ' not.
-            listerNodeList = xmlDoc.GetElementsByTagName("Nourritures")
+            listerNodeList = xmlDoc.GetElementsByTagName("nourriture")
 
             'Création d'un Nouvel element
             Dim ncf = New Nourriture

@@ -1,0 +1,49 @@
+Option Strict On
+Option Explicit On
+
+Namespace My.Resources
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Private resourceCulture As Global.System.Globalization.CultureInfo
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("VelreTra.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set(ByVal value As Global.System.Globalization.CultureInfo)
+                resourceCulture = value
+            End Set
+        End Property
+
+        Friend ReadOnly Property aucunePhoto() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("aucunePhoto", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property banniere() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("banniere", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property chargement() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("chargement", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
