@@ -32,9 +32,8 @@ Public Class UcInvertebres
     End Sub
 
     Private Sub LstInvertebres_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstInvertebres.SelectedIndexChanged
-        ' The search text alone decides which list the selected index points into; the category
-        ' combo is not consulted here.
-        If txtRechercheInvertebres.Text <> String.Empty Then
+        ' A search text or a type other than "Tous" means the list box shows the filtered list.
+        If txtRechercheInvertebres.Text <> String.Empty OrElse cbxCriteresInvertebres.SelectedItem.ToString <> "Tous" Then
             If LstInvertebres.SelectedItems.Count = 1 Then
                 ' The list index is used as a position in the ArrayList, so the displayed order
                 ' must match InvertebresRechXmlArrayList's order for the right entry to be read.
