@@ -41,8 +41,6 @@ Public Class LocalReport
         parametres(parameter.Name) = parameter.Value
     End Sub
 
-    Friend ReadOnly Property ColonnesCachees As New List(Of Integer)
-
     Private Function Elements(nom As String) As IEnumerable(Of XElement)
         Return definition.Descendants().Where(Function(e) e.Name.LocalName = nom)
     End Function
@@ -51,9 +49,8 @@ Public Class LocalReport
         Return parent.Descendants().Where(Function(e) e.Name.LocalName = nom).SelectMany(Function(e) e.Descendants().Where(Function(v) v.Name.LocalName = "Value")).Select(Function(v) v.Value.Trim()).ToList()
     End Function
 
-    ''' <summary>The rows of the table, one column per detail cell, headed by the header cell above it.</summary>
+    ''' <summary>The rows of the table, one column per visible detail cell, headed by the header cell above it.</summary>
     Friend Function ConstruireTable() As DataTable
-        ColonnesCachees.Clear()
         If definition Is Nothing Then Return Nothing
         Dim tableau = Elements("Table").FirstOrDefault()
         If tableau Is Nothing Then Return Nothing
@@ -64,10 +61,13 @@ Public Class LocalReport
         Dim colonnes = tableau.Descendants().Where(Function(e) e.Name.LocalName = "TableColumn").ToList()
 
         Dim resultat As New DataTable(nomDataSet)
+        Dim visibles As New List(Of Integer)
         For i = 0 To cellules.Count - 1
-            resultat.Columns.Add(If(i < entetes.Count, entetes(i), "Colonne" & i), GetType(String))
             Dim cache = colonnes(i).Descendants().FirstOrDefault(Function(e) e.Name.LocalName = "Hidden")
-            If cache IsNot Nothing AndAlso EstVrai(cache.Value.Trim()) Then ColonnesCachees.Add(i)
+            If cache Is Nothing OrElse Not EstVrai(cache.Value.Trim()) Then
+                visibles.Add(i)
+                resultat.Columns.Add(If(i < entetes.Count, entetes(i), "Colonne" & i), GetType(String))
+            End If
         Next
 
         Dim source = DataSources.FirstOrDefault(Function(d) d.Name = nomDataSet)
@@ -76,13 +76,13 @@ Public Class LocalReport
         Dim proprietes = ListBindingHelper.GetListItemProperties(source.Value)
         For Each element In DirectCast(liste, IEnumerable)
             Dim ligne = resultat.NewRow()
-            For i = 0 To cellules.Count - 1
-                Dim champ = ChampDe(cellules(i))
+            For j = 0 To visibles.Count - 1
+                Dim champ = ChampDe(cellules(visibles(j)))
                 If champ Is Nothing Then
-                    ligne(i) = cellules(i)
+                    ligne(j) = cellules(visibles(j))
                 Else
                     Dim valeur = proprietes.Find(champs(champ), False)?.GetValue(element)
-                    ligne(i) = If(valeur Is Nothing OrElse IsDBNull(valeur), String.Empty, valeur.ToString())
+                    ligne(j) = If(valeur Is Nothing OrElse IsDBNull(valeur), String.Empty, valeur.ToString())
                 End If
             Next
             resultat.Rows.Add(ligne)

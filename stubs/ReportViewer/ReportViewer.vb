@@ -33,21 +33,16 @@ Public Class ReportViewer
     Public Property ShowStopButton As Boolean = True
     Public Property ShowParameterPrompts As Boolean = True
     Public Property ZoomMode As ZoomMode = ZoomMode.Percent
-    Public ReadOnly Property DisplayMode As DisplayMode = DisplayMode.Normal
 
+    ' The grid has one layout whatever the mode.
     Public Sub SetDisplayMode(mode As DisplayMode)
-        _DisplayMode = mode
     End Sub
 
     ''' <summary>Renders the report again from the current definition, parameters and data.</summary>
     Public Sub RefreshReport()
         grille.DataSource = Nothing
         grille.Columns.Clear()
-        Dim table = LocalReport.ConstruireTable()
-        If table IsNot Nothing Then grille.DataSource = table
-        For Each colonne As DataGridViewColumn In grille.Columns
-            colonne.Visible = Not LocalReport.ColonnesCachees.Contains(colonne.Index)
-        Next
+        grille.DataSource = LocalReport.ConstruireTable()
     End Sub
 
 End Class
