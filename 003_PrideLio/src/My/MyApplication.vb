@@ -48,6 +48,10 @@ Partial Friend Class MyApplication
         Me.MainForm = My.Forms.mainForm
     End Sub
 
+    Protected Overrides Sub OnCreateSplashScreen()
+        Me.SplashScreen = My.Forms.SplashScreen
+    End Sub
+
     Protected Overrides Function OnInitialize(commandLineArgs As System.Collections.ObjectModel.ReadOnlyCollection(Of String)) As Boolean
         Me.MinimumSplashScreenDisplayTime = 0
         Return MyBase.OnInitialize(commandLineArgs)
