@@ -688,84 +688,84 @@ Partial Public Class FonctionsPrideLio
                 ' The list is emptied and then given its undetermined entry before the file is
                 ' read. That entry is therefore always the first row, and a second call does not
                 ' leave two of them.
-                FonctionsPrideLio.mainForm.BddTemp1.lstPlantes.Clear()
-                Dim drpVideLstPlantes As DataRow = FonctionsPrideLio.mainForm.BddTemp1.lstPlantes.NewRow()
+                mainForm.BddTemp1.lstPlantes.Clear()
+                Dim drpVideLstPlantes As DataRow = mainForm.BddTemp1.lstPlantes.NewRow()
                 drpVideLstPlantes("nomSci") = My.Resources.indetermine
                 drpVideLstPlantes("nomCommun") = My.Resources.indetermine
                 drpVideLstPlantes("nomSciCommun") = My.Resources.indetermine
-                FonctionsPrideLio.mainForm.BddTemp1.lstPlantes.Rows.Add(drpVideLstPlantes)
+                mainForm.BddTemp1.lstPlantes.Rows.Add(drpVideLstPlantes)
                 FonctionsPrideLio.ChargerFichierPlantes()
                 drpVideLstPlantes = Nothing
             End If
 
             Bdd.Options.Rows(0)("PoissonsPrecharges") = "False"
             If Bdd.Options.Rows(0)("PoissonsPrecharges").ToString() = "False" Then
-                FonctionsPrideLio.mainForm.BddTemp1.lstPoissons.Clear()
-                Dim drpVideLstPoissons As DataRow = FonctionsPrideLio.mainForm.BddTemp1.lstPoissons.NewRow()
+                mainForm.BddTemp1.lstPoissons.Clear()
+                Dim drpVideLstPoissons As DataRow = mainForm.BddTemp1.lstPoissons.NewRow()
                 drpVideLstPoissons("nomSci") = My.Resources.indetermine
                 drpVideLstPoissons("nomCommun") = My.Resources.indetermine
                 drpVideLstPoissons("nomSciCommun") = My.Resources.indetermine
-                FonctionsPrideLio.mainForm.BddTemp1.lstPoissons.Rows.Add(drpVideLstPoissons)
+                mainForm.BddTemp1.lstPoissons.Rows.Add(drpVideLstPoissons)
                 FonctionsPrideLio.ChargerFichierPoissons()
                 drpVideLstPoissons = Nothing
             End If
 
             Bdd.Options.Rows(0)("EscargotsPrecharges") = "False"
             If Bdd.Options.Rows(0)("EscargotsPrecharges").ToString() = "False" Then
-                FonctionsPrideLio.mainForm.BddTemp1.lstEscargots.Clear()
-                Dim drpVideLstEscargots As DataRow = FonctionsPrideLio.mainForm.BddTemp1.lstEscargots.NewRow()
+                mainForm.BddTemp1.lstEscargots.Clear()
+                Dim drpVideLstEscargots As DataRow = mainForm.BddTemp1.lstEscargots.NewRow()
                 drpVideLstEscargots("nomSci") = My.Resources.indetermine
                 drpVideLstEscargots("nomCommun") = My.Resources.indetermine
                 drpVideLstEscargots("nomSciCommun") = My.Resources.indetermine
-                FonctionsPrideLio.mainForm.BddTemp1.lstEscargots.Rows.Add(drpVideLstEscargots)
+                mainForm.BddTemp1.lstEscargots.Rows.Add(drpVideLstEscargots)
                 FonctionsPrideLio.ChargerFichierEscargots()
                 drpVideLstEscargots = Nothing
             End If
 
             Bdd.Options.Rows(0)("CrustacesPrecharges") = "False"
             If Bdd.Options.Rows(0)("CrustacesPrecharges").ToString() = "False" Then
-                FonctionsPrideLio.mainForm.BddTemp1.lstCrustaces.Clear()
-                Dim drpVideLstCrustaces As DataRow = FonctionsPrideLio.mainForm.BddTemp1.lstCrustaces.NewRow()
+                mainForm.BddTemp1.lstCrustaces.Clear()
+                Dim drpVideLstCrustaces As DataRow = mainForm.BddTemp1.lstCrustaces.NewRow()
                 drpVideLstCrustaces("nomSci") = My.Resources.indetermine
                 drpVideLstCrustaces("nomCommun") = My.Resources.indetermine
                 drpVideLstCrustaces("nomSciCommun") = My.Resources.indetermine
-                FonctionsPrideLio.mainForm.BddTemp1.lstCrustaces.Rows.Add(drpVideLstCrustaces)
+                mainForm.BddTemp1.lstCrustaces.Rows.Add(drpVideLstCrustaces)
                 FonctionsPrideLio.ChargerFichierCrustaces()
                 drpVideLstCrustaces = Nothing
             End If
 
             Bdd.Options.Rows(0)("CorauxPrecharges") = "False"
             If Bdd.Options.Rows(0)("CorauxPrecharges").ToString() = "False" Then
-                FonctionsPrideLio.mainForm.BddTemp1.lstCoraux.Clear()
+                mainForm.BddTemp1.lstCoraux.Clear()
                 ' Only nomSci is filled for the coral entry. The other lists also set nomCommun
                 ' and nomSciCommun.
-                Dim drpVideLstCoraux As DataRow = FonctionsPrideLio.mainForm.BddTemp1.lstCoraux.NewRow()
+                Dim drpVideLstCoraux As DataRow = mainForm.BddTemp1.lstCoraux.NewRow()
                 drpVideLstCoraux("nomSci") = My.Resources.indetermine
-                FonctionsPrideLio.mainForm.BddTemp1.lstCoraux.Rows.Add(drpVideLstCoraux)
+                mainForm.BddTemp1.lstCoraux.Rows.Add(drpVideLstCoraux)
                 FonctionsPrideLio.ChargerFichierCoraux()
                 drpVideLstCoraux = Nothing
             End If
 
             Bdd.Options.Rows(0)("InvertebresPrecharges") = "False"
             If Bdd.Options.Rows(0)("InvertebresPrecharges").ToString() = "False" Then
-                FonctionsPrideLio.mainForm.BddTemp1.lstInvertebres.Clear()
-                Dim drpVideLstInvertebres As DataRow = FonctionsPrideLio.mainForm.BddTemp1.lstInvertebres.NewRow()
+                mainForm.BddTemp1.lstInvertebres.Clear()
+                Dim drpVideLstInvertebres As DataRow = mainForm.BddTemp1.lstInvertebres.NewRow()
                 drpVideLstInvertebres("nomSci") = My.Resources.indetermine
                 drpVideLstInvertebres("nomCommun") = My.Resources.indetermine
                 drpVideLstInvertebres("nomSciCommun") = My.Resources.indetermine
-                FonctionsPrideLio.mainForm.BddTemp1.lstInvertebres.Rows.Add(drpVideLstInvertebres)
+                mainForm.BddTemp1.lstInvertebres.Rows.Add(drpVideLstInvertebres)
                 FonctionsPrideLio.ChargerFichierInvertebres()
                 drpVideLstInvertebres = Nothing
             End If
 
             Bdd.Options.Rows(0)("AxolotlsPrecharges") = "False"
             If Bdd.Options.Rows(0)("AxolotlsPrecharges").ToString() = "False" Then
-                FonctionsPrideLio.mainForm.BddTemp1.lstAxolotls.Clear()
-                Dim drpVideLstAxolotls As DataRow = FonctionsPrideLio.mainForm.BddTemp1.lstAxolotls.NewRow()
+                mainForm.BddTemp1.lstAxolotls.Clear()
+                Dim drpVideLstAxolotls As DataRow = mainForm.BddTemp1.lstAxolotls.NewRow()
                 drpVideLstAxolotls("nomSci") = My.Resources.indetermine
                 drpVideLstAxolotls("nomCommun") = My.Resources.indetermine
                 drpVideLstAxolotls("nomSciCommun") = My.Resources.indetermine
-                FonctionsPrideLio.mainForm.BddTemp1.lstAxolotls.Rows.Add(drpVideLstAxolotls)
+                mainForm.BddTemp1.lstAxolotls.Rows.Add(drpVideLstAxolotls)
                 FonctionsPrideLio.ChargerFichierAxolotls()
                 drpVideLstAxolotls = Nothing
             End If

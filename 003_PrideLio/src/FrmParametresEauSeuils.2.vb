@@ -566,4 +566,259 @@ Partial Public Class FrmParametresEauSeuils
 
     End Sub
 
+    Private Sub CbxAquarium_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' With no selection, the tank, its water type and the rows shown stay as they were.
+        If cbxAquarium.SelectedValue IsNot Nothing Then
+            inputNumIdAqua = cbxAquarium.SelectedValue.ToString
+            eauDeMer = (mainForm.Bdd1.Aquarium.Select("numIdAqua=" & inputNumIdAqua)(0)("type").ToString = TypeAquaEnFrancais(My.Resources.aquaEauDeMer))
+            ' Sea water only: alkalinity, density, salinity, calcium, strontium, iodine, boron.
+            ' Fresh water only: chlorine and potassium.
+            alcalin.Visible = eauDeMer
+            txtAlcalinMin.Visible = eauDeMer
+            txtAlcalinMax.Visible = eauDeMer
+            lblUniteAlcalin.Visible = eauDeMer
+            densite.Visible = eauDeMer
+            txtDensiteMin.Visible = eauDeMer
+            txtDensiteMax.Visible = eauDeMer
+            lblUniteDensite.Visible = eauDeMer
+            salinite.Visible = eauDeMer
+            txtSaliniteMin.Visible = eauDeMer
+            txtSaliniteMax.Visible = eauDeMer
+            lblUniteSalinite.Visible = eauDeMer
+            calcium.Visible = eauDeMer
+            txtCalciumMin.Visible = eauDeMer
+            txtCalciumMax.Visible = eauDeMer
+            lblUniteCalcium.Visible = eauDeMer
+            Strontium.Visible = eauDeMer
+            txtStrontiumMin.Visible = eauDeMer
+            txtStrontiumMax.Visible = eauDeMer
+            lblUniteStrontium.Visible = eauDeMer
+            Iode.Visible = eauDeMer
+            txtIodeMin.Visible = eauDeMer
+            txtIodeMax.Visible = eauDeMer
+            lblUniteIode.Visible = eauDeMer
+            Bore.Visible = eauDeMer
+            txtBoreMin.Visible = eauDeMer
+            txtBoreMax.Visible = eauDeMer
+            lblUniteBore.Visible = eauDeMer
+            chlore.Visible = Not eauDeMer
+            txtChloreMin.Visible = Not eauDeMer
+            txtChloreMax.Visible = Not eauDeMer
+            lblUniteChlore.Visible = Not eauDeMer
+            potassium.Visible = Not eauDeMer
+            txtPotassiumMin.Visible = Not eauDeMer
+            txtPotassiumMax.Visible = Not eauDeMer
+            lblUnitePotassium.Visible = Not eauDeMer
+        End If
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    ''' <summary>
+    ''' An unchecked parameter keeps its values on screen but they cannot be changed; AlimDataRowAvecChamps
+    ''' saves it as Inactif.
+    ''' </summary>
+    Private Sub Temp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles temp.CheckedChanged
+        txtTempMin.Enabled = temp.Checked
+        txtTempMax.Enabled = temp.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub PH_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PH.CheckedChanged
+        txtPHMin.Enabled = PH.Checked
+        txtPHMax.Enabled = PH.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub GH_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GH.CheckedChanged
+        txtGHMin.Enabled = GH.Checked
+        txtGHMax.Enabled = GH.Checked
+        cbxUnitGH.Enabled = GH.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub KH_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KH.CheckedChanged
+        txtKHMin.Enabled = KH.Checked
+        txtKHMax.Enabled = KH.Checked
+        cbxUnitKH.Enabled = KH.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub NH3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NH3.CheckedChanged
+        txtNH3Min.Enabled = NH3.Checked
+        txtNH3Max.Enabled = NH3.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub NO2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NO2.CheckedChanged
+        txtNO2Min.Enabled = NO2.Checked
+        txtNO2Max.Enabled = NO2.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub NO3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NO3.CheckedChanged
+        txtNO3Min.Enabled = NO3.Checked
+        txtNO3Max.Enabled = NO3.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub O2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles O2.CheckedChanged
+        txtO2Min.Enabled = O2.Checked
+        txtO2Max.Enabled = O2.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub CO2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CO2.CheckedChanged
+        txtCO2Min.Enabled = CO2.Checked
+        txtCO2Max.Enabled = CO2.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Fe_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Fe.CheckedChanged
+        txtFeMin.Enabled = Fe.Checked
+        txtFeMax.Enabled = Fe.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub PO4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PO4.CheckedChanged
+        txtPO4Min.Enabled = PO4.Checked
+        txtPO4Max.Enabled = PO4.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Cuivre_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cuivre.CheckedChanged
+        txtCuivreMin.Enabled = cuivre.Checked
+        txtCuivreMax.Enabled = cuivre.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Conductivite_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles conductivite.CheckedChanged
+        txtConductiviteMin.Enabled = conductivite.Checked
+        txtConductiviteMax.Enabled = conductivite.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Silicate_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles silicate.CheckedChanged
+        txtSilicateMin.Enabled = silicate.Checked
+        txtSilicateMax.Enabled = silicate.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Densite_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles densite.CheckedChanged
+        txtDensiteMin.Enabled = densite.Checked
+        txtDensiteMax.Enabled = densite.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Salinite_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles salinite.CheckedChanged
+        txtSaliniteMin.Enabled = salinite.Checked
+        txtSaliniteMax.Enabled = salinite.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Calcium_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calcium.CheckedChanged
+        txtCalciumMin.Enabled = calcium.Checked
+        txtCalciumMax.Enabled = calcium.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Alcalin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles alcalin.CheckedChanged
+        txtAlcalinMin.Enabled = alcalin.Checked
+        txtAlcalinMax.Enabled = alcalin.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Magnesium_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles magnesium.CheckedChanged
+        txtMagnesiumMin.Enabled = magnesium.Checked
+        txtMagnesiumMax.Enabled = magnesium.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Potassium_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles potassium.CheckedChanged
+        txtPotassiumMin.Enabled = potassium.Checked
+        txtPotassiumMax.Enabled = potassium.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Chlore_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chlore.CheckedChanged
+        txtChloreMin.Enabled = chlore.Checked
+        txtChloreMax.Enabled = chlore.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Strontium_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Strontium.CheckedChanged
+        txtStrontiumMin.Enabled = Strontium.Checked
+        txtStrontiumMax.Enabled = Strontium.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Iode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Iode.CheckedChanged
+        txtIodeMin.Enabled = Iode.Checked
+        txtIodeMax.Enabled = Iode.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Bore_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bore.CheckedChanged
+        txtBoreMin.Enabled = Bore.Checked
+        txtBoreMax.Enabled = Bore.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Redox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Redox.CheckedChanged
+        txtRedoxMin.Enabled = Redox.Checked
+        txtRedoxMax.Enabled = Redox.Checked
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub Field_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTempMin.ValueChanged, txtTempMax.ValueChanged, txtPHMin.ValueChanged, txtPHMax.ValueChanged, txtGHMin.ValueChanged, txtGHMax.ValueChanged, txtKHMin.ValueChanged, txtKHMax.ValueChanged, txtNH3Min.ValueChanged, txtNH3Max.ValueChanged, txtNO2Min.ValueChanged, txtNO2Max.ValueChanged, txtNO3Min.ValueChanged, txtNO3Max.ValueChanged, txtO2Min.ValueChanged, txtO2Max.ValueChanged, txtCO2Min.ValueChanged, txtCO2Max.ValueChanged, txtFeMin.ValueChanged, txtFeMax.ValueChanged, txtPO4Min.ValueChanged, txtPO4Max.ValueChanged, txtCuivreMin.ValueChanged, txtCuivreMax.ValueChanged, txtConductiviteMin.ValueChanged, txtConductiviteMax.ValueChanged, txtSilicateMin.ValueChanged, txtSilicateMax.ValueChanged, txtDensiteMin.ValueChanged, txtDensiteMax.ValueChanged, txtSaliniteMin.ValueChanged, txtSaliniteMax.ValueChanged, txtCalciumMin.ValueChanged, txtCalciumMax.ValueChanged, txtAlcalinMin.ValueChanged, txtAlcalinMax.ValueChanged, txtMagnesiumMin.ValueChanged, txtMagnesiumMax.ValueChanged, txtPotassiumMin.ValueChanged, txtPotassiumMax.ValueChanged, txtChloreMin.ValueChanged, txtChloreMax.ValueChanged, txtStrontiumMin.ValueChanged, txtStrontiumMax.ValueChanged, txtIodeMin.ValueChanged, txtIodeMax.ValueChanged, txtBoreMin.ValueChanged, txtBoreMax.ValueChanged, txtRedoxMin.ValueChanged, txtRedoxMax.ValueChanged
+        Design(ConstantesCommunes.EventType.Population2)
+    End Sub
+
+    Private Sub CbxUnitGH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxUnitGH.SelectedIndexChanged
+        ' Same limits as the analysis form: 50 °dGH, 900 mg/L and 90 TH. The values are not converted.
+        Select Case cbxUnitGH.SelectedItem.ToString
+            Case DGH
+                txtGHMin.Maximum = 50
+                txtGHMax.Maximum = 50
+                txtGHMin.Increment = 1
+                txtGHMax.Increment = 1
+            Case MGL
+                txtGHMin.Maximum = 900
+                txtGHMax.Maximum = 900
+                txtGHMin.Increment = 50
+                txtGHMax.Increment = 50
+            Case TH
+                txtGHMin.Maximum = 90
+                txtGHMax.Maximum = 90
+                txtGHMin.Increment = 5
+                txtGHMax.Increment = 5
+        End Select
+        Design(ConstantesCommunes.EventType.Form)
+    End Sub
+
+    Private Sub CbxUnitKH_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxUnitKH.SelectedIndexChanged
+        ' Same limits as the analysis form: 25 °dKH, 450 mg/L and 45 TAC.
+        Select Case cbxUnitKH.SelectedItem.ToString
+            Case DKH
+                txtKHMin.Maximum = 25
+                txtKHMax.Maximum = 25
+                txtKHMin.Increment = 1
+                txtKHMax.Increment = 1
+            Case MGL
+                txtKHMin.Maximum = 450
+                txtKHMax.Maximum = 450
+                txtKHMin.Increment = 50
+                txtKHMax.Increment = 50
+            Case TAC
+                txtKHMin.Maximum = 45
+                txtKHMax.Maximum = 45
+                txtKHMin.Increment = 5
+                txtKHMax.Increment = 5
+        End Select
+        Design(ConstantesCommunes.EventType.Form)
+    End Sub
+
+    Private Sub BtnQuitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitter.Click
+        Me.Close()
+    End Sub
+
 End Class

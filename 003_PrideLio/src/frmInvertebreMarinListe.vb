@@ -28,7 +28,7 @@ Public Class frmInvertebreMarinListe
         'Si un aquarium a été spécifié, on l'affiche en entête :
         If inputNumIdAqua <> String.Empty Then
             Dim nomAquarium As String
-            nomAquarium = Me.mainForm.Bdd1.Aquarium.Select("numIdAqua=" & inputNumIdAqua)(0).Item("nom").ToString()
+            nomAquarium = mainForm.Bdd1.Aquarium.Select("numIdAqua=" & inputNumIdAqua)(0).Item("nom").ToString()
             Me.Text = Me.Text & " " & My.Resources.aquarium & " " & nomAquarium & ")"
         Else    'Sinon, pas de transfert à faire (car pas d'aquarium de destination):
             ' Without a given tank, transfer stays hidden, so the transfer handler always has a
@@ -183,9 +183,9 @@ Public Class frmInvertebreMarinListe
         If inputNumIdAqua <> String.Empty Then        'affichage des invertébrés actifs ou morts d'un aquarium donné :
             ' The tank id is compared as quoted text here. Only rows with statut Actif or Mort are
             ' listed.
-            rows = Me.mainForm.Bdd1.Invertebre.Select("(statut ='Actif' or statut='Mort') and numIdAqua ='" & inputNumIdAqua & "'")
+            rows = mainForm.Bdd1.Invertebre.Select("(statut ='Actif' or statut='Mort') and numIdAqua ='" & inputNumIdAqua & "'")
         Else        'affichage de tous les invertébrés actifs ou morts :
-            rows = Me.mainForm.Bdd1.Invertebre.Select("statut ='Actif' or statut='Mort'")
+            rows = mainForm.Bdd1.Invertebre.Select("statut ='Actif' or statut='Mort'")
         End If
         Dim aquarium As String = String.Empty
         Dim magasin As String = String.Empty
@@ -210,8 +210,8 @@ Public Class frmInvertebreMarinListe
         For i As Integer = 0 To CInt(rows.Length - 1) Step 1
             ' Every invertebrate's numIdMag and numIdAqua must match a row in Magasin and
             ' Aquarium, because the first match is taken without checking for an empty result.
-            magasin = Me.mainForm.Bdd1.Magasin.Select("numIdMag=" & rows(i).Item("numIdMag").ToString())(0).Item("nom").ToString()
-            aquarium = Me.mainForm.Bdd1.Aquarium.Select("numIdAqua=" & rows(i).Item("numIdAqua").ToString())(0).Item("nom").ToString()
+            magasin = mainForm.Bdd1.Magasin.Select("numIdMag=" & rows(i).Item("numIdMag").ToString())(0).Item("nom").ToString()
+            aquarium = mainForm.Bdd1.Aquarium.Select("numIdAqua=" & rows(i).Item("numIdAqua").ToString())(0).Item("nom").ToString()
 
             If rows(i).Item("statut").ToString() = "Actif" Then
                 res = My.Resources.ServiceOK
@@ -348,9 +348,9 @@ Public Class frmInvertebreMarinListe
         Dim objAqua() As DataRow
         Dim objMag() As DataRow
         For j As Integer = 0 To Me.dgvInvertebre.RowCount - 1
-            objAqua = Me.mainForm.Bdd1.Aquarium.Select("numIdAqua=" & Me.dgvInvertebre.Rows(j).Cells(Me.numIdAqua.Name).Value.ToString())
+            objAqua = mainForm.Bdd1.Aquarium.Select("numIdAqua=" & Me.dgvInvertebre.Rows(j).Cells(Me.numIdAqua.Name).Value.ToString())
             Me.dgvInvertebre.Rows(j).Cells(Me.aquarium.Name).Value = objAqua(0)("nom").ToString()
-            objMag = Me.mainForm.Bdd1.Magasin.Select("numIdMag=" & Me.dgvInvertebre.Rows(j).Cells(Me.numIdMag.Name).Value.ToString())
+            objMag = mainForm.Bdd1.Magasin.Select("numIdMag=" & Me.dgvInvertebre.Rows(j).Cells(Me.numIdMag.Name).Value.ToString())
             Me.dgvInvertebre.Rows(j).Cells(Me.magasin.Name).Value = objMag(0)("nom").ToString()
         Next
     End Sub

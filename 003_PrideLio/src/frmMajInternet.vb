@@ -135,7 +135,7 @@ Public Class frmMajInternet
 #Region "Fonctions"
     Public Sub GestionBouton()
 
-        If (Not IsMonoExec()) OrElse (IsMonoExec() AndAlso IsMonoWindows()) Then
+        If (Not FonctionsCommunes.IsMonoExec()) OrElse (FonctionsCommunes.IsMonoExec() AndAlso FonctionsCommunes.IsMonoWindows()) Then
             MajLogicielOk()
             gbxMajDonnées.Visible = False
             btnToutMettreAJour.Visible = False

@@ -9,7 +9,8 @@ Imports Obmetor.Common.FonctionsCommunes
 Partial Public Class mainForm
     Inherits System.Windows.Forms.Form
 
-    Public Shared Bdd1 As bdd
+    Public Shared Bdd1 As New bdd()
+    Public Shared BddTemp1 As New bddTemp()
 
     Dim nwEntretien As New NotifyWindow
 
