@@ -125,7 +125,12 @@ Partial Public Class FonctionsPrideLio
     Public Shared Function VerifyVersionOffline(ByRef infoOffline As String) As Boolean
         Dim result As Boolean
 
-        infoOffline = FonctionsCommunes.DecryptFileToString(ConstantesCommunes.CHEMIN_LOCAL_LICENCE, "LICENCE_KEY_PLACEHOLDER")
+        ' The key in this code is a placeholder that DES refuses: the licence then reads as absent.
+        Try
+            infoOffline = FonctionsCommunes.DecryptFileToString(ConstantesCommunes.CHEMIN_LOCAL_LICENCE, "LICENCE_KEY_PLACEHOLDER")
+        Catch ex As Exception
+            infoOffline = String.Empty
+        End Try
 
         Dim email As String = String.Empty, firstname As String = String.Empty, lastname As String = String.Empty, serial As String = String.Empty, activation As String = String.Empty, datefin As String = String.Empty
         Dim infoOnline As String = String.Empty
