@@ -1,18 +1,17 @@
 Imports System.IO
 Imports System.Xml
 Imports DalmeNia
-Imports Obmetor.Common
 Imports Xunit
 
 <Collection("Serveur de remplacement")>
 Public Class DalmeNiaTests
 
-    ' Le serveur de remplacement (stubs/WebServer) sur un port libre, atteint par le proxy des options
+    ' Le serveur de remplacement (stubs/WebServer) sur un port libre, atteint comme le proxy de
+    ' l'environnement (http_proxy), celui que GetFile prend quand les options n'en donnent pas
     Friend Shared Function DemarrerServeur(dossier As String) As WebServer.Serveur
         Dim serveur As New WebServer.Serveur(0, dossier)
         serveur.Demarrer()
-        ConstantesCommunes.PROXY_ADR = "127.0.0.1"
-        ConstantesCommunes.PROXY_PORT = serveur.Port
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", serveur.Port)
         File.WriteAllText(Path.Combine(Directory.CreateDirectory(Path.Combine(dossier, "www.google.com")).FullName, "index.html"), "<html></html>")
         Return serveur
     End Function
