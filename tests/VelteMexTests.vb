@@ -1,0 +1,60 @@
+Imports VelteMex
+Imports Xunit
+
+Public Class VelteMexTests
+
+    Private Shared Function Champ(Of T As Control)(calculatrice As MainForm, nom As String) As T
+        Return DirectCast(calculatrice.Controls.Find(nom, True).Single(), T)
+    End Function
+
+    Private Shared Function Resultat(calculatrice As MainForm, nom As String) As Double
+        Return CDbl(Champ(Of TextBox)(calculatrice, nom).Text)
+    End Function
+
+    <Fact>
+    Public Sub DonneesChangeCalculeVolumesChauffageEtPoids()
+        Using calculatrice As New MainForm()
+            ' Valeurs par défaut : 100 x 40 x 40 cm, 4 cm de gravier, verre de 6 mm, 2 kg de décor, 20 °C / 26 °C, avec couvercle.
+            calculatrice.DonneesChange()
+            Assert.Equal(160, Resultat(calculatrice, "txtResVolumeBrut"), 6)
+            Assert.Equal(136, Resultat(calculatrice, "txtResVolumeUtile"), 6)
+            Assert.Equal(125, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
+            Assert.Equal(24, Resultat(calculatrice, "txtPoidsGravier"), 6)
+            Assert.Equal(184.8, Resultat(calculatrice, "txtPoidsTotal"), 6)
+
+            ' Cocher "aquarium ouvert" recalcule : 140,8 W arrondis à 150, et 25 % de marge donnent 200.
+            Champ(Of CheckBox)(calculatrice, "ckbAquaOuvert").Checked = True
+            Assert.Equal(150, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
+            Assert.Contains("une résistance de 200 Watts", Champ(Of TextBox)(calculatrice, "TextBoxResume").Text)
+
+            ' Un bac de 60 x 30 x 35 cm, saisi champ par champ.
+            Champ(Of NumericUpDown)(calculatrice, "numLongueur").Value = 60
+            Champ(Of NumericUpDown)(calculatrice, "numLargeur").Value = 30
+            Champ(Of NumericUpDown)(calculatrice, "numHauteur").Value = 35
+            Assert.Equal(63, Resultat(calculatrice, "txtResVolumeBrut"), 6)
+            Assert.Equal(53.55, Resultat(calculatrice, "txtResVolumeUtile"), 6)
+            Assert.Equal(100, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
+            Assert.Equal(10.8, Resultat(calculatrice, "txtPoidsGravier"), 6)
+            Assert.Equal(78.5, Resultat(calculatrice, "txtPoidsTotal"), 6)
+            Champ(Of CheckBox)(calculatrice, "ckbAquaOuvert").Checked = False
+            Assert.Equal(75, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConversionsDeDureteDansLesDeuxSens()
+        Using calculatrice As New MainForm()
+            ' °GH vers °TH et ppm.
+            Champ(Of NumericUpDown)(calculatrice, "numDGH").Value = 5
+            Assert.Equal(8.925, CDbl(Champ(Of NumericUpDown)(calculatrice, "numFTH").Value), 3)
+            Assert.Equal(89.25, CDbl(Champ(Of NumericUpDown)(calculatrice, "numPPMT").Value), 3)
+
+            ' ppm vers °TAC et °KH, avec le texte de la barre.
+            Champ(Of NumericUpDown)(calculatrice, "numPPMC").Value = 100
+            Assert.Equal(10, CDbl(Champ(Of NumericUpDown)(calculatrice, "numFTAC").Value), 3)
+            Assert.Equal(5.602, CDbl(Champ(Of NumericUpDown)(calculatrice, "numDKH").Value), 3)
+            Assert.StartsWith("Eau douce", Champ(Of Label)(calculatrice, "lblResumeDureteCarbonatee").Text)
+        End Using
+    End Sub
+
+End Class
