@@ -8,57 +8,57 @@ Public Class BddXmlTests
 
     <Fact>
     Public Sub EnregistrementPuisLectureRendLesMemesLignes()
-        Dim bdd1 = mainForm.Bdd1
+        Dim bdd1 As DataSet = mainForm.Bdd1
         For Each table As DataTable In bdd1.Tables
             table.Clear()
         Next
-        Dim aqua = bdd1.Aquarium.NewRow()
+        Dim aqua = bdd1.Tables("Aquarium").NewRow()
         aqua("numIdAqua") = 7
         aqua("nom") = "Bac du salon é"
         aqua("type") = "Eau douce"
         aqua("statut") = "Actif"
-        bdd1.Aquarium.Rows.Add(aqua)
-        Dim poisson = bdd1.Poisson.NewRow()
+        bdd1.Tables("Aquarium").Rows.Add(aqua)
+        Dim poisson = bdd1.Tables("Poisson").NewRow()
         poisson("numIdPoisson") = 3
         poisson("numIdAqua") = 7
         poisson("nomSci") = "Paracheirodon innesi"
         poisson("statut") = "Actif"
-        bdd1.Poisson.Rows.Add(poisson)
-        Dim analyse = bdd1.ParametreEau.NewRow()
+        bdd1.Tables("Poisson").Rows.Add(poisson)
+        Dim analyse = bdd1.Tables("ParametreEau").NewRow()
         analyse("numIdParametreEau") = 11
         analyse("numIdAqua") = 7
         analyse("PH") = 6.8D
-        bdd1.ParametreEau.Rows.Add(analyse)
+        bdd1.Tables("ParametreEau").Rows.Add(analyse)
 
         FonctionsPrideLio.EnregistrerBaseDeDonnees()
         ' The file holds the compressed form, not the plain XML.
         Assert.DoesNotContain("Paracheirodon", File.ReadAllText(ConstantesCommunes.CHEMIN_LOCAL_BDD_XML))
-        bdd1.Aquarium.Clear()
-        bdd1.Poisson.Clear()
-        bdd1.ParametreEau.Clear()
+        bdd1.Tables("Aquarium").Clear()
+        bdd1.Tables("Poisson").Clear()
+        bdd1.Tables("ParametreEau").Clear()
         FonctionsPrideLio.LectureXmlEnBdd()
 
-        Assert.Equal("Bac du salon é", bdd1.Aquarium.Select("numIdAqua=7")(0)("nom"))
-        Assert.Equal("Paracheirodon innesi", bdd1.Poisson.Select("numIdPoisson=3")(0)("nomSci"))
-        Assert.Equal(6.8D, CDec(bdd1.ParametreEau.Select("numIdParametreEau=11")(0)("PH")))
-        Assert.Equal(1, bdd1.Aquarium.Rows.Count)
+        Assert.Equal("Bac du salon é", bdd1.Tables("Aquarium").Select("numIdAqua=7")(0)("nom"))
+        Assert.Equal("Paracheirodon innesi", bdd1.Tables("Poisson").Select("numIdPoisson=3")(0)("nomSci"))
+        Assert.Equal(6.8D, CDec(bdd1.Tables("ParametreEau").Select("numIdParametreEau=11")(0)("PH")))
+        Assert.Equal(1, bdd1.Tables("Aquarium").Rows.Count)
     End Sub
 
     <Fact>
     Public Sub ChargeBddSurUneInstallationVideCreeLesLignesParDefaut()
         File.Delete(ConstantesCommunes.CHEMIN_LOCAL_BDD_XML)
         FonctionsPrideLio.LectureXmlEnBdd()
-        Assert.Equal(0, mainForm.Bdd1.Options.Rows.Count)
+        Assert.Equal(0, mainForm.Bdd1.Tables("Options").Rows.Count)
 
         FonctionsPrideLio.ChargeBdd(False)
 
-        Dim bdd1 = mainForm.Bdd1
-        Assert.Equal(1, bdd1.Options.Rows.Count)
-        Assert.Equal("3", bdd1.Options.Rows(0)("nbJoursAvantRappels").ToString())
-        Assert.Equal("False", bdd1.Options.Rows(0)("pro").ToString())
-        Assert.Single(bdd1.Aquarium.Select("numIdAqua=0"))
-        Assert.Single(bdd1.ParametreEauSeuils.Select("numIdAqua=0"))
-        Assert.Single(bdd1.blocNotes.Select("numIdBlocNotes=0"))
+        Dim bdd1 As DataSet = mainForm.Bdd1
+        Assert.Equal(1, bdd1.Tables("Options").Rows.Count)
+        Assert.Equal("3", bdd1.Tables("Options").Rows(0)("nbJoursAvantRappels").ToString())
+        Assert.Equal("False", bdd1.Tables("Options").Rows(0)("pro").ToString())
+        Assert.Single(bdd1.Tables("Aquarium").Select("numIdAqua=0"))
+        Assert.Single(bdd1.Tables("ParametreEauSeuils").Select("numIdAqua=0"))
+        Assert.Single(bdd1.Tables("BlocNotes").Select("numIdBlocNotes=0"))
         Assert.Equal("Français", ConstantesCommunes.LANGUE)
     End Sub
 

@@ -2,7 +2,7 @@ Imports Obmetor.Common
 
 ''' <summary>
 ''' Slideshow of the active photos of one aquarium (all aquariums when inputNumIdAqua is empty), in
-''' date order: a new photo every few seconds, a click or the right arrow shows the next one,
+''' date order, the window title giving its rank and comment: a new photo every few seconds, a click or the right arrow shows the next one,
 ''' the left arrow the previous one, Escape closes.
 ''' </summary>
 Public Class frmDiaporamaPreview
@@ -13,7 +13,6 @@ Public Class frmDiaporamaPreview
     Public inputNumIdAqua As String = String.Empty
 
     Private WithEvents pbxPhoto As New PictureBox With {.Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.Zoom, .BackColor = Color.Black}
-    Private WithEvents lblCommentaire As New Label With {.Dock = DockStyle.Bottom, .Height = 24, .TextAlign = ContentAlignment.MiddleCenter}
     Private WithEvents tmrDiaporama As New Timer With {.Interval = 3000}
     Private photos As New List(Of DataRow)
     Private indexPhoto As Integer = -1
@@ -23,8 +22,6 @@ Public Class frmDiaporamaPreview
         Me.Size = New Size(800, 600)
         Me.KeyPreview = True
         Me.Controls.Add(pbxPhoto)
-        Me.Controls.Add(lblCommentaire)
-        pbxPhoto.BringToFront()
     End Sub
 
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -53,14 +50,14 @@ Public Class frmDiaporamaPreview
     ''' </summary>
     Private Sub AfficherPhoto(pas As Integer)
         If photos.Count = 0 Then
-            lblCommentaire.Text = "0 / 0"
+            Me.Text = "0 / 0"
             Exit Sub
         End If
         indexPhoto = (indexPhoto + pas + photos.Count) Mod photos.Count
         Dim dr As DataRow = photos(indexPhoto)
         If pbxPhoto.Image IsNot Nothing Then pbxPhoto.Image.Dispose()
         pbxPhoto.Image = FonctionsCommunes.FromFile(CheminPhoto(dr))
-        lblCommentaire.Text = (indexPhoto + 1).ToString & " / " & photos.Count.ToString & "   " & dr("commentaire").ToString
+        Me.Text = (indexPhoto + 1).ToString & " / " & photos.Count.ToString & "   " & dr("commentaire").ToString
     End Sub
 
     Private Sub TmrDiaporama_Tick(sender As Object, e As EventArgs) Handles tmrDiaporama.Tick
