@@ -6,6 +6,15 @@ Imports Xunit
 <Collection("PrideLio")>
 Public Class BddXmlTests
 
+    ' Sous le testhost, Application.StartupPath est le dossier du SDK : bdd.xml va dans un dossier temporaire et
+    ' les données de référence sont lues dans le Obmetor.Database.dll construit.
+    Shared Sub New()
+        Dim dossier = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(dossier)
+        ConstantesCommunes.CHEMIN_LOCAL_BDD_XML = Path.Combine(dossier, "bdd.xml")
+        ConstantesCommunes.FICHIER_DATABASE = GetType(Obmetor.Database.Database).Assembly.Location
+    End Sub
+
     <Fact>
     Public Sub EnregistrementPuisLectureRendLesMemesLignes()
         Dim bdd1 As DataSet = mainForm.Bdd1
@@ -27,6 +36,7 @@ Public Class BddXmlTests
         Dim analyse = bdd1.Tables("ParametreEau").NewRow()
         analyse("numIdParametreEau") = 11
         analyse("numIdAqua") = 7
+        analyse("date") = "14/12/2026"
         analyse("PH") = 6.8D
         bdd1.Tables("ParametreEau").Rows.Add(analyse)
 
@@ -59,6 +69,9 @@ Public Class BddXmlTests
         Assert.Single(bdd1.Tables("Aquarium").Select("numIdAqua=0"))
         Assert.Single(bdd1.Tables("ParametreEauSeuils").Select("numIdAqua=0"))
         Assert.Single(bdd1.Tables("BlocNotes").Select("numIdBlocNotes=0"))
+        ' Les marques et la liste des poissons viennent de Obmetor.Database.dll.
+        Assert.Single(bdd1.Tables("Marque").Select("nom='Eheim'"))
+        Assert.NotEmpty(CType(mainForm.BddTemp1, DataSet).Tables("lstPoissons").Select("nomSci='Paracheirodon innesi'"))
         Assert.Equal("Français", ConstantesCommunes.LANGUE)
     End Sub
 
