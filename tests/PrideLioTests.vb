@@ -3,7 +3,9 @@ Imports Obmetor.Common
 Imports PrideLio
 Imports Xunit
 
-<Collection("PrideLio")>
+' Les formulaires WinForms de Mono ne supportent pas d'être créés sur plusieurs fils à la fois : les tests tournent l'un après l'autre.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class BddXmlTests
 
     ' Sous le testhost, Application.StartupPath est le dossier du SDK : bdd.xml va dans un dossier temporaire et
