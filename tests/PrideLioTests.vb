@@ -6,7 +6,7 @@ Imports Xunit
 ' Les formulaires WinForms de Mono ne supportent pas d'être créés sur plusieurs fils à la fois : les tests tournent l'un après l'autre.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-Public Class BddXmlTests
+Public Class PrideLioTests
 
     ' Sous le testhost, Application.StartupPath est le dossier du SDK : bdd.xml va dans un dossier temporaire et
     ' les données de référence sont lues dans le Obmetor.Database.dll construit.
@@ -75,6 +75,49 @@ Public Class BddXmlTests
         Assert.Single(bdd1.Tables("Marque").Select("nom='Eheim'"))
         Assert.NotEmpty(CType(mainForm.BddTemp1, DataSet).Tables("lstPoissons").Select("nomSci='Paracheirodon innesi'"))
         Assert.Equal("Français", ConstantesCommunes.LANGUE)
+    End Sub
+
+    Private Shared Function Champ(Of T As Control)(f As Form, nom As String) As T
+        Return CType(f.Controls.Find(nom, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub LesSeuilsEnregistresReviennentEtSuiventLeTypeDEau()
+        Dim bdd1 As DataSet = mainForm.Bdd1
+        For Each table As DataTable In bdd1.Tables
+            table.Clear()
+        Next
+        For Each aqua In {New Object() {1, "Récif", "Eau de mer"}, New Object() {2, "Amazone", "Amazonien"}}
+            Dim ligne = bdd1.Tables("Aquarium").NewRow()
+            ligne("numIdAqua") = aqua(0)
+            ligne("nom") = aqua(1)
+            ligne("type") = aqua(2)
+            ligne("statut") = "Actif"
+            bdd1.Tables("Aquarium").Rows.Add(ligne)
+        Next
+
+        Dim seuils As New FrmParametresEauSeuils With {.inputNumIdAqua = "1"}
+        seuils.Show()
+        Assert.False(Champ(Of Button)(seuils, "btnEnregistrer").Enabled)
+        Assert.True(Champ(Of NumericUpDown)(seuils, "txtDensiteMin").Visible)
+        Assert.False(Champ(Of NumericUpDown)(seuils, "txtChloreMin").Visible)
+        Champ(Of CheckBox)(seuils, "temp").Checked = True
+        Champ(Of NumericUpDown)(seuils, "txtTempMin").Value = 24
+        Champ(Of NumericUpDown)(seuils, "txtTempMax").Value = 28
+        Assert.True(Champ(Of Button)(seuils, "btnEnregistrer").Enabled)
+        Champ(Of Button)(seuils, "btnEnregistrer").PerformClick()
+        seuils.Close()
+
+        seuils = New FrmParametresEauSeuils With {.inputNumIdAqua = "1"}
+        seuils.Show()
+        Assert.True(Champ(Of CheckBox)(seuils, "temp").Checked)
+        Assert.Equal(24D, Champ(Of NumericUpDown)(seuils, "txtTempMin").Value)
+        Assert.True(Champ(Of NumericUpDown)(seuils, "txtTempMax").Enabled)
+        Assert.False(Champ(Of NumericUpDown)(seuils, "txtPHMax").Enabled)
+        Champ(Of ComboBox)(seuils, "cbxAquarium").SelectedValue = 2
+        Assert.False(Champ(Of NumericUpDown)(seuils, "txtDensiteMin").Visible)
+        Assert.True(Champ(Of NumericUpDown)(seuils, "txtChloreMin").Visible)
+        seuils.Close()
     End Sub
 
 End Class
