@@ -31,4 +31,16 @@ Public Class WebServerTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub LaVerificationDeLicenceRefuseToujours()
+        Dim web = DalmeNiaTests.DemarrerServeur(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName)
+        Try
+            Dim info As String = String.Empty
+            Assert.Equal("False", PrideLio.FonctionsPrideLio.VerifyVersionOnline("donateur@example.org", "0123-4567-89AB", False, info))
+            Assert.Equal(String.Empty, info)
+        Finally
+            web.Arreter()
+        End Try
+    End Sub
+
 End Class
