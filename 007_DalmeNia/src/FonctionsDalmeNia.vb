@@ -407,9 +407,7 @@ Public Class FonctionsDalmeNia
         'récup page google
         Dim page As String = "https://www.google.com/search?tbm=isch&start=" & index.ToString() & "&q=" & search & "&surl=1"
         Dim lstImages As New List(Of String)()
-        Application.DoEvents()
         Dim htmlgoogle As String = GetFile(page, System.Text.Encoding.[Default])
-        Application.DoEvents()
         'traitement page html pour récupération des images
         Dim posDebut As Integer = 0
         Dim posTempDebut As Integer = 0
@@ -445,8 +443,6 @@ Public Class FonctionsDalmeNia
                         image = htmlgoogle.Substring(posDebut, posFin - posDebut)
                         lstImages.Add(image)
                     End If
-
-                    Application.DoEvents()
                 End If
             End If
         Loop
