@@ -112,6 +112,7 @@ Partial Public Class FrmEntretienListe
         Dim nomProduit As String = String.Empty
         Dim produits() As DataRow
         Dim periodicite As String = String.Empty
+        Dim idAqua As String = String.Empty
 
         dgvEntretien.Rows.Clear()
         For i As Integer = 0 To entretiens.Length - 1
@@ -120,6 +121,7 @@ Partial Public Class FrmEntretienListe
             nomAqua = String.Empty
             nomMat = String.Empty
             nomProduit = String.Empty
+            idAqua = entretiens(i).Item("numIdAqua").ToString
 
             ' typeAquaMat can hold several of the letters A, M and P, and each is tested on its
             ' own. An aquarium found through the material or the product overwrites the task's own
@@ -136,6 +138,7 @@ Partial Public Class FrmEntretienListe
                 ' "0" means the material is not attached to an aquarium, and the name from the
                 ' task's own aquarium is kept.
                 If mats(0).Item("numIdAqua").ToString <> "0" Then
+                    idAqua = mats(0).Item("numIdAqua").ToString
                     nomAqua = mainForm.Bdd1.Aquarium.Select("numIdAqua=" & mats(0).Item("numIdAqua").ToString)(0).Item("nom").ToString
                 End If
             End If
@@ -144,9 +147,13 @@ Partial Public Class FrmEntretienListe
                 produits = mainForm.Bdd1.Produit.Select("numIdProduit=" & entretiens(i).Item("numIdProduit").ToString)
                 nomProduit = produits(0).Item("nom").ToString
                 If produits(0).Item("numIdAqua").ToString <> "0" Then
+                    idAqua = produits(0).Item("numIdAqua").ToString
                     nomAqua = mainForm.Bdd1.Aquarium.Select("numIdAqua=" & produits(0).Item("numIdAqua").ToString)(0).Item("nom").ToString
                 End If
             End If
+
+            ' Opened from an aquarium's summary: only the tasks of that aquarium
+            If inputNumIdAqua <> String.Empty AndAlso idAqua <> inputNumIdAqua Then Continue For
 
             ' Périodicité pour affichage : mise en clair
             If Convert.IsDBNull(entretiens(i).Item("periodicite")) AndAlso Convert.IsDBNull(entretiens(i).Item("nbJours")) Then

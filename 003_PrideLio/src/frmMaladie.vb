@@ -398,6 +398,8 @@ Public Class frmMaladie
             If element IsNot Nothing Then
                 FormateRichText(element)
             End If
+            ' Détails opens the reference on the diseases that it holds
+            btnDetails.Visible = element IsNot Nothing
         End If
     End Sub
 
