@@ -101,7 +101,7 @@ Public Class ConstantesCommunes
 #Region "Statuts de fiche"
 
     ''' <summary>
-    ''' Members start at 1, so an unassigned EventType (0, Undefined) matches no event.
+    ''' Load and Changed start at 1, so an unassigned EventType (0, Undefined) matches no event.
     ''' Each form names its own events: the names of a form's loading join Load, those of a change
     ''' join Changed.
     ''' </summary>
