@@ -62,12 +62,11 @@ Partial Public Class mainForm
 #Region "Ouverture des fiches"
 
     ''' <summary>
-    ''' Ouvre une fiche détail en création, comme AjouterAxolotlToolStripMenuItem_Click.
+    ''' Ouvre une fiche détail en création, comme AjouterAxolotlToolStripMenuItem_Click. La fiche est
+    ''' l'instance par défaut : celle d'une ouverture précédente, libérée, a déjà été remplacée.
     ''' </summary>
     Private Sub OuvrirEnCreation(ByVal fiche As Form)
-        fiche.Close()
         CObj(fiche).inputModeOuverture = MODE_CREATION
-        fiche.Visible = False
         fiche.ShowDialog()
         fiche.Dispose()
     End Sub
@@ -77,8 +76,6 @@ Partial Public Class mainForm
     ''' limitée à l'aquarium de l'onglet courant.
     ''' </summary>
     Private Sub OuvrirListe(ByVal liste As Form, ByVal globale As Boolean)
-        liste.Close()
-        liste.Visible = False
         If Not globale AndAlso MdiTabControl.TabPages.SelectedTab IsNot Nothing Then
             CObj(liste).inputNumIdAqua = DirectCast(MdiTabControl.TabPages.SelectedTab.Form, FrmRecapitulatif).inputValeur
         End If
