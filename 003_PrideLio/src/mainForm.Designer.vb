@@ -547,6 +547,7 @@ Partial Class mainForm
         'ToolStripSeparator15
         '
         Me.ToolStripSeparator15.Name = "ToolStripSeparator15"
+        Me.ToolStripSeparator15.Visible = False
         '
         'CacherMainToolStripMenuItem
         '
