@@ -8,8 +8,7 @@ Public Class FonctionsDalmeNia
     'VERIFA CONNECTION
     Public Shared Function IsConnected() As Boolean
         Try
-            GetFile("http://www.google.com", System.Text.Encoding.UTF8)
-            Return True
+            Return GetFile("http://www.google.com", System.Text.Encoding.UTF8) <> String.Empty
         Catch ex As Exception
             Return False
         End Try
@@ -408,9 +407,7 @@ Public Class FonctionsDalmeNia
         'récup page google
         Dim page As String = "https://www.google.com/search?tbm=isch&start=" & index.ToString() & "&q=" & search & "&surl=1"
         Dim lstImages As New List(Of String)()
-        Application.DoEvents()
         Dim htmlgoogle As String = GetFile(page, System.Text.Encoding.[Default])
-        Application.DoEvents()
         'traitement page html pour récupération des images
         Dim posDebut As Integer = 0
         Dim posTempDebut As Integer = 0
@@ -446,8 +443,6 @@ Public Class FonctionsDalmeNia
                         image = htmlgoogle.Substring(posDebut, posFin - posDebut)
                         lstImages.Add(image)
                     End If
-
-                    Application.DoEvents()
                 End If
             End If
         Loop
