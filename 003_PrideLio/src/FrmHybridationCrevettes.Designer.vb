@@ -43,6 +43,7 @@ Partial Class FrmHybridationCrevettes
         '
         'FrmHybridationCrevettes
         '
+        Me.CancelButton = Me.btnQuitterInvisible
         Me.ClientSize = New System.Drawing.Size(900, 700)
         Me.Controls.Add(Me.picHybridations)
         Me.Controls.Add(Me.flpLegende)

@@ -73,6 +73,7 @@ Partial Class FrmOptions
         '
         'FrmOptions
         '
+        Me.CancelButton = Me.btnQuitter
         Me.ClientSize = New System.Drawing.Size(484, 620)
         Me.Controls.Add(Me.tlpOptions)
         Me.Controls.Add(Me.pnlBoutons)
