@@ -38,3 +38,87 @@ Public Class DatabaseTests
     End Sub
 
 End Class
+
+Public Class VelreTraTests
+
+    Public Sub New()
+        ConstantesCommunes.FICHIER_DATABASE = GetType(Database).Assembly.Location
+    End Sub
+
+    Private Shared Function Trouver(Of T As Control)(parent As Control, nom As String) As T
+        Return CType(parent.Controls.Find(nom, True).Single(), T)
+    End Function
+
+    ' Chaque ligne : le nom d'InputType passé par l'appelant, la liste de l'onglet qu'il doit ouvrir, la recherche
+    ' (inputNomSci), la fiche trouvée et un extrait de son détail ; le statut compte les fiches chargées.
+    <Theory>
+    <InlineData("AxolotlNomSci", "LstPoissons", "Ambystoma mexicanum", "Ambystoma mexicanum", "Xochimilco", "4 poissons")>
+    <InlineData("Poisson", "LstPoissons", "guppy", "Poecilia reticulata", "Poeciliidae", "4 poissons")>
+    <InlineData("PoissonCestTropBeau", "LstPoissons", "Paracheirodon innesi", "Paracheirodon innesi", "Characidae", "4 poissons")>
+    <InlineData("NomSci", "LstPlantes", "Microsorum pteropus", "Microsorum pteropus", "rhizome", "3 plantes")>
+    <InlineData("Algues", "LstAlgues", "diatom", "Diatomées (Bacillariophyceae)", "silicates", "3 algues")>
+    <InlineData("Escargot", "LstEscargots", "Melanoides tuberculata", "Melanoides tuberculata", "opercule", "3 escargots")>
+    <InlineData("Crustacés", "LstCrustaces", "Neocaridina davidi", "Neocaridina davidi", "Taïwan", "3 crustacés")>
+    <InlineData("maladie", "LstMaladies", "Hydropisie", "Hydropisie", "pomme de pin", "3 maladies")>
+    <InlineData("Clubs", "LstClubs", "killi", "Killi Club de France", "Cyprinodontiformes", "3 clubs")>
+    <InlineData("Produits", "LstProduits", "ferropol", "JBL Ferropol", "Engrais", "3 produits")>
+    <InlineData("Livres", "LstLivres", "walstad", "Ecology of the Planted Aquarium", "Echinodorus", "3 livres")>
+    <InlineData("Magasins", "LstMagasins", "zooplus", "Zooplus", "Allemagne", "3 magasins")>
+    <InlineData("Fabricants", "LstFabricants", "eheim", "Eheim", "Deizisau", "4 fabricants")>
+    <InlineData("Coraux", "LstCoraux", "euphyllia", "Euphyllia ancora", "Euphyllia_ancora", "3 coraux")>
+    <InlineData("InvertebresMarins", "LstInvertebres", "oursin", "Diadema setosum", "Diadema_setosum", "3 invertébrés marins")>
+    Public Sub LOngletDeLAppelantTrouveSaFiche(onglet As String, liste As String, recherche As String, fiche As String, detail As String, statut As String)
+        Using f As New VelreTra.mainFormVelreTra With {
+                .inputOnglet = CType([Enum].Parse(GetType(VelreTra.mainFormVelreTra.InputType), onglet), VelreTra.mainFormVelreTra.InputType),
+                .inputNomSci = recherche}
+            f.Show()
+            Dim lst = Trouver(Of ListBox)(f, liste)
+            Assert.Equal(New Object() {fiche}, lst.Items.Cast(Of Object)().ToArray())
+            Assert.Equal(fiche, lst.SelectedItem)
+            Dim uc As Control = lst
+            Do Until TypeOf uc Is UserControl
+                uc = uc.Parent
+            Loop
+            Assert.Contains(detail, Trouver(Of RichTextBox)(uc, "richText").Text)
+            Assert.StartsWith(statut & " chargé", Trouver(Of StatusStrip)(f, "StatusStrip").Items(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaRechercheParParametresDeLEauLitLesDecimalesDeLaBase()
+        Using uc As New VelreTra.UcPoissons
+            Trouver(Of ComboBox)(uc, "cbxCriteresPoisson").SelectedItem = "Tous"
+            uc.ChargerFichierPoissons()
+            Trouver(Of TextBox)(uc, "txtTaille").Text = "4"
+            uc.AlimenterListePoissonsMultiCriteres()
+            Assert.Equal(New Object() {"Paracheirodon innesi"}, Trouver(Of ListBox)(uc, "LstPoissons").Items.Cast(Of Object)().ToArray())
+            Trouver(Of TextBox)(uc, "txtTaille").Text = ""
+            Trouver(Of TextBox)(uc, "txtTemp").Text = "15"
+            uc.AlimenterListePoissonsMultiCriteres()
+            Assert.Equal(New Object() {"Ambystoma mexicanum"}, Trouver(Of ListBox)(uc, "LstPoissons").Items.Cast(Of Object)().ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LeFiltreParTypeDInvertebreMontreLaFicheChoisie()
+        Using uc As New VelreTra.UcInvertebres
+            uc.ChargerFichierInvertebres()
+            Trouver(Of ComboBox)(uc, "cbxCriteresInvertebres").SelectedItem = "Anémone"
+            Dim lst = Trouver(Of ListBox)(uc, "LstInvertebres")
+            Assert.Equal(New Object() {"Entacmaea quadricolor"}, lst.Items.Cast(Of Object)().ToArray())
+            lst.SelectedIndex = 0
+            Assert.Contains("Anémone à bulles", Trouver(Of RichTextBox)(uc, "richText").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LesNourrituresSontLuesSousLaBaliseQueLitPrideLio()
+        Using uc As New VelreTra.ucNourritures
+            Trouver(Of ComboBox)(uc, "cbxCriteresNourriture").SelectedItem = "Tous"
+            uc.ChargerFichierNourritures()
+            Trouver(Of TextBox)(uc, "txtRechercheNourriture").Text = "novobel"
+            Assert.Equal(New Object() {"JBL NovoBel"}, Trouver(Of ListBox)(uc, "LstNourritures").Items.Cast(Of Object)().ToArray())
+        End Using
+    End Sub
+
+End Class
