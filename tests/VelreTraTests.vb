@@ -13,7 +13,7 @@ Public Class DatabaseTests
     <InlineData("Algues", "algues", "Diatomées")>
     <InlineData("Escargots", "escargots", "Melanoides tuberculata")>
     <InlineData("Crustaces", "crustaces", "Neocaridina davidi")>
-    <InlineData("Maladies", "maladies", "Oodiniose")>
+    <InlineData("Maladies", "maladies", "Oodinium")>
     <InlineData("Clubs", "clubs", "Killi Club de France")>
     <InlineData("Produits", "produits", "JBL Ferropol")>
     <InlineData("Livres", "livres", "Nature Aquarium World")>
