@@ -46,10 +46,14 @@ Public Class UcRichTextBox
     End Function
 
     ''' <summary>
-    ''' Charge un texte RTF ; un texte qui n'est pas du RTF est pris tel quel.
+    ''' Charge un texte RTF ; un texte qui n'est pas du RTF est pris tel quel. Le dernier \par du
+    ''' RTF ne fait que clore le document : la lecture sous Mono en tirerait une ligne vide de plus
+    ''' à chaque aller-retour, il est donc retiré avant la lecture (GetRtf le remet).
     ''' </summary>
     Public Sub SetRtf(texte As String)
         If texte.TrimStart().StartsWith("{\rtf", StringComparison.Ordinal) Then
+            Dim dernierPar As Integer = texte.LastIndexOf("\par", StringComparison.Ordinal)
+            If dernierPar >= 0 AndAlso texte.Substring(dernierPar + 4).Replace(vbNullChar, String.Empty).Trim() = "}" Then texte = texte.Remove(dernierPar, 4)
             rtbTexte.Rtf = texte
         Else
             rtbTexte.Text = texte
