@@ -88,19 +88,6 @@ End Class
 
 Public Class DataGridViewGroupTests
 
-    ' Comparateur de DataRow sur une colonne, comme ceux que les listes passent à Sort.
-    Private Class ComparateurLignes
-        Implements IComparer
-        Private ReadOnly colonne As Integer, sens As Integer
-        Public Sub New(colonne As Integer, direction As ListSortDirection)
-            Me.colonne = colonne
-            sens = If(direction = ListSortDirection.Ascending, 1, -1)
-        End Sub
-        Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
-            Return String.Compare(CType(x, DataRow)(colonne).ToString(), CType(y, DataRow)(colonne).ToString()) * sens
-        End Function
-    End Class
-
     <Fact>
     Public Sub RegroupeLesLignesSousUneLigneParValeurEtLesTrie()
         Using hote As New Form()
@@ -118,16 +105,16 @@ Public Class DataGridViewGroupTests
             table.Rows.Add("2", "Cabomba", "Mort")
             table.Rows.Add("3", "Ambulia", "Vivant")
 
-            ' Sans colonne de groupe : une ligne par DataRow, triée par le comparateur.
+            ' Sans colonne de groupe : une ligne par DataRow, triée par le comparateur des listes.
             grille.BindData(donnees, "table")
             Assert.Equal(3, grille.RowCount)
-            grille.Sort(New ComparateurLignes(nom.Index, ListSortDirection.Descending))
+            grille.Sort(New PrideLio.DataRowComparer(nom.Index, ListSortDirection.Descending, "string"))
             Assert.Equal({"2", "1", "3"}, grille.Rows.Cast(Of DataGridViewRow)().Select(Function(ligne) ligne.Cells("numId").Value.ToString()))
 
             ' Regroupées par état, dans l'ordre décroissant : Vivant (1, 3) puis Mort (2).
             grille.GroupTemplate.Column = etat
             grille.GroupTemplate.SortOrder = ListSortDirection.Descending
-            grille.Sort(New ComparateurLignes(etat.Index, ListSortDirection.Descending))
+            grille.Sort(New PrideLio.DataRowComparer(etat.Index, ListSortDirection.Descending, "string"))
             Dim lignes = grille.Rows.Cast(Of DataGridViewGroupRow)().ToList()
             Assert.Equal({True, False, False, True, False}, lignes.Select(Function(ligne) ligne.IsGroupRow))
             Assert.Equal({"", "1", "3", "", "2"}, lignes.Select(Function(ligne) ligne.Cells("numId").Value.ToString()))
