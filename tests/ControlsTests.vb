@@ -126,6 +126,12 @@ Public Class DataGridViewGroupTests
             GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grille, {New DataGridViewCellEventArgs(1, 0)})
             Assert.False(lignes(1).Visible)
             Assert.True(lignes(4).Visible)
+
+            ' Le clic d'un en-tête arrive aux listes en CellClick à la ligne -1, sur lequel elles trient.
+            Dim ligneCliquee As Integer = 0
+            AddHandler grille.CellClick, Sub(s, e) ligneCliquee = e.RowIndex
+            GetType(DataGridView).GetMethod("OnColumnHeaderMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grille, {New DataGridViewCellMouseEventArgs(2, -1, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+            Assert.Equal(-1, ligneCliquee)
         End Using
     End Sub
 

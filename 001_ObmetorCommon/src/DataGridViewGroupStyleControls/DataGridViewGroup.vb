@@ -112,11 +112,23 @@ Public Class DataGridViewGroup
         InvalidateRow(ligneGroupe.Index)
     End Sub
 
+    ''' <summary>
+    ''' Clic d'une cellule, ou d'un en-tête de colonne (ligne -1) sur lequel les listes trient.
+    ''' .NET le déclenche pour un en-tête, Mono non : sous Mono, OnColumnHeaderMouseClick le fait.
+    ''' </summary>
+    Public Shadows Event CellClick As DataGridViewCellEventHandler
+
     Protected Overrides Sub OnCellClick(e As DataGridViewCellEventArgs)
         MyBase.OnCellClick(e)
+        RaiseEvent CellClick(Me, e)
         If e.RowIndex < 0 Then Return
         Dim ligne As DataGridViewGroupRow = TryCast(Rows(e.RowIndex), DataGridViewGroupRow)
         If ligne IsNot Nothing AndAlso ligne.IsGroupRow Then Replier(ligne)
+    End Sub
+
+    Protected Overrides Sub OnColumnHeaderMouseClick(e As DataGridViewCellMouseEventArgs)
+        MyBase.OnColumnHeaderMouseClick(e)
+        If FonctionsCommunes.IsMonoExec() AndAlso e.Button = MouseButtons.Left Then RaiseEvent CellClick(Me, New DataGridViewCellEventArgs(e.ColumnIndex, -1))
     End Sub
 
     ''' <summary>
