@@ -665,6 +665,37 @@ Public Class frmParametresEauConduiteListe
 
     End Sub
 
+    ''' <summary>
+    ''' Compares the selected tap-water test with the species of the default aquarium, as the
+    ''' aquarium list does with its own aquarium; a missing value falls back to 0, the unit to DGH.
+    ''' </summary>
+    Private Sub TsmiCompatibilite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiPoissonsCompatibilite.Click, tsmiPlantesCompatibilite.Click
+
+        frmParametresEauGraphiqueCompatibilite.Close()
+        frmParametresEauGraphiqueCompatibilite.inputNumIdAqua = NUMID_AQUARIUM_PAR_DEFAUT
+        frmParametresEauGraphiqueCompatibilite.inputPoissonsPlantes = If(sender Is tsmiPoissonsCompatibilite, "POISSONS", "PLANTES")
+        Try
+            frmParametresEauGraphiqueCompatibilite.inputpH = dgvMesures.SelectedRows(0).Cells(PHDataGridViewTextBoxColumn.Name).Value.ToString
+        Catch ex As Exception
+            frmParametresEauGraphiqueCompatibilite.inputpH = 0
+        End Try
+        Try
+            frmParametresEauGraphiqueCompatibilite.inputGH = dgvMesures.SelectedRows(0).Cells(GHDataGridViewTextBoxColumn.Name).Value.ToString
+        Catch ex As Exception
+            frmParametresEauGraphiqueCompatibilite.inputGH = 0
+        End Try
+        Try
+            frmParametresEauGraphiqueCompatibilite.inputUnitGH = dgvMesures.SelectedRows(0).Cells(colUniteGH.Name).Value.ToString
+        Catch ex As Exception
+            frmParametresEauGraphiqueCompatibilite.inputUnitGH = DGH
+        End Try
+
+        frmParametresEauGraphiqueCompatibilite.ShowDialog()
+        frmParametresEauGraphiqueCompatibilite.Dispose()
+        frmParametresEauGraphiqueCompatibilite = Nothing
+
+    End Sub
+
     Private Sub DgvMesures_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvMesures.CellMouseDown
 
         ' A right click moves the current cell, and with FullRowSelect that selects the row. This
