@@ -43,6 +43,7 @@ Public Class ReportViewer
         grille.DataSource = Nothing
         grille.Columns.Clear()
         grille.DataSource = LocalReport.ConstruireTable()
+        grille.AutoResizeColumns()
     End Sub
 
 End Class
