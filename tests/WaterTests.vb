@@ -40,7 +40,7 @@ Public Class WaterTests
     End Function
 
     <Fact>
-    Public Sub UneMesureHorsDesSeuilsDuBacSAfficheEnRouge()
+    Public Sub LesSeuilsDuBacMarquentLaListeEtLHistorique()
         Dim bdd1 = NouvelleBase()
         Dim seuils = bdd1.Tables("ParametreEauSeuils").NewRow()
         seuils("numIdAqua") = 1
@@ -62,10 +62,18 @@ Public Class WaterTests
         liste.Show()
         Dim grille = Champ(Of DataGridView)(liste, "dgvMesures")
         Dim couleurs = grille.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells("tempDataGridViewTextBoxColumn").Value.ToString, Function(r) r.Cells("tempDataGridViewTextBoxColumn").Style.ForeColor)
+        Dim graphique As New frmParametresEauGraphique With {.inputNumIdAqua = "1", .inputNomAqua = "Amazone"}
+        graphique.Show()
+        Dim courbes = Champ(Of ZedGraph.ZedGraphControl)(graphique, "ZedGraphControl1").GraphPane.CurveList
+        graphique.Close()
         liste.Close()
 
         Assert.Equal(Color.Red, couleurs("31"))
         Assert.NotEqual(Color.Red, couleurs("26"))
+        ' L'historique de la température suit les deux mesures entre ses lignes de seuils.
+        Assert.Equal({26.0, 31.0}, Enumerable.Range(0, 2).Select(Function(i) courbes("°C").Points(i).Y))
+        Assert.Equal({24.0, 24.0}, Enumerable.Range(0, 2).Select(Function(i) courbes("Température min").Points(i).Y))
+        Assert.Equal({28.0, 28.0}, Enumerable.Range(0, 2).Select(Function(i) courbes("Température max").Points(i).Y))
     End Sub
 
     <Fact>
