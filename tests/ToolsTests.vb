@@ -187,6 +187,11 @@ Public Class ToolsTests
         Ajoute(bdd1, "Poisson", "numIdPoisson", 1, "numIdAqua", 1, "nomSci", "Paracheirodon innesi", "statut", "Actif")
         recap.AfficheDetail()
         Assert.Equal("Nombre de poissons : 1", Champ(Of Label)(recap, "lblNbPoissons").Text)
+
+        ' A note typed in the notepad is saved in blocNotes under the aquarium's id.
+        Champ(Of Control)(recap, "UcBlocNotes").Controls.OfType(Of RichTextBox)().First().Text = "Penser au test NO3"
+        Champ(Of Button)(recap, "btnEnregistrer").PerformClick()
         fenetre.Close()
+        Assert.Contains("Penser au test NO3", bdd1.Tables("blocNotes").Select("numIdBlocNotes=1")(0)("texte").ToString())
     End Sub
 End Class
