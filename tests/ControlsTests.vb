@@ -127,6 +127,10 @@ Public Class DataGridViewGroupTests
             Assert.False(lignes(1).Visible)
             Assert.True(lignes(4).Visible)
 
+            ' Relue avec une colonne de groupe déjà choisie, la grille compte ses seuls articles jusqu'au tri.
+            grille.BindData(donnees, "table")
+            Assert.Equal(3, grille.RowCount)
+
             ' Le clic d'un en-tête arrive aux listes en CellClick à la ligne -1, sur lequel elles trient.
             Dim ligneCliquee As Integer = 0
             AddHandler grille.CellClick, Sub(s, e) ligneCliquee = e.RowIndex

@@ -22,7 +22,8 @@ Public Class DataGridViewGroup
     ''' <summary>
     ''' Remplit la grille avec les lignes de la table, dans l'ordre de la table. Les colonnes de la
     ''' grille sont reprises par leur nom ; une colonne de la table absente de la grille y est
-    ''' ajoutée. Le tri et le regroupement viennent ensuite par Sort.
+    ''' ajoutée. Le tri et le regroupement viennent ensuite par Sort : d'ici là RowCount compte les
+    ''' seules lignes de données, que les listes affichent comme leur nombre d'articles.
     ''' </summary>
     Public Sub BindData(dataSet As DataSet, tableName As String)
         Dim table As DataTable = dataSet.Tables(tableName)
@@ -46,7 +47,7 @@ Public Class DataGridViewGroup
             Next
             lignesDonnees.Add(ligne)
         Next
-        Afficher(lignesDonnees)
+        Afficher(lignesDonnees, False)
     End Sub
 
     ''' <summary>
@@ -55,13 +56,13 @@ Public Class DataGridViewGroup
     ''' </summary>
     Public Overloads Sub Sort(comparer As IComparer)
         Dim comparateur As IComparer(Of DataGridViewGroupRow) = Generic.Comparer(Of DataGridViewGroupRow).Create(Function(a, b) comparer.Compare(a.LigneTable, b.LigneTable))
-        Afficher(lignesDonnees.OrderBy(Function(ligne) ligne, comparateur).ToList())
+        Afficher(lignesDonnees.OrderBy(Function(ligne) ligne, comparateur).ToList(), True)
     End Sub
 
-    Private Sub Afficher(lignes As List(Of DataGridViewGroupRow))
+    Private Sub Afficher(lignes As List(Of DataGridViewGroupRow), regrouper As Boolean)
         Rows.Clear()
         Dim colonne As DataGridViewColumn = Nothing
-        If GroupTemplate.Column IsNot Nothing AndAlso Columns.Contains(GroupTemplate.Column.Name) Then colonne = Columns(GroupTemplate.Column.Name)
+        If regrouper AndAlso GroupTemplate.Column IsNot Nothing AndAlso Columns.Contains(GroupTemplate.Column.Name) Then colonne = Columns(GroupTemplate.Column.Name)
         If colonne Is Nothing Then
             Rows.AddRange(lignes.ToArray())
             Return
