@@ -398,8 +398,9 @@ Public Class frmMaladie
             If element IsNot Nothing Then
                 FormateRichText(element)
             End If
-            ' Détails opens the reference on the diseases that it holds
+            ' Détails (over the list) opens the reference on the diseases that it holds
             btnDetails.Visible = element IsNot Nothing
+            btnDetails.BringToFront()
         End If
     End Sub
 
