@@ -13,6 +13,7 @@ Public Class InventoryTests
     Private ReadOnly attentes As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private ReadOnly messages As New List(Of String)
     Private erreur As Exception
+    Private ReadOnly chrono As Stopwatch = Stopwatch.StartNew()
 
     Public Sub New()
         Dim dossier = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
@@ -42,22 +43,34 @@ Public Class InventoryTests
     End Sub
 
     Private Sub Surveiller(sender As Object, e As EventArgs)
+        If chrono.Elapsed.TotalSeconds > 30 Then
+            ' A dialog nothing answers: it is named and closed so that the test ends.
+            chrono.Restart()
+            erreur = If(erreur, New TimeoutException(String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & " " & x.Text))))
+            For Each f In Application.OpenForms.Cast(Of Form).Reverse().ToList()
+                f.Close()
+            Next
+        End If
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
             If f.GetType().Name = "MessageBoxForm" Then
                 messages.Add(f.Text)
-                Dim oui = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.DialogResult = DialogResult.OK)
-                If oui Is Nothing Then f.Close() Else oui.PerformClick()
+                ' Mono's message box puts Yes (or OK) first.
+                f.Controls.OfType(Of Button).First().PerformClick()
                 Return
             End If
             Dim attente = attentes.FirstOrDefault(Function(a) a.Key = f.GetType().Name)
             If attente.Value IsNot Nothing Then
                 attentes.Remove(attente)
-                Try
-                    attente.Value.Invoke(f)
-                Catch ex As Exception
-                    erreur = ex
-                    f.Close()
-                End Try
+                ' Run from the message queue, not inside this tick, so that the timer still ticks in
+                ' the dialogs that the action opens.
+                f.BeginInvoke(New Action(Sub()
+                                             Try
+                                                 attente.Value.Invoke(f)
+                                             Catch ex As Exception
+                                                 erreur = If(erreur, ex)
+                                                 f.Close()
+                                             End Try
+                                         End Sub))
                 Return
             End If
         Next
@@ -83,8 +96,21 @@ Public Class InventoryTests
     End Function
 
     Private Shared Function Bouton(f As Form, nom As String) As ToolStripItem
-        Return Tous(f).OfType(Of ToolStrip).First(Function(t) t.Items.ContainsKey(nom)).Items(nom)
+        Return Tous(f).OfType(Of ToolStrip).SelectMany(Function(t) Elements(t.Items)).First(Function(i) i.Name = nom)
     End Function
+
+    Private Shared Function Elements(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TryCast(i, ToolStripDropDownItem) Is Nothing, {}, Elements(CType(i, ToolStripDropDownItem).DropDownItems))))
+    End Function
+
+    ' Selects the list's rows that show this text, as a user does with Ctrl+click.
+    Private Shared Sub Selectionner(liste As Form, texte As String)
+        Dim grille = Tous(liste).OfType(Of DataGridView).First()
+        grille.ClearSelection()
+        For Each ligne As DataGridViewRow In grille.Rows
+            ligne.Selected = ligne.Cells.Cast(Of DataGridViewCell).Any(Function(c) texte.Equals(c.Value))
+        Next
+    End Sub
 
     ' What a user must fill: the empty name box and each list left without a choice. Then saves.
     Private Shared Sub RemplirEtEnregistrer(f As Form, nom As String)
@@ -138,22 +164,199 @@ Public Class InventoryTests
         Assert.Equal("Eau de mer", Relu("Aquarium").Select("nom='Bac du salon'")(0)("type"))
     End Sub
 
+    <Fact>
+    Public Sub SansLaVersionDonateurUnSeulAquariumActif()
+        CreerAquarium("Premier", "Autre")
+        ConstantesCommunes.VERSION_DONATEUR = False
+        Dim liste = Ouvrir("frmAquaListe")
+        Quand("FrmAquaDetail", Sub(f) Throw New Exception("le second aquarium s'ouvre"))
+        Cliquer(liste, "tsBtnAjouter")
+        Assert.Contains("Version Donateur", messages)
+        Assert.Single(mainForm.Bdd1.Tables("Aquarium").Select("statut='Actif'"))
+    End Sub
+
+    <Fact>
+    Public Sub PoissonsSupprimesEnNombreEtDateDeDeces()
+        Dim numIdAqua = CreerAquarium("Bac", "Autre")
+        Dim liste = Ouvrir("frmPoissonListe", numIdAqua)
+        ' A quantity of 3 adds three fish.
+        Quand("FrmPoissonDetail", Sub(f)
+                                      Champ(Of NumericUpDown)(f, "txtQuantite").Value = 3
+                                      RemplirEtEnregistrer(f, "Guppy")
+                                  End Sub)
+        Cliquer(liste, "tsBtnAjouter")
+        Dim ids = mainForm.Bdd1.Tables("Poisson").Select("nom='Guppy'").Select(Function(r) CInt(r("numIdPoisson"))).ToList()
+        Assert.Equal(3, ids.Count)
+
+        ' A death date makes the first one dead.
+        Selectionner(liste, ids(0).ToString())
+        Quand("FrmPoissonDetail", Sub(f)
+                                      Champ(Of DateTimePicker)(f, "dtpDateDeces").Checked = True
+                                      Champ(Of DateTimePicker)(f, "dtpDateDeces").Value = Date.Today.AddDays(-1)
+                                      Champ(Of Button)(f, "btnEnregistrer").PerformClick()
+                                      f.Close()
+                                  End Sub)
+        Cliquer(liste, "tsBtnModifier")
+        Assert.Equal("Mort", mainForm.Bdd1.Tables("Poisson").Select("numIdPoisson=" & ids(0))(0)("statut"))
+
+        ' The two others, selected together, are deleted after one confirmation.
+        Selectionner(liste, "Guppy")
+        Dim grille = Tous(liste).OfType(Of DataGridView).First()
+        For Each ligne As DataGridViewRow In grille.Rows
+            ligne.Selected = ligne.Selected AndAlso Not ligne.Cells.Cast(Of DataGridViewCell).Any(Function(c) ids(0).ToString().Equals(c.Value))
+        Next
+        Cliquer(liste, "tsBtnSupprimer")
+        Dim poissons = Relu("Poisson")
+        Assert.Equal("Mort", poissons.Select("numIdPoisson=" & ids(0))(0)("statut"))
+        Assert.Equal(2, poissons.Select("nom='Guppy' and statut='Inactif'").Length)
+    End Sub
+
+    <Fact>
+    Public Sub UnePlanteTransfereeVaDansUnAquariumDuMemeType()
+        Dim recif = CreerAquarium("Récif", "Eau de mer")
+        Dim nano = CreerAquarium("Nano", "Eau de mer")
+        CreerAquarium("Douce", "Autre")
+        Dim liste = Ouvrir("frmPlanteListe", recif)
+        Quand("FrmPlanteDetail", Sub(f) RemplirEtEnregistrer(f, "Caulerpa"))
+        Cliquer(liste, "tsBtnAjouter")
+        Selectionner(liste, "Caulerpa")
+        Quand("frmTransfert", Sub(f)
+                                  Dim aquariums = Champ(Of ComboBox)(f, "cbxAquarium")
+                                  Assert.DoesNotContain("Douce", aquariums.Items.Cast(Of DataRow).Select(Function(r) r("nom").ToString()))
+                                  aquariums.SelectedValue = CInt(nano)
+                                  Champ(Of Button)(f, "btnEnregistrer").PerformClick()
+                              End Sub)
+        Cliquer(liste, "tsBtnTransfert")
+        Assert.DoesNotContain("Caulerpa", Lignes(liste))
+        Assert.Equal(nano, Relu("Plante").Select("nom='Caulerpa'")(0)("numIdAqua").ToString())
+    End Sub
+
+    <Fact>
+    Public Sub UnePompeDoseuseRecoitUneVoieEtSonEntretien()
+        Dim numIdAqua = CreerAquarium("Bac", "Autre")
+        Dim produits = Ouvrir("FrmProduitListe", numIdAqua)
+        Quand("FrmProduitDetail", Sub(f)
+                                      Champ(Of NumericUpDown)(f, "txtDureeDeVie").Value = 500
+                                      RemplirEtEnregistrer(f, "Oligo")
+                                  End Sub)
+        Cliquer(produits, "tsBtnAjouter")
+        Dim numIdProduit = CInt(mainForm.Bdd1.Tables("Produit").Select("nom='Oligo'")(0)("numIdProduit"))
+
+        Dim liste = Ouvrir("frmMaterielListe", numIdAqua)
+        Quand("FrmMaterielDetail", Sub(f)
+                                       Champ(Of ComboBox)(f, "cbxType").SelectedItem = "Pompe doseuse"
+                                       Champ(Of NumericUpDown)(f, "txtDureeDeVie").Value = 100
+                                       Champ(Of NumericUpDown)(f, "txtDureeUtilisationJour").Value = 10
+                                       RemplirEtEnregistrer(f, "Doseuse")
+                                   End Sub)
+        Cliquer(liste, "tsBtnAjouter")
+        Dim numIdMat = mainForm.Bdd1.Tables("Materiel").Select("nom='Doseuse'")(0)("numIdMat").ToString()
+
+        Selectionner(liste, "Doseuse")
+        Quand("FrmMaterielDetail", Sub(f)
+                                       Quand("frmMaterielDetailVoies", Sub(v)
+                                                                           Champ(Of ComboBox)(v, "cbxNumVoie").SelectedIndex = 0
+                                                                           Champ(Of ComboBox)(v, "cbxProduit").SelectedValue = numIdProduit
+                                                                           Champ(Of NumericUpDown)(v, "txtNbrDistribution").Value = 2
+                                                                           Champ(Of NumericUpDown)(v, "txtQttDistribution").Value = 5
+                                                                           Champ(Of Button)(v, "btnEnregistrer").PerformClick()
+                                                                           v.Close()
+                                                                       End Sub)
+                                       Champ(Of Button)(f, "btnDetailVoies").PerformClick()
+                                       Champ(Of Button)(f, "btnAjouterEntretien").PerformClick()
+                                       f.Close()
+                                   End Sub)
+        Cliquer(liste, "tsBtnModifier")
+        Assert.Contains("Entretien créé", messages)
+        Assert.Single(Relu("PompeVoie").Select("statut='Actif' and numIdMat=" & numIdMat & " and numIdProduit=" & numIdProduit))
+        Assert.Single(mainForm.Bdd1.Tables("Entretien").Select("statut='A faire' and type='Remplacement' and numIdMat=" & numIdMat))
+    End Sub
+
+    <Fact>
+    Public Sub UneReproductionDonneDesAlevinsQuiDeviennentDesPoissons()
+        Dim numIdAqua = CreerAquarium("Bac", "Autre")
+        Dim poissons = mainForm.Bdd1.Tables("Poisson")
+        For Each parent In {New Object() {1, "Pierre", "Mâle"}, New Object() {2, "Marie", "Femelle"}}
+            Dim ligne = poissons.NewRow()
+            ligne("numIdPoisson") = parent(0)
+            ligne("numIdAqua") = CInt(numIdAqua)
+            ligne("numIdMag") = 0
+            ligne("nom") = parent(1)
+            ligne("sexe") = parent(2)
+            ligne("statut") = "Actif"
+            poissons.Rows.Add(ligne)
+        Next
+        Dim liste = Ouvrir("frmReproductionListe", numIdAqua)
+        Quand("frmReproductionDetail", Sub(f)
+                                           Champ(Of ComboBox)(f, "cbxMale").SelectedValue = 1
+                                           Champ(Of ComboBox)(f, "cbxFemelle").SelectedValue = 2
+                                           Champ(Of NumericUpDown)(f, "txtVivants").Value = 2
+                                           RemplirEtEnregistrer(f, String.Empty)
+                                       End Sub)
+        Cliquer(liste, "tsBtnAjouter")
+        Assert.Contains("Pierre", Lignes(liste))
+
+        Tous(liste).OfType(Of DataGridView).First().Rows(0).Selected = True
+        Quand("frmReproductionDetail", Sub(f)
+                                           Champ(Of Button)(f, "btnCreerAlevins").PerformClick()
+                                           Quand("frmAlevinListe", Sub(a)
+                                                                       Selectionner(a, "alevin001")
+                                                                       Bouton(a, "tsBtnCreerPoisson").PerformClick()
+                                                                       a.Close()
+                                                                   End Sub)
+                                           Champ(Of Button)(f, "btnListeAlevins").PerformClick()
+                                           f.Close()
+                                       End Sub)
+        Cliquer(liste, "tsBtnModifier")
+        Assert.Equal(2, mainForm.Bdd1.Tables("Alevin").Rows.Count)
+        Assert.Single(Relu("Alevin").Select("statut='Actif'"))
+        Assert.Single(mainForm.Bdd1.Tables("Poisson").Select("nom='alevin001' and statut='Actif'"))
+    End Sub
+
+    <Fact>
+    Public Sub UnClientSeVoitAttribuerUnAquarium()
+        Dim numIdAqua = CreerAquarium("Bac loué", "Autre")
+        Dim liste = Ouvrir("frmClientListe")
+        Quand("frmClientDetail", Sub(f) RemplirEtEnregistrer(f, "Dupont"))
+        Cliquer(liste, "tsBtnAjouter")
+        Selectionner(liste, "Dupont")
+        Quand("frmAquaListe", Sub(f)
+                                  Selectionner(f, "Bac loué")
+                                  Bouton(f, "tsBtnSelectionner").PerformClick()
+                              End Sub)
+        Cliquer(liste, "tsBtnAjouterAttribution")
+        Assert.Contains("Bac loué", Lignes(liste))
+        Dim client = mainForm.Bdd1.Tables("Client").Select("nom='Dupont'")(0)("numIdClient")
+        Assert.Single(Relu("AttributionClient").Select("statut='Actif' and numIdAqua=" & numIdAqua & " and numIdClient=" & client.ToString()))
+    End Sub
+
     <Theory>
-    <InlineData("frmPoissonListe", "FrmPoissonDetail", "Poisson")>
-    <InlineData("frmPlanteListe", "FrmPlanteDetail", "Plante")>
-    <InlineData("frmEscargotListe", "frmEscargotDetail", "Escargot")>
-    <InlineData("frmCrustaceListe", "frmCrustaceDetail", "Crustace")>
-    <InlineData("frmCorauxListe", "frmCorauxDetail", "Coraux")>
-    <InlineData("frmInvertebreMarinListe", "frmInvertebreMarinDetail", "Invertebre")>
-    <InlineData("FrmAxolotlListe", "FrmAxolotlDetail", "Axolotl")>
-    <InlineData("frmDecorationListe", "FrmDecorationDetail", "Decoration")>
-    Public Sub UneFicheCreeDansUnAquariumSeVoitDansSaListeEtDansBddXml(nomListe As String, nomDetail As String, table As String)
-        Dim numIdAqua = CreerAquarium("Bac test", "Eau de mer")
+    <InlineData("frmPoissonListe", "FrmPoissonDetail", "Poisson", True)>
+    <InlineData("frmPlanteListe", "FrmPlanteDetail", "Plante", True)>
+    <InlineData("frmEscargotListe", "frmEscargotDetail", "Escargot", True)>
+    <InlineData("frmCrustaceListe", "frmCrustaceDetail", "Crustace", True)>
+    <InlineData("frmCorauxListe", "frmCorauxDetail", "Coraux", True)>
+    <InlineData("frmInvertebreMarinListe", "frmInvertebreMarinDetail", "Invertebre", True)>
+    <InlineData("FrmAxolotlListe", "FrmAxolotlDetail", "Axolotl", True)>
+    <InlineData("frmDecorationListe", "FrmDecorationDetail", "Decoration", True)>
+    <InlineData("frmMaterielListe", "FrmMaterielDetail", "Materiel", True)>
+    <InlineData("FrmProduitListe", "FrmProduitDetail", "Produit", True)>
+    <InlineData("frmMagasinListe", "FrmMagasinDetail", "Magasin", False)>
+    <InlineData("FrmMarqueListe", "FrmMarqueDetail", "Marque", False)>
+    <InlineData("FrmNourritureListe", "FrmNourritureDetail", "Nourriture", False)>
+    <InlineData("frmClientListe", "frmClientDetail", "Client", False)>
+    Public Sub UneFicheCreeDepuisSaListeSyVoitEtVaDansBddXml(nomListe As String, nomDetail As String, table As String, dansUnAquarium As Boolean)
+        Dim filtre = "nom='Fiche test'"
+        Dim numIdAqua As String = Nothing
+        If dansUnAquarium Then
+            numIdAqua = CreerAquarium("Bac test", "Eau de mer")
+            filtre &= " and numIdAqua=" & numIdAqua
+        End If
         Dim liste = Ouvrir(nomListe, numIdAqua)
         Quand(nomDetail, Sub(f) RemplirEtEnregistrer(f, "Fiche test"))
         Cliquer(liste, "tsBtnAjouter")
         Assert.Contains("Fiche test", Lignes(liste))
-        Assert.Single(Relu(table).Select("nom='Fiche test' and numIdAqua=" & numIdAqua))
+        Assert.Single(Relu(table).Select(filtre))
     End Sub
 
 End Class

@@ -241,13 +241,13 @@ Public Class FrmDecorationDetail
                 Using bmp As New Bitmap(btnPhoto.BackgroundImage)
                     ' The bitmap is copied before saving because an image loaded with
                     ' Image.FromFile keeps its file locked, so saving straight over the same
-                    ' Decorations\<id>.gif would fail.
-                    bmp.Save(CHEMIN_LOCAL_IMAGES & Path.DirectorySeparatorChar & "Decorations" & Path.DirectorySeparatorChar & dr.Item("numIdDecoration").ToString & ".gif", ImageFormat.Gif)
+                    ' decorations\<id>.gif would fail.
+                    bmp.Save(CHEMIN_LOCAL_IMAGES & Path.DirectorySeparatorChar & "decorations" & Path.DirectorySeparatorChar & dr.Item("numIdDecoration").ToString & ".gif", ImageFormat.Gif)
                 End Using
                 ' The photo column holds only the relative path as ASCII bytes. For example,
-                ' numIdDecoration 42 gives "Decorations\42.gif" on Windows. With no photo on the
+                ' numIdDecoration 42 gives "decorations\42.gif" on Windows. With no photo on the
                 ' button, the column is left as it was.
-                dr.Item("photo") = Encoding.ASCII.GetBytes("Decorations" & Path.DirectorySeparatorChar & dr.Item("numIdDecoration").ToString & ".gif")
+                dr.Item("photo") = Encoding.ASCII.GetBytes("decorations" & Path.DirectorySeparatorChar & dr.Item("numIdDecoration").ToString & ".gif")
             Catch ex As Exception
                 MsgBox("Erreur lors de l'enregistrement de l'image" & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, ERREUR_TECHNIQUE)
             End Try

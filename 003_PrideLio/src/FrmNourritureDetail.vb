@@ -243,7 +243,7 @@ Public Class FrmNourritureDetail
                     Catch ex As Exception
                     End Try
 
-                    FonctionsPrideLio.EnvoiFiche("FICHE Nourritures V" + version + vbCrLf + inputModeOuverture + " de " + ancienNom + vbCrLf + vbCrLf + "<fabricants><Nom>" + dr("nom").ToString() + "</Nom><Adresse1>" + dr("adresse1").ToString() + "</Adresse1><Adresse2>" + dr("adresse2").ToString() + "</Adresse2><CodePostal>" + dr("codePostal").ToString() + "</CodePostal><Ville>" + dr("ville").ToString() + "</Ville><Pays>" + dr("pays").ToString() + "</Pays><Telephone>" + dr("telephone").ToString() + "</Telephone><Fax>" + dr("fax").ToString() + "</Fax><URL>" + dr("url").ToString() + "</URL><Produits /><auteurAquabase /><urlAquabase /></fabricants>", "nourriture", version)
+                    FonctionsPrideLio.EnvoiFiche("FICHE Nourritures V" + version + vbCrLf + inputModeOuverture + " de " + ancienNom + vbCrLf + vbCrLf + "<nourriture><Nom>" + dr("nom").ToString() + "</Nom><Marque>" + cbxMarque.Text + "</Marque><Type>" + dr("type").ToString() + "</Type><Espece>" + dr("espece").ToString() + "</Espece><auteurAquabase /><urlAquabase /></nourriture>", "nourriture", version)
                 End If
             End If
         Catch ex As Exception

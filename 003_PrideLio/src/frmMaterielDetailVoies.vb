@@ -367,6 +367,7 @@ Public Class frmMaterielDetailVoies
         ' maintenance and delete.
         donneesSaved = True
         btnEnregistrer.Enabled = False
+        FonctionsPrideLio.EnregistrerBaseDeDonnees()
 
         GestionBoutonEnregistrer()
 
@@ -500,6 +501,7 @@ Public Class frmMaterielDetailVoies
             Next
 
             btnSupprimer.Enabled = False
+            FonctionsPrideLio.EnregistrerBaseDeDonnees()
         End If
         ' Reloads the channel. Its row is now Inactif, so the active lookup finds nothing and the
         ' form is reset to an empty channel.
