@@ -23,7 +23,10 @@ Partial Public Class mainForm
         RefreshBarreDeStatut()
 
         ' SaveOrderTabPages enregistre les onglets du dernier au premier : ils sont rouverts dans
-        ' l'ordre affiché, MiseAJourCompteurs ajoute ensuite les autres aquariums actifs.
+        ' l'ordre affiché, MiseAJourCompteurs ajoute ensuite les autres aquariums actifs. Il rattache
+        ' lui-même SelectedTabChanged, détaché ici : sinon le premier onglet ouvert le lancerait, qui
+        ' réécrit tabPagesOrder pendant qu'on le lit et ouvre les autres onglets une seconde fois.
+        RemoveHandler MdiTabControl.SelectedTabChanged, AddressOf MdiTabControl_SelectedTabChanged
         For i As Integer = Bdd1.tabPagesOrder.Rows.Count - 1 To 0 Step -1
             For Each LaLigneAquariumActif As DataRow In Bdd1.Aquarium.Select("statut ='Actif'")
                 If LaLigneAquariumActif("numIdAqua").ToString = Bdd1.tabPagesOrder.Rows(i)("numIdAqua").ToString Then
