@@ -31,6 +31,8 @@ Public Class OngletsTests
             ligne("numIdAqua") = aqua.id
             ligne("nom") = aqua.nom
             ligne("statut") = "Actif"
+            ligne("numIdMag") = 0
+            ligne("numIdMarque") = 0
             aquariums.Rows.Add(ligne)
         Next
         ' SaveOrderTabPages écrit les onglets du dernier au premier : C, A, B à l'écran.
@@ -55,6 +57,9 @@ Public Class OngletsTests
             Assert.Equal({"Bac C", "Bac A", "Bac B"}, noms.ToArray())
         Finally
             fenetre.Close()
+            For Each table As DataTable In PrideLio.mainForm.Bdd1.Tables
+                table.Clear()
+            Next
         End Try
     End Sub
 
