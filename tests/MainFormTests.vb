@@ -61,11 +61,13 @@ Public Class FenetrePrincipaleChargee
 
     ''' <summary>
     ''' Lance action, qui ouvre une fiche modale ; dès qu'une fiche de type T est ouverte, agir la
-    ''' manipule, puis elle est fermée si elle ne l'est pas. Renvoie la fiche vue, ou Nothing.
+    ''' manipule, puis elle est fermée si elle ne l'est pas ; une erreur de agir est relancée. Renvoie la
+''' fiche vue, ou Nothing.
     ''' Une fiche modale inattendue est fermée au bout de 5 s.
     ''' </summary>
     Public Shared Function Dialogue(Of T As Form)(ByVal action As Action, Optional ByVal agir As Action(Of T) = Nothing) As T
         Dim vue As T = Nothing
+        Dim erreur As Exception = Nothing
         Dim attente As Integer = 0
         Dim minuterie As New Timer With {.Interval = 200}
         AddHandler minuterie.Tick,
@@ -76,7 +78,11 @@ Public Class FenetrePrincipaleChargee
                 If fiche IsNot Nothing AndAlso vue Is Nothing Then
                     vue = fiche
                     minuterie.Stop()
-                    If agir IsNot Nothing Then agir(fiche)
+                    Try
+                        If agir IsNot Nothing Then agir(fiche)
+                    Catch ex As Exception
+                        erreur = ex
+                    End Try
                     If Not fiche.IsDisposed AndAlso fiche.Visible Then fiche.Close()
                 ElseIf attente > 25 Then
                     For Each f As Form In ouvertes.Where(Function(o) o.Modal)
@@ -87,6 +93,7 @@ Public Class FenetrePrincipaleChargee
         minuterie.Start()
         action()
         minuterie.Stop()
+        If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
         Return vue
     End Function
 End Class
@@ -168,6 +175,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub LesOptionsEnregistreesSontAppliquees()
+        OngletAquarium()
         Dim options As DataRow = PrideLio.mainForm.Bdd1.Tables("Options").Rows(0)
         Dim avant As Object() = options.ItemArray
         Try
@@ -186,10 +194,22 @@ Public Class MainFormTests
             ' Un port qui n'est pas un nombre n'est pas gardé.
             Assert.Equal(DBNull.Value, options("proxyPort"))
             Assert.Equal(0, PROXY_PORT)
+
+            ' Une autre langue reconstruit la fenêtre : elle reste un conteneur MDI avec l'onglet de l'aquarium.
+            FenetrePrincipaleChargee.Dialogue(Of PrideLio.FrmOptions)(
+                Sub() principale.Cliquer("OptionsToolStripMenuItem"),
+                Sub(fiche)
+                    fiche.Controls.Find("tlpOptions", True)(0).Controls.Cast(Of Control)().First(Function(c) "langue".Equals(c.Tag)).Text = "Anglais"
+                    DirectCast(fiche.Controls.Find("btnEnregistrer", True)(0), Button).PerformClick()
+                End Sub)
+            Assert.Equal("en-US", Threading.Thread.CurrentThread.CurrentUICulture.Name)
+            Assert.True(principale.Fenetre.IsMdiContainer)
+            Assert.Equal(1, principale.Onglets.Count)
         Finally
             options.ItemArray = avant
             PrideLio.FonctionsPrideLio.ChargeBdd(False)
             principale.Fenetre.RefreshPro()
+            principale.Fenetre.RefreshLangue(LANGUE)
         End Try
     End Sub
 

@@ -4,7 +4,8 @@ Imports Obmetor.Common.ConstantesCommunes
 ''' <summary>
 ''' Options du logiciel : chaque ligne édite une colonne de la ligne Options (son nom est dans le
 ''' Tag du contrôle). Enregistrer écrit la base puis applique les valeurs par ChargeBdd et les
-''' méthodes de rafraîchissement de la fenêtre principale.
+''' méthodes de rafraîchissement de la fenêtre principale ; elle change de langue une fois la
+''' fiche fermée.
 ''' </summary>
 Public Class FrmOptions
 
@@ -101,7 +102,6 @@ Public Class FrmOptions
         FonctionsPrideLio.EnregistrerBaseDeDonnees()
         FonctionsPrideLio.ChargeBdd(False)
         mainForm.RefreshPro()
-        mainForm.RefreshLangue(LANGUE)
         mainForm.RefreshTheme()
         Me.Close()
     End Sub

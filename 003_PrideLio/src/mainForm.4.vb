@@ -132,6 +132,9 @@ Partial Public Class mainForm
                 ' The controls are cleared, then InitializeComponent rebuilds them with resources
                 ' in the new culture.
                 Me.Controls.Clear()
+                ' The MdiClient left with the controls: InitializeComponent makes the form an MDI
+                ' container again with a new one.
+                Me.IsMdiContainer = False
                 InitializeComponent()
                 FonctionsPrideLio.ChargeBdd(False)
                 RefreshPro()

@@ -257,6 +257,8 @@ Partial Public Class mainForm
         FrmOptions.Visible = False
         FrmOptions.ShowDialog()
         FrmOptions.Dispose()
+        ' La fenêtre est reconstruite dans la langue choisie une fois les options fermées.
+        RefreshLangue(LANGUE)
     End Sub
 
     Private Sub HybridationCrevettesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HybridationCrevettesToolStripMenuItem.Click
