@@ -144,4 +144,33 @@ Public Class EquipementTests
         Assert.Single(mainForm.Bdd1.Tables("Entretien").Select("statut='Inactif' and numIdMat=" & numIdMat))
     End Sub
 
+    <Fact>
+    Public Sub UneMarqueEtUnMagasinEnregistresNePartentQueSiLEnvoiEstActif()
+        Dim donnees = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim journal = Path.Combine(donnees, "www.fiches-aquariophilie.example", "webservices")
+        Dim web = DalmeNiaTests.DemarrerServeur(donnees)
+        Try
+            Dim marques As New FrmMarqueListe
+            marques.Show()
+            ConstantesCommunes.ENVOI_DONNEES = "False"
+            Creer(marques, "Privee")
+            Assert.False(Directory.Exists(journal))
+            ConstantesCommunes.ENVOI_DONNEES = "True"
+            Creer(marques, "Tunze")
+            Dim magasins As New frmMagasinListe
+            magasins.Show()
+            Creer(magasins, "AquaSud")
+            Assert.Contains("AquaSud", Grille(magasins).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("nom").Value)))
+
+            Dim envois = File.ReadAllText(Path.Combine(journal, "mailFicheMarque.php.log"))
+            Assert.Contains("Tunze", envois)
+            Assert.DoesNotContain("Privee", envois)
+            Assert.Contains("AquaSud", File.ReadAllText(Path.Combine(journal, "mailFicheMagasin.php.log")))
+            Assert.Single(Relu("Marque").Select("nom='Privee' and statut='Ajouté'"))
+            Assert.Single(mainForm.Bdd1.Tables("Magasin").Select("nom='AquaSud'"))
+        Finally
+            web.Arreter()
+        End Try
+    End Sub
+
 End Class
