@@ -17,6 +17,10 @@ Public Class EquipementTests
         ConstantesCommunes.CHEMIN_LOCAL_BDD_XML = Path.Combine(dossier, "bdd.xml")
         ConstantesCommunes.FICHIER_DATABASE = GetType(Obmetor.Database.Database).Assembly.Location
         ' A list closing makes the main window (it reads bdd.xml): done before the rows are laid.
+        ' What earlier tests left in the shared data set is cleared first: the list's Load reads it.
+        For Each table As DataTable In mainForm.Bdd1.Tables
+            table.Clear()
+        Next
         Dim premiere As New FrmMarqueListe
         premiere.Show()
         premiere.Close()

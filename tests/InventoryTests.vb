@@ -23,6 +23,10 @@ Public Class InventoryTests
         ConstantesCommunes.FICHIER_DATABASE = GetType(Obmetor.Database.Database).Assembly.Location
         ConstantesCommunes.VERSION_DONATEUR = True
         ' Closing a list makes the main window, which reads bdd.xml: done once here, before the timer runs.
+        ' What earlier tests left in the shared data set is cleared first: the list's Load reads it.
+        For Each table As DataTable In mainForm.Bdd1.Tables
+            table.Clear()
+        Next
         Dim premiere As New frmAquaListe
         premiere.Show()
         premiere.Close()
