@@ -929,7 +929,7 @@ Public Class FrmPreviewRapportsInventaire
                     prix = 0
                 End Try
                 ' The folder name here starts with a capital D, unlike the other image folders.
-                uriPhoto = New Uri(CHEMIN_LOCAL_IMAGES & System.IO.Path.DirectorySeparatorChar & "Decorations" & System.IO.Path.DirectorySeparatorChar & rowDecoration(index).Item("numIdDecoration").ToString & ".gif")
+                uriPhoto = New Uri(CHEMIN_LOCAL_IMAGES & System.IO.Path.DirectorySeparatorChar & "decorations" & System.IO.Path.DirectorySeparatorChar & rowDecoration(index).Item("numIdDecoration").ToString & ".gif")
 
                 If File.Exists(uriPhoto.OriginalString) Then
                     ' Values are placed by position. Here the photo is the ninth value, before
