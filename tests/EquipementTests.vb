@@ -177,4 +177,19 @@ Public Class EquipementTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub LeBoutonFavorisBasculeLeMagasinUneFois()
+        Dim magasins = mainForm.Bdd1.Tables("Magasin")
+        Dim id = magasins.Rows(magasins.Rows.Count - 1)("numIdMag").ToString()
+        For Each attendu In {"O", "N"}
+            ' As frmMagasinListe's Favoris button opens it.
+            Dim fiche As New FrmMagasinDetail
+            fiche.inputModeOuverture = ConstantesCommunes.MODE_FAVORIS
+            fiche.inputValeur = id
+            fiche.ShowDialog()
+            fiche.Dispose()
+            Assert.Equal(attendu, magasins.Select("numIdMag=" & id)(0)("favoris").ToString())
+        Next
+    End Sub
+
 End Class

@@ -48,7 +48,8 @@ Public Class FrmMagasinDetail
                 ' Load.
                 Visible = False
                 Opacity = 0
-                ShowInTaskbar = False
+                ' Sous Mono, changer ShowInTaskbar recrée la fenêtre et relance Load : le favori serait basculé deux fois.
+                If Not FonctionsCommunes.IsMonoExec() Then ShowInTaskbar = False
 
                 Dim dr As DataRow = LectureDonnees(mainForm.Bdd1.Magasin, "numIdMag", inputValeur)
                 AlimChampsAvecDataRowMagasin(dr)

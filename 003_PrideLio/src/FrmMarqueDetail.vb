@@ -46,7 +46,8 @@ Public Class FrmMarqueDetail
                 ' the form closes.
                 Me.Visible = False
                 Me.Opacity = 0
-                Me.ShowInTaskbar = False
+                ' Sous Mono, changer ShowInTaskbar recrée la fenêtre et relance Load : le favori serait basculé deux fois.
+                If Not FonctionsCommunes.IsMonoExec() Then Me.ShowInTaskbar = False
 
                 Dim dr As DataRow
                 dr = LectureDonnees(mainForm.Bdd1.Marque, "numIdMarque", inputValeur)

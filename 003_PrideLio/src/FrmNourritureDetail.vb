@@ -41,7 +41,8 @@ Public Class FrmNourritureDetail
                 ' hidden and kept out of the taskbar.
                 Visible = False
                 Opacity = 0
-                ShowInTaskbar = False
+                ' Sous Mono, changer ShowInTaskbar recrée la fenêtre et relance Load : le favori serait basculé deux fois.
+                If Not FonctionsCommunes.IsMonoExec() Then ShowInTaskbar = False
                 Dim drFav As DataRow = FonctionsCommunes.LectureDonnees(mainForm.Bdd1.Nourriture, "numIdNourriture", inputValeur)
                 AlimChampsAvecDataRowNourriture(drFav)
                 ' Favourite mode flips the stored flag: "O" becomes not favourite, and anything
