@@ -22,6 +22,8 @@ Public Class InventoryTests
         ConstantesCommunes.CHEMIN_LOCAL_IMAGES = dossier
         ConstantesCommunes.FICHIER_DATABASE = GetType(Obmetor.Database.Database).Assembly.Location
         ConstantesCommunes.VERSION_DONATEUR = True
+        ' What other tests left open (a shown main window runs its own loading) is closed first.
+        Dispose()
         ' Closing a list makes the main window, which reads bdd.xml: done once here, before the timer runs.
         Dim premiere As New frmAquaListe
         premiere.Show()
