@@ -10,6 +10,11 @@ Public Class WaterTests
         Dim dossier = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dossier)
         ConstantesCommunes.CHEMIN_LOCAL_BDD_XML = Path.Combine(dossier, "bdd.xml")
+        ' Fermer une fiche crée la fenêtre principale, qui relit bdd.xml et vide la base : c'est fait
+        ' ici, avant que les tests la remplissent et lient leurs listes à ses lignes.
+        Dim premiere As New frmAquaListe
+        premiere.Show()
+        premiere.Close()
     End Sub
 
     ' Un bac d'eau douce (1) et un bac d'eau de mer (2), sans autre donnée.
