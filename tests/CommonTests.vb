@@ -105,4 +105,33 @@ Public Class FonctionsCommunesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AideEnLigneEtLiensSOuvrentParXdgOpenSousMono()
+        ' xdg-open (xdg-utils) passe l'adresse au navigateur que nomme BROWSER : ici un script qui l'écrit.
+        Dim dossier = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(dossier)
+        Dim recu = Path.Combine(dossier, "adresses.txt")
+        Dim navigateur = Path.Combine(dossier, "navigateur.sh")
+        File.WriteAllText(navigateur, "#!/bin/sh" & vbLf & "echo ""$#:$1"" >> '" & recu & "'" & vbLf)
+        Process.Start("chmod", "+x " & navigateur).WaitForExit()
+        Dim attendre = Function(lignes As Integer)
+                           Dim fin = Date.Now.AddSeconds(20)
+                           While Date.Now < fin AndAlso Not (File.Exists(recu) AndAlso File.ReadAllLines(recu).Length >= lignes)
+                               Threading.Thread.Sleep(100)
+                           End While
+                           Return If(File.Exists(recu), File.ReadAllLines(recu), New String() {})
+                       End Function
+        Dim ancien = Environment.GetEnvironmentVariable("BROWSER")
+        Environment.SetEnvironmentVariable("BROWSER", navigateur)
+        Try
+            FonctionsCommunes.ExecuteShellWiki("Analyses_de_l'eau", String.Empty)
+            attendre(1)
+            FonctionsCommunes.ExecuteShell("https://www.paypal.com/cgi-bin/webscr?item_name=Don PrideLio&amount=10", String.Empty)
+            Assert.Equal({"1:http://wiki.site.example/wiki/index.php?title=Analyses_de_l'eau",
+                          "1:https://www.paypal.com/cgi-bin/webscr?item_name=Don PrideLio&amount=10"}, attendre(2))
+        Finally
+            Environment.SetEnvironmentVariable("BROWSER", ancien)
+        End Try
+    End Sub
+
 End Class

@@ -810,7 +810,12 @@ Public Class FonctionsCommunes
         Try
             System.Diagnostics.Process.Start("http://wiki.site.example/wiki/index.php?title=" & pathAndFile, arg)
         Catch ex As Exception
-            System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo("http://wiki.site.example/wiki/index.php?title=" & pathAndFile, arg))
+            If IsMonoExec() Then
+                ' Mono n'ouvre pas un lien : xdg-open (xdg-utils) l'ouvre dans le navigateur
+                System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo("xdg-open", """http://wiki.site.example/wiki/index.php?title=" & pathAndFile & """") With {.UseShellExecute = False})
+            Else
+                System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo("http://wiki.site.example/wiki/index.php?title=" & pathAndFile, arg))
+            End If
         End Try
     End Sub
 
@@ -824,7 +829,12 @@ Public Class FonctionsCommunes
         Try
             System.Diagnostics.Process.Start(pathAndFile, arg)
         Catch ex As Exception
-            System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo(pathAndFile, arg))
+            If IsMonoExec() Then
+                ' Mono n'ouvre pas un lien : xdg-open (xdg-utils) l'ouvre dans le navigateur
+                System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo("xdg-open", """" & pathAndFile & """") With {.UseShellExecute = False})
+            Else
+                System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo(pathAndFile, arg))
+            End If
         End Try
     End Sub
 
