@@ -178,6 +178,21 @@ Public Class EquipementTests
     End Sub
 
     <Fact>
+    Public Sub UneNourritureModifieeGardeSaMarque()
+        Dim marque = mainForm.Bdd1.Tables("Marque").Select("nom='Eheim'")(0)("numIdMarque")
+        Dim liste As New FrmNourritureListe
+        liste.Show()
+        Creer(liste, "Granules", Sub(f) Champ(Of ComboBox)(f, "cbxMarque").SelectedValue = marque)
+        Grille(liste).ClearSelection()
+        Grille(liste).Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("Nom").Value.ToString() = "Granules").Selected = True
+        Cliquer(liste, "tsBtnModifier", Sub(f)
+                                            Champ(Of TextBox)(f, "txtNom").Text = "Granules Recif"
+                                            Champ(Of Button)(f, "btnEnregistrer").PerformClick()
+                                        End Sub)
+        Assert.Single(Relu("Nourriture").Select("nom='Granules Recif' and numIdMarque='" & marque.ToString() & "'"))
+    End Sub
+
+    <Fact>
     Public Sub LeBoutonFavorisBasculeLeMagasinUneFois()
         Dim magasins = mainForm.Bdd1.Tables("Magasin")
         Dim id = magasins.Rows(magasins.Rows.Count - 1)("numIdMag").ToString()

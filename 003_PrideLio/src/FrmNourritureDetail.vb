@@ -256,7 +256,7 @@ Public Class FrmNourritureDetail
     ''' flag, favoris stays as it was and no star image is set.
     ''' </summary>
     Private Sub AlimChampsAvecDataRowNourriture(ByVal dr As DataRow)
-        cbxMarque.SelectedValue = dr("numIdMarque")
+        cbxMarque.SelectedValue = CInt(dr("numIdMarque"))
         txtNom.Text = dr("nom").ToString()
         If Not Convert.IsDBNull(dr("type")) Then
             cbxType.SelectedItem = dr("type").ToString()
