@@ -77,6 +77,30 @@ Public Class WaterTests
     End Sub
 
     <Fact>
+    Public Sub LesSeuilsEnMgLReviennentAvecLeurUnite()
+        NouvelleBase()
+        Dim seuils As New FrmParametresEauSeuils With {.inputNumIdAqua = "1"}
+        seuils.Show()
+        For Each mesure In {New Object() {"GH", 100, 150}, New Object() {"KH", 30, 40}}
+            Champ(Of CheckBox)(seuils, mesure(0).ToString()).Checked = True
+            Champ(Of ComboBox)(seuils, "cbxUnit" & mesure(0).ToString()).SelectedItem = ConstantesCommunes.MGL
+            Champ(Of NumericUpDown)(seuils, "txt" & mesure(0).ToString() & "Min").Value = CDec(mesure(1))
+            Champ(Of NumericUpDown)(seuils, "txt" & mesure(0).ToString() & "Max").Value = CDec(mesure(2))
+        Next
+        Champ(Of Button)(seuils, "btnEnregistrer").PerformClick()
+        seuils.Close()
+
+        seuils = New FrmParametresEauSeuils With {.inputNumIdAqua = "1"}
+        seuils.Show()
+        Dim relus = {"txtGHMin", "txtGHMax", "txtKHMin", "txtKHMax"}.Select(Function(n) Champ(Of NumericUpDown)(seuils, n).Value).ToArray()
+        Dim unites = {"cbxUnitGH", "cbxUnitKH"}.Select(Function(n) Champ(Of ComboBox)(seuils, n).SelectedItem).ToArray()
+        seuils.Close()
+
+        Assert.Equal({100D, 150D, 30D, 40D}, relus)
+        Assert.Equal(New Object() {"mg/L", "mg/L"}, unites)
+    End Sub
+
+    <Fact>
     Public Sub LaFicheCalculeLeCO2DuPHEtDuKH()
         NouvelleBase()
         Dim f = Detail("1")

@@ -102,6 +102,17 @@ Partial Public Class FrmParametresEauSeuils
         If (Not Convert.IsDBNull(dr("GHStatut")) AndAlso dr("GHStatut").ToString = "Actif") OrElse (Convert.IsDBNull(dr("GHStatut"))) Then
             ' GH follows the same status and threshold rules as temperature and also loads a unit.
             GH.Checked = True
+            ' The unit is set only while GH is monitored. An unmonitored parameter keeps whatever
+            ' unit the list already shows. It comes before the limits: it sets the Maximum that they
+            ' are checked against (KH likewise).
+            If Not Convert.IsDBNull(dr("unitGH")) Then
+                ' The stored value is matched against the list's items, so it is selected only if
+                ' it equals one of them.
+                cbxUnitGH.SelectedItem = dr("unitGH")
+            Else
+                ' A null unit falls back to the shared GH default.
+                cbxUnitGH.SelectedItem = ConstantesCommunes.UNIT_GH
+            End If
             If Not Convert.IsDBNull(dr("GHMin")) Then
                 Try
                     If CDec(dr("GHMin")) >= txtGHMin.Minimum AndAlso CDec(dr("GHMin")) <= txtGHMin.Maximum Then
@@ -124,16 +135,6 @@ Partial Public Class FrmParametresEauSeuils
                     txtGHMax.Value = txtGHMax.Maximum
                 End Try
             End If
-            ' The unit is set only while GH is monitored. An unmonitored parameter keeps whatever
-            ' unit the list already shows.
-            If Not Convert.IsDBNull(dr("unitGH")) Then
-                ' The stored value is matched against the list's items, so it is selected only if
-                ' it equals one of them.
-                cbxUnitGH.SelectedItem = dr("unitGH")
-            Else
-                ' A null unit falls back to the shared GH default.
-                cbxUnitGH.SelectedItem = ConstantesCommunes.UNIT_GH
-            End If
         Else
             GH.Checked = False
             ' Called directly so the unchecked state applies even without a change of Checked.
@@ -144,6 +145,12 @@ Partial Public Class FrmParametresEauSeuils
         If (Not Convert.IsDBNull(dr("KHStatut")) AndAlso dr("KHStatut").ToString = "Actif") OrElse (Convert.IsDBNull(dr("KHStatut"))) Then
             ' KH follows the same status, threshold and unit rules as GH.
             KH.Checked = True
+            If Not Convert.IsDBNull(dr("unitKH")) Then
+                cbxUnitKH.SelectedItem = dr("unitKH")
+            Else
+                ' A null unit falls back to the shared KH default.
+                cbxUnitKH.SelectedItem = ConstantesCommunes.UNIT_KH
+            End If
             If Not Convert.IsDBNull(dr("KHMin")) Then
                 Try
                     If CDec(dr("KHMin")) >= txtKHMin.Minimum AndAlso CDec(dr("KHMin")) <= txtKHMin.Maximum Then
@@ -165,12 +172,6 @@ Partial Public Class FrmParametresEauSeuils
                 Catch ex As Exception
                     txtKHMax.Value = txtKHMax.Maximum
                 End Try
-            End If
-            If Not Convert.IsDBNull(dr("unitKH")) Then
-                cbxUnitKH.SelectedItem = dr("unitKH")
-            Else
-                ' A null unit falls back to the shared KH default.
-                cbxUnitKH.SelectedItem = ConstantesCommunes.UNIT_KH
             End If
         Else
             KH.Checked = False
