@@ -4,7 +4,7 @@ Imports PrideLio
 Imports Xunit
 
 ' Les outils de PrideLio, chacun par son propre formulaire : entretiens, budget, eau osmosée,
-' maladies, sauvegarde et récapitulatif.
+' maladies, sauvegarde, diaporama et récapitulatif.
 Public Class ToolsTests
 
     Private Shared ReadOnly dossier As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
@@ -170,6 +170,23 @@ Public Class ToolsTests
 
         Assert.Equal("Bac salon", mainForm.Bdd1.Tables("Aquarium").Select("numIdAqua=1")(0)("nom"))
         Assert.True(File.Exists(Path.Combine(ConstantesCommunes.CHEMIN_LOCAL_IMAGES, "1.gif")))
+    End Sub
+
+    <Fact>
+    Public Sub LeDiaporamaTitreLaPhotoDeSonRangEtDuTexteDeSonCommentaire()
+        Dim bdd1 = NouvelleBase()
+        ConstantesCommunes.CHEMIN_LOCAL_IMAGES = Path.Combine(dossier, "images")
+        Directory.CreateDirectory(ConstantesCommunes.CHEMIN_LOCAL_IMAGES)
+        Using image As New Drawing.Bitmap(4, 4)
+            image.Save(Path.Combine(ConstantesCommunes.CHEMIN_LOCAL_IMAGES, "a.png"))
+        End Using
+        Ajoute(bdd1, "DiaporamaAqua", "numIdAqua", 1, "date", Date.Today, "photo", "a.png", "commentaire", "{\rtf1\ansi Vue de face}", "statut", "Actif")
+        Dim liste As New FrmDiaporamaListe With {.inputNumIdAqua = "1"}
+        liste.Show()
+        FenetrePrincipaleChargee.Dialogue(Of frmDiaporamaPreview)(
+            Sub() Champ(Of ToolStrip)(liste, "ToolStrip1").Items("tsBtnDiaporama").PerformClick(),
+            Sub(diaporama) Assert.Equal("1 / 1   Vue de face", diaporama.Text))
+        liste.Close()
     End Sub
 
     <Fact>

@@ -57,7 +57,7 @@ Public Class frmDiaporamaPreview
         Dim dr As DataRow = photos(indexPhoto)
         If pbxPhoto.Image IsNot Nothing Then pbxPhoto.Image.Dispose()
         pbxPhoto.Image = FonctionsCommunes.FromFile(CheminPhoto(dr))
-        Me.Text = (indexPhoto + 1).ToString & " / " & photos.Count.ToString & "   " & dr("commentaire").ToString
+        Me.Text = (indexPhoto + 1).ToString & " / " & photos.Count.ToString & "   " & FonctionsCommunes.RtfToTxt(dr("commentaire").ToString)
     End Sub
 
     Private Sub TmrDiaporama_Tick(sender As Object, e As EventArgs) Handles tmrDiaporama.Tick
