@@ -132,6 +132,15 @@ Public Class MainFormTests
         ' Seul l'aquarium réservé existe, il n'est pas actif : aucun onglet.
         Assert.Equal(0, principale.OngletsApresChargement)
         Assert.True(File.Exists(CHEMIN_LOCAL_BDD_XML))
+        ' Précédent depuis la dernière page remet Suivant à la place de Terminer.
+        FenetrePrincipaleChargee.Dialogue(Of PrideLio.WizardForm)(
+            Sub() principale.Cliquer("AssistantToolStripMenuItem"),
+            Sub(assistant)
+                For Each nom As String In {"btnSuivant", "btnSuivant", "btnSuivant", "btnSuivant", "btnSuivant", "btnPrecedent"}
+                    DirectCast(assistant.Controls.Find(nom, True)(0), Button).PerformClick()
+                Next
+                Assert.False(assistant.Controls.Find("btnTerminer", True)(0).Visible)
+            End Sub)
     End Sub
 
     <Fact>

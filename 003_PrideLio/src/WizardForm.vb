@@ -28,6 +28,7 @@ Public NotInheritable Class WizardForm
 
     Private Sub BtnPrecedent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrecedent.Click
         indexPage = indexPage - 1
+        btnTerminer.Visible = False
         btnSuivant.Visible = True
         Affichage()
         If (indexPage <= [INDEX_PAGE_MIN]) Then
