@@ -90,7 +90,8 @@ Public Class FrmOptions
             ElseIf colonne = "motDePasse" Then
                 options(colonne) = If(champ.Text = String.Empty, String.Empty, FonctionsPrideLio.EncryptMdp(champ.Text, "motDePasse"))
             ElseIf colonne = "proxyPort" Then
-                options(colonne) = If(IsNumeric(champ.Text), CObj(CInt(champ.Text)), DBNull.Value)
+                Dim port As Integer
+                options(colonne) = If(Integer.TryParse(champ.Text, port), CObj(port), DBNull.Value)
             Else
                 options(colonne) = champ.Text
             End If
