@@ -928,7 +928,6 @@ Public Class FrmPreviewRapportsInventaire
                 Catch ex As Exception
                     prix = 0
                 End Try
-                ' The folder name here starts with a capital D, unlike the other image folders.
                 uriPhoto = New Uri(CHEMIN_LOCAL_IMAGES & System.IO.Path.DirectorySeparatorChar & "decorations" & System.IO.Path.DirectorySeparatorChar & rowDecoration(index).Item("numIdDecoration").ToString & ".gif")
 
                 If File.Exists(uriPhoto.OriginalString) Then
