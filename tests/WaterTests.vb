@@ -12,7 +12,7 @@ Public Class WaterTests
         ConstantesCommunes.CHEMIN_LOCAL_BDD_XML = Path.Combine(dossier, "bdd.xml")
         ' Fermer une fiche crée la fenêtre principale, qui relit bdd.xml et vide la base : c'est fait
         ' ici, avant que les tests la remplissent et lient leurs listes à ses lignes.
-        Dim premiere As New frmAquaListe
+        Dim premiere As New Presentation.FormBase
         premiere.Show()
         premiere.Close()
     End Sub
