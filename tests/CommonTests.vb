@@ -27,38 +27,6 @@ Public Class GzipTests
 
 End Class
 
-Public Class CompressedStringTests
-
-    <Fact>
-    Public Sub BaseDeDonneesFaitLAllerRetourAvecLaPhraseDePasseSeulement()
-        Dim xml As New System.Text.StringBuilder("<?xml version=""1.0"" standalone=""yes""?><Bdd>")
-        For i As Integer = 1 To 3000
-            xml.Append("<Poisson><numIdPoisson>" & i & "</numIdPoisson><nom>Néon bleu n°" & i & "</nom><commentaires>Eau douce, pH 6,5 à 7,5 ; très grégaire</commentaires></Poisson>")
-        Next
-        xml.Append("<Options><proxyAdr>127.0.0.1</proxyAdr></Options></Bdd>")
-        Dim texte = xml.ToString()
-        Dim fichier = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-
-        ' Comme PrideLio : écrit en utf-8, relu en utf-16.
-        Dim ecrit As New ClsCompressedString(System.Text.Encoding.GetEncoding("utf-8")) With {.Passphrase = "encrypt", .UnCompressed = texte}
-        File.WriteAllText(fichier, ecrit.Compressed, System.Text.Encoding.GetEncoding("utf-8"))
-        Dim contenu = File.ReadAllText(fichier, System.Text.Encoding.GetEncoding("utf-16"))
-        Assert.DoesNotContain("Poisson", contenu)
-        Assert.True(contenu.Length < texte.Length)
-
-        Dim lu As New ClsCompressedString(System.Text.Encoding.GetEncoding("utf-8")) With {.Passphrase = "encrypt", .Compressed = contenu}
-        Assert.Equal(texte, lu.UnCompressed)
-
-        Dim autre As New ClsCompressedString(System.Text.Encoding.GetEncoding("utf-8")) With {.Passphrase = "autre", .Compressed = contenu}
-        Assert.Equal(String.Empty, autre.UnCompressed)
-
-        ' Un bdd.xml en clair donne un texte vide : les appelants le relisent alors comme XML.
-        Dim clair As New ClsCompressedString(System.Text.Encoding.GetEncoding("utf-8")) With {.Passphrase = "encrypt", .Compressed = texte}
-        Assert.Equal(String.Empty, clair.UnCompressed)
-    End Sub
-
-End Class
-
 Public Class FonctionsCommunesTests
 
     <Fact>

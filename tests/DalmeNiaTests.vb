@@ -79,6 +79,31 @@ Public Class DalmeNiaTests
     End Sub
 
     <Fact>
+    Public Sub LaRechercheDImagesDeVelreTraDonneLaPhotoDeLaPage()
+        Dim donnees = Dossier("images")
+        For Each largeur In {2, 4}
+            Using image As New Bitmap(largeur, 3)
+                image.Save(Path.Combine(donnees, "Betta splendens " & largeur & ".png"), Imaging.ImageFormat.Png)
+            End Using
+        Next
+        ' La recherche passe en https par le tunnel du serveur : son certificat est accepté ici
+        Dim certificat As New Security.Cryptography.X509Certificates.X509Certificate2(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "certificat.pfx"), "")
+        Net.ServicePointManager.ServerCertificateValidationCallback = Function(s, c, ch, e) c.GetCertHashString() = certificat.GetCertHashString()
+        Dim web = DemarrerServeur(Directory.GetParent(donnees).FullName)
+        Try
+            ' Comme les fiches de VelreTra : la page 1, puis la première adresse lue comme image
+            Dim adresses = FonctionsDalmeNia.GetImagesFromGoogleParPage("Betta splendens", 1)
+            Assert.Single(adresses)
+            Using flux = FonctionsDalmeNia.GetFileInStream(adresses(0), Text.Encoding.UTF8, 5000), photo = Image.FromStream(flux)
+                Assert.Equal(New Size(4, 3), photo.Size)
+            End Using
+        Finally
+            web.Arreter()
+            Net.ServicePointManager.ServerCertificateValidationCallback = Nothing
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LeTelechargementEcritLeFichierOuSignaleLEchec()
         Dim racine = Dossier()
         Dim donnees = Directory.CreateDirectory(Path.Combine(racine, "donnees", "updates.example", "Maj")).FullName

@@ -28,6 +28,7 @@ Public Class PrideLioTests
         aqua("nom") = "Bac du salon é"
         aqua("type") = "Eau douce"
         aqua("statut") = "Actif"
+        aqua("commentaire") = String.Join(" ", Enumerable.Repeat("Eau douce, pH 6,5 à 7,5 ; très grégaire", 200))
         bdd1.Tables("Aquarium").Rows.Add(aqua)
         Dim poisson = bdd1.Tables("Poisson").NewRow()
         poisson("numIdPoisson") = 3
@@ -42,9 +43,11 @@ Public Class PrideLioTests
         analyse("PH") = 6.8D
         bdd1.Tables("ParametreEau").Rows.Add(analyse)
 
+        Dim xml = bdd1.GetXml()
         FonctionsPrideLio.EnregistrerBaseDeDonnees()
         ' The file holds the compressed form, not the plain XML.
         Assert.DoesNotContain("Paracheirodon", File.ReadAllText(ConstantesCommunes.CHEMIN_LOCAL_BDD_XML))
+        Assert.True(New FileInfo(ConstantesCommunes.CHEMIN_LOCAL_BDD_XML).Length < xml.Length)
         bdd1.Tables("Aquarium").Clear()
         bdd1.Tables("Poisson").Clear()
         bdd1.Tables("ParametreEau").Clear()
@@ -54,6 +57,38 @@ Public Class PrideLioTests
         Assert.Equal("Paracheirodon innesi", bdd1.Tables("Poisson").Select("numIdPoisson=3")(0)("nomSci"))
         Assert.Equal(6.8D, CDec(bdd1.Tables("ParametreEau").Select("numIdParametreEau=11")(0)("PH")))
         Assert.Equal(1, bdd1.Tables("Aquarium").Rows.Count)
+
+        ' A plain bdd.xml is read as XML.
+        bdd1.WriteXml(ConstantesCommunes.CHEMIN_LOCAL_BDD_XML)
+        FonctionsPrideLio.LectureXmlEnBdd()
+        Assert.Equal("Paracheirodon innesi", bdd1.Tables("Poisson").Select("numIdPoisson=3")(0)("nomSci"))
+
+        ' One compressed under another passphrase is refused: the tables stay empty, with the message.
+        Dim autre As New ClsCompressedString(Text.Encoding.UTF8) With {.Passphrase = "autre", .UnCompressed = xml}
+        File.WriteAllText(ConstantesCommunes.CHEMIN_LOCAL_BDD_XML, autre.Compressed, Text.Encoding.UTF8)
+        Dim titre As String = Nothing
+        Using minuterie As New Timer With {.Interval = 50}
+            AddHandler minuterie.Tick, Sub()
+                                           Dim boite = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm")
+                                           If boite IsNot Nothing Then titre = boite.Text : boite.Close()
+                                       End Sub
+            minuterie.Start()
+            FonctionsPrideLio.LectureXmlEnBdd()
+        End Using
+        Assert.Equal("Erreur de chargement de la base de données", titre)
+        Assert.Equal(0, bdd1.Tables("Aquarium").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub UneLicenceRefuseeParLeServeurRendFalseSansInfo()
+        Dim web = DalmeNiaTests.DemarrerServeur(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName)
+        Try
+            Dim info As String = String.Empty
+            Assert.Equal("False", FonctionsPrideLio.VerifyVersionOnline("donateur@example.org", "0123-4567-89AB", False, info))
+            Assert.Equal(String.Empty, info)
+        Finally
+            web.Arreter()
+        End Try
     End Sub
 
     <Fact>
