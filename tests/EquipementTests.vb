@@ -10,6 +10,7 @@ Public Class EquipementTests
 
     Private ReadOnly minuterie As New Timer With {.Interval = 20}
     Private ReadOnly actions As New Queue(Of Action(Of Form))
+    Private ReadOnly messages As New List(Of String)
     Private erreur As Exception
 
     Public Sub New()
@@ -47,6 +48,7 @@ Public Class EquipementTests
         Dim dessus = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
         If dessus Is Nothing Then Return
         If dessus.GetType().Name = "MessageBoxForm" Then
+            messages.Add(dessus.Text)
             ' Yes (or OK) is the first button.
             dessus.Controls.OfType(Of Button).OrderBy(Function(b) b.Left).First().PerformClick()
         ElseIf actions.Count > 0 Then
@@ -116,14 +118,23 @@ Public Class EquipementTests
 
         Dim liste As New frmMaterielListe With {.inputNumIdAqua = "1"}
         liste.Show()
-        Creer(liste, "Doseuse", Sub(f) Champ(Of ComboBox)(f, "cbxType").SelectedItem = "Pompe doseuse")
+        Creer(liste, "Doseuse", Sub(f)
+                                    Champ(Of ComboBox)(f, "cbxType").SelectedItem = "Pompe doseuse"
+                                    Champ(Of ComboBox)(f, "cbxUniteDeVie").SelectedItem = "Heures"
+                                    Champ(Of NumericUpDown)(f, "txtDureeDeVie").Value = 100
+                                    Champ(Of NumericUpDown)(f, "txtDureeUtilisationJour").Value = 10
+                                End Sub)
         Creer(liste, "Rampe")
         Assert.Equal(2, Grille(liste).Rows.Count)
         Dim numIdMat = mainForm.Bdd1.Tables("Materiel").Select("nom='Doseuse'")(0)("numIdMat").ToString()
 
         Grille(liste).ClearSelection()
         Grille(liste).Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("nom").Value.ToString() = "Doseuse").Selected = True
-        Cliquer(liste, "tsBtnModifier", Sub(f) Champ(Of Button)(f, "btnDetailVoies").PerformClick(),
+        ' The channel gets its product's task, and the pump its own at the end of its life.
+        Cliquer(liste, "tsBtnModifier", Sub(f)
+                                            Champ(Of Button)(f, "btnDetailVoies").PerformClick()
+                                            Champ(Of Button)(f, "btnAjouterEntretien").PerformClick()
+                                        End Sub,
                 Sub(v)
                     Champ(Of ComboBox)(v, "cbxNumVoie").SelectedItem = "2"
                     Champ(Of ComboBox)(v, "cbxProduit").SelectedValue = numIdProduit
@@ -133,7 +144,8 @@ Public Class EquipementTests
                     Champ(Of Button)(v, "btnAjouterEntretien").PerformClick()
                 End Sub)
         Assert.Single(Relu("PompeVoie").Select("statut='Actif' and numIdVoie=2 and numIdMat=" & numIdMat & " and numIdProduit=" & numIdProduit.ToString()))
-        Assert.Single(mainForm.Bdd1.Tables("Entretien").Select("statut='A faire' and numIdMat=" & numIdMat))
+        Assert.Equal({"Entretien créé", "Entretien créé"}, messages)
+        Assert.Equal({0, 2}, mainForm.Bdd1.Tables("Entretien").Select("statut='A faire' and type='Remplacement' and numIdMat=" & numIdMat, "numIdVoie").Select(Function(r) CInt(r("numIdVoie"))))
 
         ' Both rows deleted at once: the pump takes its channel and its task with it.
         liste = New frmMaterielListe With {.inputNumIdAqua = "1"}
@@ -145,7 +157,7 @@ Public Class EquipementTests
         Assert.Equal(0, Grille(liste).Rows.Count)
         Assert.Equal(2, Relu("Materiel").Select("statut='Inactif'").Length)
         Assert.Single(mainForm.Bdd1.Tables("PompeVoie").Select("statut='Inactif'"))
-        Assert.Single(mainForm.Bdd1.Tables("Entretien").Select("statut='Inactif' and numIdMat=" & numIdMat))
+        Assert.Equal(2, mainForm.Bdd1.Tables("Entretien").Select("statut='Inactif' and numIdMat=" & numIdMat).Length)
     End Sub
 
     <Fact>

@@ -165,12 +165,6 @@ Public Class InventoryTests
     End Function
 
     <Fact>
-    Public Sub UnAquariumCreeSeVoitDansLaListeEtDansBddXml()
-        CreerAquarium("Bac du salon", "Eau de mer")
-        Assert.Equal("Eau de mer", Relu("Aquarium").Select("nom='Bac du salon'")(0)("type"))
-    End Sub
-
-    <Fact>
     Public Sub SansLaVersionDonateurUnSeulAquariumActif()
         CreerAquarium("Premier", "Autre")
         ConstantesCommunes.VERSION_DONATEUR = False
@@ -235,47 +229,7 @@ Public Class InventoryTests
         Cliquer(liste, "tsBtnTransfert")
         Assert.DoesNotContain("Caulerpa", Lignes(liste))
         Assert.Equal(nano, Relu("Plante").Select("nom='Caulerpa'")(0)("numIdAqua").ToString())
-    End Sub
-
-    <Fact>
-    Public Sub UnePompeDoseuseRecoitUneVoieEtSonEntretien()
-        Dim numIdAqua = CreerAquarium("Bac", "Autre")
-        Dim produits = Ouvrir("FrmProduitListe", numIdAqua)
-        Quand("FrmProduitDetail", Sub(f)
-                                      Champ(Of NumericUpDown)(f, "txtDureeDeVie").Value = 500
-                                      RemplirEtEnregistrer(f, "Oligo")
-                                  End Sub)
-        Cliquer(produits, "tsBtnAjouter")
-        Dim numIdProduit = CInt(mainForm.Bdd1.Tables("Produit").Select("nom='Oligo'")(0)("numIdProduit"))
-
-        Dim liste = Ouvrir("frmMaterielListe", numIdAqua)
-        Quand("FrmMaterielDetail", Sub(f)
-                                       Champ(Of ComboBox)(f, "cbxType").SelectedItem = "Pompe doseuse"
-                                       Champ(Of NumericUpDown)(f, "txtDureeDeVie").Value = 100
-                                       Champ(Of NumericUpDown)(f, "txtDureeUtilisationJour").Value = 10
-                                       RemplirEtEnregistrer(f, "Doseuse")
-                                   End Sub)
-        Cliquer(liste, "tsBtnAjouter")
-        Dim numIdMat = mainForm.Bdd1.Tables("Materiel").Select("nom='Doseuse'")(0)("numIdMat").ToString()
-
-        Selectionner(liste, "Doseuse")
-        Quand("FrmMaterielDetail", Sub(f)
-                                       Quand("frmMaterielDetailVoies", Sub(v)
-                                                                           Champ(Of ComboBox)(v, "cbxNumVoie").SelectedIndex = 0
-                                                                           Champ(Of ComboBox)(v, "cbxProduit").SelectedValue = numIdProduit
-                                                                           Champ(Of NumericUpDown)(v, "txtNbrDistribution").Value = 2
-                                                                           Champ(Of NumericUpDown)(v, "txtQttDistribution").Value = 5
-                                                                           Champ(Of Button)(v, "btnEnregistrer").PerformClick()
-                                                                           v.Close()
-                                                                       End Sub)
-                                       Champ(Of Button)(f, "btnDetailVoies").PerformClick()
-                                       Champ(Of Button)(f, "btnAjouterEntretien").PerformClick()
-                                       f.Close()
-                                   End Sub)
-        Cliquer(liste, "tsBtnModifier")
-        Assert.Contains("Entretien créé", messages)
-        Assert.Single(Relu("PompeVoie").Select("statut='Actif' and numIdMat=" & numIdMat & " and numIdProduit=" & numIdProduit))
-        Assert.Single(mainForm.Bdd1.Tables("Entretien").Select("statut='A faire' and type='Remplacement' and numIdMat=" & numIdMat))
+        Assert.Equal("Eau de mer", mainForm.Bdd1.Tables("Aquarium").Select("numIdAqua=" & nano)(0)("type"))
     End Sub
 
     <Fact>

@@ -156,15 +156,6 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub SansVersionDonateurUnSecondAquariumNEstPasCree()
-        OngletAquarium()
-        Dim fiche As PrideLio.FrmAquaDetail = FenetrePrincipaleChargee.Dialogue(Of PrideLio.FrmAquaDetail)(
-            Sub() principale.Cliquer("AjouterAquariumToolStripMenuItem"))
-        Assert.Null(fiche)
-        Assert.Equal(1, principale.Onglets.Count)
-    End Sub
-
-    <Fact>
     Public Sub LeChoixDeLAquariumEnFaitLAquariumParDefaut()
         Dim recap As PrideLio.FrmRecapitulatif = OngletAquarium()
         principale.Cliquer("ChoixDeLAquariumToolStripMenuItem")
