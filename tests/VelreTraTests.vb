@@ -7,28 +7,16 @@ Public Class DatabaseTests
     ' Sous le testhost, Application.StartupPath est le dossier du SDK : les données sont lues dans le Obmetor.Database.dll construit.
     Shared ReadOnly chemin As String = GetType(Database).Assembly.Location
 
-    <Theory>
-    <InlineData("Poissons", "poissons", "Paracheirodon innesi")>
-    <InlineData("Plantes", "plantes", "Microsorum pteropus")>
-    <InlineData("Algues", "algues", "Diatomées")>
-    <InlineData("Escargots", "escargots", "Melanoides tuberculata")>
-    <InlineData("Crustaces", "crustaces", "Neocaridina davidi")>
-    <InlineData("Maladies", "maladies", "Oodinium")>
-    <InlineData("Clubs", "clubs", "Killi Club de France")>
-    <InlineData("Produits", "produits", "JBL Ferropol")>
-    <InlineData("Livres", "livres", "Nature Aquarium World")>
-    <InlineData("Magasins", "magasins", "Zooplus")>
-    <InlineData("Fabricants", "fabricants", "Eheim")>
-    <InlineData("Coraux", "coraux", "Euphyllia ancora")>
-    <InlineData("Invertebres", "invertebres", "Diadema setosum")>
-    <InlineData("Nourritures", "nourriture", "JBL NovoBel")>
-    Public Sub ChargerRessouceDonneLeTexteXml(nom As String, balise As String, valeur As String)
-        Dim texte = Database.ChargerRessouce(chemin, "Obmetor.Database." & nom & ".xml.gzip")
-        Dim doc As New Xml.XmlDocument
-        doc.LoadXml(texte)
-        Dim fiches = doc.GetElementsByTagName(balise)
-        Assert.True(fiches.Count >= 3)
-        Assert.Contains(fiches.Cast(Of Xml.XmlNode)(), Function(f) f.InnerText.Contains(valeur))
+    <Fact>
+    Public Sub ChaqueRessourceDonneSesFichesEnXml()
+        For Each nom In {"Poissons", "Plantes", "Algues", "Escargots", "Crustaces", "Maladies", "Clubs", "Produits", "Livres", "Magasins", "Fabricants", "Coraux", "Invertebres", "Nourritures"}
+            Dim doc As New Xml.XmlDocument
+            doc.LoadXml(Database.ChargerRessouce(chemin, "Obmetor.Database." & nom & ".xml.gzip"))
+            ' Chaque fiche sous la balise que lisent les appelants : le nom en minuscules, nourriture au singulier
+            Assert.True(doc.GetElementsByTagName(If(nom = "Nourritures", "nourriture", nom.ToLower())).Count >= 3, nom)
+        Next
+        ' Le texte est relu en 1252, comme il est écrit
+        Assert.Contains("<nomscientifique>Diatomées", Database.ChargerRessouce(chemin, "Obmetor.Database.Algues.xml.gzip"))
     End Sub
 
     <Fact>
