@@ -6,13 +6,16 @@ Imports Xunit
 
 ''' <summary>
 ''' Les onglets des aquariums actifs rouverts au chargement de la fenêtre principale, dans l'ordre
-''' enregistré dans tabPagesOrder.
+''' enregistré dans tabPagesOrder, jamais deux pour un même aquarium (ni après Quitter).
 ''' </summary>
 <Collection("PrideLio")>
 Public Class OngletsTests
 
-    <Fact>
-    Public Sub LOrdreEnregistreDesOngletsEstRepris()
+    ''' <summary>
+    ''' Trois aquariums actifs, Bac A, B et C (numIdAqua 1 à 3), les onglets enregistrés dans l'ordre
+    ''' donné, puis une fenêtre principale neuve du programme (My.Forms.mainForm), pas encore montrée.
+    ''' </summary>
+    Private Shared Function FenetreSurTroisAquariums(ByVal ordreEnregistre As Integer()) As PrideLio.mainForm
         Dim dossier = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dossier)
         CHEMIN_LOCAL_INSTALLATION = dossier
@@ -35,10 +38,9 @@ Public Class OngletsTests
             ligne("numIdMarque") = 0
             aquariums.Rows.Add(ligne)
         Next
-        ' SaveOrderTabPages écrit les onglets du dernier au premier : C, A, B à l'écran.
         Dim ordre = PrideLio.mainForm.Bdd1.Tables("tabPagesOrder")
         ordre.Clear()
-        For Each id In {2, 1, 3}
+        For Each id In ordreEnregistre
             ordre.Rows.Add(id)
         Next
         PrideLio.FonctionsPrideLio.EnregistrerBaseDeDonnees()
@@ -46,7 +48,21 @@ Public Class OngletsTests
         Dim projet As Type = GetType(PrideLio.mainForm).Assembly.GetType("PrideLio.My.MyProject")
         Dim fiches As Object = projet.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
         fiches.GetType().GetProperty("mainForm").SetValue(fiches, Nothing)
-        Dim fenetre = DirectCast(fiches.GetType().GetProperty("mainForm").GetValue(fiches), PrideLio.mainForm)
+        Return DirectCast(fiches.GetType().GetProperty("mainForm").GetValue(fiches), PrideLio.mainForm)
+    End Function
+
+    Private Shared Sub Fermer(ByVal fenetre As PrideLio.mainForm)
+        fenetre.Close()
+        For Each table As DataTable In PrideLio.mainForm.Bdd1.Tables
+            table.Clear()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub LOrdreEnregistreDesOngletsEstRepris()
+        ' SaveOrderTabPages écrit les onglets du dernier au premier : C, A, B à l'écran ; l'aquarium 1
+        ' enregistré deux fois n'a qu'un onglet.
+        Dim fenetre = FenetreSurTroisAquariums({1, 2, 1, 3})
         Try
             fenetre.Show()
             Dim onglets = DirectCast(fenetre.Controls.Find("MdiTabControl", True)(0), MdiTabControl).TabPages
@@ -56,10 +72,25 @@ Public Class OngletsTests
             Next
             Assert.Equal({"Bac C", "Bac A", "Bac B"}, noms.ToArray())
         Finally
-            fenetre.Close()
-            For Each table As DataTable In PrideLio.mainForm.Bdd1.Tables
-                table.Clear()
-            Next
+            Fermer(fenetre)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuitterUneFenetreDeplaceeNeRouvrePasSesOnglets()
+        Dim fenetre = FenetreSurTroisAquariums({2, 1, 3})
+        Try
+            fenetre.Show()
+            Dim chargements As Integer = 0
+            AddHandler fenetre.Load, Sub() chargements += 1
+            ' Un gestionnaire de fenêtres la place ; Quitter la ferme sans la recharger : un onglet par
+            ' aquarium reste enregistré.
+            fenetre.Location = New Point(60, 60)
+            DirectCast(fenetre.MainMenuStrip.Items("FileMenu"), ToolStripMenuItem).DropDownItems("QuitterMainToolStripMenuItem").PerformClick()
+            Assert.Equal(0, chargements)
+            Assert.Equal(3, PrideLio.mainForm.Bdd1.Tables("tabPagesOrder").Rows.Count)
+        Finally
+            Fermer(fenetre)
         End Try
     End Sub
 

@@ -214,9 +214,10 @@ Partial Public Class mainForm
 
     Private Sub QuitterMainToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitterMainToolStripMenuItem.Click
         ' The window goes fully transparent before Close so it disappears at once. The taskbar
-        ' entry is kept only when both IsMonoExec() and IsMonoWindows() are true.
+        ' entry is kept under Mono: changing ShowInTaskbar there recreates the window and runs Load
+        ' again (the wizard, a second tab for each aquarium).
         Me.Opacity = 0
-        If Not IsMonoExec() OrElse Not IsMonoWindows() Then
+        If Not IsMonoExec() Then
             Me.ShowInTaskbar = False
         End If
         quitter = True

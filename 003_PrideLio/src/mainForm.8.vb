@@ -26,10 +26,12 @@ Partial Public Class mainForm
         ' l'ordre affiché, MiseAJourCompteurs ajoute ensuite les autres aquariums actifs. Il rattache
         ' lui-même SelectedTabChanged, détaché ici : sinon le premier onglet ouvert le lancerait, qui
         ' réécrit tabPagesOrder pendant qu'on le lit et ouvre les autres onglets une seconde fois.
+        ' Comme dans MiseAJourCompteurs, un aquarium qui a déjà son onglet n'en a pas un second.
         RemoveHandler MdiTabControl.SelectedTabChanged, AddressOf MdiTabControl_SelectedTabChanged
         For i As Integer = Bdd1.tabPagesOrder.Rows.Count - 1 To 0 Step -1
             For Each LaLigneAquariumActif As DataRow In Bdd1.Aquarium.Select("statut ='Actif'")
-                If LaLigneAquariumActif("numIdAqua").ToString = Bdd1.tabPagesOrder.Rows(i)("numIdAqua").ToString Then
+                If LaLigneAquariumActif("numIdAqua").ToString = Bdd1.tabPagesOrder.Rows(i)("numIdAqua").ToString AndAlso
+                        Not MdiTabControl.TabPages.Cast(Of MdiTabPage)().Any(Function(t) CType(t.Form, FrmRecapitulatif).inputValeur = LaLigneAquariumActif("numIdAqua").ToString) Then
                     Dim LeFormRecap As New FrmRecapitulatif
                     LeFormRecap.Dock = DockStyle.Fill
                     LeFormRecap.inputModeOuverture = MODE_VISUALISATION
