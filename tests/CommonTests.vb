@@ -81,6 +81,12 @@ Public Class FonctionsCommunesTests
     End Sub
 
     <Fact>
+    Public Sub RtfToTxtLitLeRtfEtRendLeTexteSimpleTelQuel()
+        Assert.Equal("Jeune mâle", FonctionsCommunes.RtfToTxt("{\rtf1\ansi Jeune m\'e2le}"))
+        Assert.Equal("Jeune mâle élevé à part", FonctionsCommunes.RtfToTxt("Jeune mâle élevé à part"))
+    End Sub
+
+    <Fact>
     Public Sub SeulsLesControlesValidesOuIndeterminesValidentLaFiche()
         Using fiche As New System.Windows.Forms.Form()
             Dim groupe As New System.Windows.Forms.GroupBox()

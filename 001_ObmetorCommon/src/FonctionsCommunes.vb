@@ -662,6 +662,9 @@ Public Class FonctionsCommunes
 
             Try
 
+                ' .NET refuses plain text as RTF (and it is returned as is below); Mono takes it and
+                ' drops its accented letters.
+                If IsMonoExec() AndAlso Not rtf.StartsWith("{\rtf", StringComparison.Ordinal) Then Return rtf
                 txt.Rtf = rtf
                 src = txt.Text
                 Return src
