@@ -263,8 +263,9 @@ Public Class InventoryTests
                                        Quand("frmMaterielDetailVoies", Sub(v)
                                                                            Champ(Of ComboBox)(v, "cbxNumVoie").SelectedIndex = 0
                                                                            Champ(Of ComboBox)(v, "cbxProduit").SelectedValue = numIdProduit
-                                                                           Champ(Of NumericUpDown)(v, "txtNbrDistribution").Value = 2
-                                                                           Champ(Of NumericUpDown)(v, "txtQttDistribution").Value = 5
+                                                                           Taper(Champ(Of NumericUpDown)(v, "txtNbrDistribution"), "2")
+                                                                           Taper(Champ(Of NumericUpDown)(v, "txtQttDistribution"), "5")
+                                                                           Champ(Of ComboBox)(v, "cbxProduit").Focus()
                                                                            Champ(Of Button)(v, "btnEnregistrer").PerformClick()
                                                                            v.Close()
                                                                        End Sub)
@@ -296,7 +297,8 @@ Public Class InventoryTests
         Quand("frmReproductionDetail", Sub(f)
                                            Champ(Of ComboBox)(f, "cbxMale").SelectedValue = 1
                                            Champ(Of ComboBox)(f, "cbxFemelle").SelectedValue = 2
-                                           Champ(Of NumericUpDown)(f, "txtVivants").Value = 2
+                                           Taper(Champ(Of NumericUpDown)(f, "txtVivants"), "2")
+                                           Champ(Of NumericUpDown)(f, "txtMorts").Focus()
                                            RemplirEtEnregistrer(f, String.Empty)
                                        End Sub)
         Cliquer(liste, "tsBtnAjouter")

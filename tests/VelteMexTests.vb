@@ -42,6 +42,24 @@ Public Class VelteMexTests
     End Sub
 
     <Fact>
+    Public Sub UnNombreTapeEstPrisQuandOnQuitteLaCase()
+        Using calculatrice As New MainForm()
+            calculatrice.Show()
+            Champ(Of TabControl)(calculatrice, "TabControl").SelectedIndex = 0
+            Dim longueur = Champ(Of NumericUpDown)(calculatrice, "numLongueur")
+            Dim largeur = Champ(Of NumericUpDown)(calculatrice, "numLargeur")
+            ' 100 remplacé par 80, puis la case suivante : 80 x 40 x 40 cm font 128 L.
+            Taper(longueur, "80")
+            largeur.Focus()
+            Assert.Equal(128, Resultat(calculatrice, "txtResVolumeBrut"), 6)
+            ' Un seul chiffre tapé ensuite dans la même case compte aussi : 9 x 40 x 40 cm font 14,4 L.
+            Taper(longueur, "9")
+            largeur.Focus()
+            Assert.Equal(14.4, Resultat(calculatrice, "txtResVolumeBrut"), 6)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConversionsDeDureteDansLesDeuxSens()
         Using calculatrice As New MainForm()
             ' °GH vers °TH et ppm.
@@ -58,3 +76,22 @@ Public Class VelteMexTests
     End Sub
 
 End Class
+
+' Des chiffres tapés au clavier dans une case, son texte sélectionné : chaque touche arrive dans la
+' procédure de fenêtre de la zone de texte de la case comme Mono y porte une frappe réelle
+' (WM_KEYDOWN, WM_CHAR, WM_KEYUP).
+Friend Module Clavier
+
+    Friend Sub Taper(boite As NumericUpDown, chiffres As String)
+        boite.Focus()
+        Dim zone = boite.Controls.OfType(Of TextBox)().Single()
+        zone.SelectAll()
+        Dim procedure = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        For Each chiffre In chiffres
+            For Each code In {&H100, &H102, &H101}
+                procedure.Invoke(zone, {Message.Create(zone.Handle, code, New IntPtr(AscW(chiffre)), IntPtr.Zero)})
+            Next
+        Next
+    End Sub
+
+End Module

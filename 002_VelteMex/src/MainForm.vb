@@ -28,14 +28,17 @@ Public Class MainForm
 
     ''' <summary>
     ''' Every key event and value change on any input reruns DonneesChange, so the results stay
-    ''' current while typing.
+    ''' current while typing. Under Mono, reading a NumericUpDown's Value while the user types
+    ''' takes the half-typed text and rewrites the box, so the next digits land in the wrong place:
+    ''' there the keys (Mono's NumericUpDown raises no KeyUp) leave it to the value change, which
+    ''' comes once the box is left. The hardness boxes below do the same.
     ''' </summary>
     Private Sub NumDonnee_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numLongueur.KeyDown, numLargeur.KeyDown, numTempPiece.KeyDown, numTempAqua.KeyDown, numPoidsDeco.KeyDown, numHauteur.KeyDown, numHauteurGravier.KeyDown, numEpaisseurVerre.KeyDown, ckbAquaOuvert.KeyDown
-        Me.DonneesChange()
+        If Not FonctionsCommunes.IsMonoExec() Then Me.DonneesChange()
     End Sub
 
     Private Sub NumDonnee_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles numLongueur.KeyPress, numLargeur.KeyPress, numTempPiece.KeyPress, numTempAqua.KeyPress, numPoidsDeco.KeyPress, numHauteur.KeyPress, numHauteurGravier.KeyPress, numEpaisseurVerre.KeyPress, ckbAquaOuvert.KeyPress
-        Me.DonneesChange()
+        If Not FonctionsCommunes.IsMonoExec() Then Me.DonneesChange()
     End Sub
 
     Private Sub NumDonnee_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numLongueur.KeyUp, numLargeur.KeyUp, numTempPiece.KeyUp, numTempAqua.KeyUp, numPoidsDeco.KeyUp, numHauteur.KeyUp, numHauteurGravier.KeyUp, numEpaisseurVerre.KeyUp, ckbAquaOuvert.KeyUp
@@ -44,6 +47,16 @@ Public Class MainForm
 
     Private Sub NumDonnee_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numLongueur.ValueChanged, numLargeur.ValueChanged, numTempPiece.ValueChanged, numTempAqua.ValueChanged, numPoidsDeco.ValueChanged, numHauteur.ValueChanged, numHauteurGravier.ValueChanged, numEpaisseurVerre.ValueChanged, ckbAquaOuvert.CheckedChanged
         Me.DonneesChange()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's NumericUpDown leaves ChangingText set when it writes its own text unchanged (when it
+    ''' is made, and each time a typed value is taken), and then takes the next keystroke for its
+    ''' own change, so a lone digit typed then was lost. It is cleared before each key, as .NET
+    ''' does once the text is written.
+    ''' </summary>
+    Private Sub NumSaisie_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numLongueur.KeyDown, numLargeur.KeyDown, numTempPiece.KeyDown, numTempAqua.KeyDown, numPoidsDeco.KeyDown, numHauteur.KeyDown, numHauteurGravier.KeyDown, numEpaisseurVerre.KeyDown, numDGH.KeyDown, numFTH.KeyDown, numPPMT.KeyDown, numDKH.KeyDown, numFTAC.KeyDown, numPPMC.KeyDown
+        If FonctionsCommunes.IsMonoExec() Then GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(sender, False, Nothing)
     End Sub
 
     ''' <summary>
@@ -168,11 +181,11 @@ Public Class MainForm
 #Region "Dureté carbonate équivalence"
 
     Private Sub NumDGH_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numDGH.KeyDown
-        Me.NumDGH_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumDGH_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumDGH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles numDGH.KeyPress
-        Me.NumDGH_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumDGH_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumDGH_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numDGH.KeyUp
@@ -226,11 +239,11 @@ Public Class MainForm
     End Sub
 
     Private Sub NumFTH_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numFTH.KeyDown
-        Me.NumFTH_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumFTH_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumFTH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles numFTH.KeyPress
-        Me.NumFTH_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumFTH_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumFTH_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numFTH.KeyUp
@@ -313,11 +326,11 @@ Public Class MainForm
     End Sub
 
     Private Sub NumPPMT_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numPPMT.KeyDown
-        Me.NumPPMT_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumPPMT_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumPPMT_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles numPPMT.KeyPress
-        Me.NumPPMT_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumPPMT_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumPPMT_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numPPMT.KeyUp
@@ -352,11 +365,11 @@ Public Class MainForm
     End Sub
 
     Private Sub NumDKH_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numDKH.KeyDown
-        Me.NumDKH_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumDKH_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumDKH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles numDKH.KeyPress
-        Me.NumDKH_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumDKH_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumDKH_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numDKH.KeyUp
@@ -399,11 +412,11 @@ Public Class MainForm
     End Sub
 
     Private Sub NumFTAC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numFTAC.KeyDown
-        Me.NumFTAC_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumFTAC_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumFTAC_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles numFTAC.KeyPress
-        Me.NumFTAC_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumFTAC_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumFTAC_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numFTAC.KeyUp
@@ -481,11 +494,11 @@ Public Class MainForm
     End Sub
 
     Private Sub NumPPMC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numPPMC.KeyDown
-        Me.NumPPMC_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumPPMC_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumPPMC_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles numPPMC.KeyPress
-        Me.NumPPMC_ValueChanged(sender, e)
+        If Not FonctionsCommunes.IsMonoExec() Then Me.NumPPMC_ValueChanged(sender, e)
     End Sub
 
     Private Sub NumPPMC_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numPPMC.KeyUp
