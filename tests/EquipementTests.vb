@@ -138,8 +138,9 @@ Public Class EquipementTests
                 Sub(v)
                     Champ(Of ComboBox)(v, "cbxNumVoie").SelectedItem = "2"
                     Champ(Of ComboBox)(v, "cbxProduit").SelectedValue = numIdProduit
-                    Champ(Of NumericUpDown)(v, "txtNbrDistribution").Value = 2
-                    Champ(Of NumericUpDown)(v, "txtQttDistribution").Value = 5
+                    Taper(Champ(Of NumericUpDown)(v, "txtNbrDistribution"), "2")
+                    Taper(Champ(Of NumericUpDown)(v, "txtQttDistribution"), "5")
+                    Champ(Of ComboBox)(v, "cbxProduit").Focus()
                     Champ(Of Button)(v, "btnEnregistrer").PerformClick()
                     Champ(Of Button)(v, "btnAjouterEntretien").PerformClick()
                 End Sub)

@@ -250,7 +250,8 @@ Public Class InventoryTests
         Quand("frmReproductionDetail", Sub(f)
                                            Champ(Of ComboBox)(f, "cbxMale").SelectedValue = 1
                                            Champ(Of ComboBox)(f, "cbxFemelle").SelectedValue = 2
-                                           Champ(Of NumericUpDown)(f, "txtVivants").Value = 2
+                                           Taper(Champ(Of NumericUpDown)(f, "txtVivants"), "2")
+                                           Champ(Of NumericUpDown)(f, "txtMorts").Focus()
                                            RemplirEtEnregistrer(f, String.Empty)
                                        End Sub)
         Cliquer(liste, "tsBtnAjouter")
