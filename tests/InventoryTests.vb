@@ -26,15 +26,11 @@ Public Class InventoryTests
         Dispose()
         ' Closing a list makes the main window, which reads bdd.xml: done once here, before the timer runs.
         ' What earlier tests left in the shared data set is cleared first: the list's Load reads it.
-        For Each table As DataTable In mainForm.Bdd1.Tables
-            table.Clear()
-        Next
+        ViderLaBase()
         Dim premiere As New frmAquaListe
         premiere.Show()
         premiere.Close()
-        For Each table As DataTable In mainForm.Bdd1.Tables
-            table.Clear()
-        Next
+        ViderLaBase()
         FonctionsPrideLio.ChargeBdd(False)
         AddHandler Application.ThreadException, Sub(o, e) erreur = If(erreur, e.Exception)
         AddHandler minuterie.Tick, AddressOf Surveiller
@@ -97,10 +93,6 @@ Public Class InventoryTests
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Tous(c)))
     End Function
 
-    Private Shared Function Champ(Of T As Control)(f As Form, nom As String) As T
-        Return CType(f.Controls.Find(nom, True)(0), T)
-    End Function
-
     Private Shared Function Bouton(f As Form, nom As String) As ToolStripItem
         Return Tous(f).OfType(Of ToolStrip).SelectMany(Function(t) Elements(t.Items)).First(Function(i) i.Name = nom)
     End Function
@@ -109,11 +101,14 @@ Public Class InventoryTests
         Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TryCast(i, ToolStripDropDownItem) Is Nothing, {}, Elements(CType(i, ToolStripDropDownItem).DropDownItems))))
     End Function
 
+    Private Shared Function Grille(liste As Form) As DataGridView
+        Return Tous(liste).OfType(Of DataGridView).First()
+    End Function
+
     ' Selects the list's rows that show this text, as a user does with Ctrl+click.
     Private Shared Sub Selectionner(liste As Form, texte As String)
-        Dim grille = Tous(liste).OfType(Of DataGridView).First()
-        grille.ClearSelection()
-        For Each ligne As DataGridViewRow In grille.Rows
+        Grille(liste).ClearSelection()
+        For Each ligne As DataGridViewRow In Grille(liste).Rows
             ligne.Selected = ligne.Cells.Cast(Of DataGridViewCell).Any(Function(c) texte.Equals(c.Value))
         Next
     End Sub
@@ -125,10 +120,24 @@ Public Class InventoryTests
             Dim liste = TryCast(c, ComboBox)
             If liste IsNot Nothing AndAlso liste.SelectedIndex = -1 AndAlso liste.Items.Count > 0 Then liste.SelectedIndex = liste.Items.Count - 1
         Next
+        EnregistrerLaFiche(f)
+    End Sub
+
+    Private Shared Sub EnregistrerLaFiche(f As Form)
         Dim enregistrer = Champ(Of Button)(f, "btnEnregistrer")
         Assert.True(enregistrer.Enabled, f.Name & " ne permet pas d'enregistrer")
         enregistrer.PerformClick()
         If f.Visible Then f.Close()
+    End Sub
+
+    ' A record made from its list with this name, the rest of its detail form set by remplir.
+    Private Sub Creer(liste As Form, nomDetail As String, nom As String, Optional remplir As Action(Of Form) = Nothing)
+        Quand(nomDetail, Sub(f)
+                             Champ(Of TextBox)(f, "txtNom").Text = nom
+                             If remplir IsNot Nothing Then remplir(f)
+                             EnregistrerLaFiche(f)
+                         End Sub)
+        Cliquer(liste, "tsBtnAjouter")
     End Sub
 
     Private Shared Function Ouvrir(nomForm As String, Optional numIdAqua As String = Nothing) As Form
@@ -139,17 +148,7 @@ Public Class InventoryTests
     End Function
 
     Private Shared Function Lignes(liste As Form) As List(Of String)
-        Dim grille = Tous(liste).OfType(Of DataGridView).First()
-        Return grille.Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(c) If(c.Value, String.Empty).ToString())).ToList()
-    End Function
-
-    ' bdd.xml read back into the data set in place of what is in memory.
-    Private Shared Function Relu(table As String) As DataTable
-        For Each t As DataTable In mainForm.Bdd1.Tables
-            t.Clear()
-        Next
-        FonctionsPrideLio.LectureXmlEnBdd()
-        Return mainForm.Bdd1.Tables(table)
+        Return Grille(liste).Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(c) If(c.Value, String.Empty).ToString())).ToList()
     End Function
 
     Private Function CreerAquarium(nom As String, type As String) As String
@@ -201,8 +200,7 @@ Public Class InventoryTests
 
         ' The two others, selected together, are deleted after one confirmation.
         Selectionner(liste, "Guppy")
-        Dim grille = Tous(liste).OfType(Of DataGridView).First()
-        For Each ligne As DataGridViewRow In grille.Rows
+        For Each ligne As DataGridViewRow In Grille(liste).Rows
             ligne.Selected = ligne.Selected AndAlso Not ligne.Cells.Cast(Of DataGridViewCell).Any(Function(c) ids(0).ToString().Equals(c.Value))
         Next
         Cliquer(liste, "tsBtnSupprimer")
@@ -235,16 +233,8 @@ Public Class InventoryTests
     <Fact>
     Public Sub UneReproductionDonneDesAlevinsQuiDeviennentDesPoissons()
         Dim numIdAqua = CreerAquarium("Bac", "Autre")
-        Dim poissons = mainForm.Bdd1.Tables("Poisson")
         For Each parent In {New Object() {1, "Pierre", "Mâle"}, New Object() {2, "Marie", "Femelle"}}
-            Dim ligne = poissons.NewRow()
-            ligne("numIdPoisson") = parent(0)
-            ligne("numIdAqua") = CInt(numIdAqua)
-            ligne("numIdMag") = 0
-            ligne("nom") = parent(1)
-            ligne("sexe") = parent(2)
-            ligne("statut") = "Actif"
-            poissons.Rows.Add(ligne)
+            Ajoute("Poisson", "numIdPoisson", parent(0), "numIdAqua", CInt(numIdAqua), "numIdMag", 0, "nom", parent(1), "sexe", parent(2), "statut", "Actif")
         Next
         Dim liste = Ouvrir("frmReproductionListe", numIdAqua)
         Quand("frmReproductionDetail", Sub(f)
@@ -257,7 +247,7 @@ Public Class InventoryTests
         Cliquer(liste, "tsBtnAjouter")
         Assert.Contains("Pierre", Lignes(liste))
 
-        Tous(liste).OfType(Of DataGridView).First().Rows(0).Selected = True
+        Grille(liste).Rows(0).Selected = True
         Quand("frmReproductionDetail", Sub(f)
                                            Champ(Of Button)(f, "btnCreerAlevins").PerformClick()
                                            Quand("frmAlevinListe", Sub(a)
@@ -289,6 +279,119 @@ Public Class InventoryTests
         Assert.Contains("Bac loué", Lignes(liste))
         Dim client = mainForm.Bdd1.Tables("Client").Select("nom='Dupont'")(0)("numIdClient")
         Assert.Single(Relu("AttributionClient").Select("statut='Actif' and numIdAqua=" & numIdAqua & " and numIdClient=" & client.ToString()))
+    End Sub
+
+    <Fact>
+    Public Sub UnePompeDoseuseEnregistreeAvecSaVoieSeSupprimeAvecElle()
+        Dim numIdAqua = CreerAquarium("Récif", "Eau de mer")
+        Dim produits = Ouvrir("FrmProduitListe", numIdAqua)
+        Creer(produits, "FrmProduitDetail", "Oligo", Sub(f)
+                                                         Champ(Of ComboBox)(f, "cbxType").SelectedIndex = 0
+                                                         Champ(Of NumericUpDown)(f, "txtDureeDeVie").Value = 500
+                                                         Champ(Of ComboBox)(f, "cbxUniteDeVie").SelectedItem = "MilliLitres"
+                                                     End Sub)
+        produits.Close()
+        Dim numIdProduit = mainForm.Bdd1.Tables("Produit").Select("nom='Oligo'")(0)("numIdProduit")
+
+        Dim liste = Ouvrir("frmMaterielListe", numIdAqua)
+        Creer(liste, "FrmMaterielDetail", "Doseuse", Sub(f)
+                                                         Champ(Of ComboBox)(f, "cbxType").SelectedItem = "Pompe doseuse"
+                                                         Champ(Of ComboBox)(f, "cbxUniteDeVie").SelectedItem = "Heures"
+                                                         Champ(Of NumericUpDown)(f, "txtDureeDeVie").Value = 100
+                                                         Champ(Of NumericUpDown)(f, "txtDureeUtilisationJour").Value = 10
+                                                     End Sub)
+        Creer(liste, "FrmMaterielDetail", "Rampe")
+        Assert.Equal(2, Grille(liste).Rows.Count)
+        Dim numIdMat = mainForm.Bdd1.Tables("Materiel").Select("nom='Doseuse'")(0)("numIdMat").ToString()
+
+        Selectionner(liste, "Doseuse")
+        ' The channel gets its product's task, and the pump its own at the end of its life.
+        Quand("FrmMaterielDetail", Sub(f)
+                                       Quand("frmMaterielDetailVoies", Sub(v)
+                                                                           Champ(Of ComboBox)(v, "cbxNumVoie").SelectedItem = "2"
+                                                                           Champ(Of ComboBox)(v, "cbxProduit").SelectedValue = numIdProduit
+                                                                           Taper(Champ(Of NumericUpDown)(v, "txtNbrDistribution"), "2")
+                                                                           Taper(Champ(Of NumericUpDown)(v, "txtQttDistribution"), "5")
+                                                                           Champ(Of ComboBox)(v, "cbxProduit").Focus()
+                                                                           Champ(Of Button)(v, "btnEnregistrer").PerformClick()
+                                                                           Champ(Of Button)(v, "btnAjouterEntretien").PerformClick()
+                                                                           v.Close()
+                                                                       End Sub)
+                                       Champ(Of Button)(f, "btnDetailVoies").PerformClick()
+                                       Champ(Of Button)(f, "btnAjouterEntretien").PerformClick()
+                                       f.Close()
+                                   End Sub)
+        Cliquer(liste, "tsBtnModifier")
+        Assert.Single(Relu("PompeVoie").Select("statut='Actif' and numIdVoie=2 and numIdMat=" & numIdMat & " and numIdProduit=" & numIdProduit.ToString()))
+        Assert.Equal({"Entretien créé", "Entretien créé"}, messages)
+        Assert.Equal({0, 2}, mainForm.Bdd1.Tables("Entretien").Select("statut='A faire' and type='Remplacement' and numIdMat=" & numIdMat, "numIdVoie").Select(Function(r) CInt(r("numIdVoie"))))
+
+        ' Both rows deleted at once: the pump takes its channel and its task with it.
+        liste = Ouvrir("frmMaterielListe", numIdAqua)
+        Grille(liste).SelectAll()
+        Assert.Equal(2, Grille(liste).SelectedRows.Count)
+        Assert.True(Bouton(liste, "tsBtnSupprimer").Enabled)
+        Cliquer(liste, "tsBtnSupprimer")
+        Assert.Equal(0, Grille(liste).Rows.Count)
+        Assert.Equal(2, Relu("Materiel").Select("statut='Inactif'").Length)
+        Assert.Single(mainForm.Bdd1.Tables("PompeVoie").Select("statut='Inactif'"))
+        Assert.Equal(2, mainForm.Bdd1.Tables("Entretien").Select("statut='Inactif' and numIdMat=" & numIdMat).Length)
+    End Sub
+
+    <Fact>
+    Public Sub UneMarqueEtUnMagasinEnregistresNePartentQueSiLEnvoiEstActif()
+        Dim donnees = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim journal = Path.Combine(donnees, "www.fiches-aquariophilie.example", "webservices")
+        Dim web = DalmeNiaTests.DemarrerServeur(donnees)
+        Try
+            Dim marques = Ouvrir("FrmMarqueListe")
+            ConstantesCommunes.ENVOI_DONNEES = "False"
+            Creer(marques, "FrmMarqueDetail", "Privee")
+            Assert.False(Directory.Exists(journal))
+            ConstantesCommunes.ENVOI_DONNEES = "True"
+            Creer(marques, "FrmMarqueDetail", "Tunze")
+            Dim magasins = Ouvrir("frmMagasinListe")
+            Creer(magasins, "FrmMagasinDetail", "AquaSud")
+            Assert.Contains("AquaSud", Lignes(magasins))
+
+            Dim envois = File.ReadAllText(Path.Combine(journal, "mailFicheMarque.php.log"))
+            Assert.Contains("Tunze", envois)
+            Assert.DoesNotContain("Privee", envois)
+            Assert.Contains("AquaSud", File.ReadAllText(Path.Combine(journal, "mailFicheMagasin.php.log")))
+            Assert.Single(Relu("Marque").Select("nom='Privee' and statut='Ajouté'"))
+            Assert.Single(mainForm.Bdd1.Tables("Magasin").Select("nom='AquaSud'"))
+        Finally
+            web.Arreter()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UneNourritureModifieeGardeSaMarque()
+        Dim marque = mainForm.Bdd1.Tables("Marque").Select("nom='Eheim'")(0)("numIdMarque")
+        Dim liste = Ouvrir("FrmNourritureListe")
+        Creer(liste, "FrmNourritureDetail", "Granules", Sub(f) Champ(Of ComboBox)(f, "cbxMarque").SelectedValue = marque)
+        Selectionner(liste, "Granules")
+        Quand("FrmNourritureDetail", Sub(f)
+                                         Champ(Of TextBox)(f, "txtNom").Text = "Granules Recif"
+                                         EnregistrerLaFiche(f)
+                                     End Sub)
+        Cliquer(liste, "tsBtnModifier")
+        Assert.Single(Relu("Nourriture").Select("nom='Granules Recif' and numIdMarque='" & marque.ToString() & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub LeBoutonFavorisBasculeLeMagasinUneFois()
+        Dim magasins = mainForm.Bdd1.Tables("Magasin")
+        Dim id = magasins.Rows(magasins.Rows.Count - 1)("numIdMag").ToString()
+        For Each attendu In {"O", "N"}
+            ' As frmMagasinListe's Favoris button opens it.
+            Dim fiche As New FrmMagasinDetail
+            fiche.inputModeOuverture = ConstantesCommunes.MODE_FAVORIS
+            fiche.inputValeur = id
+            fiche.ShowDialog()
+            fiche.Dispose()
+            Assert.Equal(attendu, magasins.Select("numIdMag=" & id)(0)("favoris").ToString())
+        Next
     End Sub
 
     <Theory>

@@ -22,9 +22,7 @@ Public Class OngletsTests
         CHEMIN_LOCAL_IMAGES = Path.Combine(dossier, "images")
         CHEMIN_LOCAL_BDD_XML = Path.Combine(dossier, "bdd.xml")
         FICHIER_DATABASE = GetType(Obmetor.Database.Database).Assembly.Location
-        For Each table As DataTable In PrideLio.mainForm.Bdd1.Tables
-            table.Clear()
-        Next
+        ViderLaBase()
         PrideLio.FonctionsPrideLio.ChargeBdd(False)
         Dim aquariums = PrideLio.mainForm.Bdd1.Tables("Aquarium")
         Dim modele As Object() = aquariums.Rows(0).ItemArray
@@ -51,15 +49,8 @@ Public Class OngletsTests
         Return DirectCast(fiches.GetType().GetProperty("mainForm").GetValue(fiches), PrideLio.mainForm)
     End Function
 
-    Private Shared Sub Fermer(ByVal fenetre As PrideLio.mainForm)
-        fenetre.Close()
-        For Each table As DataTable In PrideLio.mainForm.Bdd1.Tables
-            table.Clear()
-        Next
-    End Sub
-
     <Fact>
-    Public Sub LOrdreEnregistreDesOngletsEstRepris()
+    Public Sub LOrdreEnregistreDesOngletsEstReprisEtQuitterUneFenetreDeplaceeNeLesRouvrePas()
         ' SaveOrderTabPages écrit les onglets du dernier au premier : C, A, B à l'écran ; l'aquarium 1
         ' enregistré deux fois n'a qu'un onglet.
         Dim fenetre = FenetreSurTroisAquariums({1, 2, 1, 3})
@@ -71,16 +62,7 @@ Public Class OngletsTests
                 noms.Add(onglets(i).Form.Text)
             Next
             Assert.Equal({"Bac C", "Bac A", "Bac B"}, noms.ToArray())
-        Finally
-            Fermer(fenetre)
-        End Try
-    End Sub
 
-    <Fact>
-    Public Sub QuitterUneFenetreDeplaceeNeRouvrePasSesOnglets()
-        Dim fenetre = FenetreSurTroisAquariums({2, 1, 3})
-        Try
-            fenetre.Show()
             Dim chargements As Integer = 0
             AddHandler fenetre.Load, Sub() chargements += 1
             ' Un gestionnaire de fenêtres la place ; Quitter la ferme sans la recharger : un onglet par
@@ -90,7 +72,8 @@ Public Class OngletsTests
             Assert.Equal(0, chargements)
             Assert.Equal(3, PrideLio.mainForm.Bdd1.Tables("tabPagesOrder").Rows.Count)
         Finally
-            Fermer(fenetre)
+            fenetre.Close()
+            ViderLaBase()
         End Try
     End Sub
 

@@ -19,29 +19,12 @@ Public Class PrideLioTests
 
     <Fact>
     Public Sub EnregistrementPuisLectureRendLesMemesLignes()
+        ViderLaBase()
         Dim bdd1 As DataSet = mainForm.Bdd1
-        For Each table As DataTable In bdd1.Tables
-            table.Clear()
-        Next
-        Dim aqua = bdd1.Tables("Aquarium").NewRow()
-        aqua("numIdAqua") = 7
-        aqua("nom") = "Bac du salon é"
-        aqua("type") = "Eau douce"
-        aqua("statut") = "Actif"
-        aqua("commentaire") = String.Join(" ", Enumerable.Repeat("Eau douce, pH 6,5 à 7,5 ; très grégaire", 200))
-        bdd1.Tables("Aquarium").Rows.Add(aqua)
-        Dim poisson = bdd1.Tables("Poisson").NewRow()
-        poisson("numIdPoisson") = 3
-        poisson("numIdAqua") = 7
-        poisson("nomSci") = "Paracheirodon innesi"
-        poisson("statut") = "Actif"
-        bdd1.Tables("Poisson").Rows.Add(poisson)
-        Dim analyse = bdd1.Tables("ParametreEau").NewRow()
-        analyse("numIdParametreEau") = 11
-        analyse("numIdAqua") = 7
-        analyse("date") = "14/12/2026"
-        analyse("PH") = 6.8D
-        bdd1.Tables("ParametreEau").Rows.Add(analyse)
+        Ajoute("Aquarium", "numIdAqua", 7, "nom", "Bac du salon é", "type", "Eau douce", "statut", "Actif",
+               "commentaire", String.Join(" ", Enumerable.Repeat("Eau douce, pH 6,5 à 7,5 ; très grégaire", 200)))
+        Ajoute("Poisson", "numIdPoisson", 3, "numIdAqua", 7, "nomSci", "Paracheirodon innesi", "statut", "Actif")
+        Ajoute("ParametreEau", "numIdParametreEau", 11, "numIdAqua", 7, "date", "14/12/2026", "PH", 6.8D)
 
         Dim xml = bdd1.GetXml()
         FonctionsPrideLio.EnregistrerBaseDeDonnees()
@@ -66,17 +49,10 @@ Public Class PrideLioTests
         ' One compressed under another passphrase is refused: the tables stay empty, with the message.
         Dim autre As New ClsCompressedString(Text.Encoding.UTF8) With {.Passphrase = "autre", .UnCompressed = xml}
         File.WriteAllText(ConstantesCommunes.CHEMIN_LOCAL_BDD_XML, autre.Compressed, Text.Encoding.UTF8)
-        Dim titre As String = Nothing
-        Using minuterie As New Timer With {.Interval = 50}
-            AddHandler minuterie.Tick, Sub()
-                                           Dim boite = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm")
-                                           If boite IsNot Nothing Then titre = boite.Text : boite.Close()
-                                       End Sub
-            minuterie.Start()
-            FonctionsPrideLio.LectureXmlEnBdd()
-        End Using
-        Assert.Equal("Erreur de chargement de la base de données", titre)
+        Assert.Equal({"Erreur de chargement de la base de données"}, EnAcceptantLesMessages(Sub() FonctionsPrideLio.LectureXmlEnBdd()))
         Assert.Equal(0, bdd1.Tables("Aquarium").Rows.Count)
+        ' Not left for the next test that reads bdd.xml: its message box would wait for an answer.
+        File.Delete(ConstantesCommunes.CHEMIN_LOCAL_BDD_XML)
     End Sub
 
     <Fact>
@@ -110,49 +86,6 @@ Public Class PrideLioTests
         Assert.Single(bdd1.Tables("Marque").Select("nom='Eheim'"))
         Assert.NotEmpty(CType(mainForm.BddTemp1, DataSet).Tables("lstPoissons").Select("nomSci='Paracheirodon innesi'"))
         Assert.Equal("Français", ConstantesCommunes.LANGUE)
-    End Sub
-
-    Private Shared Function Champ(Of T As Control)(f As Form, nom As String) As T
-        Return CType(f.Controls.Find(nom, True)(0), T)
-    End Function
-
-    <Fact>
-    Public Sub LesSeuilsEnregistresReviennentEtSuiventLeTypeDEau()
-        Dim bdd1 As DataSet = mainForm.Bdd1
-        For Each table As DataTable In bdd1.Tables
-            table.Clear()
-        Next
-        For Each aqua In {New Object() {1, "Récif", "Eau de mer"}, New Object() {2, "Amazone", "Amazonien"}}
-            Dim ligne = bdd1.Tables("Aquarium").NewRow()
-            ligne("numIdAqua") = aqua(0)
-            ligne("nom") = aqua(1)
-            ligne("type") = aqua(2)
-            ligne("statut") = "Actif"
-            bdd1.Tables("Aquarium").Rows.Add(ligne)
-        Next
-
-        Dim seuils As New FrmParametresEauSeuils With {.inputNumIdAqua = "1"}
-        seuils.Show()
-        Assert.False(Champ(Of Button)(seuils, "btnEnregistrer").Enabled)
-        Assert.True(Champ(Of NumericUpDown)(seuils, "txtDensiteMin").Visible)
-        Assert.False(Champ(Of NumericUpDown)(seuils, "txtChloreMin").Visible)
-        Champ(Of CheckBox)(seuils, "temp").Checked = True
-        Champ(Of NumericUpDown)(seuils, "txtTempMin").Value = 24
-        Champ(Of NumericUpDown)(seuils, "txtTempMax").Value = 28
-        Assert.True(Champ(Of Button)(seuils, "btnEnregistrer").Enabled)
-        Champ(Of Button)(seuils, "btnEnregistrer").PerformClick()
-        seuils.Close()
-
-        seuils = New FrmParametresEauSeuils With {.inputNumIdAqua = "1"}
-        seuils.Show()
-        Assert.True(Champ(Of CheckBox)(seuils, "temp").Checked)
-        Assert.Equal(24D, Champ(Of NumericUpDown)(seuils, "txtTempMin").Value)
-        Assert.True(Champ(Of NumericUpDown)(seuils, "txtTempMax").Enabled)
-        Assert.False(Champ(Of NumericUpDown)(seuils, "txtPHMax").Enabled)
-        Champ(Of ComboBox)(seuils, "cbxAquarium").SelectedValue = 2
-        Assert.False(Champ(Of NumericUpDown)(seuils, "txtDensiteMin").Visible)
-        Assert.True(Champ(Of NumericUpDown)(seuils, "txtChloreMin").Visible)
-        seuils.Close()
     End Sub
 
 End Class

@@ -8,28 +8,11 @@ Public Class RapportsTests
 
     <Fact>
     Public Sub InventairePoissonsSuitLeFiltreDeStatut()
-        Dim bdd As DataSet = mainForm.Bdd1
-        For Each table As DataTable In bdd.Tables
-            table.Clear()
-        Next
-        Dim aquarium = bdd.Tables("Aquarium").NewRow()
-        aquarium("numIdAqua") = 1
-        aquarium("nom") = "Bac du salon"
-        aquarium("statut") = "Actif"
-        bdd.Tables("Aquarium").Rows.Add(aquarium)
-        Dim magasin = bdd.Tables("Magasin").NewRow()
-        magasin("numIdMag") = 1
-        magasin("nom") = "Animalerie du port"
-        bdd.Tables("Magasin").Rows.Add(magasin)
-        For Each poisson In {("Néon", "Paracheirodon innesi", "Actif"), ("Guppy", "Poecilia reticulata", "Mort")}
-            Dim ligne = bdd.Tables("Poisson").NewRow()
-            ligne("numIdAqua") = 1
-            ligne("numIdMag") = 1
-            ligne("nom") = poisson.Item1
-            ligne("nomSci") = poisson.Item2
-            ligne("statut") = poisson.Item3
-            bdd.Tables("Poisson").Rows.Add(ligne)
-        Next
+        ViderLaBase()
+        Ajoute("Aquarium", "numIdAqua", 1, "nom", "Bac du salon", "statut", "Actif")
+        Ajoute("Magasin", "numIdMag", 1, "nom", "Animalerie du port")
+        Ajoute("Poisson", "numIdAqua", 1, "numIdMag", 1, "nom", "Néon", "nomSci", "Paracheirodon innesi", "statut", "Actif")
+        Ajoute("Poisson", "numIdAqua", 1, "numIdMag", 1, "nom", "Guppy", "nomSci", "Poecilia reticulata", "statut", "Mort")
 
         ' Sous le testhost, Application.StartupPath est le dossier du SDK : la fenêtre y cherche Obmetor.Reports.dll
         ' sans l'y trouver. Le test lui montre le dossier de test, et donne au visualiseur la définition que la fenêtre

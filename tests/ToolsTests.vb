@@ -20,56 +20,20 @@ Public Class ToolsTests
     ''' </summary>
     Private Shared Function NouvelleBase() As DataSet
         File.Delete(ConstantesCommunes.CHEMIN_LOCAL_BDD_XML)
+        ViderLaBase()
         Dim bdd1 As DataSet = mainForm.Bdd1
-        For Each table As DataTable In bdd1.Tables
-            table.Clear()
-        Next
         FonctionsPrideLio.ChargeBdd(False)
-        Ajoute(bdd1, "Aquarium", "numIdAqua", 1, "nom", "Bac salon", "type", "Eau douce", "statut", "Actif")
+        Ajoute("Aquarium", "numIdAqua", 1, "nom", "Bac salon", "type", "Eau douce", "statut", "Actif")
         Return bdd1
     End Function
-
-    Private Shared Sub Ajoute(bdd1 As DataSet, table As String, ParamArray champs() As Object)
-        Dim ligne = bdd1.Tables(table).NewRow()
-        For i As Integer = 0 To champs.Length - 1 Step 2
-            ligne(CStr(champs(i))) = champs(i + 1)
-        Next
-        bdd1.Tables(table).Rows.Add(ligne)
-    End Sub
-
-    Private Shared Function Champ(Of T As Control)(f As Form, nom As String) As T
-        Return CType(f.Controls.Find(nom, True)(0), T)
-    End Function
-
-    ''' <summary>
-    ''' Answers the program's message boxes with their first button (OK, Yes) while action runs.
-    ''' </summary>
-    Private Shared Sub EnAcceptantLesMessages(action As Action)
-        Dim minuterie As New Timer With {.Interval = 200}
-        AddHandler minuterie.Tick, Sub()
-                                       For Each fenetre As Form In Application.OpenForms
-                                           If fenetre.GetType().Name.Contains("MessageBox") Then
-                                               Dim boutons = fenetre.Controls.OfType(Of Button)().OrderBy(Function(b) b.Left).ToList()
-                                               If boutons.Count > 0 Then boutons(0).PerformClick()
-                                               Exit For
-                                           End If
-                                       Next
-                                   End Sub
-        minuterie.Start()
-        Try
-            action()
-        Finally
-            minuterie.Stop()
-        End Try
-    End Sub
 
     <Fact>
     Public Sub UnEntretienPeriodiqueEffectueCreeLeSuivantDansLaListeDeSonAquarium()
         Dim bdd1 = NouvelleBase()
-        Ajoute(bdd1, "Aquarium", "numIdAqua", 2, "nom", "Bac bureau", "type", "Eau douce", "statut", "Actif")
+        Ajoute("Aquarium", "numIdAqua", 2, "nom", "Bac bureau", "type", "Eau douce", "statut", "Actif")
         Dim aujourdhui = FonctionsCommunes.DateToString(Date.Today)
-        Ajoute(bdd1, "Entretien", "numIdEntretien", 1, "typeAquaMat", "A", "numIdAqua", 1, "type", "Changement d'eau", "date", aujourdhui, "periodicite", "1 Semaine", "statut", "A faire")
-        Ajoute(bdd1, "Entretien", "numIdEntretien", 2, "typeAquaMat", "A", "numIdAqua", 2, "type", "Nettoyage", "date", aujourdhui, "statut", "A faire")
+        Ajoute("Entretien", "numIdEntretien", 1, "typeAquaMat", "A", "numIdAqua", 1, "type", "Changement d'eau", "date", aujourdhui, "periodicite", "1 Semaine", "statut", "A faire")
+        Ajoute("Entretien", "numIdEntretien", 2, "typeAquaMat", "A", "numIdAqua", 2, "type", "Nettoyage", "date", aujourdhui, "statut", "A faire")
 
         ' Opened from the summary of aquarium 1: only its task is listed.
         Dim liste As New FrmEntretienListe With {.inputNumIdAqua = "1"}
@@ -90,11 +54,11 @@ Public Class ToolsTests
 
     <Fact>
     Public Sub LeBudgetNeCompteQueLesAchatsDeLaPeriode()
-        Dim bdd1 = NouvelleBase()
+        NouvelleBase()
         Dim cetteAnnee = FonctionsCommunes.DateToString(New Date(Date.Today.Year, 3, 10))
-        Ajoute(bdd1, "Poisson", "numIdPoisson", 1, "numIdAqua", 1, "nomSci", "Paracheirodon innesi", "statut", "Actif", "dateAchat", cetteAnnee, "prix", "3,5")
-        Ajoute(bdd1, "Poisson", "numIdPoisson", 2, "numIdAqua", 1, "nomSci", "Corydoras paleatus", "statut", "Mort", "dateAchat", cetteAnnee, "prix", "2")
-        Ajoute(bdd1, "Poisson", "numIdPoisson", 3, "numIdAqua", 1, "nomSci", "Betta splendens", "statut", "Actif", "dateAchat", FonctionsCommunes.DateToString(New Date(Date.Today.Year - 1, 6, 1)), "prix", "10")
+        Ajoute("Poisson", "numIdPoisson", 1, "numIdAqua", 1, "nomSci", "Paracheirodon innesi", "statut", "Actif", "dateAchat", cetteAnnee, "prix", "3,5")
+        Ajoute("Poisson", "numIdPoisson", 2, "numIdAqua", 1, "nomSci", "Corydoras paleatus", "statut", "Mort", "dateAchat", cetteAnnee, "prix", "2")
+        Ajoute("Poisson", "numIdPoisson", 3, "numIdAqua", 1, "nomSci", "Betta splendens", "statut", "Actif", "dateAchat", FonctionsCommunes.DateToString(New Date(Date.Today.Year - 1, 6, 1)), "prix", "10")
 
         Dim budget As New FrmBudget With {.inputValeur = "1"}
         budget.Show()
@@ -174,13 +138,13 @@ Public Class ToolsTests
 
     <Fact>
     Public Sub LeDiaporamaTitreLaPhotoDeSonRangEtDuTexteDeSonCommentaire()
-        Dim bdd1 = NouvelleBase()
+        NouvelleBase()
         ConstantesCommunes.CHEMIN_LOCAL_IMAGES = Path.Combine(dossier, "images")
         Directory.CreateDirectory(ConstantesCommunes.CHEMIN_LOCAL_IMAGES)
         Using image As New Drawing.Bitmap(4, 4)
             image.Save(Path.Combine(ConstantesCommunes.CHEMIN_LOCAL_IMAGES, "a.png"))
         End Using
-        Ajoute(bdd1, "DiaporamaAqua", "numIdAqua", 1, "date", Date.Today, "photo", "a.png", "commentaire", "{\rtf1\ansi Vue de face}", "statut", "Actif")
+        Ajoute("DiaporamaAqua", "numIdAqua", 1, "date", Date.Today, "photo", "a.png", "commentaire", "{\rtf1\ansi Vue de face}", "statut", "Actif")
         Dim liste As New FrmDiaporamaListe With {.inputNumIdAqua = "1"}
         liste.Show()
         FenetrePrincipaleChargee.Dialogue(Of frmDiaporamaPreview)(
@@ -201,7 +165,7 @@ Public Class ToolsTests
         onglets.TabPages.Add(recap)
         Assert.Equal("Nombre de poissons : 0", Champ(Of Label)(recap, "lblNbPoissons").Text)
 
-        Ajoute(bdd1, "Poisson", "numIdPoisson", 1, "numIdAqua", 1, "nomSci", "Paracheirodon innesi", "statut", "Actif")
+        Ajoute("Poisson", "numIdPoisson", 1, "numIdAqua", 1, "nomSci", "Paracheirodon innesi", "statut", "Actif")
         recap.AfficheDetail()
         Assert.Equal("Nombre de poissons : 1", Champ(Of Label)(recap, "lblNbPoissons").Text)
 

@@ -9,27 +9,12 @@ Public Class TorroLorTests
     Public Sub RechercheEntretienForEachNommeLesEntretiensDusEtEnRetard()
         Using rappels As New TorroLor.TorroLor()
             ' Le constructeur a relu bdd.xml dans mainForm.Bdd1 ; le test le remplace par ses propres données.
-            Dim bdd As DataSet = mainForm.Bdd1
-            For Each table As DataTable In bdd.Tables
-                table.Clear()
-            Next
-            Dim options = bdd.Tables("Options").NewRow()
-            options("nbJoursAvantRappels") = 3
-            bdd.Tables("Options").Rows.Add(options)
+            ViderLaBase()
+            Ajoute("Options", "nbJoursAvantRappels", 3)
             Dim entretiens As New List(Of DataRow)
             For Each cas In {(1, "Bac de demain", 1, "A faire"), (2, "Bac en retard", -5, "A faire"), (3, "Bac du mois prochain", 30, "A faire"), (4, "Bac déjà fait", 1, "Effectué")}
-                Dim aquarium = bdd.Tables("Aquarium").NewRow()
-                aquarium("numIdAqua") = cas.Item1
-                aquarium("nom") = cas.Item2
-                bdd.Tables("Aquarium").Rows.Add(aquarium)
-                Dim entretien = bdd.Tables("Entretien").NewRow()
-                entretien("typeAquaMat") = "A"
-                entretien("numIdAqua") = cas.Item1
-                entretien("type") = "Nettoyage"
-                entretien("date") = Date.Today.AddDays(cas.Item3).ToString("dd/MM/yyyy")
-                entretien("statut") = cas.Item4
-                bdd.Tables("Entretien").Rows.Add(entretien)
-                entretiens.Add(entretien)
+                Ajoute("Aquarium", "numIdAqua", cas.Item1, "nom", cas.Item2)
+                entretiens.Add(Ajoute("Entretien", "typeAquaMat", "A", "numIdAqua", cas.Item1, "type", "Nettoyage", "date", Date.Today.AddDays(cas.Item3).ToString("dd/MM/yyyy"), "statut", cas.Item4))
             Next
 
             Dim recherche = GetType(TorroLor.TorroLor).GetMethod("RechercheEntretienForEach", BindingFlags.Instance Or BindingFlags.NonPublic)

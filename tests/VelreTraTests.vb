@@ -33,10 +33,6 @@ Public Class VelreTraTests
         ConstantesCommunes.FICHIER_DATABASE = GetType(Database).Assembly.Location
     End Sub
 
-    Private Shared Function Trouver(Of T As Control)(parent As Control, nom As String) As T
-        Return CType(parent.Controls.Find(nom, True).Single(), T)
-    End Function
-
     ' Chaque ligne : le nom d'InputType passé par l'appelant, la liste de l'onglet qu'il doit ouvrir, la recherche
     ' (inputNomSci), la fiche trouvée et un extrait de son détail ; le statut compte les fiches chargées.
     <Theory>
@@ -60,30 +56,30 @@ Public Class VelreTraTests
                 .inputOnglet = CType([Enum].Parse(GetType(VelreTra.mainFormVelreTra.InputType), onglet), VelreTra.mainFormVelreTra.InputType),
                 .inputNomSci = recherche}
             f.Show()
-            Dim lst = Trouver(Of ListBox)(f, liste)
+            Dim lst = Champ(Of ListBox)(f, liste)
             Assert.Equal(New Object() {fiche}, lst.Items.Cast(Of Object)().ToArray())
             Assert.Equal(fiche, lst.SelectedItem)
             Dim uc As Control = lst
             Do Until TypeOf uc Is UserControl
                 uc = uc.Parent
             Loop
-            Assert.Contains(detail, Trouver(Of RichTextBox)(uc, "richText").Text)
-            Assert.StartsWith(statut & " chargé", Trouver(Of StatusStrip)(f, "StatusStrip").Items(0).Text)
+            Assert.Contains(detail, Champ(Of RichTextBox)(uc, "richText").Text)
+            Assert.StartsWith(statut & " chargé", Champ(Of StatusStrip)(f, "StatusStrip").Items(0).Text)
         End Using
     End Sub
 
     <Fact>
     Public Sub LaRechercheParParametresDeLEauLitLesDecimalesDeLaBase()
         Using uc As New VelreTra.UcPoissons
-            Trouver(Of ComboBox)(uc, "cbxCriteresPoisson").SelectedItem = "Tous"
+            Champ(Of ComboBox)(uc, "cbxCriteresPoisson").SelectedItem = "Tous"
             uc.ChargerFichierPoissons()
-            Trouver(Of TextBox)(uc, "txtTaille").Text = "4"
+            Champ(Of TextBox)(uc, "txtTaille").Text = "4"
             uc.AlimenterListePoissonsMultiCriteres()
-            Assert.Equal(New Object() {"Paracheirodon innesi"}, Trouver(Of ListBox)(uc, "LstPoissons").Items.Cast(Of Object)().ToArray())
-            Trouver(Of TextBox)(uc, "txtTaille").Text = ""
-            Trouver(Of TextBox)(uc, "txtTemp").Text = "15"
+            Assert.Equal(New Object() {"Paracheirodon innesi"}, Champ(Of ListBox)(uc, "LstPoissons").Items.Cast(Of Object)().ToArray())
+            Champ(Of TextBox)(uc, "txtTaille").Text = ""
+            Champ(Of TextBox)(uc, "txtTemp").Text = "15"
             uc.AlimenterListePoissonsMultiCriteres()
-            Assert.Equal(New Object() {"Ambystoma mexicanum"}, Trouver(Of ListBox)(uc, "LstPoissons").Items.Cast(Of Object)().ToArray())
+            Assert.Equal(New Object() {"Ambystoma mexicanum"}, Champ(Of ListBox)(uc, "LstPoissons").Items.Cast(Of Object)().ToArray())
         End Using
     End Sub
 
@@ -91,21 +87,21 @@ Public Class VelreTraTests
     Public Sub LeFiltreParTypeDInvertebreMontreLaFicheChoisie()
         Using uc As New VelreTra.UcInvertebres
             uc.ChargerFichierInvertebres()
-            Trouver(Of ComboBox)(uc, "cbxCriteresInvertebres").SelectedItem = "Anémone"
-            Dim lst = Trouver(Of ListBox)(uc, "LstInvertebres")
+            Champ(Of ComboBox)(uc, "cbxCriteresInvertebres").SelectedItem = "Anémone"
+            Dim lst = Champ(Of ListBox)(uc, "LstInvertebres")
             Assert.Equal(New Object() {"Entacmaea quadricolor"}, lst.Items.Cast(Of Object)().ToArray())
             lst.SelectedIndex = 0
-            Assert.Contains("Anémone à bulles", Trouver(Of RichTextBox)(uc, "richText").Text)
+            Assert.Contains("Anémone à bulles", Champ(Of RichTextBox)(uc, "richText").Text)
         End Using
     End Sub
 
     <Fact>
     Public Sub LesNourrituresSontLuesSousLaBaliseQueLitPrideLio()
         Using uc As New VelreTra.ucNourritures
-            Trouver(Of ComboBox)(uc, "cbxCriteresNourriture").SelectedItem = "Tous"
+            Champ(Of ComboBox)(uc, "cbxCriteresNourriture").SelectedItem = "Tous"
             uc.ChargerFichierNourritures()
-            Trouver(Of TextBox)(uc, "txtRechercheNourriture").Text = "novobel"
-            Assert.Equal(New Object() {"JBL NovoBel"}, Trouver(Of ListBox)(uc, "LstNourritures").Items.Cast(Of Object)().ToArray())
+            Champ(Of TextBox)(uc, "txtRechercheNourriture").Text = "novobel"
+            Assert.Equal(New Object() {"JBL NovoBel"}, Champ(Of ListBox)(uc, "LstNourritures").Items.Cast(Of Object)().ToArray())
         End Using
     End Sub
 

@@ -3,10 +3,6 @@ Imports Xunit
 
 Public Class VelteMexTests
 
-    Private Shared Function Champ(Of T As Control)(calculatrice As MainForm, nom As String) As T
-        Return DirectCast(calculatrice.Controls.Find(nom, True).Single(), T)
-    End Function
-
     Private Shared Function Resultat(calculatrice As MainForm, nom As String) As Double
         Return CDbl(Champ(Of TextBox)(calculatrice, nom).Text)
     End Function

@@ -18,25 +18,11 @@ Public Class WaterTests
     End Sub
 
     ' Un bac d'eau douce (1) et un bac d'eau de mer (2), sans autre donnée.
-    Private Shared Function NouvelleBase() As DataSet
-        Dim bdd1 As DataSet = mainForm.Bdd1
-        For Each table As DataTable In bdd1.Tables
-            table.Clear()
-        Next
-        For Each aqua In {New Object() {1, "Amazone", "Amazonien"}, New Object() {2, "Récif", "Eau de mer"}}
-            Dim ligne = bdd1.Tables("Aquarium").NewRow()
-            ligne("numIdAqua") = aqua(0)
-            ligne("nom") = aqua(1)
-            ligne("type") = aqua(2)
-            ligne("statut") = "Actif"
-            bdd1.Tables("Aquarium").Rows.Add(ligne)
-        Next
-        Return bdd1
-    End Function
-
-    Private Shared Function Champ(Of T As Control)(f As Form, nom As String) As T
-        Return CType(f.Controls.Find(nom, True)(0), T)
-    End Function
+    Private Shared Sub NouvelleBase()
+        ViderLaBase()
+        Ajoute("Aquarium", "numIdAqua", 1, "nom", "Amazone", "type", "Amazonien", "statut", "Actif")
+        Ajoute("Aquarium", "numIdAqua", 2, "nom", "Récif", "type", "Eau de mer", "statut", "Actif")
+    End Sub
 
     Private Shared Function Detail(numIdAqua As String) As FrmParametresEauDetail
         Dim f As New FrmParametresEauDetail With {.inputModeOuverture = ConstantesCommunes.MODE_CREATION, .inputNumIdAqua = numIdAqua}
@@ -46,21 +32,10 @@ Public Class WaterTests
 
     <Fact>
     Public Sub LesSeuilsDuBacMarquentLaListeEtLHistorique()
-        Dim bdd1 = NouvelleBase()
-        Dim seuils = bdd1.Tables("ParametreEauSeuils").NewRow()
-        seuils("numIdAqua") = 1
-        seuils("tempMin") = 24
-        seuils("tempMax") = 28
-        bdd1.Tables("ParametreEauSeuils").Rows.Add(seuils)
+        NouvelleBase()
+        Ajoute("ParametreEauSeuils", "numIdAqua", 1, "tempMin", 24, "tempMax", 28)
         For Each analyse In {New Object() {1, 26D}, New Object() {2, 31D}}
-            Dim ligne = bdd1.Tables("ParametreEau").NewRow()
-            ligne("numIdParametreEau") = analyse(0)
-            ligne("numIdAqua") = 1
-            ligne("date") = "1" & analyse(0).ToString & "/12/2026"
-            ligne("temp") = analyse(1)
-            ligne("CO2") = 0
-            ligne("statut") = "Actif"
-            bdd1.Tables("ParametreEau").Rows.Add(ligne)
+            Ajoute("ParametreEau", "numIdParametreEau", analyse(0), "numIdAqua", 1, "date", "1" & analyse(0).ToString & "/12/2026", "temp", analyse(1), "CO2", 0, "statut", "Actif")
         Next
 
         Dim liste As New FrmParametresEauListe With {.inputNumIdAqua = "1"}
@@ -82,27 +57,40 @@ Public Class WaterTests
     End Sub
 
     <Fact>
-    Public Sub LesSeuilsEnMgLReviennentAvecLeurUnite()
+    Public Sub LesSeuilsEnregistresReviennentAvecLeurUniteEtSuiventLeTypeDEau()
         NouvelleBase()
         Dim seuils As New FrmParametresEauSeuils With {.inputNumIdAqua = "1"}
         seuils.Show()
+        Assert.False(Champ(Of Button)(seuils, "btnEnregistrer").Enabled)
+        Assert.False(Champ(Of NumericUpDown)(seuils, "txtDensiteMin").Visible)
+        Assert.True(Champ(Of NumericUpDown)(seuils, "txtChloreMin").Visible)
+        Champ(Of CheckBox)(seuils, "temp").Checked = True
+        Champ(Of NumericUpDown)(seuils, "txtTempMin").Value = 24
+        Champ(Of NumericUpDown)(seuils, "txtTempMax").Value = 28
+        ' GH et KH en mg/L : leurs seuils dépassent le maximum de l'unité par défaut.
         For Each mesure In {New Object() {"GH", 100, 150}, New Object() {"KH", 30, 40}}
             Champ(Of CheckBox)(seuils, mesure(0).ToString()).Checked = True
             Champ(Of ComboBox)(seuils, "cbxUnit" & mesure(0).ToString()).SelectedItem = ConstantesCommunes.MGL
             Champ(Of NumericUpDown)(seuils, "txt" & mesure(0).ToString() & "Min").Value = CDec(mesure(1))
             Champ(Of NumericUpDown)(seuils, "txt" & mesure(0).ToString() & "Max").Value = CDec(mesure(2))
         Next
+        Assert.True(Champ(Of Button)(seuils, "btnEnregistrer").Enabled)
         Champ(Of Button)(seuils, "btnEnregistrer").PerformClick()
         seuils.Close()
 
         seuils = New FrmParametresEauSeuils With {.inputNumIdAqua = "1"}
         seuils.Show()
-        Dim relus = {"txtGHMin", "txtGHMax", "txtKHMin", "txtKHMax"}.Select(Function(n) Champ(Of NumericUpDown)(seuils, n).Value).ToArray()
-        Dim unites = {"cbxUnitGH", "cbxUnitKH"}.Select(Function(n) Champ(Of ComboBox)(seuils, n).SelectedItem).ToArray()
+        Assert.True(Champ(Of CheckBox)(seuils, "temp").Checked)
+        Assert.Equal(24D, Champ(Of NumericUpDown)(seuils, "txtTempMin").Value)
+        Assert.True(Champ(Of NumericUpDown)(seuils, "txtTempMax").Enabled)
+        Assert.False(Champ(Of NumericUpDown)(seuils, "txtPHMax").Enabled)
+        Assert.Equal({100D, 150D, 30D, 40D}, {"txtGHMin", "txtGHMax", "txtKHMin", "txtKHMax"}.Select(Function(n) Champ(Of NumericUpDown)(seuils, n).Value))
+        Assert.Equal(New Object() {"mg/L", "mg/L"}, {"cbxUnitGH", "cbxUnitKH"}.Select(Function(n) Champ(Of ComboBox)(seuils, n).SelectedItem))
+        ' Le bac d'eau de mer choisi, la fiche montre ses mesures marines.
+        Champ(Of ComboBox)(seuils, "cbxAquarium").SelectedValue = 2
+        Assert.True(Champ(Of NumericUpDown)(seuils, "txtDensiteMin").Visible)
+        Assert.False(Champ(Of NumericUpDown)(seuils, "txtChloreMin").Visible)
         seuils.Close()
-
-        Assert.Equal({100D, 150D, 30D, 40D}, relus)
-        Assert.Equal(New Object() {"mg/L", "mg/L"}, unites)
     End Sub
 
     <Fact>
