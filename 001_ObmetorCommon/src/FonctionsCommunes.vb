@@ -696,6 +696,16 @@ Public Class FonctionsCommunes
     End Function
 
     ''' <summary>
+    ''' Mono's NumericUpDown leaves ChangingText set when it writes its own text unchanged (when it is
+    ''' made, given the value it shows, or when a typed value is taken), and then takes the next
+    ''' keystroke for its own change, so a lone digit typed then is lost. Called before each key under
+    ''' Mono, this clears it, as .NET does once the text is written.
+    ''' </summary>
+    Public Shared Sub LibererSaisieNumerique(ByVal boite As UpDownBase)
+        GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(boite, False, Nothing)
+    End Sub
+
+    ''' <summary>
     ''' Identifie la plateforme installée (Windows / Linux / MacOs)
     ''' </summary>
     ''' <returns>True si on est en train de travailler sous mono du côté windows; False dans les autres cas

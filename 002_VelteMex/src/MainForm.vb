@@ -49,14 +49,9 @@ Public Class MainForm
         Me.DonneesChange()
     End Sub
 
-    ''' <summary>
-    ''' Mono's NumericUpDown leaves ChangingText set when it writes its own text unchanged (when it
-    ''' is made, and each time a typed value is taken), and then takes the next keystroke for its
-    ''' own change, so a lone digit typed then was lost. It is cleared before each key, as .NET
-    ''' does once the text is written.
-    ''' </summary>
+    ' Under Mono a lone typed digit was lost (FonctionsCommunes.LibererSaisieNumerique).
     Private Sub NumSaisie_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numLongueur.KeyDown, numLargeur.KeyDown, numTempPiece.KeyDown, numTempAqua.KeyDown, numPoidsDeco.KeyDown, numHauteur.KeyDown, numHauteurGravier.KeyDown, numEpaisseurVerre.KeyDown, numDGH.KeyDown, numFTH.KeyDown, numPPMT.KeyDown, numDKH.KeyDown, numFTAC.KeyDown, numPPMC.KeyDown
-        If FonctionsCommunes.IsMonoExec() Then GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(sender, False, Nothing)
+        If FonctionsCommunes.IsMonoExec() Then FonctionsCommunes.LibererSaisieNumerique(CType(sender, UpDownBase))
     End Sub
 
     ''' <summary>

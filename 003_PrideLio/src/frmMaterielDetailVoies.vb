@@ -137,13 +137,9 @@ Public Class frmMaterielDetailVoies
         Me.Design(EventType.ControlEvent)
     End Sub
 
-    ''' <summary>
-    ''' Mono's NumericUpDown takes the first key typed after it has written its own text unchanged
-    ''' (here each time a channel sets it to 0) for its own change, as it leaves ChangingText set: a
-    ''' lone digit was lost and Enregistrer stayed disabled. Cleared before each key, as .NET does.
-    ''' </summary>
+    ' Under Mono a lone typed digit was lost (FonctionsCommunes.LibererSaisieNumerique).
     Private Sub NumericUpDown_KeyDown(sender As Object, e As KeyEventArgs) Handles txtQttDistribution.KeyDown, txtNbrDistribution.KeyDown
-        If FonctionsCommunes.IsMonoExec() Then GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(sender, False, Nothing)
+        If FonctionsCommunes.IsMonoExec() Then FonctionsCommunes.LibererSaisieNumerique(sender)
     End Sub
 
     Private Sub UcCommentaires_TextChanged(sender As Object, e As EventArgs) Handles UcCommentaires.RichtextChanged, UcCommentaires.ToolBarClick

@@ -521,13 +521,9 @@ Partial Public Class frmReproductionDetail
         Design(EventType.Changing)
     End Sub
 
-    ''' <summary>
-    ''' Under Mono a NumericUpDown that writes its own text unchanged (when it is made, or given the
-    ''' value it shows) leaves ChangingText set and takes the next keystroke for its own change: a
-    ''' lone digit typed then was never taken. Cleared before each key, as .NET does.
-    ''' </summary>
+    ' Under Mono a lone typed digit was lost (FonctionsCommunes.LibererSaisieNumerique).
     Private Sub Naissances_KeyDown(sender As Object, e As KeyEventArgs) Handles txtVivants.KeyDown, txtMorts.KeyDown
-        If FonctionsCommunes.IsMonoExec() Then GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(sender, False, Nothing)
+        If FonctionsCommunes.IsMonoExec() Then FonctionsCommunes.LibererSaisieNumerique(sender)
     End Sub
 
     Private Sub LinkGoogleImage_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkGoogleImage.LinkClicked
