@@ -44,14 +44,15 @@ Public Class VelteMexTests
             Champ(Of TabControl)(calculatrice, "TabControl").SelectedIndex = 0
             Dim longueur = Champ(Of NumericUpDown)(calculatrice, "numLongueur")
             Dim largeur = Champ(Of NumericUpDown)(calculatrice, "numLargeur")
-            ' 100 remplacé par 80, puis la case suivante : 80 x 40 x 40 cm font 128 L.
+            ' 100 remplacé par 80, puis Tab vers la largeur, où 35 remplace 40 : 80 x 35 x 40 cm font 112 L.
             Taper(longueur, "80")
-            largeur.Focus()
-            Assert.Equal(128, Resultat(calculatrice, "txtResVolumeBrut"), 6)
-            ' Un seul chiffre tapé ensuite dans la même case compte aussi : 9 x 40 x 40 cm font 14,4 L.
+            Taper(largeur, "35", longueur)
+            longueur.Focus()
+            Assert.Equal(112, Resultat(calculatrice, "txtResVolumeBrut"), 6)
+            ' Un seul chiffre tapé ensuite dans la même case compte aussi : 9 x 35 x 40 cm font 12,6 L.
             Taper(longueur, "9")
             largeur.Focus()
-            Assert.Equal(14.4, Resultat(calculatrice, "txtResVolumeBrut"), 6)
+            Assert.Equal(12.6, Resultat(calculatrice, "txtResVolumeBrut"), 6)
         End Using
     End Sub
 
@@ -73,15 +74,22 @@ Public Class VelteMexTests
 
 End Class
 
-' Des chiffres tapés au clavier dans une case, son texte sélectionné : chaque touche arrive dans la
-' procédure de fenêtre de la zone de texte de la case comme Mono y porte une frappe réelle
-' (WM_KEYDOWN, WM_CHAR, WM_KEYUP).
+' Des chiffres tapés au clavier dans une case, son texte sélectionné, ou la case atteinte par Tab
+' depuis la case précédente : chaque touche arrive dans la procédure de fenêtre de la zone de texte
+' de la case comme Mono y porte une frappe réelle (WM_KEYDOWN, WM_CHAR, WM_KEYUP), Tab par
+' PreProcessMessage, comme la boucle de messages la porte.
 Friend Module Clavier
 
-    Friend Sub Taper(boite As NumericUpDown, chiffres As String)
-        boite.Focus()
+    Friend Sub Taper(boite As NumericUpDown, chiffres As String, Optional precedente As NumericUpDown = Nothing)
         Dim zone = boite.Controls.OfType(Of TextBox)().Single()
-        zone.SelectAll()
+        If precedente Is Nothing Then
+            boite.Focus()
+            zone.SelectAll()
+        Else
+            Dim depart = precedente.Controls.OfType(Of TextBox)().Single()
+            depart.PreProcessMessage(Message.Create(depart.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero))
+            Assert.True(zone.Focused)
+        End If
         Dim procedure = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         For Each chiffre In chiffres
             For Each code In {&H100, &H102, &H101}

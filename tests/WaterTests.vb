@@ -97,8 +97,13 @@ Public Class WaterTests
     Public Sub LaFicheCalculeLeCO2DuPHEtDuKH()
         NouvelleBase()
         Dim f = Detail("1")
-        Champ(Of NumericUpDown)(f, "txtPH").Value = 7.5D
-        Champ(Of NumericUpDown)(f, "txtKH").Value = 5
+        Dim ph = Champ(Of NumericUpDown)(f, "txtPH")
+        ph.Value = 7.5D
+        ' Un chiffre seul tapé une seconde fois dans la case compte aussi : 9 puis 5.
+        For Each chiffre In {"9", "5"}
+            Taper(Champ(Of NumericUpDown)(f, "txtKH"), chiffre)
+            ph.Focus()
+        Next
         Dim texte = Champ(Of Label)(f, "lblValeursCalculees").Text
         f.Close()
 

@@ -696,13 +696,41 @@ Public Class FonctionsCommunes
     End Function
 
     ''' <summary>
+    ''' Under Mono, readies every spin box of a window, those of its panels, tab pages and user
+    ''' controls included, for typing as under .NET: each key frees the box first
+    ''' (LibererSaisieNumerique), and a box entered from the keyboard selects its text
+    ''' (SelectionnerSaisieNumerique), so that the number typed replaces its value.
+    ''' </summary>
+    Public Shared Sub PreparerSaisiesNumeriques(ByVal conteneur As Control)
+        For Each enfant As Control In conteneur.Controls
+            If TypeOf enfant Is UpDownBase Then
+                AddHandler enfant.KeyDown, AddressOf LibererSaisieNumerique
+                AddHandler enfant.Enter, AddressOf SelectionnerSaisieNumerique
+            Else
+                PreparerSaisiesNumeriques(enfant)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Mono's NumericUpDown leaves ChangingText set when it writes its own text unchanged (when it is
     ''' made, given the value it shows, or when a typed value is taken), and then takes the next
-    ''' keystroke for its own change, so a lone digit typed then is lost. Called before each key under
+    ''' keystroke for its own change, so a lone digit typed then is lost. Run before each key under
     ''' Mono, this clears it, as .NET does once the text is written.
     ''' </summary>
-    Public Shared Sub LibererSaisieNumerique(ByVal boite As UpDownBase)
-        GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(boite, False, Nothing)
+    Private Shared Sub LibererSaisieNumerique(ByVal sender As Object, ByVal e As KeyEventArgs)
+        GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(sender, False, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's spin box keeps its caret when Tab enters it, so the digits typed went in beside the
+    ''' old value: its text is selected, as .NET does. A click places the caret where it falls.
+    ''' </summary>
+    Private Shared Sub SelectionnerSaisieNumerique(ByVal sender As Object, ByVal e As EventArgs)
+        If Control.MouseButtons = MouseButtons.None Then
+            Dim boite As UpDownBase = CType(sender, UpDownBase)
+            boite.Select(0, boite.Text.Length)
+        End If
     End Sub
 
     ''' <summary>

@@ -49,11 +49,6 @@ Public Class MainForm
         Me.DonneesChange()
     End Sub
 
-    ' Under Mono a lone typed digit was lost (FonctionsCommunes.LibererSaisieNumerique).
-    Private Sub NumSaisie_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles numLongueur.KeyDown, numLargeur.KeyDown, numTempPiece.KeyDown, numTempAqua.KeyDown, numPoidsDeco.KeyDown, numHauteur.KeyDown, numHauteurGravier.KeyDown, numEpaisseurVerre.KeyDown, numDGH.KeyDown, numFTH.KeyDown, numPPMT.KeyDown, numDKH.KeyDown, numFTAC.KeyDown, numPPMC.KeyDown
-        If FonctionsCommunes.IsMonoExec() Then FonctionsCommunes.LibererSaisieNumerique(CType(sender, UpDownBase))
-    End Sub
-
     ''' <summary>
     ''' Recomputes every box on the results tab from the inputs. Order matters here. The total
     ''' weight parses the gravel and usable-volume boxes, and the summary parses the wattage
@@ -169,6 +164,9 @@ Public Class MainForm
 
         ' The form opens on the about tab.
         Me.TabControl.SelectTab(Me.TabAPropos)
+
+        ' Under Mono its spin boxes take typed numbers as under .NET.
+        If FonctionsCommunes.IsMonoExec() Then FonctionsCommunes.PreparerSaisiesNumeriques(Me)
     End Sub
 
 #End Region

@@ -137,11 +137,6 @@ Public Class frmMaterielDetailVoies
         Me.Design(EventType.ControlEvent)
     End Sub
 
-    ' Under Mono a lone typed digit was lost (FonctionsCommunes.LibererSaisieNumerique).
-    Private Sub NumericUpDown_KeyDown(sender As Object, e As KeyEventArgs) Handles txtQttDistribution.KeyDown, txtNbrDistribution.KeyDown
-        If FonctionsCommunes.IsMonoExec() Then FonctionsCommunes.LibererSaisieNumerique(sender)
-    End Sub
-
     Private Sub UcCommentaires_TextChanged(sender As Object, e As EventArgs) Handles UcCommentaires.RichtextChanged, UcCommentaires.ToolBarClick
         donneesSaved = False
         GestionBoutonEnregistrer()

@@ -521,11 +521,6 @@ Partial Public Class frmReproductionDetail
         Design(EventType.Changing)
     End Sub
 
-    ' Under Mono a lone typed digit was lost (FonctionsCommunes.LibererSaisieNumerique).
-    Private Sub Naissances_KeyDown(sender As Object, e As KeyEventArgs) Handles txtVivants.KeyDown, txtMorts.KeyDown
-        If FonctionsCommunes.IsMonoExec() Then FonctionsCommunes.LibererSaisieNumerique(sender)
-    End Sub
-
     Private Sub LinkGoogleImage_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkGoogleImage.LinkClicked
         Dim recherche As String = String.Empty
 

@@ -239,6 +239,17 @@ Namespace Presentation
         End Sub
 #End Region
 
+#Region " Saisies numériques sous Mono "
+        ''' <summary>
+        ''' Under Mono, once the window's own Load has run (it may add boxes), its spin boxes are
+        ''' readied for typing (FonctionsCommunes.PreparerSaisiesNumeriques).
+        ''' </summary>
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            MyBase.OnLoad(e)
+            If IsMonoExec() Then PreparerSaisiesNumeriques(Me)
+        End Sub
+#End Region
+
         Private Sub BtnQuitterInvisible_Click(sender As Object, e As EventArgs) Handles btnQuitterInvisible.Click
             Me.Close()
         End Sub
