@@ -88,4 +88,31 @@ Public Class PrideLioTests
         Assert.Equal("Français", ConstantesCommunes.LANGUE)
     End Sub
 
+    <Fact>
+    Public Sub F1DansUnChampOuvreLAideDeLaFenetre()
+        Using fenetre As New Presentation.FormBase
+            Dim champ As New TextBox
+            Dim panneau As New Panel With {.Dock = DockStyle.Fill}
+            panneau.Controls.Add(champ)
+            fenetre.Controls.Add(panneau)
+            Dim aides As New List(Of String)
+            AddHandler fenetre.HelpRequested, Sub() aides.Add("fenêtre")
+            fenetre.Show()
+            champ.Focus()
+            ' F1 comme Mono le porte : WM_HELP à la procédure de fenêtre du champ qui a le focus, puis
+            ' la touche par PreProcessMessage, comme sa boucle de messages.
+            Dim procedure = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim appuyerF1 = Sub()
+                                procedure.Invoke(champ, {Message.Create(champ.Handle, &H53, IntPtr.Zero, IntPtr.Zero)})
+                                champ.PreProcessMessage(Message.Create(champ.Handle, &H100, New IntPtr(Keys.F1), IntPtr.Zero))
+                            End Sub
+            appuyerF1()
+            Assert.Equal({"fenêtre"}, aides)
+            ' Un champ qui traite sa propre aide la garde, comme sous .NET.
+            AddHandler champ.HelpRequested, Sub() aides.Add("champ")
+            appuyerF1()
+            Assert.Equal({"fenêtre", "champ"}, aides)
+        End Using
+    End Sub
+
 End Class

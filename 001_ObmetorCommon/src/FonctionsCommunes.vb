@@ -832,6 +832,30 @@ Public Class FonctionsCommunes
         End Try
     End Sub
 
+    ''' <summary>
+    ''' F1 sous Mono : Mono ne lève HelpRequested que sur le contrôle qui a le focus, là où .NET le
+    ''' fait monter de parent en parent jusqu'au premier qui le traite (la fenêtre, qui ouvre sa page
+    ''' du wiki). Appelée par ProcessCmdKey des fenêtres, où la touche arrive après l'aide : si le
+    ''' contrôle visé n'a pas de gestionnaire, son premier parent qui en a un reçoit l'aide.
+    ''' </summary>
+    ''' <returns>True pour F1 sous Mono : la touche est prise, pour qu'une fenêtre placée dans une
+    ''' autre (les onglets de la fenêtre principale) ne la fasse pas monter une seconde fois.</returns>
+    Public Shared Function TransmettreAideF1(ByVal msg As Message, ByVal keyData As Keys) As Boolean
+        If keyData <> Keys.F1 OrElse Not IsMonoExec() Then Return False
+        Dim prive As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim evenements = GetType(System.ComponentModel.Component).GetProperty("Events", prive)
+        Dim cle = GetType(Control).GetField("HelpRequestedEvent", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing)
+        Dim traite = Function(c As Control) CType(evenements.GetValue(c, Nothing), System.ComponentModel.EventHandlerList)(cle) IsNot Nothing
+        Dim controle As Control = Control.FromChildHandle(msg.HWnd)
+        ' Un contrôle qui a son propre gestionnaire l'a déjà vu lever par Mono : l'aide ne monte pas.
+        If controle Is Nothing OrElse traite(controle) Then Return True
+        Do
+            controle = controle.Parent
+        Loop Until controle Is Nothing OrElse traite(controle)
+        If controle IsNot Nothing Then GetType(Control).GetMethod("OnHelpRequested", prive).Invoke(controle, {New HelpEventArgs(Control.MousePosition)})
+        Return True
+    End Function
+
 
     ''' <summary>
     ''' Permet d'exécuter un programme sous mono

@@ -320,6 +320,17 @@ Partial Public Class mainForm
 
 #End Region
 
+#Region "Aide (F1)"
+
+    ''' <summary>
+    ''' Sous Mono, F1 dans un contrôle de la fenêtre ouvre l'aide de la fenêtre, comme sous .NET.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Return TransmettreAideF1(msg, keyData) OrElse MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
+#End Region
+
 #Region "Zone de notification"
 
     Private Sub AfficherToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AfficherToolStripMenuItem.Click

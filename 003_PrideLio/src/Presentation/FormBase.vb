@@ -95,6 +95,17 @@ Namespace Presentation
 
 #End Region
 
+#Region "Aide (F1)"
+
+        ''' <summary>
+        ''' Sous Mono, F1 dans un contrôle de la fenêtre ouvre l'aide de la fenêtre, comme sous .NET.
+        ''' </summary>
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+            Return TransmettreAideF1(msg, keyData) OrElse MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+#End Region
+
 #End Region
 
 #Region "Private Methods"
