@@ -213,4 +213,33 @@ Public Class MainFormTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub LesNouveautesDuMenuMontrentLeTexteDuServeur()
+        Dim donnees As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim dossierNews As String = Directory.CreateDirectory(Path.Combine(donnees, "www.site.example", "pridelio", "PrideLio", "News")).FullName
+        File.WriteAllText(Path.Combine(dossierNews, "news_v3.20.4.1.xml"), "<root><newsVersion>3.24.1.1</newsVersion><news><url>http://www.site.example/pridelio/PrideLio/News/news.rtf</url><date>01/02/2026</date></news></root>")
+        File.WriteAllText(Path.Combine(dossierNews, "news.rtf"), "{\rtf1\ansi Nouvelle liste des entretiens\par" & String.Concat(Enumerable.Repeat("- correction\par ", 100)) & "}")
+        Dim web = DalmeNiaTests.DemarrerServeur(donnees)
+        Try
+            ' Le texte, long comme un journal des modifications, arrive par le fil que lance l'ouverture de la fiche,
+            ' pendant qu'elle s'affiche : il est attendu, fiche ouverte, à chacune de trois ouvertures à la suite.
+            For ouverture As Integer = 1 To 3
+                Dim texte As String = String.Empty
+                FenetrePrincipaleChargee.Dialogue(Of PrideLio.NewsForm)(
+                    Sub() principale.Cliquer("NouveautesToolStripMenuItem"),
+                    Sub(fiche)
+                        Dim chrono As Stopwatch = Stopwatch.StartNew()
+                        Do Until texte.Contains("Nouvelle liste") OrElse chrono.ElapsedMilliseconds > 10000
+                            Application.DoEvents()
+                            texte = fiche.Controls.Find("txtNews", True)(0).Text
+                        Loop
+                    End Sub)
+                Assert.StartsWith("Nouvelle liste des entretiens", texte)
+                Assert.True(principale.Element("NouveautesToolStripMenuItem").Enabled)
+            Next
+        Finally
+            web.Arreter()
+        End Try
+    End Sub
+
 End Class

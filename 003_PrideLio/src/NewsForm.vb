@@ -144,7 +144,14 @@ Public NotInheritable Class NewsForm
 
         Try
             Dim AfficherTexteNews As AfficherTexteNewsDelegate = New AfficherTexteNewsDelegate(AddressOf Me.AfficherTextNewsFunction)
-            Me.Invoke(AfficherTexteNews, texte)
+            If FonctionsCommunes.IsMonoExec() Then
+                ' Sous Mono, Load (qui lance ce fil) et l'affichage de la fiche se font pendant la création de son handle,
+                ' avant que Mono ne retienne le fil de la fiche : Invoke afficherait alors le texte depuis ce fil-ci, pendant
+                ' que la fiche s'affiche. BeginInvoke le passe toujours au fil de la fiche, EndInvoke en attend la fin.
+                Me.EndInvoke(Me.BeginInvoke(AfficherTexteNews, texte))
+            Else
+                Me.Invoke(AfficherTexteNews, texte)
+            End If
         Catch ex As Exception
 
         End Try
@@ -159,7 +166,7 @@ Public NotInheritable Class NewsForm
             Dim lien As Uri = Nothing
             If Uri.TryCreate(e.LinkText, UriKind.Absolute, lien) AndAlso _
                 (lien.Scheme = Uri.UriSchemeHttp OrElse lien.Scheme = Uri.UriSchemeHttps OrElse lien.Scheme = Uri.UriSchemeMailto) Then
-                System.Diagnostics.Process.Start(lien.AbsoluteUri)
+                ExecuteShell(lien.AbsoluteUri, "")
             End If
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
