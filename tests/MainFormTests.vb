@@ -14,6 +14,7 @@ Public Class FenetrePrincipaleChargee
     Public ReadOnly Fenetre As PrideLio.mainForm
     Public ReadOnly Assistant As PrideLio.WizardForm
     Public ReadOnly OngletsApresChargement As Integer
+    Public ReadOnly ListesEntretiens As Integer
 
     Public Sub New()
         CHEMIN_LOCAL_INSTALLATION = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
@@ -27,7 +28,12 @@ Public Class FenetrePrincipaleChargee
         ' Une instance laissée par un autre test est remplacée : le constructeur relit la base, absente.
         fiches.GetType().GetProperty("mainForm").SetValue(fiches, Nothing)
         Fenetre = DirectCast(fiches.GetType().GetProperty("mainForm").GetValue(fiches), PrideLio.mainForm)
-        Assistant = Dialogue(Of PrideLio.WizardForm)(AddressOf Fenetre.Show)
+        ' Lancée comme par TorroLor : PrideLio.exe ENTRETIENS, que MyApplication met dans "arg".
+        Environment.SetEnvironmentVariable("arg", "ENTRETIENS")
+        Dim listes As Integer
+        Assistant = Dialogue(Of PrideLio.WizardForm)(Sub() listes = Ouvertures(Of PrideLio.FrmEntretienListe)(AddressOf Fenetre.Show))
+        ListesEntretiens = listes
+        Environment.SetEnvironmentVariable("arg", String.Empty)
         OngletsApresChargement = Onglets.Count
     End Sub
 
@@ -96,6 +102,23 @@ Public Class FenetrePrincipaleChargee
         If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
         Return vue
     End Function
+
+    ''' <summary>Lance action et compte les fiches de type T qui s'y ouvrent, chacune fermée dès qu'elle est vue.</summary>
+    Public Shared Function Ouvertures(Of T As Form)(ByVal action As Action) As Integer
+        Dim vues As New List(Of T)
+        Dim minuterie As New Timer With {.Interval = 200}
+        AddHandler minuterie.Tick,
+            Sub()
+                For Each fiche As T In Application.OpenForms.OfType(Of T)().Where(Function(f) f.Visible AndAlso Not vues.Contains(f)).ToArray()
+                    vues.Add(fiche)
+                    fiche.Close()
+                Next
+            End Sub
+        minuterie.Start()
+        action()
+        minuterie.Stop()
+        Return vues.Count
+    End Function
 End Class
 
 <CollectionDefinition("PrideLio", DisableParallelization:=True)>
@@ -132,6 +155,14 @@ Public Class MainFormTests
         ' Seul l'aquarium réservé existe, il n'est pas actif : aucun onglet.
         Assert.Equal(0, principale.OngletsApresChargement)
         Assert.True(File.Exists(CHEMIN_LOCAL_BDD_XML))
+        ' ENTRETIENS ouvre la liste des entretiens une fois ; la fenêtre cachée puis montrée de nouveau
+        ' (StartupNextInstance) la rouvre.
+        Assert.Equal(1, principale.ListesEntretiens)
+        principale.Fenetre.Hide()
+        Environment.SetEnvironmentVariable("arg", "ENTRETIENS")
+        Dim rouvertes As Integer = FenetrePrincipaleChargee.Ouvertures(Of PrideLio.FrmEntretienListe)(AddressOf principale.Fenetre.Show)
+        Environment.SetEnvironmentVariable("arg", String.Empty)
+        Assert.Equal(1, rouvertes)
         ' Précédent depuis la dernière page remet Suivant à la place de Terminer.
         FenetrePrincipaleChargee.Dialogue(Of PrideLio.WizardForm)(
             Sub() principale.Cliquer("AssistantToolStripMenuItem"),

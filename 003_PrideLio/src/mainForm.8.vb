@@ -59,7 +59,9 @@ Partial Public Class mainForm
         newsThread.Start(Nothing)
 
         RechercheEntretien()
-        formloaded = True
+        ' Le premier VisibleChanged vient avant Shown, qui lance déjà Arguments : formloaded n'est mis
+        ' à True qu'au premier Shown, après MainForm_Shown (attaché dès le constructeur).
+        AddHandler Shown, Sub() formloaded = True
     End Sub
 
 #End Region
