@@ -848,16 +848,7 @@ Public Class FonctionsCommunes
     ''' <param name="pathAndFile">titre de la page</param>
     ''' <param name="arg">arguments</param>
     Public Shared Sub ExecuteShellWiki(ByVal pathAndFile As String, ByVal arg As String)
-        Try
-            System.Diagnostics.Process.Start("http://wiki.site.example/wiki/index.php?title=" & pathAndFile, arg)
-        Catch ex As Exception
-            If IsMonoExec() Then
-                ' Mono n'ouvre pas un lien : xdg-open (xdg-utils) l'ouvre dans le navigateur
-                System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo("xdg-open", """http://wiki.site.example/wiki/index.php?title=" & pathAndFile & """") With {.UseShellExecute = False})
-            Else
-                System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo("http://wiki.site.example/wiki/index.php?title=" & pathAndFile, arg))
-            End If
-        End Try
+        ExecuteShell("http://wiki.site.example/wiki/index.php?title=" & pathAndFile, arg)
     End Sub
 
     ''' <summary>
