@@ -279,11 +279,17 @@ Public Class FonctionsCommunes
 
             Select Case SetStatus(ctrl)
                 Case StatusType.Incomplet
-                    SetRectangle(ctrl.Parent.CreateGraphics, ctrl, COULEUR_INCOMPLET, LARGEUR_TRAITS)
+                    Using g As Graphics = ctrl.Parent.CreateGraphics
+                        SetRectangle(g, ctrl, COULEUR_INCOMPLET, LARGEUR_TRAITS)
+                    End Using
                 Case StatusType.Invalid
-                    SetRectangle(ctrl.Parent.CreateGraphics, ctrl, COULEUR_INVALID, LARGEUR_TRAITS)
+                    Using g As Graphics = ctrl.Parent.CreateGraphics
+                        SetRectangle(g, ctrl, COULEUR_INVALID, LARGEUR_TRAITS)
+                    End Using
                 Case StatusType.Valid
-                    SetRectangle(ctrl.Parent.CreateGraphics, ctrl, COULEUR_VALID, LARGEUR_TRAITS)
+                    Using g As Graphics = ctrl.Parent.CreateGraphics
+                        SetRectangle(g, ctrl, COULEUR_VALID, LARGEUR_TRAITS)
+                    End Using
             End Select
 
             If ctrl.HasChildren Then
@@ -433,6 +439,7 @@ Public Class FonctionsCommunes
         img.SetResolution(96, 96)
         Dim gr As Graphics = Graphics.FromImage(img)
         gr.Clear(GetColorTheme)
+        gr.Dispose()
 
         Return img
     End Function
@@ -449,6 +456,7 @@ Public Class FonctionsCommunes
         Dim gr As Graphics = Graphics.FromImage(img)
         gr.Clear(GetColorTheme)
         gr.DrawLine(Pens.Black, 0, 0, 128, 0)
+        gr.Dispose()
         Return img
     End Function
 
