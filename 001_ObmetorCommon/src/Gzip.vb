@@ -30,9 +30,11 @@ Public Class Gzip
 
     Public Shared Function DecompresserFichier(ByVal cheminSource As String, ByVal cheminDestination As String) As Boolean
 
+        Dim FSource As FileStream = Nothing
+        Dim compressed As GZipStream = Nothing
         Try
-            Dim FSource As New FileStream(cheminSource, FileMode.Open)
-            Dim compressed As New GZipStream(FSource, CompressionMode.Decompress)
+            FSource = New FileStream(cheminSource, FileMode.Open)
+            compressed = New GZipStream(FSource, CompressionMode.Decompress)
 
             Dim readBuffer(3) As Byte
             ' The gzip trailer ends with the uncompressed length as four little-endian bytes, so
@@ -74,6 +76,14 @@ Public Class Gzip
             Return True
 
         Catch ex As Exception
+            Try
+                If FSource IsNot Nothing Then FSource.Close()
+            Catch
+            End Try
+            Try
+                If compressed IsNot Nothing Then compressed.Close()
+            Catch
+            End Try
             Return False
         End Try
 
@@ -136,6 +146,7 @@ Public Class Gzip
                 zip.AddItem(Source, "images")
                 zip.Save(Destination)
             End Using
+            Return True
 
         Catch exc1 As Exception
             Console.Error.WriteLine("exception: {0}", exc1.ToString())
@@ -149,6 +160,7 @@ Public Class Gzip
                 zip.AddFile(Source2, "")
                 zip.Save(Destination)
             End Using
+            Return True
 
         Catch exc1 As Exception
             Console.Error.WriteLine("exception: {0}", exc1.ToString())
@@ -166,6 +178,7 @@ Public Class Gzip
                 e.Extract(Destination, ExtractExistingFileAction.OverwriteSilently)
             Next
         End Using
+        Return True
 
     End Function
     Public Shared Function Decompress2Files(ByVal Source As String) As Boolean
@@ -180,6 +193,7 @@ Public Class Gzip
 
             Next
         End Using
+        Return True
 
     End Function
 
