@@ -72,7 +72,7 @@ Public Class WebUtilities
     <Obsolete("Utiliser la nouvelle méthode", True)>
     Public Shared Function GetImagesFromGoogle(search As String) As List(Of String)
 
-        Dim url As String = "https://www.google.com/search?tbm=isch&q=" + search + "&surl=1"
+        Dim url As String = "https://www.google.com/search?tbm=isch&q=" + Uri.EscapeDataString(search) + "&surl=1"
 
 
         Dim imageUrls As List(Of String) = New List(Of String)
@@ -97,6 +97,7 @@ Public Class WebUtilities
             If firstIndex <> -1 Then
 
                 EndIndex = html.IndexOf(Chr(34) & " width=", firstIndex)
+                If EndIndex = -1 Then Exit While
                 imageToAdd = String.Empty
                 imageToAdd = html.Substring(firstIndex, EndIndex - firstIndex)
 
@@ -114,8 +115,8 @@ Public Class WebUtilities
     <Obsolete("Utiliser la nouvelle méthode", True)>
     Public Shared Function GetImagesFromGoogleParPage(search As String, index As Integer) As List(Of String)
 
-        ' start is the result offset, and search is inserted as given, without encoding.
-        Dim url As String = "https://www.google.com/search?tbm=isch&start=" + index.ToString + "&q=" + search + "&surl=1"
+        ' start is the result offset, and search is inserted URL-encoded.
+        Dim url As String = "https://www.google.com/search?tbm=isch&start=" + index.ToString + "&q=" + Uri.EscapeDataString(search) + "&surl=1"
 
 
         Dim imageUrls As List(Of String) = New List(Of String)
@@ -136,6 +137,7 @@ Public Class WebUtilities
             If firstIndex <> -1 Then
 
                 EndIndex = html.IndexOf(Chr(34) & " width=", firstIndex)
+                If EndIndex = -1 Then Exit While
                 imageToAdd = String.Empty
                 imageToAdd = html.Substring(firstIndex, EndIndex - firstIndex)
 
