@@ -4,9 +4,10 @@ Public Class XmlClasse
     Private Sub Lecture(ByVal fichier As String, ByVal tag As String)
         Dim list As XmlNodeList
         'lecture d un fichier
-        Dim fileStream As New FileStream(fichier, FileMode.Open, FileAccess.Read)
         Dim xmlDOc As New XmlDocument()
-        xmlDOc.Load(fileStream)
+        Using fileStream As New FileStream(fichier, FileMode.Open, FileAccess.Read)
+            xmlDOc.Load(fileStream)
+        End Using
         list = xmlDOc.GetElementsByTagName(tag)
         ' Each matched element needs at least three child nodes; otherwise Item returns Nothing
         ' and reading InnerText throws.
@@ -19,10 +20,11 @@ Public Class XmlClasse
 
     End Sub
     Private Sub Chercher()
-        Dim xmlRead As XmlReader = XmlReader.Create("Product.xml", New XmlReaderSettings())
         Dim ds As New DataSet()
-        'Lecture du fichier
-        ds.ReadXml(xmlRead)
+        Using xmlRead As XmlReader = XmlReader.Create("Product.xml", New XmlReaderSettings())
+            'Lecture du fichier
+            ds.ReadXml(xmlRead)
+        End Using
         ' Tables(0) throws when the file yields no table.
         Dim table As New DataView(ds.Tables(0))
 
@@ -45,9 +47,10 @@ Public Class XmlClasse
     End Sub
     '---------------------pour Filtrer une valeur-------------
     Private Sub Filtrer()
-        Dim xmlRead As XmlReader = XmlReader.Create("Product.xml", New XmlReaderSettings())
         Dim ds As New DataSet()
-        ds.ReadXml(xmlRead)
+        Using xmlRead As XmlReader = XmlReader.Create("Product.xml", New XmlReaderSettings())
+            ds.ReadXml(xmlRead)
+        End Using
         ' Keeps current rows whose Product_price is at least 3000, ordered by Product_Name;
         ' Result.xml is a relative path, so it lands in the current working directory.
         Dim dv As New DataView(ds.Tables(0), "Product_price > = 3000", "Product_Name", DataViewRowState.CurrentRows)
