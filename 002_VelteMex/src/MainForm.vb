@@ -13,13 +13,13 @@ Public Class MainForm
 
     ''' <summary>
     ''' Rounds Nombre up to a multiple of multiple and returns it as text, e.g. (140.8, 25)
-    ''' gives "150". The step up only happens when CInt of the remainder is above zero, so a
-    ''' remainder of 0.5 or less is dropped: (100.3, 25) gives "100".
+    ''' gives "150". The step up happens whenever the remainder is above zero: (100.3, 25)
+    ''' gives "125".
     ''' </summary>
     Public Function Plafond(ByVal Nombre As Double, ByVal multiple As Integer) As String
 
         Dim multiplebis As Integer = CInt(Int(Nombre / multiple))
-        If CInt((Nombre Mod multiple)) > 0 Then multiplebis += 1
+        If (Nombre Mod multiple) > 0 Then multiplebis += 1
 
         Return (multiplebis * multiple).ToString
     End Function
@@ -70,14 +70,14 @@ Public Class MainForm
             'PUISSANCE DE LA RESISTANCE EN WATT
             If Me.ckbAquaOuvert.Checked Then
                 ' Dimensions go from cm to dm before the areas are formed. The 0.06 × (water −
-                ' room temperature) factor applies only to the last term of the sum. With the
-                ' default 100×40×40 tank at 26/20 °C: 80 + 32 + 80 × 0.36 = 140.8, which
-                ' Plafond turns into 150.
-                Me.txtResPuissanceWatt.Text = Plafond(((((Me.numLongueur.Value / 10) * (Me.numHauteur.Value / 10) * 2) + ((Me.numLargeur.Value / 10) * (Me.numHauteur.Value / 10) * 2)) + ((((Me.numLongueur.Value / 10) * (Me.numLargeur.Value / 10) * 2)) * 0.06 * (CDec(Me.numTempAqua.Value) - CDec(Me.numTempPiece.Value)))), 25)
+                ' room temperature) factor applies to the whole sum. With the default
+                ' 100×40×40 tank at 26/20 °C: (80 + 32 + 80) × 0.36 = 69.12, which
+                ' Plafond turns into 75.
+                Me.txtResPuissanceWatt.Text = Plafond(((((Me.numLongueur.Value / 10) * (Me.numHauteur.Value / 10) * 2) + ((Me.numLargeur.Value / 10) * (Me.numHauteur.Value / 10) * 2)) + (((Me.numLongueur.Value / 10) * (Me.numLargeur.Value / 10) * 2))) * 0.06 * (CDec(Me.numTempAqua.Value) - CDec(Me.numTempPiece.Value)), 25)
             Else
-                ' With a lid and the same defaults: 80 + 32 × 2 × 0.36 = 103.04, rounded up to
-                ' 125.
-                Me.txtResPuissanceWatt.Text = Plafond((((Me.numLongueur.Value / 10) * (Me.numLargeur.Value / 10) * 2)) + (((Me.numLargeur.Value / 10) * (Me.numHauteur.Value / 10) * 2) * 2 * 0.06 * (CDec(Me.numTempAqua.Value) - CDec(Me.numTempPiece.Value))), 25)
+                ' With a lid and the same defaults: (80 + 32 × 2) × 0.36 = 51.84, rounded up to
+                ' 75.
+                Me.txtResPuissanceWatt.Text = Plafond(((((Me.numLongueur.Value / 10) * (Me.numLargeur.Value / 10) * 2)) + (((Me.numLargeur.Value / 10) * (Me.numHauteur.Value / 10) * 2) * 2)) * 0.06 * (CDec(Me.numTempAqua.Value) - CDec(Me.numTempPiece.Value)), 25)
             End If
 
 
@@ -228,6 +228,7 @@ Public Class MainForm
             AddHandler Me.numPPMT.ValueChanged, AddressOf Me.NumPPMT_ValueChanged
 
         End Try
+        Me.NumFTH_ValueChanged(sender, e)
 
     End Sub
 
@@ -401,6 +402,7 @@ Public Class MainForm
             AddHandler Me.numPPMC.ValueChanged, AddressOf Me.NumPPMC_ValueChanged
 
         End Try
+        Me.NumFTAC_ValueChanged(sender, e)
 
     End Sub
 
