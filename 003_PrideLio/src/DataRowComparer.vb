@@ -23,21 +23,21 @@ Public Class DataRowComparer : Implements IComparer
             Case "string"
                 Return String.Compare(dr1(columnIndex).ToString, dr2(columnIndex).ToString) * If(direction = ListSortDirection.Ascending, 1, -1)
             Case "date"
-                If dr1(columnIndex).ToString = String.Empty Then dr1(columnIndex) = "01.01.0001"
-                If dr2(columnIndex).ToString = String.Empty Then dr2(columnIndex) = "01.01.0001"
+                Dim date1 As DateTime = If(dr1(columnIndex).ToString = String.Empty, DateTime.MinValue, Convert.ToDateTime(dr1(columnIndex)))
+                Dim date2 As DateTime = If(dr2(columnIndex).ToString = String.Empty, DateTime.MinValue, Convert.ToDateTime(dr2(columnIndex)))
 
-                If Convert.ToDateTime(dr1(columnIndex)) > Convert.ToDateTime(dr2(columnIndex)) Then
+                If date1 > date2 Then
                     Return If(direction = ListSortDirection.Ascending, 1, -1)
-                ElseIf Convert.ToDateTime(dr1(columnIndex)) < Convert.ToDateTime(dr2(columnIndex)) Then
+                ElseIf date1 < date2 Then
                     Return If(direction = ListSortDirection.Ascending, -1, 1)
                 Else
                     Return 0
                 End If
             Case "integer"
                 Try
-                    If Convert.ToDouble(dr1(columnIndex)) > Convert.ToDouble(dr2(columnIndex)) Then
+                    If ToNumber(dr1(columnIndex)) > ToNumber(dr2(columnIndex)) Then
                         Return If(direction = ListSortDirection.Ascending, 1, -1)
-                    ElseIf Convert.ToDouble(dr1(columnIndex)) < Convert.ToDouble(dr2(columnIndex)) Then
+                    ElseIf ToNumber(dr1(columnIndex)) < ToNumber(dr2(columnIndex)) Then
                         Return If(direction = ListSortDirection.Ascending, -1, 1)
                     Else
                         Return 0
@@ -68,6 +68,14 @@ Public Class DataRowComparer : Implements IComparer
             Case Else
                 Return String.Compare(dr1(columnIndex).ToString, dr2(columnIndex).ToString) * If(direction = ListSortDirection.Ascending, 1, -1)
         End Select
+    End Function
+
+    Private Shared Function ToNumber(ByVal value As Object) As Double
+        Try
+            Return Convert.ToDouble(value)
+        Catch ex As Exception
+            Return Double.MinValue
+        End Try
     End Function
 End Class
 #End Region
