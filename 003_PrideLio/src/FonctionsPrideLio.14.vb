@@ -14,13 +14,16 @@ Partial Public Class FonctionsPrideLio
             XmlFiche = System.Web.HttpUtility.UrlEncode(XmlFiche)
 
             Select Case True
-                Case XmlFiche.Length >= 4000 AndAlso XmlFiche.Length < 6000
-                    Fiche1 = XmlFiche.Substring(0, 2000)
-                    Fiche2 = XmlFiche.Substring(2000, 2000)
-                    Fiche3 = XmlFiche.Substring(4000)
+                Case XmlFiche.Length >= 4000
+                    Dim coupure1 As Integer = PointCoupure(XmlFiche, 2000)
+                    Dim coupure2 As Integer = PointCoupure(XmlFiche, 4000)
+                    Fiche1 = XmlFiche.Substring(0, coupure1)
+                    Fiche2 = XmlFiche.Substring(coupure1, coupure2 - coupure1)
+                    Fiche3 = XmlFiche.Substring(coupure2)
                 Case XmlFiche.Length >= 2000 AndAlso XmlFiche.Length < 4000
-                    Fiche1 = XmlFiche.Substring(0, 2000)
-                    Fiche2 = XmlFiche.Substring(2000)
+                    Dim coupure As Integer = PointCoupure(XmlFiche, 2000)
+                    Fiche1 = XmlFiche.Substring(0, coupure)
+                    Fiche2 = XmlFiche.Substring(coupure)
                 Case XmlFiche.Length > 0 AndAlso XmlFiche.Length < 2000
                     Fiche1 = XmlFiche
             End Select
@@ -70,6 +73,13 @@ Partial Public Class FonctionsPrideLio
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>Position de découpe ne coupant pas une séquence %XX</summary>
+    Private Shared Function PointCoupure(ByVal texte As String, ByVal position As Integer) As Integer
+        If position >= 1 AndAlso position <= texte.Length AndAlso texte(position - 1) = "%"c Then Return position - 1
+        If position >= 2 AndAlso position <= texte.Length AndAlso texte(position - 2) = "%"c Then Return position - 2
+        Return position
+    End Function
 
     ''' <summary>Méthode permettant la lecture du paramétrage du logiciel</summary>
     Public Shared Sub LectureVersionDonateur()
