@@ -49,11 +49,11 @@ Partial Public Class FonctionsPrideLio
             ' That note is keyed by the tank id and seeded with the default text. An empty table
             ' gets only the default note here, and a table with two or more notes is left as it
             ' is.
-            Dim drpBlocNotesDefaut As DataRow = FonctionsCommunes.LectureDonnees(mainForm.Bdd1.blocNotes, "numIdBlocNotes", "0")
+            Dim drpBlocNotesDefaut As DataRow = FonctionsCommunes.LectureDonnees(Bdd.blocNotes, "numIdBlocNotes", "0")
             'Pour chaque aquarium, je vérifie si un bloc notes existe
             For i As Integer = 0 To Bdd.Aquarium.Rows.Count - 1
                 'Si aucun bloc notes n'existe pour l'aquarium en cours:
-                If FonctionsCommunes.LectureDonnees(mainForm.Bdd1.blocNotes, "numIdBlocNotes", Bdd.Aquarium.Rows.Item(i)("numIdAqua").ToString()) Is Nothing Then
+                If FonctionsCommunes.LectureDonnees(Bdd.blocNotes, "numIdBlocNotes", Bdd.Aquarium.Rows.Item(i)("numIdAqua").ToString()) Is Nothing Then
                     'J'en crée un et je copie le texte du bloc notes par défaut
                     Dim drpBlocNotes As DataRow = Bdd.blocNotes.NewRow()
                     ' The tank with id 0 maps to key "0", which is the default note itself, so the
