@@ -1,4 +1,5 @@
 Imports System.Xml
+Imports System.Globalization
 Imports Obmetor.Common
 Imports Obmetor.Common.FonctionsCommunes
 Imports Obmetor.Common.FenetreSelection
@@ -43,7 +44,7 @@ Partial Public Class FonctionsPrideLio
                             drLigneTemp("nomSci") = caractPoisson.InnerText
                         Case "nomc1", "nomc2", "nomc3", "nomc4", "nomc5", "nomc6", "nomc7", "nomc8", "nomc9", "nomc10", "nomc11", "nomc12", "nomc13", "nomc14", "nomc15"
                             If caractPoisson.InnerText <> "" Then
-                                If caractPoisson.Name.ToLower() = "nomc1" Then
+                                If drLigneTemp("nomCommun").ToString = "" Then
                                     ' On a fresh row, nomCommun is DBNull, whose ToString is
                                     ' empty, so the first name starts the list without a
                                     ' separator. The names are appended in the order they appear
@@ -59,31 +60,31 @@ Partial Public Class FonctionsPrideLio
                             ' An empty value leaves the column unset on the new row rather than
                             ' storing zero.
                             If caractPoisson.InnerText <> "" Then
-                                ' The comma swap assumes the current culture uses a comma as
-                                ' decimal separator, since CDbl parses with that culture. For
-                                ' example, "24.5" becomes "24,5" and is read as 24.5 under such a
-                                ' culture. The same applies to every range value below.
-                                drLigneTemp("tempMin") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                ' The dot is swapped for the current culture's decimal
+                                ' separator, since CDbl parses with that culture. For
+                                ' example, "24.5" becomes "24,5" under a comma culture and is read
+                                ' as 24.5. The same applies to every range value below.
+                                drLigneTemp("tempMin") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                             End If
                         Case "tempmax"
                             If caractPoisson.InnerText <> "" Then
-                                drLigneTemp("tempMax") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                drLigneTemp("tempMax") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                             End If
                         Case "phmin"
                             If caractPoisson.InnerText <> "" Then
-                                drLigneTemp("pHMin") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                drLigneTemp("pHMin") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                             End If
                         Case "phmax"
                             If caractPoisson.InnerText <> "" Then
-                                drLigneTemp("pHMax") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                drLigneTemp("pHMax") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                             End If
                         Case "ghmin"
                             If caractPoisson.InnerText <> "" Then
-                                drLigneTemp("GHMin") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                drLigneTemp("GHMin") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                             End If
                         Case "ghmax"
                             If caractPoisson.InnerText <> "" Then
-                                drLigneTemp("GHMax") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                drLigneTemp("GHMax") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                             End If
 
                     End Select
@@ -149,7 +150,7 @@ Partial Public Class FonctionsPrideLio
                                 drLigneTemp("nomSci") = caractPoisson.InnerText
                             Case "nomc1", "nomc2", "nomc3", "nomc4", "nomc5", "nomc6", "nomc7", "nomc8", "nomc9", "nomc10", "nomc11", "nomc12", "nomc13", "nomc14", "nomc15"
                                 If caractPoisson.InnerText <> "" Then
-                                    If caractPoisson.Name.ToLower = "nomc1" Then
+                                    If drLigneTemp("nomCommun").ToString = "" Then
                                         drLigneTemp("nomCommun") = drLigneTemp("nomCommun").ToString + caractPoisson.InnerText
                                     Else
                                         drLigneTemp("nomCommun") = drLigneTemp("nomCommun").ToString + ", " + caractPoisson.InnerText
@@ -157,27 +158,27 @@ Partial Public Class FonctionsPrideLio
                                 End If
                             Case "tempmin"
                                 If caractPoisson.InnerText <> "" Then
-                                    drLigneTemp("tempMin") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                    drLigneTemp("tempMin") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                                 End If
                             Case "tempmax"
                                 If caractPoisson.InnerText <> "" Then
-                                    drLigneTemp("tempMax") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                    drLigneTemp("tempMax") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                                 End If
                             Case "phmin"
                                 If caractPoisson.InnerText <> "" Then
-                                    drLigneTemp("pHMin") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                    drLigneTemp("pHMin") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                                 End If
                             Case "phmax"
                                 If caractPoisson.InnerText <> "" Then
-                                    drLigneTemp("pHMax") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                    drLigneTemp("pHMax") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                                 End If
                             Case "ghmin"
                                 If caractPoisson.InnerText <> "" Then
-                                    drLigneTemp("GHMin") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                    drLigneTemp("GHMin") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                                 End If
                             Case "ghmax"
                                 If caractPoisson.InnerText <> "" Then
-                                    drLigneTemp("GHMax") = CDbl(caractPoisson.InnerText.Replace(".", ","))
+                                    drLigneTemp("GHMax") = CDbl(caractPoisson.InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                                 End If
 
                         End Select
