@@ -150,15 +150,15 @@ Partial Public Class FonctionsPrideLio
 
                         Case "nomscientifique" : newRow3("nomSci") = noeudPlante.InnerText
 
-                        ' Up to ten common names are joined into one text. nomc1 is added without
-                        ' a separator and the others with ", ", so nomc1 "A" and nomc2 "B" give
+                        ' Up to ten common names are joined into one text. The first filled name is
+                        ' added without a separator and the others with ", ", so nomc1 "A" and nomc2 "B" give
                         ' "A, B". This relies on nomCommun starting empty, since a DBNull column
                         ' gives "" through ToString.
                         Case "nomc1", "nomc2", "nomc3", "nomc4", "nomc5", "nomc6", "nomc7", "nomc8", "nomc9", "nomc10"
 
                             If Not noeudPlante.InnerText = String.Empty Then
 
-                                If noeudPlante.Name.ToLower <> "nomc1" Then
+                                If newRow3("nomCommun").ToString <> String.Empty Then
                                     newRow3("nomCommun") = newRow3("nomCommun").ToString & ", " & noeudPlante.InnerText
                                 Else
                                     newRow3("nomCommun") = newRow3("nomCommun").ToString & noeudPlante.InnerText
