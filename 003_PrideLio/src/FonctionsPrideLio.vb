@@ -123,11 +123,12 @@ Partial Public Class FonctionsPrideLio
             LARGEUR_TRAITS = mainForm.Bdd1.Options.Rows(0).Item("largeurTraits")
         End If
 
-        ' Both colours are set when either one is filled, so a blank one goes through
-        ' Color.FromName with an empty name.
-        If mainForm.Bdd1.Options.Rows(0).Item("couleurIncomplet").ToString <> String.Empty OrElse
-                mainForm.Bdd1.Options.Rows(0).Item("couleurInvalide").ToString <> String.Empty Then
+        ' Each colour is set only when its own value is filled; a blank one keeps the
+        ' current colour.
+        If mainForm.Bdd1.Options.Rows(0).Item("couleurIncomplet").ToString <> String.Empty Then
             COULEUR_INCOMPLET = Drawing.Color.FromName(mainForm.Bdd1.Options.Rows(0).Item("couleurIncomplet").ToString)
+        End If
+        If mainForm.Bdd1.Options.Rows(0).Item("couleurInvalide").ToString <> String.Empty Then
             COULEUR_INVALID = Drawing.Color.FromName(mainForm.Bdd1.Options.Rows(0).Item("couleurInvalide").ToString)
         End If
 
