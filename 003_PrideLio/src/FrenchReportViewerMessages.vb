@@ -209,7 +209,7 @@ Public Class FrenchReportViewerMessages
 
     Private ReadOnly Property UserNamePrompt As String Implements IReportViewerMessages.UserNamePrompt
         Get
-            Return "SelectAValue"
+            Return "Nom d'utilisateur"
         End Get
     End Property
 
