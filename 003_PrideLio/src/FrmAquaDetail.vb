@@ -751,7 +751,7 @@ Partial Public Class FrmAquaDetail
         dr("dateMiseEnEau") = DateToString(dtpDateMiseEnEauAqua.Value)
         dr("dateAchat") = DateToString(dtpDateAchat.Value)
         dr("prix") = txtPrixAqua.Value
-        dr("notePerso") = cbxNotePersoAqua.SelectedItem
+        dr("notePerso") = If(cbxNotePersoAqua.SelectedItem, DBNull.Value)
 
         If btnPhoto.BackgroundImage IsNot Nothing Then
             Try
@@ -915,13 +915,13 @@ Partial Public Class FrmAquaDetail
             ' against the stored type, not the previous selection.
             If drAquarium IsNot Nothing AndAlso drAquarium("type").ToString = TypeAquaEnFrancais(My.Resources.aquaEauDeMer) AndAlso TypeAquaEnFrancais(cbxTypeAqua.SelectedItem.ToString) <> TypeAquaEnFrancais(My.Resources.aquaEauDeMer) Then
                 If mainForm.Bdd1.Coraux.Select("statut ='Actif' and numIdAqua ='" & inputValeur & "'").Length >= 1 Then
+                    If SetStatus(cbxTypeAqua) <> ConstantesCommunes.StatusType.Warning Then MsgBox(My.Resources.corauxRattacheAquaImpossible, MsgBoxStyle.Exclamation, My.Resources.corauxRattacheAqua)
                     SetStatus(cbxTypeAqua, ConstantesCommunes.StatusType.Warning)
-                    MsgBox(My.Resources.corauxRattacheAquaImpossible, MsgBoxStyle.Exclamation, My.Resources.corauxRattacheAqua)
 
 
                 ElseIf mainForm.Bdd1.Invertebre.Select("statut ='Actif' and numIdAqua ='" & inputValeur & "'").Length >= 1 Then
+                    If SetStatus(cbxTypeAqua) <> ConstantesCommunes.StatusType.Warning Then MsgBox(My.Resources.InvertebreRattacheAquaImpossible, MsgBoxStyle.Exclamation, My.Resources.InvertebreRattacheAqua)
                     SetStatus(cbxTypeAqua, ConstantesCommunes.StatusType.Warning)
-                    MsgBox(My.Resources.InvertebreRattacheAquaImpossible, MsgBoxStyle.Exclamation, My.Resources.InvertebreRattacheAqua)
                 Else
                     SetStatus(cbxTypeAqua, ConstantesCommunes.StatusType.Correct)
                 End If
@@ -1085,10 +1085,12 @@ Partial Public Class FrmAquaDetail
 
                 ' The thumbnail is only attempted on the chosen file. If that throws, the full
                 ' image is loaded as is.
-                thumb = Image.FromFile(ofdPhoto.FileName)
-                thumb.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                thumb = FromFile(ofdPhoto.FileName)
+                thumb.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
 
+                Dim ancienne As Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = thumb
+                If ancienne IsNot Nothing Then ancienne.Dispose()
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
 
@@ -1097,7 +1099,9 @@ Partial Public Class FrmAquaDetail
                 'les images .wmf ne sont pas supportees dans getthumbnail
                 'on code provisoirement ainsi cette erreur
                 Try
+                    Dim ancienne As Image = btnPhoto.BackgroundImage
                     btnPhoto.BackgroundImage = Image.FromFile(ofdPhoto.FileName)
+                    If ancienne IsNot Nothing Then ancienne.Dispose()
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch exp As Exception
