@@ -351,7 +351,9 @@ Public Class FrmAxolotlDetail
             dr("numIdMag") = cbxMag.SelectedValue
         End If
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr("numIdAqua") = 0
+            If dr.RowState = DataRowState.Detached Then
+                dr("numIdAqua") = 0
+            End If
         Else
             dr("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -519,9 +521,14 @@ Public Class FrmAxolotlDetail
 
         If ofdPhoto.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             Try
-                Dim texteSauvegardeImage As Image = Image.FromFile(ofdPhoto.FileName)
-                texteSauvegardeImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim texteSauvegardeImage As Image
+                Using imageFichier As Image = Image.FromFile(ofdPhoto.FileName)
+                    texteSauvegardeImage = New Bitmap(imageFichier)
+                End Using
+                texteSauvegardeImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
+                Dim ancienneImage As Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = texteSauvegardeImage
+                If ancienneImage IsNot Nothing Then ancienneImage.Dispose()
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
@@ -607,7 +614,7 @@ Public Class FrmAxolotlDetail
             Next i
 
             ' Message si aucune correspondance de nommée
-            If i = mainForm.BddTemp1.lstAxolotls.Rows.Count - 1 OrElse i = mainForm.BddTemp1.lstAxolotls.Rows.Count Then
+            If i > mainForm.BddTemp1.lstAxolotls.Rows.Count - 1 Then
                 MsgBox(String.Format(My.Resources.plusAucunTrouveDebut, My.Resources.axolotlSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = 0
             End If
@@ -632,10 +639,6 @@ Public Class FrmAxolotlDetail
                 End If
             End If
 
-            If compteur = 0 Then
-                compteur = mainForm.BddTemp1.lstAxolotls.Rows.Count - 1
-            End If
-
             ' Si le dataset n'est pas vide on parcours le dataset pour rechercher un matchcode
             For i = compteur To 0 Step -1
                 If mainForm.BddTemp1.lstAxolotls.Rows(i)("nomSciCommun").ToString.ToLower.Contains(Trim(txtNom.Text.ToLower)) Then
@@ -647,7 +650,7 @@ Public Class FrmAxolotlDetail
             Next i
 
             ' Message si aucune correspondance de nommée
-            If i = 0 OrElse i = -1 Then
+            If i < 0 Then
                 MsgBox(String.Format(My.Resources.plusAucunTrouveFin, My.Resources.axolotlSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = mainForm.BddTemp1.lstAxolotls.Rows.Count - 1
             End If
@@ -677,14 +680,16 @@ Public Class FrmAxolotlDetail
         ' Récupère l'image sélectionnée
         If outputImageGoogle IsNot Nothing Then
             Try
-                Dim texteSauvegardeImage As Image = Image.FromHbitmap(CType(outputImageGoogle.GetHbitmap(), IntPtr))
-                texteSauvegardeImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim texteSauvegardeImage As Image = New Bitmap(outputImageGoogle)
+                texteSauvegardeImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
+                Dim ancienneImage As Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = texteSauvegardeImage
+                If ancienneImage IsNot Nothing Then ancienneImage.Dispose()
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
                 Try
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(CType(outputImageGoogle.GetHbitmap(), IntPtr))
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex1 As Exception
