@@ -17,6 +17,9 @@ Public Class FrmAxolotlListe
     Private prevColIndex As Integer = -1
     Private prevSortDirection As System.ComponentModel.ListSortDirection = ComponentModel.ListSortDirection.Ascending
     Private sortedColumn As DataGridViewColumn
+    ' State icons loaded once and shared by every row of every reload.
+    Private ReadOnly imgServiceOK As Drawing.Image = My.Resources.ServiceOK
+    Private ReadOnly imgServiceKO As Drawing.Image = My.Resources.ServiceKO
 
 
     ''' <summary>
@@ -222,6 +225,7 @@ Public Class FrmAxolotlListe
         ' sortedColumn.
         Dim sortColumn As DataGridViewColumn = dgvAxolotl.GroupTemplate.Column
         If sortColumn Is Nothing AndAlso Not GROUPER_LISTES_AXOLOTLS Then sortColumn = sortedColumn
+        If sortColumn IsNot Nothing AndAlso sortColumn.Name = colEtatString.Name Then sortColumn = colEtat
         Dim sortDirection As ComponentModel.ListSortDirection = dgvAxolotl.GroupTemplate.SortOrder
         Dim dr() As DataRow
         If Not inputNumIdAqua = String.Empty Then
@@ -273,12 +277,12 @@ Public Class FrmAxolotlListe
             ' Statut d'état
             Dim imagesServiceKOetOK As Drawing.Image
             If dr(iCount)("statut").ToString = "Actif" Then
-                imagesServiceKOetOK = My.Resources.ServiceOK
+                imagesServiceKOetOK = imgServiceOK
                 ' The Tag text becomes the colEtatString value, which gives this column its sort
                 ' key and its tooltip.
                 imagesServiceKOetOK.Tag = "Vivant"
             Else
-                imagesServiceKOetOK = My.Resources.ServiceKO
+                imagesServiceKOetOK = imgServiceKO
                 imagesServiceKOetOK.Tag = "Mort/retiré"
             End If
             ' These values are positional and must follow the exact order of dgvAxolotl.Columns:
@@ -496,7 +500,7 @@ Public Class FrmAxolotlListe
         tsmiSupprimer.Enabled = tsBtnSupprimer.Enabled
     End Sub
     Private Sub TsBtnTransfert_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnTransfert.EnabledChanged
-        tsmiTransferer.Enabled = tsBtnTransfert.Enabled
+        tsmiTransferer.Enabled = tsBtnTransfert.Enabled AndAlso tsBtnTransfert.Available
     End Sub
     Private Sub TsBtnDupliquer_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnDupliquer.EnabledChanged
         tsmiDupliquer.Enabled = tsBtnDupliquer.Enabled
@@ -566,7 +570,7 @@ Public Class FrmAxolotlListe
         End If
         Dim dateDiffAbsoluteOutputJours As Integer = Integer.Parse(dateDiffAbsoluteString.Substring(6, 2))
         Dim nbDaysOfMonth As Integer = DateTime.DaysInMonth(dateDebut.Year, dateDebut.Month)
-        If dateDiffAbsoluteOutputJours >= nbDaysOfMonth Then
+        If dateDiffAbsoluteOutputJours > 31 Then
             ' A borrow from the month digits leaves 100 minus the missing days, so the start
             ' month's length is added back. In the example, November has 30 days, and 30 - 100 +
             ' 85 = 15 days, which gives "0A 2M 15J".
