@@ -106,6 +106,9 @@ Public Class FrmBackup
 
                     MsgBox(My.Resources.toutesDonneesRestSucces, MsgBoxStyle.Information, My.Resources.restaurationDonnees)
                 Else
+                    ' Fermeture attente
+                    va_AttenteWnd.Close()
+
                     MainForm.Enabled() = True
                     MainForm.BringToFront()
 
@@ -194,6 +197,8 @@ Public Class FrmBackup
 
             Return True
         Catch ex As Exception
+            ' Fermeture attente
+            Call va_AttenteWnd.Close()
             Return False
         Finally
             ' Réactivation de MainForm
@@ -276,7 +281,7 @@ Public Class FrmBackup
     End Sub
 
     Private Sub BtnRestaurerAutreSupport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestaurerAutreSupport.Click
-        Me.OpenFileDialog1.Filter = My.Resources.fichiersImagesBmpJpg
+        Me.OpenFileDialog1.Filter = "*.*|*.*"
         Me.OpenFileDialog1.FileName = String.Empty
 
         If Me.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
