@@ -139,8 +139,8 @@ Public Class FrmDecorationDetail
                 AlimChampsAvecDataRow(drSuppr)
                 drSuppr = LectureDonnees(mainForm.Bdd1.Decoration, "numIdDecoration", inputValeur)
                 drSuppr.BeginEdit()
-                AlimDataRowAvecChamps(drSuppr)
                 statut = "Inactif"
+                AlimDataRowAvecChamps(drSuppr)
                 drSuppr.EndEdit()
                 drSuppr.AcceptChanges()
                 EnregistrerBaseDeDonnees()
@@ -220,7 +220,9 @@ Public Class FrmDecorationDetail
             dr.Item("numIdMag") = cbxMag.SelectedValue
         End If
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr.Item("numIdAqua") = 0
+            If dr.RowState = DataRowState.Detached Then
+                dr.Item("numIdAqua") = 0
+            End If
         Else
             dr.Item("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -407,8 +409,9 @@ Public Class FrmDecorationDetail
         ofdPhoto.FileName = String.Empty
         If ofdPhoto.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
-                Dim img As Image = Image.FromFile(ofdPhoto.FileName)
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                Dim img As Image = FromFile(ofdPhoto.FileName)
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = img
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -449,14 +452,15 @@ Public Class FrmDecorationDetail
         frmPreviewImageGoogle.ShowDialog()
         If Not outputImageGoogle Is Nothing Then
             Try
-                Dim img As Image = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                Dim img As Image = New Bitmap(outputImageGoogle)
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = img
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
                 Try
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex2 As Exception
