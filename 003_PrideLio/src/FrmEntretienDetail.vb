@@ -130,7 +130,7 @@ Public Class FrmEntretienDetail
                 ' proposes the next occurrence.
                 inputModeOuverture = ConstantesCommunes.MODE_MODIFICATION
                 cbxStatutEntretien.SelectedItem = My.Resources.entretienEffectue
-                Me.btnEnregistrer.PerformClick()
+                Call BtnEnregistrer_Click(Me.btnEnregistrer, EventArgs.Empty)
                 ' In this mode the form is hidden and closed from within Load and never shown.
                 Me.Opacity = 0
                 Me.Visible = False
@@ -143,7 +143,7 @@ Public Class FrmEntretienDetail
 
                 ' Deletion also goes through the save, where AlimDataRowEntretienAvecChamps forces
                 ' the status to "Inactif".
-                Me.btnEnregistrer.PerformClick()
+                Call BtnEnregistrer_Click(Me.btnEnregistrer, EventArgs.Empty)
 
                 ' erreur is set only by the catch blocks of the save.
                 If Not erreur Then
