@@ -230,7 +230,7 @@ Public Class FrmMagasinDetail
                     dr("statut") = "Noté/Commenté"
                 End If
                 ' A comment that differs from the stored value also marks it "Noté/Commenté".
-                If (Convert.IsDBNull(dr("commentaire")) AndAlso Not cbxNotePerso.SelectedItem.ToString = String.Empty) OrElse (Not Convert.IsDBNull(dr("commentaire")) AndAlso (dr("commentaire").ToString <> UcCommentaires.GetRtf OrElse dr("commentaire").ToString <> UcCommentaires.GetText)) Then
+                If (Convert.IsDBNull(dr("commentaire")) AndAlso Not cbxNotePerso.SelectedItem.ToString = String.Empty) OrElse (Not Convert.IsDBNull(dr("commentaire")) AndAlso (dr("commentaire").ToString <> UcCommentaires.GetRtf AndAlso dr("commentaire").ToString <> UcCommentaires.GetText)) Then
                     dr("statut") = "Noté/Commenté"
                 End If
             End If
@@ -282,7 +282,7 @@ Public Class FrmMagasinDetail
 
                     ' The header line, mode and previous name come first, then a blank line, then
                     ' the XML. The rating, comment and favourite are never sent.
-                    FonctionsPrideLio.EnvoiFiche("FICHE magasins V" & version & vbCrLf & inputModeOuverture & " de " & ancienStatut & vbCrLf & vbCrLf & "<magasins><Nom>" & dr("nom").ToString & "</Nom><Adresse1>" & dr("adresse1").ToString & "</Adresse1><Adresse2>" & dr("adresse2").ToString & "</Adresse2><CodePostal>" & dr("codePostal").ToString & "</CodePostal><Ville>" & dr("ville").ToString & "</Ville><Pays>" & dr("pays").ToString & "</Pays><Telephone>" & dr("telephone").ToString & "</Telephone><Fax>" & dr("fax").ToString & "</Fax><URL>" & dr("url").ToString & "</URL><VPC>" & dr("vpc").ToString & "</VPC><Horaire>" & dr("horaire").ToString & "</Horaire><auteurAquabase /><urlAquabase /></magasins>", "magasin", version)
+                    FonctionsPrideLio.EnvoiFiche("FICHE magasins V" & version & vbCrLf & inputModeOuverture & " de " & ancienStatut & vbCrLf & vbCrLf & "<magasins><Nom>" & XmlTexte(dr("nom")) & "</Nom><Adresse1>" & XmlTexte(dr("adresse1")) & "</Adresse1><Adresse2>" & XmlTexte(dr("adresse2")) & "</Adresse2><CodePostal>" & XmlTexte(dr("codePostal")) & "</CodePostal><Ville>" & XmlTexte(dr("ville")) & "</Ville><Pays>" & XmlTexte(dr("pays")) & "</Pays><Telephone>" & XmlTexte(dr("telephone")) & "</Telephone><Fax>" & XmlTexte(dr("fax")) & "</Fax><URL>" & XmlTexte(dr("url")) & "</URL><VPC>" & XmlTexte(dr("vpc")) & "</VPC><Horaire>" & XmlTexte(dr("horaire")) & "</Horaire><auteurAquabase /><urlAquabase /></magasins>", "magasin", version)
 
                 End If
             End If
@@ -290,6 +290,14 @@ Public Class FrmMagasinDetail
 
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Escapes the two characters that would break the XML sent to the central base. Any other
+    ''' text goes as it is.
+    ''' </summary>
+    Private Function XmlTexte(ByVal valeur As Object) As String
+        Return valeur.ToString.Replace("&", "&amp;").Replace("<", "&lt;")
+    End Function
 
     Private Sub AlimChampsAvecDataRowMagasin(ByVal dr As DataRow)
         txtNom.Text = dr("nom").ToString
