@@ -189,7 +189,7 @@ Public Class FrmNourritureDetail
 
         ' The status depends on the mode. Modification and favourite modes give "Modifié", raised
         ' to "Noté/Commenté" only when a note is selected and either the note differs or the
-        ' stored comment differs from the RTF or the plain text.
+        ' stored comment differs from both the RTF and the plain text.
         If inputModeOuverture = ConstantesCommunes.MODE_CREATION OrElse inputModeOuverture = ConstantesCommunes.MODE_DUPLICATION Then
             dr("statut") = "Ajouté"
         ElseIf inputModeOuverture = ConstantesCommunes.MODE_SUPPRESSION Then
@@ -200,7 +200,7 @@ Public Class FrmNourritureDetail
                 If (Convert.IsDBNull(dr("notePerso")) AndAlso cbxNotePerso.SelectedItem IsNot Nothing) OrElse (Not Convert.IsDBNull(dr("notePerso")) AndAlso dr("notePerso").ToString() <> cbxNotePerso.SelectedItem.ToString()) Then
                     dr("statut") = "Noté/Commenté"
                 End If
-                If (Convert.IsDBNull(dr("commentaire")) AndAlso cbxNotePerso.SelectedItem.ToString() <> String.Empty) OrElse (Not Convert.IsDBNull(dr("commentaire")) AndAlso (dr("commentaire").ToString() <> UcCommentaires.GetRtf() OrElse dr("commentaire").ToString() <> UcCommentaires.GetText())) Then
+                If (Convert.IsDBNull(dr("commentaire")) AndAlso cbxNotePerso.SelectedItem.ToString() <> String.Empty) OrElse (Not Convert.IsDBNull(dr("commentaire")) AndAlso (dr("commentaire").ToString() <> UcCommentaires.GetRtf() AndAlso dr("commentaire").ToString() <> UcCommentaires.GetText())) Then
                     dr("statut") = "Noté/Commenté"
                 End If
             End If
@@ -244,12 +244,20 @@ Public Class FrmNourritureDetail
                     Catch ex As Exception
                     End Try
 
-                    FonctionsPrideLio.EnvoiFiche("FICHE Nourritures V" + version + vbCrLf + inputModeOuverture + " de " + ancienNom + vbCrLf + vbCrLf + "<nourriture><Nom>" + dr("nom").ToString() + "</Nom><Marque>" + cbxMarque.Text + "</Marque><Type>" + dr("type").ToString() + "</Type><Espece>" + dr("espece").ToString() + "</Espece><auteurAquabase /><urlAquabase /></nourriture>", "nourriture", version)
+                    FonctionsPrideLio.EnvoiFiche("FICHE Nourritures V" + version + vbCrLf + inputModeOuverture + " de " + ancienNom + vbCrLf + vbCrLf + "<nourriture><Nom>" + XmlTexte(dr("nom")) + "</Nom><Marque>" + XmlTexte(cbxMarque.Text) + "</Marque><Type>" + XmlTexte(dr("type")) + "</Type><Espece>" + XmlTexte(dr("espece")) + "</Espece><auteurAquabase /><urlAquabase /></nourriture>", "nourriture", version)
                 End If
             End If
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Escapes the two characters that would break the XML sent to the server. Any other text
+    ''' goes as it is.
+    ''' </summary>
+    Private Function XmlTexte(ByVal valeur As Object) As String
+        Return valeur.ToString().Replace("&", "&amp;").Replace("<", "&lt;")
+    End Function
 
     ''' <summary>
     ''' DBNull type, kind, note and comment leave the control unchanged. With a DBNull favourite
