@@ -134,9 +134,9 @@ Public Class FrmParametresEauConduiteDetail
                 ' without the user editing anything.
                 dr1 = FonctionsCommunes.LectureDonnees(mainForm.Bdd1.ParametreEauConduite, "numIdParametreEau", inputValeur)
                 dr1.BeginEdit()
+                statut = "Inactif"
                 AlimDataRowAvecChamps(dr1)
 
-                statut = "Inactif"
                 dr1.EndEdit()
                 dr1.AcceptChanges()
 
