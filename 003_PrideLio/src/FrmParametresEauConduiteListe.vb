@@ -191,7 +191,7 @@ Public Class frmParametresEauConduiteListe
 
             If IsDBNull(listRowsTri(n)("NO3Statut")) OrElse listRowsTri(n)("NO3Statut").ToString = "Actif" Then
 
-                no3 = listRowsTri(n)("NO3").ToString
+                no3 = listRowsTri(n)("NO3").ToString.Replace(",00", "")
             Else
 
                 no3 = String.Empty
