@@ -450,9 +450,11 @@ Partial Public Class FrmParametresEauDetail
             Fe.Checked = True
             conductivite.Checked = True
             cuivre.Checked = True
-            densite.Checked = True
-            salinite.Checked = True
-            calcium.Checked = True
+            If typeAqua = FonctionsPrideLio.TypeAquaEnFrancais(My.Resources.Resources.aquaEauDeMer) Then
+                densite.Checked = True
+                salinite.Checked = True
+                calcium.Checked = True
+            End If
             magnesium.Checked = True
             silicate.Checked = True
 
@@ -471,10 +473,13 @@ Partial Public Class FrmParametresEauDetail
                 End If
             End If
 
-            ' These four are ticked whatever the water type.
-            Strontium.Checked = True
-            Iode.Checked = True
-            Bore.Checked = True
+            ' Strontium, iodine and boron are ticked on sea water only. Redox is ticked whatever
+            ' the water type.
+            If typeAqua = FonctionsPrideLio.TypeAquaEnFrancais(My.Resources.Resources.aquaEauDeMer) Then
+                Strontium.Checked = True
+                Iode.Checked = True
+                Bore.Checked = True
+            End If
             Redox.Checked = True
         Else
             temp.Checked = False
