@@ -215,7 +215,7 @@ Partial Public Class FrmParametresEauListe
                 If IsDBNull(rowsParametreEau(i)("NO3Statut")) OrElse
                     rowsParametreEau(i)("NO3Statut").ToString() = "Actif" Then
 
-                    NO3 = rowsParametreEau(i)("NO3").ToString()
+                    NO3 = rowsParametreEau(i)("NO3").ToString().Replace(",00", "")
                 Else
                     NO3 = String.Empty
                 End If
@@ -635,9 +635,9 @@ Partial Public Class FrmParametresEauListe
                                         End Try
                                     Case (dgvMesures.Rows(i).Cells(colUniteGH.Name).Value.ToString() = ConstantesCommunes.TH AndAlso .Item("unitGH").ToString() = ConstantesCommunes.MGL)
                                         Try
-                                            If ((Convert.ToDecimal(dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Value)) / 10) <
+                                            If ((Convert.ToDecimal(dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Value)) * 10) <
                                                 Convert.ToDecimal(.Item("GHMin")) OrElse
-                                                ((Convert.ToDecimal(dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Value)) / 10) >
+                                                ((Convert.ToDecimal(dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Value)) * 10) >
                                                 Convert.ToDecimal(.Item("GHMax")) Then
 
                                                 dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Style.ForeColor = Color.Red
@@ -673,9 +673,9 @@ Partial Public Class FrmParametresEauListe
                                         End Try
                                     Case (dgvMesures.Rows(i).Cells(colUniteGH.Name).Value.ToString() = ConstantesCommunes.MGL AndAlso .Item("unitGH").ToString() = ConstantesCommunes.TH)
                                         Try
-                                            If (Convert.ToDecimal(dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Value) * 10) <
+                                            If (Convert.ToDecimal(dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Value) / 10) <
                                                 Convert.ToDecimal(.Item("GHMin")) OrElse
-                                                (Convert.ToDecimal(dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Value) * 10) >
+                                                (Convert.ToDecimal(dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Value) / 10) >
                                                 Convert.ToDecimal(.Item("GHMax")) Then
 
                                                 dgvMesures.Rows(i).Cells(GHDataGridViewTextBoxColumn.Name).Style.ForeColor = Color.Red
@@ -785,9 +785,9 @@ Partial Public Class FrmParametresEauListe
                                         End Try
                                     Case (dgvMesures.Rows(i).Cells(colUniteKH.Name).Value.ToString() = ConstantesCommunes.TAC AndAlso .Item("unitKH").ToString() = ConstantesCommunes.MGL)
                                         Try
-                                            If ((Convert.ToDecimal(dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Value)) / 10) <
+                                            If ((Convert.ToDecimal(dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Value)) * 10) <
                                                 Convert.ToDecimal(.Item("KHMin")) OrElse
-                                                ((Convert.ToDecimal(dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Value)) / 10) >
+                                                ((Convert.ToDecimal(dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Value)) * 10) >
                                                 Convert.ToDecimal(.Item("KHMax")) Then
 
                                                 dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Style.ForeColor = Color.Red
@@ -823,9 +823,9 @@ Partial Public Class FrmParametresEauListe
                                         End Try
                                     Case (dgvMesures.Rows(i).Cells(colUniteKH.Name).Value.ToString() = ConstantesCommunes.MGL AndAlso .Item("unitKH").ToString() = ConstantesCommunes.TAC)
                                         Try
-                                            If (Convert.ToDecimal(dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Value) * 10) <
+                                            If (Convert.ToDecimal(dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Value) / 10) <
                                                 Convert.ToDecimal(.Item("KHMin")) OrElse
-                                                (Convert.ToDecimal(dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Value) * 10) >
+                                                (Convert.ToDecimal(dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Value) / 10) >
                                                 Convert.ToDecimal(.Item("KHMax")) Then
 
                                                 dgvMesures.Rows(i).Cells(KHDataGridViewTextBoxColumn.Name).Style.ForeColor = Color.Red
@@ -891,8 +891,6 @@ Partial Public Class FrmParametresEauListe
                             Not IsDBNull(.Item("NO3Min")) AndAlso
                             Not IsDBNull(.Item("NO3Max")) Then
                             Try
-                                ' NO3 keeps its ",00" suffix in the cell, which Convert.ToDecimal
-                                ' still parses in a comma-decimal culture.
                                 If Convert.ToDecimal(dgvMesures.Rows(i).Cells(NO3DataGridViewTextBoxColumn.Name).Value) <
                                     Convert.ToDecimal(.Item("NO3Min")) OrElse
                                     Convert.ToDecimal(dgvMesures.Rows(i).Cells(NO3DataGridViewTextBoxColumn.Name).Value) >
