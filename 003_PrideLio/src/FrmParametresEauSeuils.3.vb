@@ -297,10 +297,10 @@ Partial Public Class FrmParametresEauSeuils
                     If CDec(dr("CO2Max")) >= txtCO2Max.Minimum AndAlso CDec(dr("CO2Max")) <= txtCO2Max.Maximum Then
                         txtCO2Max.Value = CDec(dr("CO2Max"))
                     Else
-                        txtCO2Max.Value = txtCO2Max.Minimum
+                        txtCO2Max.Value = txtCO2Max.Maximum
                     End If
                 Catch ex As Exception
-                    txtCO2Max.Value = txtCO2Max.Minimum
+                    txtCO2Max.Value = txtCO2Max.Maximum
                 End Try
             End If
         Else
