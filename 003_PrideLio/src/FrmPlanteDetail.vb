@@ -210,6 +210,7 @@ Public Class FrmPlanteDetail
                 dr.BeginEdit()
                 AlimDataRowAvecChamps(dr)
                 statut = "Inactif"
+                dr("statut") = statut
                 dr.EndEdit()
                 ' AcceptChanges leaves the row Unchanged, so RowState and GetChanges do not reveal
                 ' this edit.
@@ -296,7 +297,8 @@ Public Class FrmPlanteDetail
     End Sub
 
     ''' <summary>
-    ''' Missing store or aquarium ids are written as 0, and a missing name or position as DBNull.
+    ''' A missing store id is written as 0, a missing aquarium id as 0 on a new row only, and a
+    ''' missing name or position as DBNull.
     ''' The status is derived from the death-date box.
     ''' </summary>
     Private Sub AlimDataRowAvecChamps(ByRef dr As DataRow)
@@ -307,7 +309,10 @@ Public Class FrmPlanteDetail
         End If
 
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr("numIdAqua") = 0
+            ' An existing row keeps its aquarium when that tank is not listed in the combo.
+            If dr.RowState = DataRowState.Detached Then
+                dr("numIdAqua") = 0
+            End If
         Else
             dr("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -539,11 +544,19 @@ Public Class FrmPlanteDetail
 
         If ofdPhoto.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Try
-                ' Image.FromFile keeps the file open for as long as the image lives.
-                Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(ofdPhoto.FileName)
+                ' Image.FromFile keeps the file open for as long as the image lives, so a copy is
+                ' kept and the file is released.
+                Dim img As System.Drawing.Image
+                Using src As System.Drawing.Image = System.Drawing.Image.FromFile(ofdPhoto.FileName)
+                    img = New Bitmap(src)
+                End Using
 
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
+                Dim ancienneImage As System.Drawing.Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = img
+                If Not ancienneImage Is Nothing Then
+                    ancienneImage.Dispose()
+                End If
 
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
 
@@ -624,9 +637,9 @@ Public Class FrmPlanteDetail
                 End If
             Next
 
-            ' With no match, i ends at Count. A match on the last row also lands here, so it is
-            ' reported as the end and the next search restarts at row 0.
-            If i = mainForm.BddTemp1.lstPlantes.Rows.Count - 1 OrElse i = mainForm.BddTemp1.lstPlantes.Rows.Count Then
+            ' With no match, i ends at Count: the end is reported and the next search restarts at
+            ' row 0.
+            If i > mainForm.BddTemp1.lstPlantes.Rows.Count - 1 Then
                 MsgBox(String.Format(My.Resources.plusAucuneTrouveDebut, My.Resources.planteSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = 0
             End If
@@ -652,11 +665,6 @@ Public Class FrmPlanteDetail
                 End If
             End If
 
-            ' A counter of 0 restarts from the last row.
-            If compteur = 0 Then
-                compteur = mainForm.BddTemp1.lstPlantes.Rows.Count - 1
-            End If
-
             For i = compteur To 0 Step -1
                 If mainForm.BddTemp1.lstPlantes.Rows(i)("nomSciCommun").ToString().ToLower().Contains(Trim(txtNom.Text.ToLower())) Then
                     cbxNomSci.SelectedValue = mainForm.BddTemp1.lstPlantes.Rows(i)("nomSci").ToString()
@@ -665,9 +673,8 @@ Public Class FrmPlanteDetail
                 End If
             Next
 
-            ' With no match, i ends at -1. A match on row 0 also lands here and is reported as the
-            ' end.
-            If i = 0 OrElse i = -1 Then
+            ' With no match, i ends at -1 and the end is reported.
+            If i < 0 Then
                 MsgBox(String.Format(My.Resources.plusAucuneTrouveFin, My.Resources.planteSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
 
                 compteur = mainForm.BddTemp1.lstPlantes.Rows.Count - 1
@@ -693,16 +700,20 @@ Public Class FrmPlanteDetail
         If Not outputImageGoogle Is Nothing Then
 
             Try
-                Dim img As Image = System.Drawing.Image.FromHbitmap(outputImageGoogle.GetHbitmap())
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim img As Image = New Bitmap(outputImageGoogle)
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
+                Dim ancienneImage As Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = img
+                If Not ancienneImage Is Nothing Then
+                    ancienneImage.Dispose()
+                End If
 
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
 
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
                 Try
-                    btnPhoto.BackgroundImage = System.Drawing.Image.FromHbitmap(outputImageGoogle.GetHbitmap())
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
 
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
 
