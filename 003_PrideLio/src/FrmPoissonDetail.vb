@@ -175,6 +175,7 @@ Partial Public Class FrmPoissonDetail
                 lDataRow.BeginEdit()
                 AlimDataRowAvecChamps(lDataRow)
                 statut = "Inactif"
+                lDataRow("statut") = statut
                 lDataRow.EndEdit()
                 lDataRow.AcceptChanges()
 
@@ -322,8 +323,8 @@ Partial Public Class FrmPoissonDetail
     End Sub
 
     ''' <summary>
-    ''' Also sets the statut field as a side effect. A missing shop or aquarium is stored as 0, and
-    ''' a missing species or sex as the undetermined value.
+    ''' Also sets the statut field as a side effect. A missing shop is stored as 0, a missing
+    ''' aquarium as 0 on a new row only, and a missing species or sex as the undetermined value.
     ''' </summary>
     Private Sub AlimDataRowAvecChamps(ByRef dr As DataRow)
 
@@ -336,7 +337,9 @@ Partial Public Class FrmPoissonDetail
 
         ' ----- numIdAqua
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr("numIdAqua") = 0
+            If dr.RowState = DataRowState.Detached Then
+                dr("numIdAqua") = 0
+            End If
         Else
             dr("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -580,8 +583,9 @@ Partial Public Class FrmPoissonDetail
             Try
                 ' ----- Meilleur qualité
 
-                Dim lImage = Image.FromFile(ofdPhoto.FileName)
-                lImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                Dim lImage = FonctionsCommunes.FromFile(ofdPhoto.FileName)
+                lImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = lImage
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -655,9 +659,8 @@ Partial Public Class FrmPoissonDetail
                 Exit For
             End If
         Next
-        ' Reaching the end, or matching on the last row, shows the end message and wraps the next
-        ' search to row 0.
-        If i = mainForm.BddTemp1.lstPoissons.Rows.Count - 1 OrElse i = mainForm.BddTemp1.lstPoissons.Rows.Count Then
+        ' Running past the end shows the end message and wraps the next search to row 0.
+        If i > mainForm.BddTemp1.lstPoissons.Rows.Count - 1 Then
             MsgBox(String.Format(My.Resources.plusAucunTrouveDebut, My.Resources.poissonSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
 
             compteur = 0
@@ -675,11 +678,6 @@ Partial Public Class FrmPoissonDetail
             ' ----- Pas de +2 lorsqu'on recherche le précédent mais le suivant +2 au début:
             If compteur < 0 Then compteur = mainForm.BddTemp1.lstPoissons.Rows.Count - 1
         End If
-        ' 0 is treated as "start from the last row".
-        If compteur = 0 Then
-            compteur = mainForm.BddTemp1.lstPoissons.Rows.Count - 1
-        End If
-
         For i = compteur To 0 Step -1
             If mainForm.BddTemp1.lstPoissons.Rows(i).Item("nomSciCommun").ToString.ToLower.Contains(Trim(txtNom.Text.ToLower)) Then
                 cbxNomSci.SelectedValue = mainForm.BddTemp1.lstPoissons.Rows(i).Item("nomSci").ToString
@@ -687,8 +685,8 @@ Partial Public Class FrmPoissonDetail
                 Exit For
             End If
         Next
-        ' Reaching row 0 shows the message and wraps the next search to the last row.
-        If i = 0 OrElse i = -1 Then
+        ' Running past row 0 shows the message and wraps the next search to the last row.
+        If i < 0 Then
             MsgBox(String.Format(My.Resources.plusAucunTrouveFin, My.Resources.poissonSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
 
             compteur = mainForm.BddTemp1.lstPoissons.Rows.Count - 1
@@ -715,14 +713,15 @@ Partial Public Class FrmPoissonDetail
         If outputImageGoogle IsNot Nothing Then
             Try
 
-                Dim lImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap())
-                lImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                Dim lImage As Image = New Bitmap(outputImageGoogle)
+                lImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = lImage
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
                 Try
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap())
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex3 As Exception
