@@ -92,15 +92,24 @@ Public Class FrmPreviewRapportsInventaire
         If stream Is Nothing Then
             Return String.Empty
         Else
-            Dim reader As New StreamReader(stream, System.Text.Encoding.Default)
             Dim retour As String = String.Empty
-            If DecompresserChaine(reader.ReadToEnd, retour) Then
+            Dim contenu As String
+            Using reader As New StreamReader(stream, System.Text.Encoding.Default)
+                contenu = reader.ReadToEnd
+            End Using
+            If DecompresserChaine(contenu, retour) Then
                 Return retour
             Else
                 Return String.Empty
             End If
         End If
     End Function
+    ''' <summary>
+    ''' Adds the data source unless one with the same name and value is already there.
+    ''' </summary>
+    Private Shared Sub AjouterSource(ByVal sources As IList(Of ReportDataSource), ByVal source As ReportDataSource)
+        If Not sources.Any(Function(d) d.Value Is source.Value AndAlso d.Name = source.Name) Then sources.Add(source)
+    End Sub
     ''' <summary>
     ''' Builds the fish report for the selected aquarium. When nothing is selected, because the list
     ''' is empty or still binding, no data is built but the viewer is still set up and refreshed.
@@ -115,7 +124,7 @@ Public Class FrmPreviewRapportsInventaire
             ' the rows added below are what RefreshReport displays.
             InventairePoissonsBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventairePoissonsBindingSource
-            ReportViewerPoissons.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerPoissons.LocalReport.DataSources, datasource)
 
             'File permettant l'affichage des images dans le rapport
             ReportViewerPoissons.LocalReport.EnableExternalImages = True
@@ -132,6 +141,7 @@ Public Class FrmPreviewRapportsInventaire
                 ' loaded, the exception is swallowed and no new definition is loaded.
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventairePoissons" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerPoissons.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
@@ -235,7 +245,7 @@ Public Class FrmPreviewRapportsInventaire
             InventairePlantesBindingSource.DataMember = "InventairePlantes"
             InventairePlantesBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventairePlantesBindingSource
-            ReportViewerPlantes.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerPlantes.LocalReport.DataSources, datasource)
 
             'File permettant l'affichage des images dans le rapport
             ReportViewerPlantes.LocalReport.EnableExternalImages = True
@@ -246,6 +256,7 @@ Public Class FrmPreviewRapportsInventaire
                 Dim s As System.IO.Stream
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventairePlantes" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerPlantes.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
@@ -318,7 +329,7 @@ Public Class FrmPreviewRapportsInventaire
             InventaireEscargotsBindingSource.DataMember = "InventaireEscargots"
             InventaireEscargotsBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventaireEscargotsBindingSource
-            ReportViewerEscargots.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerEscargots.LocalReport.DataSources, datasource)
 
             'File permettant l'affichage des images dans le rapport
             ReportViewerEscargots.LocalReport.EnableExternalImages = True
@@ -329,6 +340,7 @@ Public Class FrmPreviewRapportsInventaire
                 Dim s As System.IO.Stream
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventaireEscargots" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerEscargots.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
@@ -399,7 +411,7 @@ Public Class FrmPreviewRapportsInventaire
             InventaireCrustacesBindingSource.DataMember = "InventaireCrustaces"
             InventaireCrustacesBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventaireCrustacesBindingSource
-            ReportViewerCrustaces.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerCrustaces.LocalReport.DataSources, datasource)
 
             'File permettant l'affichage des images dans le rapport
             ReportViewerCrustaces.LocalReport.EnableExternalImages = True
@@ -410,6 +422,7 @@ Public Class FrmPreviewRapportsInventaire
                 Dim s As System.IO.Stream
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventaireCrustaces" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerCrustaces.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
@@ -481,7 +494,7 @@ Public Class FrmPreviewRapportsInventaire
             InventaireMaterielBindingSource.DataMember = "InventaireMateriel"
             InventaireMaterielBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventaireMaterielBindingSource
-            ReportViewerMateriel.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerMateriel.LocalReport.DataSources, datasource)
 
             'Tentative d'affichage du rapport spécifique au navigateur
             Try
@@ -489,6 +502,7 @@ Public Class FrmPreviewRapportsInventaire
                 Dim s As System.IO.Stream
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventaireMateriel" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerMateriel.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
@@ -561,7 +575,7 @@ Public Class FrmPreviewRapportsInventaire
             InventaireProduitsBindingSource.DataMember = "InventaireProduits"
             InventaireProduitsBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventaireProduitsBindingSource
-            ReportViewerProduits.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerProduits.LocalReport.DataSources, datasource)
 
             'Tentative d'affichage du rapport spécifique au navigateur
             Try
@@ -569,6 +583,7 @@ Public Class FrmPreviewRapportsInventaire
                 Dim s As System.IO.Stream
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventaireProduits" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerProduits.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
@@ -638,7 +653,7 @@ Public Class FrmPreviewRapportsInventaire
             InventaireCorauxBindingSource.DataMember = "InventaireCoraux"
             InventaireCorauxBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventaireCorauxBindingSource
-            ReportViewerCoraux.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerCoraux.LocalReport.DataSources, datasource)
 
             'File permettant l'affichage des images dans le rapport
             ReportViewerCoraux.LocalReport.EnableExternalImages = True
@@ -649,6 +664,7 @@ Public Class FrmPreviewRapportsInventaire
                 Dim s As System.IO.Stream
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventaireCoraux" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerCoraux.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
@@ -716,7 +732,7 @@ Public Class FrmPreviewRapportsInventaire
             ParametreEauBindingSource.DataMember = "ParametreEau"
             ParametreEauBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = ParametreEauBindingSource
-            ReportViewerParametreEau.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerParametreEau.LocalReport.DataSources, datasource)
 
             Try
                 Dim s As System.IO.Stream
@@ -725,6 +741,7 @@ Public Class FrmPreviewRapportsInventaire
                 ReportViewerParametreEau.LocalReport.ReportEmbeddedResource = String.Empty
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventaireParametreEau" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerParametreEau.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
 
             Catch ex As Exception
             End Try
@@ -800,7 +817,7 @@ Public Class FrmPreviewRapportsInventaire
             InventaireInvertebresBindingSource.DataMember = "InventaireInvertebres"
             InventaireInvertebresBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventaireInvertebresBindingSource
-            ReportViewerInvertebresMarins.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerInvertebresMarins.LocalReport.DataSources, datasource)
 
             'File permettant l'affichage des images dans le rapport
             ReportViewerInvertebresMarins.LocalReport.EnableExternalImages = True
@@ -811,6 +828,7 @@ Public Class FrmPreviewRapportsInventaire
                 Dim s As System.IO.Stream
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventaireInvertebresMarins" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerInvertebresMarins.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
@@ -886,7 +904,7 @@ Public Class FrmPreviewRapportsInventaire
             InventaireDecorationsBindingSource.DataMember = "InventaireDecorations"
             InventaireDecorationsBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventaireDecorationsBindingSource
-            ReportViewerDecorations.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerDecorations.LocalReport.DataSources, datasource)
 
             'File permettant l'affichage des images dans le rapport
             ReportViewerDecorations.LocalReport.EnableExternalImages = True
@@ -897,6 +915,7 @@ Public Class FrmPreviewRapportsInventaire
                 Dim s As System.IO.Stream
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventaireDecorations" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerDecorations.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
@@ -958,7 +977,7 @@ Public Class FrmPreviewRapportsInventaire
             InventaireEntretiensBindingSource.DataMember = "InventaireEntretien"
             InventaireEntretiensBindingSource.DataSource = mainForm.BddTemp1
             datasource.Value = InventaireEntretiensBindingSource
-            ReportViewerEntretien.LocalReport.DataSources.Add(datasource)
+            AjouterSource(ReportViewerEntretien.LocalReport.DataSources, datasource)
 
             'File permettant l'affichage des images dans le rapport
             ReportViewerEntretien.LocalReport.EnableExternalImages = True
@@ -969,6 +988,7 @@ Public Class FrmPreviewRapportsInventaire
                 Dim s As System.IO.Stream
                 s = System.Reflection.Assembly.LoadFrom(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "Obmetor.Reports.dll").GetManifestResourceStream("Obmetor.Reports.InventaireEntretien" & GetLangueWindowsEnTexte() & ".rdlc")
                 ReportViewerEntretien.LocalReport.LoadReportDefinition(s)
+                s.Dispose()
             Catch ex As Exception
             End Try
 
