@@ -368,8 +368,9 @@ Public Class FrmProduitDetail
         ofdPhoto.FileName = String.Empty
         If ofdPhoto.ShowDialog = DialogResult.OK Then
             Try
-                Dim imgTemp As Image = Image.FromFile(ofdPhoto.FileName)
-                imgTemp.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, New IntPtr)
+                Dim imgTemp As Image = FromFile(ofdPhoto.FileName)
+                imgTemp.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, New IntPtr).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = imgTemp
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -446,14 +447,15 @@ Public Class FrmProduitDetail
         ' A non-Nothing outputImageGoogle after the preview closes is taken as the chosen picture.
         If outputImageGoogle IsNot Nothing Then
             Try
-                Dim imgTemp As Image = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
-                imgTemp.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, New IntPtr)
+                Dim imgTemp As Image = New Bitmap(outputImageGoogle)
+                imgTemp.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, New IntPtr).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = imgTemp
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
                 Try
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex2 As Exception
