@@ -21,6 +21,12 @@ Public Class FrmProduitListe
     Private prevColIndex As Integer = -1
     Private prevSortDirection As System.ComponentModel.ListSortDirection = System.ComponentModel.ListSortDirection.Ascending
     Private sortedColumn As DataGridViewColumn
+    ''' <summary>
+    ''' State icons loaded once and shared by every row of every reload.
+    ''' </summary>
+    Private ReadOnly imgServiceKO As System.Drawing.Image = My.Resources.ServiceKO
+    Private ReadOnly imgServiceStock As System.Drawing.Image = My.Resources.ServiceStock
+    Private ReadOnly imgServiceOK As System.Drawing.Image = My.Resources.ServiceOK
 
 #Region "Forms Handles"
     'utilisé pour lier l'aide à l'événement F1
@@ -181,6 +187,7 @@ Public Class FrmProduitListe
         ' Outside grouping mode Sort never sets GroupTemplate.Column, so the remembered column
         ' comes from sortedColumn.
         If indexColonneTrie Is Nothing AndAlso Not ConstantesCommunes.GROUPER_LISTES_PRODUITS Then indexColonneTrie = sortedColumn
+        If indexColonneTrie IsNot Nothing AndAlso indexColonneTrie.Name = colEtatString.Name Then indexColonneTrie = colEtat
 
         'Mémorise le sens du tri
         Dim sortOrder As System.ComponentModel.ListSortDirection = dgvProduit.GroupTemplate.SortOrder
@@ -226,15 +233,15 @@ Public Class FrmProduitListe
 
             ' Any etat other than these two strings, empty included, is shown as "En service".
             If rows(i).Item("etat").ToString = "Hors service" Then
-                img = My.Resources.ServiceKO
+                img = imgServiceKO
                 ' The Tag carries the state text that fills the hidden colEtatString and the
                 ' tooltip.
                 img.Tag = "Hors service"
             ElseIf rows(i).Item("etat").ToString = "En stock" Then
-                img = My.Resources.ServiceStock
+                img = imgServiceStock
                 img.Tag = "En stock"
             Else
-                img = My.Resources.ServiceOK
+                img = imgServiceOK
                 img.Tag = "En service"
             End If
             dt.Rows.Add(New Object() _
