@@ -130,6 +130,9 @@ Public Class FrmRecapitulatif
             Catch ex As Exception
             End Try
         Else
+            If PictureBoxAqua.Image IsNot Nothing Then
+                PictureBoxAqua.Image.Dispose()
+            End If
             PictureBoxAqua.Image = My.Resources.noPhoto
         End If
 
@@ -991,7 +994,7 @@ Public Class FrmRecapitulatif
         lstDates = New List(Of DateTime)
         lstDates.Clear()
         For i As Integer = 0 To drEntretien.Length - 1
-            lstDates.Add(CDate(drEntretien(i).Item("date").ToString))
+            lstDates.Add(StringToDate(drEntretien(i).Item("date").ToString))
         Next
 
         For Each row As DataRow In mainForm.Bdd1.Produit.Select("statut='Actif' and numIdAqua=" + inputValeur)
@@ -1021,7 +1024,7 @@ Public Class FrmRecapitulatif
         lstDates = New List(Of DateTime)
         lstDates.Clear()
         For i As Integer = 0 To drEntretien.Length - 1
-            lstDates.Add(CDate(drEntretien(i).Item("date").ToString))
+            lstDates.Add(StringToDate(drEntretien(i).Item("date").ToString))
         Next
 
         For Each row As DataRow In mainForm.Bdd1.Produit.Select("statut='Actif' and numIdAqua=" + inputValeur)
@@ -1052,7 +1055,7 @@ Public Class FrmRecapitulatif
         lstDates = New List(Of DateTime)
         lstDates.Clear()
         For i As Integer = 0 To drEntretien.Length - 1
-            lstDates.Add(CDate(drEntretien(i).Item("date").ToString))
+            lstDates.Add(StringToDate(drEntretien(i).Item("date").ToString))
         Next
 
         For Each row As DataRow In mainForm.Bdd1.Produit.Select("statut='Actif' and numIdAqua=" + inputValeur)
@@ -1083,7 +1086,7 @@ Public Class FrmRecapitulatif
         lstDates = New List(Of DateTime)
         lstDates.Clear()
         For i As Integer = 0 To drEntretien.Length - 1
-            lstDates.Add(CDate(drEntretien(i).Item("date").ToString))
+            lstDates.Add(StringToDate(drEntretien(i).Item("date").ToString))
         Next
 
         For Each row As DataRow In mainForm.Bdd1.Produit.Select("statut='Actif' and numIdAqua=" + inputValeur)
@@ -1114,7 +1117,7 @@ Public Class FrmRecapitulatif
         lstDates = New List(Of DateTime)
         lstDates.Clear()
         For i As Integer = 0 To drEntretien.Length - 1
-            lstDates.Add(CDate(drEntretien(i).Item("date").ToString))
+            lstDates.Add(StringToDate(drEntretien(i).Item("date").ToString))
         Next
 
         For Each row As DataRow In mainForm.Bdd1.Produit.Select("statut='Actif' and numIdAqua=" + inputValeur)
@@ -1169,6 +1172,7 @@ Public Class FrmRecapitulatif
                 idAquarium = String.Empty
                 nomAquarium = String.Empty
                 dateEntretienStr = String.Empty
+                drAquarium = Nothing
                 'récupération de l'aquarium
                 If drEntretien(i).Item("typeAquaMat").ToString.Contains("A") Then
                     drAquarium = mainForm.Bdd1.Aquarium.Select("numIdAqua=" + drEntretien(i).Item("numIdAqua").ToString)
@@ -1305,6 +1309,8 @@ Public Class FrmRecapitulatif
             btnListeInvertebres.Visible = True
             lblNbEscargots.Top = lblNbInvertebres.Top + 25
             btnListeEscargots.Top = btnListeInvertebres.Top + 25
+            lblNbAxolotls.Visible = False
+            btnListeAxolotls.Visible = False
 
             lblNbCrustaces.Top = lblNbEscargots.Top + 25
             btnListeCrustaces.Top = btnListeEscargots.Top + 25
@@ -1322,6 +1328,8 @@ Public Class FrmRecapitulatif
             btnListeCrustaces.Top = btnListeEscargots.Top + 25
             lblNbAxolotls.Top = lblNbCrustaces.Top + 25
             btnListeAxolotls.Top = btnListeCrustaces.Top + 25
+            lblNbAxolotls.Visible = True
+            btnListeAxolotls.Visible = True
             lblPourcentagePopulation.Top = lblNbAxolotls.Top + 25
         End If
 
