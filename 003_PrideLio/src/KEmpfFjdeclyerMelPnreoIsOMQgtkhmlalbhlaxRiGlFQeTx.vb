@@ -296,6 +296,13 @@ Public Class AttenteWndFun
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub Close()
+        Dim t As Thread = loadthread
+        If t IsNot Nothing Then
+            ' Wait until the worker thread has created the window and its handle, or has ended.
+            While t.IsAlive AndAlso (loadingForm Is Nothing OrElse Not loadingForm.IsHandleCreated)
+                Thread.Sleep(10)
+            End While
+        End If
         If loadingForm IsNot Nothing Then
             ' BeginInvoke runs the close on the window's own thread and returns at once, without
             ' waiting for the window to disappear.
