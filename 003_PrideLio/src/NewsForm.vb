@@ -139,7 +139,7 @@ Public NotInheritable Class NewsForm
         Try
             texte = GetFile(inputNewsUrl, Encoding.UTF8)
         Catch ex As Exception
-            texte = "Erreur de chargement"
+            texte = "{\rtf1\ansi Erreur de chargement\par}"
         End Try
 
         Try
