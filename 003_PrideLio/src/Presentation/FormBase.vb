@@ -201,6 +201,7 @@ Namespace Presentation
             End Get
             Set(ByVal value As String)
                 Me.messageVar = value
+                Me.SetMessage()
             End Set
         End Property
 
