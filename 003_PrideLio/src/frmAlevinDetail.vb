@@ -169,8 +169,8 @@ Public Class frmAlevinDetail
 
                 dr = Common.FonctionsCommunes.LectureDonnees(mainForm.Bdd1.Alevin, "numIdAlevin", inputValeur)
                 dr.BeginEdit()
-                AlimDataRowAvecChamps(dr)
                 statut = "Inactif"
+                AlimDataRowAvecChamps(dr)
                 dr.EndEdit()
                 ' After AcceptChanges the row reports Unchanged, so its RowState no longer shows
                 ' this edit.
@@ -248,12 +248,15 @@ Public Class frmAlevinDetail
     End Sub
 
     ''' <summary>
-    ''' Unselected ids are stored as 0, and an unselected species or sex as DBNull. Species and sex
+    ''' Unselected ids are stored as 0 (the aquarium's on a new row only), and an unselected
+    ''' species or sex as DBNull. Species and sex
     ''' are stored in French and translated back in AlimChampsAvecDataRow.
     ''' </summary>
     Private Sub AlimDataRowAvecChamps(ByRef dr As DataRow)
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr("numIdAqua") = 0
+            If dr.RowState = DataRowState.Detached Then
+                dr("numIdAqua") = 0
+            End If
         Else
             dr("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -417,8 +420,10 @@ Public Class frmAlevinDetail
 
         If ofdPhoto.ShowDialog() = DialogResult.OK Then
             Try
-                Dim objImage As Image = Image.FromFile(ofdPhoto.FileName)
+                Dim objImage As Image = Common.FonctionsCommunes.FromFile(ofdPhoto.FileName)
                 Dim objThumb As Image = objImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                objThumb.Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = objImage
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -487,9 +492,8 @@ Public Class frmAlevinDetail
             End If
         Next
 
-        ' Reaching the last row or running past it shows the message and restarts the next search
-        ' from row 0.
-        If compteurTmp = mainForm.BddTemp1.lstPoissons.Rows.Count - 1 OrElse compteurTmp = mainForm.BddTemp1.lstPoissons.Rows.Count Then
+        ' Running past the last row shows the message and restarts the next search from row 0.
+        If compteurTmp > mainForm.BddTemp1.lstPoissons.Rows.Count - 1 Then
             MsgBox(String.Format(My.Resources.plusAucunTrouveDebut, My.Resources.alevinSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
             compteur = 0
         End If
@@ -512,11 +516,6 @@ Public Class frmAlevinDetail
             End If
         End If
 
-        ' A value of 0 restarts from the last row, so a backward search never begins at row 0.
-        If compteur = 0 Then
-            compteur = mainForm.BddTemp1.lstPoissons.Rows.Count - 1
-        End If
-
         For compteurTmp = compteur To 0 Step -1
             If mainForm.BddTemp1.lstPoissons.Rows(compteurTmp)("nomSciCommun").ToString.ToLower.Contains(Trim(txtNom.Text.ToLower)) Then
                 cbxNomSci.SelectedValue = mainForm.BddTemp1.lstPoissons.Rows(compteurTmp)("nomSci").ToString
@@ -525,9 +524,8 @@ Public Class frmAlevinDetail
             End If
         Next
 
-        ' Reaching row 0 or running past it shows the message and restarts the next search from
-        ' the last row.
-        If compteurTmp = 0 OrElse compteurTmp = -1 Then
+        ' Running past row 0 shows the message and restarts the next search from the last row.
+        If compteurTmp < 0 Then
             MsgBox(String.Format(My.Resources.plusAucunTrouveFin, My.Resources.alevinSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
             compteur = mainForm.BddTemp1.lstPoissons.Rows.Count - 1
         End If
@@ -551,8 +549,10 @@ Public Class frmAlevinDetail
 
         If outputImageGoogle IsNot Nothing Then
             Try
-                Dim objImage As Image = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                Dim objImage As Image = New Bitmap(outputImageGoogle)
                 Dim objThumb As Image = objImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                objThumb.Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = objImage
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -560,7 +560,7 @@ Public Class frmAlevinDetail
                 'la ligne de code suivante paraît être redondante mais elle est utile
                 'avec un fichier image de fond noir sous Windows 2000 / Windows Server 2000
                 Try
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch e1 As Exception
