@@ -435,7 +435,7 @@ Public Class frmAlevinListe
     End Sub
 
     Private Sub TsBtnTransfert_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnTransfert.EnabledChanged
-        tsmiTransferer.Enabled = tsBtnTransfert.Enabled
+        tsmiTransferer.Enabled = tsBtnTransfert.Enabled AndAlso tsBtnTransfert.Available
     End Sub
 
     Private Sub TsBtnDupliquer_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnDupliquer.EnabledChanged
