@@ -374,12 +374,12 @@ Public Class FrmBudget
                     Catch ex As Exception
 
                     End Try
-                Else
+                ElseIf datAchat < dtpDebut.Value Then
                     Try
                         If ligne(index).Item("uniteDeVie").ToString = "" OrElse ligne(index).Item("uniteDeVie").ToString = "Heures" OrElse ligne(index).Item("uniteDeVie").ToString = "Jours" OrElse ligne(index).Item("uniteDeVie").ToString = "Semaines" OrElse ligne(index).Item("uniteDeVie").ToString = "Mois" Then
-                            ' When dateUtilisation falls outside the period, before dtpDebut or
-                            ' after dtpFin, the whole span from dtpDebut to dtpFin is charged
-                            ' instead. With the default 1 Jan to 31 Dec dates, TotalDays is 364.
+                            ' When dateUtilisation falls before dtpDebut, the whole span from
+                            ' dtpDebut to dtpFin is charged instead; after dtpFin, nothing is
+                            ' charged. With the default 1 Jan to 31 Dec dates, TotalDays is 364.
                             CoutEclairage += ((((CDec(ligne(index).Item("consommation")) * CDec(ligne(index).Item("dureeUtilisation"))) * CDec((dtpFin.Value - dtpDebut.Value).TotalDays)) / 1000) * PRIX_KWH)
                         End If
                     Catch ex As Exception
@@ -409,7 +409,7 @@ Public Class FrmBudget
                     Catch ex As Exception
 
                     End Try
-                Else
+                ElseIf datAchat < dtpDebut.Value Then
                     Try
                         If ligne(index).Item("uniteDeVie").ToString = "" OrElse ligne(index).Item("uniteDeVie").ToString = "Heures" OrElse ligne(index).Item("uniteDeVie").ToString = "Jours" OrElse ligne(index).Item("uniteDeVie").ToString = "Semaines" OrElse ligne(index).Item("uniteDeVie").ToString = "Mois" Then
                             CoutFiltre += ((((CDec(ligne(index).Item("consommation")) * CDec(ligne(index).Item("dureeUtilisation"))) * CDec((dtpFin.Value - dtpDebut.Value).TotalDays)) / 1000) * PRIX_KWH)
@@ -440,7 +440,7 @@ Public Class FrmBudget
                     Catch ex As Exception
 
                     End Try
-                Else
+                ElseIf datAchat < dtpDebut.Value Then
                     Try
                         If ligne(index).Item("uniteDeVie").ToString = "" OrElse ligne(index).Item("uniteDeVie").ToString = "Heures" OrElse ligne(index).Item("uniteDeVie").ToString = "Jours" OrElse ligne(index).Item("uniteDeVie").ToString = "Semaines" OrElse ligne(index).Item("uniteDeVie").ToString = "Mois" Then
                             CoutResistance += ((((CDec(ligne(index).Item("consommation")) * CDec(ligne(index).Item("dureeUtilisation"))) * CDec((dtpFin.Value - dtpDebut.Value).TotalDays)) / 1000) * PRIX_KWH)
@@ -470,7 +470,7 @@ Public Class FrmBudget
                     Catch ex As Exception
 
                     End Try
-                Else
+                ElseIf datAchat < dtpDebut.Value Then
                     Try
                         If ligne(index).Item("uniteDeVie").ToString = "" OrElse ligne(index).Item("uniteDeVie").ToString = "Heures" OrElse ligne(index).Item("uniteDeVie").ToString = "Jours" OrElse ligne(index).Item("uniteDeVie").ToString = "Semaines" OrElse ligne(index).Item("uniteDeVie").ToString = "Mois" Then
                             CoutPompe += ((((CDec(ligne(index).Item("consommation")) * CDec(ligne(index).Item("dureeUtilisation"))) * CDec((dtpFin.Value - dtpDebut.Value).TotalDays)) / 1000) * PRIX_KWH)
@@ -500,7 +500,7 @@ Public Class FrmBudget
                     Catch ex As Exception
 
                     End Try
-                Else
+                ElseIf datAchat < dtpDebut.Value Then
                     Try
                         If ligne(index).Item("uniteDeVie").ToString = "" OrElse ligne(index).Item("uniteDeVie").ToString = "Heures" OrElse ligne(index).Item("uniteDeVie").ToString = "Jours" OrElse ligne(index).Item("uniteDeVie").ToString = "Semaines" OrElse ligne(index).Item("uniteDeVie").ToString = "Mois" Then
                             CoutOsmolateur += ((((CDec(ligne(index).Item("consommation")) * CDec(ligne(index).Item("dureeUtilisation"))) * CDec((dtpFin.Value - dtpDebut.Value).TotalDays)) / 1000) * PRIX_KWH)
@@ -530,7 +530,7 @@ Public Class FrmBudget
                     Catch ex As Exception
 
                     End Try
-                Else
+                ElseIf datAchat < dtpDebut.Value Then
                     Try
                         If ligne(index).Item("uniteDeVie").ToString = "" OrElse ligne(index).Item("uniteDeVie").ToString = "Heures" OrElse ligne(index).Item("uniteDeVie").ToString = "Jours" OrElse ligne(index).Item("uniteDeVie").ToString = "Semaines" OrElse ligne(index).Item("uniteDeVie").ToString = "Mois" Then
                             CoutPompeDoseuse += ((((CDec(ligne(index).Item("consommation")) * CDec(ligne(index).Item("dureeUtilisation"))) * CDec((dtpFin.Value - dtpDebut.Value).TotalDays)) / 1000) * PRIX_KWH)
@@ -562,7 +562,7 @@ Public Class FrmBudget
                     Catch ex As Exception
 
                     End Try
-                Else
+                ElseIf datAchat < dtpDebut.Value Then
                     Try
                         If ligne(index).Item("uniteDeVie").ToString = "" OrElse ligne(index).Item("uniteDeVie").ToString = "Heures" OrElse ligne(index).Item("uniteDeVie").ToString = "Jours" OrElse ligne(index).Item("uniteDeVie").ToString = "Semaines" OrElse ligne(index).Item("uniteDeVie").ToString = "Mois" Then
                             CoutControleurPompe += ((((CDec(ligne(index).Item("consommation")) * CDec(ligne(index).Item("dureeUtilisation"))) * CDec((dtpFin.Value - dtpDebut.Value).TotalDays)) / 1000) * PRIX_KWH)
