@@ -195,6 +195,7 @@ Public Class frmCorauxDetail
 
                 AlimDataRowAvecChamps(dr)
                 statut = "Inactif"
+                dr("statut") = statut
 
                 dr.EndEdit()
                 dr.AcceptChanges()
@@ -304,7 +305,7 @@ Public Class frmCorauxDetail
     ''' <remarks></remarks>
     Private Sub AlimDataRowAvecChamps(ByRef dr As DataRow)
 
-        ' With no shop or tank selected, 0 is stored rather than DBNull.
+        ' With no shop, or no tank on a new row, 0 is stored rather than DBNull.
         If cbxMag.SelectedValue Is Nothing Then
             dr("numIdMag") = 0
         Else
@@ -312,7 +313,9 @@ Public Class frmCorauxDetail
         End If
 
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr("numIdAqua") = 0
+            If dr.RowState = DataRowState.Detached Then
+                dr("numIdAqua") = 0
+            End If
         Else
             dr("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -536,8 +539,11 @@ Public Class frmCorauxDetail
         If ofdPhoto.ShowDialog = DialogResult.OK Then
             Try
                 Dim img As Image
-                img = Image.FromFile(ofdPhoto.FileName)
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                img = Common.FonctionsCommunes.FromFile(ofdPhoto.FileName)
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                If Not btnPhoto.BackgroundImage Is Nothing Then
+                    btnPhoto.BackgroundImage.Dispose()
+                End If
                 btnPhoto.BackgroundImage = img
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -631,7 +637,7 @@ Public Class frmCorauxDetail
 
             ' When no row matched, the loop leaves i at Count. The message then resets compteur so
             ' the next forward search starts again from row 0.
-            If i = mainForm.BddTemp1.lstCoraux.Rows.Count - 1 OrElse i = mainForm.BddTemp1.lstCoraux.Rows.Count Then
+            If i > mainForm.BddTemp1.lstCoraux.Rows.Count - 1 Then
                 MsgBox(String.Format(My.Resources.Resources.plusAucuneTrouveDebut, My.Resources.Resources.corauxSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = 0
             End If
@@ -664,11 +670,6 @@ Public Class frmCorauxDetail
                 End If
             End If
 
-            ' A counter of 0 restarts the backward search from the last row.
-            If compteur = 0 Then
-                compteur = mainForm.BddTemp1.lstCoraux.Rows.Count - 1
-            End If
-
             For i = compteur To 0 Step -1
 
                 If mainForm.BddTemp1.lstCoraux.Rows(i)("nomSci").ToString.ToLower().Contains(Trim(txtNom.Text.ToLower())) Then
@@ -680,7 +681,7 @@ Public Class frmCorauxDetail
             Next
 
             ' After the message, the next backward search starts again from the last row.
-            If i = 0 OrElse i = -1 Then
+            If i < 0 Then
                 MsgBox(String.Format(My.Resources.Resources.plusAucuneTrouveFin, My.Resources.Resources.corauxSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = mainForm.BddTemp1.lstCoraux.Rows.Count - 1
             End If
@@ -716,15 +717,18 @@ Public Class frmCorauxDetail
         If Not outputImageGoogle Is Nothing Then
             Try
                 Dim img As Image
-                img = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                img = New Bitmap(outputImageGoogle)
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                If Not btnPhoto.BackgroundImage Is Nothing Then
+                    btnPhoto.BackgroundImage.Dispose()
+                End If
                 btnPhoto.BackgroundImage = img
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
 
                 Try
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex2 As Exception
