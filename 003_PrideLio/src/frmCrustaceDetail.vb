@@ -240,6 +240,7 @@ Public Class frmCrustaceDetail
 
                 'on modifie le statut
                 statut = "Inactif"
+                drEnregistrement("statut") = statut
 
                 drEnregistrement.EndEdit()
                 drEnregistrement.AcceptChanges()
@@ -380,7 +381,10 @@ Public Class frmCrustaceDetail
         End If
 
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr("numIdAqua") = 0
+            ' An existing row keeps its aquarium when that tank is not listed.
+            If dr.RowState = DataRowState.Detached Then
+                dr("numIdAqua") = 0
+            End If
         Else
             dr("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -693,8 +697,9 @@ Public Class frmCrustaceDetail
             'on ajuste la taille
             Try
 
-                Dim imgPhoto As Image = Image.FromFile(ofdPhoto.FileName)
-                imgPhoto.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                Dim imgPhoto As Image = FromFile(ofdPhoto.FileName)
+                imgPhoto.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = imgPhoto
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -814,9 +819,9 @@ Public Class frmCrustaceDetail
 
             Next
 
-            ' When no row matches, the For loop leaves i equal to Count. A match on the last row
-            ' also ends with i = Count - 1. Both cases show the message and restart from row 0.
-            If i = mainForm.BddTemp1.lstCrustaces.Rows.Count - 1 OrElse i = mainForm.BddTemp1.lstCrustaces.Rows.Count Then
+            ' When no row matches, the For loop leaves i equal to Count: the message shows and the
+            ' search restarts from row 0.
+            If i > mainForm.BddTemp1.lstCrustaces.Rows.Count - 1 Then
                 MsgBox(String.Format(My.Resources.plusAucunTrouveDebut, My.Resources.crustaceSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = 0
             End If
@@ -849,11 +854,6 @@ Public Class frmCrustaceDetail
 
             End If
 
-            'on remet au max dans l'autre sens
-            If compteur = 0 Then
-                compteur = mainForm.BddTemp1.lstCrustaces.Rows.Count - 1
-            End If
-
             For i = compteur To 0 Step -1
 
                 'on teste sur le nom contient sans la casse
@@ -865,9 +865,9 @@ Public Class frmCrustaceDetail
 
             Next
 
-            ' When no row matches, the loop leaves i at -1. A match on row 0 also shows the
-            ' message, and the search starts again from the last row.
-            If i = 0 OrElse i = -1 Then
+            ' When no row matches, the loop leaves i at -1: the message shows and the search starts
+            ' again from the last row.
+            If i < 0 Then
                 MsgBox(String.Format(My.Resources.plusAucunTrouveFin, My.Resources.crustaceSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = mainForm.BddTemp1.lstCrustaces.Rows.Count - 1
             End If
@@ -899,8 +899,9 @@ Public Class frmCrustaceDetail
 
             Try
 
-                Dim imgPhoto As Image = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
-                imgPhoto.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                Dim imgPhoto As Image = New Bitmap(outputImageGoogle)
+                imgPhoto.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = imgPhoto
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -910,7 +911,7 @@ Public Class frmCrustaceDetail
                 'si erreur, on charge l'image sans la redimensionner
 
                 Try
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
 
