@@ -15,6 +15,10 @@ Public Class frmDecorationListe
     Private prevColIndex As Integer = -1
     Private prevSortDirection As System.ComponentModel.ListSortDirection = System.ComponentModel.ListSortDirection.Ascending
     Private sortedColumn As DataGridViewColumn
+    ' State icons loaded once and shared by every row of every reload.
+    Private ReadOnly imgServiceKO As Image = My.Resources.ServiceKO
+    Private ReadOnly imgServiceStock As Image = My.Resources.ServiceStock
+    Private ReadOnly imgServiceOK As Image = My.Resources.ServiceOK
 
     Public inputModeOuverture As String = String.Empty
     ''' <summary>
@@ -242,6 +246,9 @@ Public Class frmDecorationListe
         Dim triMode As System.ComponentModel.ListSortDirection
 
         colTri = dgvDecoration.GroupTemplate.Column
+        If colTri IsNot Nothing AndAlso colTri.Name = colEtatString.Name Then
+            colTri = colEtat
+        End If
         If colTri Is Nothing AndAlso Not ConstantesCommunes.GROUPER_LISTES_DECORATIONS Then
             colTri = sortedColumn
         End If
@@ -295,13 +302,13 @@ Public Class frmDecorationListe
             ' Any etat other than "Hors service" or "En stock" is shown as "En service". The Tag
             ' text is also written into colEtatString, which the state sort and the tooltip use.
             If listeDecorations(i)("etat").ToString = "Hors service" Then
-                imgEtat = My.Resources.ServiceKO
+                imgEtat = imgServiceKO
                 imgEtat.Tag = "Hors service" 'Utilisé par datagridviewgroup'
             ElseIf listeDecorations(i)("etat").ToString = "En stock" Then
-                imgEtat = My.Resources.ServiceStock
+                imgEtat = imgServiceStock
                 imgEtat.Tag = "En stock" 'Utilisé par datagridviewgroup'
             Else
-                imgEtat = My.Resources.ServiceOK
+                imgEtat = imgServiceOK
                 imgEtat.Tag = "En service" 'Utilisé par datagridviewgroup'
             End If
 
@@ -595,7 +602,7 @@ Public Class frmDecorationListe
     ''' <param name="e">e</param>
     ''' <remarks></remarks>
     Private Sub TsBtnTransfert_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsBtnTransfert.EnabledChanged
-        tsmiTransferer.Enabled = tsBtnTransfert.Enabled
+        tsmiTransferer.Enabled = tsBtnTransfert.Enabled AndAlso tsBtnTransfert.Available
     End Sub
 
     ''' <summary>
