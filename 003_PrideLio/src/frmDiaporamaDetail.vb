@@ -193,8 +193,10 @@ Public Class frmDiaporamaDetail
 
         '  Alimentation des champs
         If cbxAquarium.SelectedValue Is Nothing Then
-            ' With no aquarium selected, 0 is stored.
-            dr("numIdAqua") = 0
+            ' With no aquarium selected, 0 is stored on a new row; an existing row keeps its own.
+            If dr.RowState = DataRowState.Detached Then
+                dr("numIdAqua") = 0
+            End If
         Else
             dr("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -323,8 +325,12 @@ Public Class frmDiaporamaDetail
         ofdPhoto.FileName = String.Empty
         If ofdPhoto.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                Dim img As Image = Image.FromFile(ofdPhoto.FileName)
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim img As Image
+                Using fichier As Image = Image.FromFile(ofdPhoto.FileName)
+                    img = New Bitmap(fichier)
+                End Using
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = img
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -332,7 +338,9 @@ Public Class frmDiaporamaDetail
                 UcCommentaires.SetRtf(IO.Path.GetFileNameWithoutExtension(ofdPhoto.FileName))
             Catch ex As Exception
                 Try
-                    btnPhoto.BackgroundImage = Image.FromFile(ofdPhoto.FileName)
+                    Using fichier As Image = Image.FromFile(ofdPhoto.FileName)
+                        btnPhoto.BackgroundImage = New Bitmap(fichier)
+                    End Using
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex1 As Exception
