@@ -162,6 +162,7 @@ Public Class frmEscargotDetail
                 drSuppr.BeginEdit()
                 AlimDataRowAvecChamps(drSuppr)
                 statut = "Inactif"
+                drSuppr.Item("statut") = statut
                 drSuppr.EndEdit()
                 drSuppr.AcceptChanges()
                 EnregistrerBaseDeDonnees()
@@ -258,7 +259,9 @@ Public Class frmEscargotDetail
             dr.Item("numIdMag") = cbxMag.SelectedValue
         End If
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr.Item("numIdAqua") = 0
+            If dr.RowState = DataRowState.Detached Then
+                dr.Item("numIdAqua") = 0
+            End If
         Else
             dr.Item("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -462,9 +465,13 @@ Public Class frmEscargotDetail
         If ofdPhoto.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
                 'Je vérifie qu'ici on a une image : si pas le cas, je testerai une exception
-                Dim img As Image = Image.FromFile(ofdPhoto.FileName)
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim img As Image
+                Using fichier As Image = Image.FromFile(ofdPhoto.FileName)
+                    img = New Bitmap(fichier)
+                End Using
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
 
+                If Not btnPhoto.BackgroundImage Is Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = img
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -550,10 +557,9 @@ Public Class frmEscargotDetail
                     Exit For
                 End If
             Next
-            ' When no row matched, the For leaves trouve at Count, one past the last index. A hit
-            ' on the very last row also ends here, so the message shows and the search restarts
-            ' from row 0.
-            If (trouve = mainForm.BddTemp1.lstEscargots.Rows.Count - 1 OrElse trouve = mainForm.BddTemp1.lstEscargots.Rows.Count) Then
+            ' When no row matched, the For leaves trouve at Count, one past the last index, so the
+            ' message shows and the search restarts from row 0.
+            If (trouve > mainForm.BddTemp1.lstEscargots.Rows.Count - 1) Then
                 MsgBox(String.Format(My.Resources.plusAucunTrouveDebut, My.Resources.escargotSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = 0
             End If
@@ -577,12 +583,6 @@ Public Class frmEscargotDetail
                     compteur = mainForm.BddTemp1.lstEscargots.Rows.Count - 1
                 End If
             End If
-            ' A counter of 0 wraps to the last row. Row 0 is therefore only reached by a pass that
-            ' starts higher up.
-            If compteur = 0 Then
-                compteur = mainForm.BddTemp1.lstEscargots.Rows.Count - 1
-            End If
-
             For trouve = compteur To 0 Step -1
                 If (mainForm.BddTemp1.lstEscargots.Rows(trouve)("nomSciCommun").ToString.ToLower.Contains(Trim(txtNom.Text.ToLower))) Then
                     cbxNomSci.SelectedValue = mainForm.BddTemp1.lstEscargots.Rows(trouve)("nomSci").ToString
@@ -590,9 +590,8 @@ Public Class frmEscargotDetail
                     Exit For
                 End If
             Next
-            ' trouve is -1 when the Step -1 loop found nothing, and 0 when the hit was the first
-            ' row.
-            If (trouve = 0 OrElse trouve = -1) Then
+            ' trouve is -1 when the Step -1 loop found nothing.
+            If (trouve < 0) Then
                 MsgBox(String.Format(My.Resources.plusAucunTrouveFin, My.Resources.escargotSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = mainForm.BddTemp1.lstEscargots.Rows.Count - 1
             End If
@@ -615,15 +614,16 @@ Public Class frmEscargotDetail
         frmPreviewImageGoogle.ShowDialog()
         If Not outputImageGoogle Is Nothing Then
             Try
-                Dim img As Image = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim img As Image = New Bitmap(outputImageGoogle)
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
 
+                If Not btnPhoto.BackgroundImage Is Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = img
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
                 Try
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex2 As Exception
