@@ -31,6 +31,9 @@ Public Class frmEscargotListe
     ''' in GroupTemplate.Column instead.
     ''' </summary>
     Dim sortedColumn As DataGridViewColumn
+    ' State icons loaded once and shared by every row of every reload.
+    Dim imgServiceOK As Image = My.Resources.ServiceOK
+    Dim imgServiceKO As Image = My.Resources.ServiceKO
 
 #Region "Gestion du form"
     Private Sub FrmEscargotListe_HelpRequested(sender As Object, hlpevent As HelpEventArgs) Handles Me.HelpRequested
@@ -161,6 +164,7 @@ Public Class frmEscargotListe
         If colonneTriee Is Nothing AndAlso Not GROUPER_LISTES_ESCARGOTS Then
             colonneTriee = sortedColumn
         End If
+        If colonneTriee IsNot Nothing AndAlso colonneTriee.Name = colEtatString.Name Then colonneTriee = colEtat
         Dim ordreTri = dgvEscargot.GroupTemplate.SortOrder
 
         'filtre concernant les escargots actifs et morts (décédés ou retirés du commerce). Les données supprimées sont ignorées
@@ -201,12 +205,12 @@ Public Class frmEscargotListe
             nomMag = mainForm.Bdd1.Magasin.Select("numIdMag=" + escargotsRow(a).Item("numIdMag").ToString)(0)("nom").ToString
             nomAqua = mainForm.Bdd1.Aquarium.Select("numIdAqua=" + escargotsRow(a).Item("numIdAqua").ToString)(0)("nom").ToString
             If escargotsRow(a).Item("statut").ToString = "Actif" Then
-                imageSexe = My.Resources.ServiceOK
+                imageSexe = imgServiceOK
                 ' The Tag text becomes colEtatString, which is used for sorting, grouping and the
                 ' tooltip.
                 imageSexe.Tag = "Vivant"
             Else
-                imageSexe = My.Resources.ServiceKO
+                imageSexe = imgServiceKO
                 imageSexe.Tag = "Mort/retiré"
             End If
             ' Values must follow the grid column order exactly (17 columns, numIdEscargot first
@@ -392,7 +396,7 @@ Public Class frmEscargotListe
     End Sub
 
     Private Sub TsBtnTransfert_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnTransfert.EnabledChanged
-        tsmiTransferer.Enabled = tsBtnTransfert.Enabled
+        tsmiTransferer.Enabled = tsBtnTransfert.Enabled AndAlso tsBtnTransfert.Available
     End Sub
 
     Private Sub TsBtnDupliquer_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnDupliquer.EnabledChanged
