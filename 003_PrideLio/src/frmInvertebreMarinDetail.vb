@@ -186,6 +186,7 @@ Public Class frmInvertebreMarinDetail : Implements Presentation.IFormBase
                 dr.BeginEdit()
                 AlimDataRowAvecChamps(dr)
                 statut = "Inactif"
+                dr.Item("statut") = statut
                 dr.EndEdit()
                 dr.AcceptChanges()
                 EnregistrerBaseDeDonnees()
@@ -295,7 +296,10 @@ Public Class frmInvertebreMarinDetail : Implements Presentation.IFormBase
         End If
         ' numIdAqua
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr.Item("numIdAqua") = 0
+            ' An existing row keeps its aquarium when that tank is not listed.
+            If dr.RowState = DataRowState.Detached Then
+                dr.Item("numIdAqua") = 0
+            End If
         Else
             dr.Item("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -566,9 +570,11 @@ Public Class frmInvertebreMarinDetail : Implements Presentation.IFormBase
         ofdPhoto.FileName = String.Empty
         If ofdPhoto.ShowDialog() = DialogResult.OK Then
             Try
-                Dim img As Image = Image.FromFile(ofdPhoto.FileName)
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim img As Image = FromFile(ofdPhoto.FileName)
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
+                Dim oldImg As Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = img
+                If Not oldImg Is Nothing Then oldImg.Dispose()
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
@@ -655,9 +661,9 @@ Public Class frmInvertebreMarinDetail : Implements Presentation.IFormBase
                     Exit For
                 End If
             Next
-            ' The end-of-list message appears when the loop ran past the last row or stopped on
-            ' it, and compteur is reset so the next search starts from the top.
-            If i = mainForm.BddTemp1.lstInvertebres.Rows.Count - 1 OrElse i = mainForm.BddTemp1.lstInvertebres.Rows.Count Then
+            ' The end-of-list message appears when the loop ran past the last row, and compteur
+            ' is reset so the next search starts from the top.
+            If i > mainForm.BddTemp1.lstInvertebres.Rows.Count - 1 Then
                 MsgBox(String.Format(My.Resources.plusAucuneTrouveDebut, My.Resources.invertebreSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = 0
             End If
@@ -684,11 +690,6 @@ Public Class frmInvertebreMarinDetail : Implements Presentation.IFormBase
                     compteur = mainForm.BddTemp1.lstInvertebres.Rows.Count - 1
                 End If
             End If
-            ' Row 0 as a start point is treated as a wrap, so the backward scan restarts from the
-            ' last row.
-            If compteur = 0 Then
-                compteur = mainForm.BddTemp1.lstInvertebres.Rows.Count - 1
-            End If
             For i = compteur To 0 Step -1
                 If mainForm.BddTemp1.lstInvertebres.Rows.Item(i)("nomSciCommun").ToString.ToLower.Contains(Trim(txtNom.Text.ToLower)) Then
                     cbxNomSci.SelectedValue = mainForm.BddTemp1.lstInvertebres.Rows.Item(i)("nomSci").ToString
@@ -697,9 +698,9 @@ Public Class frmInvertebreMarinDetail : Implements Presentation.IFormBase
                     Exit For
                 End If
             Next
-            ' The message also appears when the scan ended on row 0, and the search then restarts
-            ' from the last row.
-            If i = 0 OrElse i = -1 Then
+            ' The message appears when the scan ran past row 0, and the search then restarts from
+            ' the last row.
+            If i < 0 Then
                 MsgBox(String.Format(My.Resources.plusAucuneTrouveFin, My.Resources.invertebreSingulier, Trim(txtNom.Text)), MsgBoxStyle.Information)
                 compteur = mainForm.BddTemp1.lstInvertebres.Rows.Count - 1
             End If
@@ -735,15 +736,17 @@ Public Class frmInvertebreMarinDetail : Implements Presentation.IFormBase
         ' dialog is taken as the chosen image.
         If Not outputImageGoogle Is Nothing Then
             Try
-                Dim img As Image = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
-                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim img As Image = New Bitmap(outputImageGoogle)
+                img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
+                Dim oldImg As Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = img
+                If Not oldImg Is Nothing Then oldImg.Dispose()
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
                 Try
                     ' Same single retry for the web image.
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex2 As Exception
