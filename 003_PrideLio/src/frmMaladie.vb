@@ -111,9 +111,11 @@ Public Class frmMaladie
 
 
     Private Sub BtnDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetails.Click
+        If dgvMaladie.SelectedRows.Count = 0 Then
+            Exit Sub
+        End If
         Dim frmBase As New mainFormVelreTra
         frmBase.inputOnglet = mainFormVelreTra.InputType.maladie
-        ' Requires a selected grid row, since SelectedRows(0) fails when there is none.
         frmBase.inputNomSci = dgvMaladie.SelectedRows(0).Cells(colNom.Index).Value.ToString
         frmBase.ShowDialog()
         ' A form shown with ShowDialog is not disposed when closed, so it is disposed here.
@@ -150,7 +152,10 @@ Public Class frmMaladie
         richText.SelectionLength = Len(My.Resources.maladieSymptome & " ")
         richText.SelectionFont = New Font("Microsoft Sans Serif", 14, FontStyle.Underline + FontStyle.Bold, GraphicsUnit.Pixel)
         richText.SelectionColor = Color.Blue
-        richText.SelectionStart = 0
+        richText.SelectionStart += richText.SelectionLength
+        richText.SelectionLength = 0
+        richText.SelectionFont = New Font("Microsoft Sans Serif", 12, FontStyle.Regular, GraphicsUnit.Pixel)
+        richText.SelectionColor = Color.Black
         richText.AppendText(vbNewLine)
         If element.Symptome IsNot Nothing Then
             richText.AppendText(element.Symptome)
@@ -385,7 +390,7 @@ Public Class frmMaladie
 
         ' Details are found by exact name match between the grid and the file. With no match, the
         ' detail pane keeps its previous text.
-        If dgvMaladie.SelectedRows.Count = 1 Then
+        If dgvMaladie.SelectedRows.Count = 1 AndAlso MaladiesXmlArrayList IsNot Nothing Then
             For index As Integer = 0 To MaladiesXmlArrayList.Count - 1
                 If dgvMaladie.SelectedRows(0).Cells(colNom.Index).Value IsNot Nothing Then
                     If CType(MaladiesXmlArrayList.Item(index), Maladie).Nom = dgvMaladie.SelectedRows(0).Cells(colNom.Index).Value.ToString Then
