@@ -478,9 +478,11 @@ Public Class FrmMaterielDetail
         ofdPhoto.FileName = String.Empty
         If ofdPhoto.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                Dim dest As Image = Image.FromFile(ofdPhoto.FileName)
-                dest.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim dest As Image = FromFile(ofdPhoto.FileName)
+                dest.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
+                Dim ancienne As Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = dest
+                If ancienne IsNot Nothing Then ancienne.Dispose()
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
@@ -643,14 +645,16 @@ Public Class FrmMaterielDetail
         My.Forms.frmPreviewImageGoogle.ShowDialog()
         If outputImageGoogle IsNot Nothing Then
             Try
-                Dim dest As Image = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
-                dest.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing)
+                Dim dest As Image = New Bitmap(outputImageGoogle)
+                dest.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
+                Dim ancienne As Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = dest
+                If ancienne IsNot Nothing Then ancienne.Dispose()
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
             Catch ex As Exception
                 Try
-                    btnPhoto.BackgroundImage = Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                    btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex2 As Exception
