@@ -179,13 +179,12 @@ Public Class frmMaterielDetailVoies
                         ' The day count shown is recomputed from the two dates, so it equals
                         ' nbJourRestant whenever AddDays succeeded.
                         lblTexteEntretien.Text = String.Format(My.Resources.produitArriveraFinDeVie, FonctionsCommunes.SetDate(dateFinVie, CURRENT_CULTURE_UI), ((dateFinVie - CDate(drProduit.Item("dateUtilisation"))).Days).ToString)
+                        result = True
 
                     Catch ex As ArgumentOutOfRangeException
                         dateFinVie = Date.MaxValue
                         result = False
                     End Try
-
-                    result = True
                 End If
             End If
         Else
@@ -198,9 +197,9 @@ Public Class frmMaterielDetailVoies
     End Function
 
     Private Sub CbxProduit_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxProduit.SelectedIndexChanged
-        AffichagedonneesProduit()
-
         btnDetailsProduit.Enabled = True
+
+        AffichagedonneesProduit()
 
         'Affichage données entretien
         Dim dateFinVie As Date = Nothing
