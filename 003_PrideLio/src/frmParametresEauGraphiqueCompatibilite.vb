@@ -60,13 +60,13 @@ Public Class frmParametresEauGraphiqueCompatibilite
         pHEspeces(0) = inputpH
 
         ' GH is compared in DGH. MGL is divided, e.g. 178.5714 / 17.85714 = 10. Any other unit is
-        ' multiplied, e.g. 5 × 1.7848 = 8.924.
+        ' divided by 1.7848, e.g. 17.848 / 1.7848 = 10.
         If inputUnitGH = DGH Then
             GHEspeces(0) = inputGH
         ElseIf inputUnitGH = MGL Then
             GHEspeces(0) = inputGH / 17.85714
         Else
-            GHEspeces(0) = inputGH * 1.7848
+            GHEspeces(0) = inputGH / 1.7848
         End If
 
         ' A zero-height bar at x = 0 lines up with the empty label in slot 0. Species bars then
@@ -111,6 +111,9 @@ Public Class frmParametresEauGraphiqueCompatibilite
                         End If
                     End If
                 End If
+                If pplTemp.Count = index Then pplTemp.Add(index, PointPair.Missing, PointPair.Missing)
+                If pplpH.Count = index Then pplpH.Add(index, PointPair.Missing, PointPair.Missing)
+                If pplGH.Count = index Then pplGH.Add(index, PointPair.Missing, PointPair.Missing)
 
                 tempEspeces(index) = inputTemp
                 pHEspeces(index) = inputpH
@@ -119,7 +122,7 @@ Public Class frmParametresEauGraphiqueCompatibilite
                 ElseIf inputUnitGH = MGL Then
                     GHEspeces(index) = inputGH / 17.85714
                 Else
-                    GHEspeces(index) = inputGH * 1.7848
+                    GHEspeces(index) = inputGH / 1.7848
                 End If
 
                 index += 1
@@ -134,7 +137,7 @@ Public Class frmParametresEauGraphiqueCompatibilite
         ElseIf inputUnitGH = MGL Then
             GHEspeces(index) = inputGH / 17.85714
         Else
-            GHEspeces(index) = inputGH * 1.7848
+            GHEspeces(index) = inputGH / 1.7848
         End If
         noms(index) = String.Empty
 
@@ -256,13 +259,13 @@ Public Class frmParametresEauGraphiqueCompatibilite
         pHEspeces(0) = inputpH
 
         ' GH is compared in DGH. MGL is divided, e.g. 178.5714 / 17.85714 = 10. Any other unit is
-        ' multiplied, e.g. 5 × 1.7848 = 8.924.
+        ' divided by 1.7848, e.g. 17.848 / 1.7848 = 10.
         If inputUnitGH = DGH Then
             GHEspeces(0) = inputGH
         ElseIf inputUnitGH = MGL Then
             GHEspeces(0) = inputGH / 17.85714
         Else
-            GHEspeces(0) = inputGH * 1.7848
+            GHEspeces(0) = inputGH / 1.7848
         End If
 
         ' A zero-height bar at x = 0 lines up with the empty label in slot 0. Species bars then
@@ -303,6 +306,9 @@ Public Class frmParametresEauGraphiqueCompatibilite
                         End If
                     End If
                 End If
+                If pplTemp.Count = index Then pplTemp.Add(index, PointPair.Missing, PointPair.Missing)
+                If pplpH.Count = index Then pplpH.Add(index, PointPair.Missing, PointPair.Missing)
+                If pplGH.Count = index Then pplGH.Add(index, PointPair.Missing, PointPair.Missing)
 
                 tempEspeces(index) = inputTemp
                 pHEspeces(index) = inputpH
@@ -311,7 +317,7 @@ Public Class frmParametresEauGraphiqueCompatibilite
                 ElseIf inputUnitGH = MGL Then
                     GHEspeces(index) = inputGH / 17.85714
                 Else
-                    GHEspeces(index) = inputGH * 1.7848
+                    GHEspeces(index) = inputGH / 1.7848
                 End If
 
                 index += 1
@@ -326,7 +332,7 @@ Public Class frmParametresEauGraphiqueCompatibilite
         ElseIf inputUnitGH = MGL Then
             GHEspeces(index) = inputGH / 17.85714
         Else
-            GHEspeces(index) = inputGH * 1.7848
+            GHEspeces(index) = inputGH / 1.7848
         End If
         noms(index) = String.Empty
 
