@@ -13,6 +13,9 @@ Public Class frmPoissonListe
     Private prevColIndex As Integer = -1
     Private prevSortDirection As System.ComponentModel.ListSortDirection = ListSortDirection.Ascending
     Private sortedColumn As DataGridViewColumn
+    ' State icons loaded once and shared by every row of every reload.
+    Private ReadOnly imgServiceOK As Image = My.Resources.ServiceOK
+    Private ReadOnly imgServiceKO As Image = My.Resources.ServiceKO
 
     Private Sub FrmPoissonListe_HelpRequested(sender As Object, hlpevent As HelpEventArgs) Handles Me.HelpRequested
         FonctionsCommunes.ExecuteShellWiki("Poissons", String.Empty)
@@ -156,6 +159,7 @@ Public Class frmPoissonListe
         If listSortKey Is Nothing AndAlso Not GROUPER_LISTES_POISSONS Then
             listSortKey = sortedColumn
         End If
+        If listSortKey IsNot Nothing AndAlso listSortKey.Name = colEtatString.Name Then listSortKey = colEtat
         Dim listSortDirection As ListSortDirection
         listSortDirection = dgvPoisson.GroupTemplate.SortOrder
         Dim rowsPoisson() As DataRow
@@ -210,12 +214,12 @@ Public Class frmPoissonListe
             nomMag = mainForm.Bdd1.Magasin.Select("numIdMag=" & rowsPoisson(i)("numIdMag").ToString)(0)("nom").ToString
             nomAqua = mainForm.Bdd1.Aquarium.Select("numIdAqua=" & rowsPoisson(i)("numIdAqua").ToString)(0)("nom").ToString
             If rowsPoisson(i)("statut").ToString = "Actif" Then
-                image = My.Resources.ServiceOK
+                image = imgServiceOK
                 ' The Tag text fills colEtatString, which both the state sort and the icon tooltip
                 ' read.
                 image.Tag = "Vivant"
             Else
-                image = My.Resources.ServiceKO
+                image = imgServiceKO
                 image.Tag = "Mort/retiré"
             End If
             myDataTable.Rows.Add(rowsPoisson(i)("numIdPoisson"), image, image.Tag.ToString(),
@@ -381,7 +385,7 @@ Public Class frmPoissonListe
     End Sub
 
     Private Sub TsBtnTransfert_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnTransfert.EnabledChanged
-        tsmiTransferer.Enabled = tsBtnTransfert.Enabled
+        tsmiTransferer.Enabled = tsBtnTransfert.Enabled AndAlso tsBtnTransfert.Available
     End Sub
 
     Private Sub TsBtnDupliquer_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnDupliquer.EnabledChanged
@@ -455,7 +459,7 @@ Public Class frmPoissonListe
         ' A day borrow leaves 100 too much in the day field, and the borrowed month is counted
         ' with the length of the start month: with March (31 days), 95 becomes 95 + 31 - 100 = 26,
         ' so the age shows as 0A 9M 26J.
-        If dj >= dc Then dj += (dc - 100)
+        If dj > 31 Then dj += (dc - 100)
         Return New Long() {(sgn * yy), (sgn * mm), (sgn * dj)}
     End Function
 
