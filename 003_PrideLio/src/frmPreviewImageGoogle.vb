@@ -119,7 +119,9 @@ Public Class frmPreviewImageGoogle : Inherits PrideLio.Presentation.FormBase : I
                 If Not stream Is Nothing Then
                     stream.ReadTimeout = 5000
                     stream.WriteTimeout = 5000
-                    img = Image.FromStream(stream)
+                    Using srcImg As Image = Image.FromStream(stream)
+                        img = New Bitmap(srcImg)
+                    End Using
                 End If
             End Using
 
@@ -268,9 +270,6 @@ Public Class frmPreviewImageGoogle : Inherits PrideLio.Presentation.FormBase : I
         ' The tag is cleared on the calling thread, before marshalling. Clearing it is the signal
         ' that this box has finished loading.
         [PictureBox].Tag = String.Empty
-        [PictureBox].SizeMode = PictureBoxSizeMode.Zoom
-        If [img] Is My.Resources.chargement Then [PictureBox].SizeMode = PictureBoxSizeMode.CenterImage
-        If [img] Is My.Resources.noPhoto Then [PictureBox].SizeMode = PictureBoxSizeMode.Zoom
 
         If [PictureBox].InvokeRequired Then
             Dim d As New SetImageCallback(AddressOf SetImage)
@@ -282,7 +281,12 @@ Public Class frmPreviewImageGoogle : Inherits PrideLio.Presentation.FormBase : I
 
             End Try
         Else
+            [PictureBox].SizeMode = PictureBoxSizeMode.Zoom
+            If [img] Is My.Resources.chargement Then [PictureBox].SizeMode = PictureBoxSizeMode.CenterImage
+            If [img] Is My.Resources.noPhoto Then [PictureBox].SizeMode = PictureBoxSizeMode.Zoom
+            Dim oldImg As Image = [PictureBox].Image
             [PictureBox].Image = [img]
+            If oldImg IsNot Nothing AndAlso oldImg IsNot [img] Then oldImg.Dispose()
         End If
     End Sub
     Private Sub PictureBox_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click, PictureBox8.Click, PictureBox7.Click, PictureBox6.Click, PictureBox5.Click, _
@@ -326,6 +330,7 @@ Public Class frmPreviewImageGoogle : Inherits PrideLio.Presentation.FormBase : I
 
         End Select
 
+        pictureBox.Image = Nothing
         Me.Close()
 
     End Sub
