@@ -327,7 +327,9 @@ Partial Public Class frmReproductionDetail
     Private Sub AlimDataRowAvecChamps(ByRef dr As DataRow)
 
         If cbxAquarium.SelectedValue Is Nothing Then
-            dr.Item("numIdAqua") = 0
+            If dr.RowState = DataRowState.Detached Then
+                dr.Item("numIdAqua") = 0
+            End If
         Else
             dr.Item("numIdAqua") = cbxAquarium.SelectedValue
         End If
@@ -495,8 +497,9 @@ Partial Public Class frmReproductionDetail
         If ofdPhoto.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
             Try
-                Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(ofdPhoto.FileName)
-                Call img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                Dim img As System.Drawing.Image = FonctionsCommunes.FromFile(ofdPhoto.FileName)
+                Call img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = img
                 ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                 btnPhoto.Text = String.Empty
@@ -540,14 +543,15 @@ Partial Public Class frmReproductionDetail
             ' save button are left unchanged.
             If outputImageGoogle IsNot Nothing Then
                 Try
-                    Dim img As System.Drawing.Image = System.Drawing.Image.FromHbitmap(outputImageGoogle.GetHbitmap)
-                    Call img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero)
+                    Dim img As System.Drawing.Image = New Bitmap(outputImageGoogle)
+                    Call img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, IntPtr.Zero).Dispose()
+                    If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                     btnPhoto.BackgroundImage = img
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex As Exception
                     Try
-                        btnPhoto.BackgroundImage = System.Drawing.Image.FromHbitmap(outputImageGoogle.GetHbitmap)
+                        btnPhoto.BackgroundImage = New Bitmap(outputImageGoogle)
                         ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                         btnPhoto.Text = String.Empty
                     Catch ex2 As Exception
