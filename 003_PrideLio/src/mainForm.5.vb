@@ -23,6 +23,9 @@ Partial Public Class mainForm
         Dim noir As Pen = Pens.Black
         Dim textbrush As Color = Color.Black
         Dim Icone As Icon = Nothing
+        Dim brosseTexte As New SolidBrush(textbrush)
+        Dim police8 As New Font("Arial", 8, System.Drawing.FontStyle.Bold)
+        Dim police7 As New Font("Arial", 7, System.Drawing.FontStyle.Bold)
         Try
 
             With gfx
@@ -41,23 +44,23 @@ Partial Public Class mainForm
                     Case Is <= 9
                         .FillEllipse(verte, TAILLE_IMAGE - 16, TAILLE_IMAGE - 16, 15, 15)
                         .DrawEllipse(noir, TAILLE_IMAGE - 16, TAILLE_IMAGE - 16, 15, 15)
-                        .DrawString(number.ToString, New Font("Arial", 8, System.Drawing.FontStyle.Bold), New SolidBrush(textbrush), TAILLE_IMAGE - 16 + 3, TAILLE_IMAGE - 16 + 1)
+                        .DrawString(number.ToString, police8, brosseTexte, TAILLE_IMAGE - 16 + 3, TAILLE_IMAGE - 16 + 1)
                     Case Is <= 99
                         .FillEllipse(verte, TAILLE_IMAGE - 16, TAILLE_IMAGE - 16, 15, 15)
                         .DrawEllipse(noir, TAILLE_IMAGE - 16, TAILLE_IMAGE - 16, 15, 15)
-                        .DrawString(number.ToString, New Font("Arial", 7, System.Drawing.FontStyle.Bold), New SolidBrush(textbrush), TAILLE_IMAGE - 16 + 1, TAILLE_IMAGE - 16 + 3)
+                        .DrawString(number.ToString, police7, brosseTexte, TAILLE_IMAGE - 16 + 1, TAILLE_IMAGE - 16 + 3)
                     Case Is <= 999
                         .FillEllipse(verte, TAILLE_IMAGE - 16 - 7, TAILLE_IMAGE - 16, 22, 15)
                         .DrawEllipse(noir, TAILLE_IMAGE - 16 - 7, TAILLE_IMAGE - 16, 22, 15)
-                        .DrawString(number.ToString, New Font("Arial", 7, System.Drawing.FontStyle.Bold), New SolidBrush(textbrush), TAILLE_IMAGE - 16 - 5, TAILLE_IMAGE - 16 + 3)
+                        .DrawString(number.ToString, police7, brosseTexte, TAILLE_IMAGE - 16 - 5, TAILLE_IMAGE - 16 + 3)
                     Case Is <= 9999
                         .FillEllipse(verte, TAILLE_IMAGE - 16 - 10, TAILLE_IMAGE - 16, 25, 15)
                         .DrawEllipse(noir, TAILLE_IMAGE - 16 - 10, TAILLE_IMAGE - 16, 25, 15)
-                        .DrawString(number.ToString, New Font("Arial", 7, System.Drawing.FontStyle.Bold), New SolidBrush(textbrush), TAILLE_IMAGE - 16 - 9, TAILLE_IMAGE - 16 + 3)
+                        .DrawString(number.ToString, police7, brosseTexte, TAILLE_IMAGE - 16 - 9, TAILLE_IMAGE - 16 + 3)
                     Case Else
                         .FillEllipse(verte, TAILLE_IMAGE - 16 - 13, TAILLE_IMAGE - 16, 28, 15)
                         .DrawEllipse(noir, TAILLE_IMAGE - 16 - 13, TAILLE_IMAGE - 16, 28, 15)
-                        .DrawString(number.ToString, New Font("Arial", 7, System.Drawing.FontStyle.Bold), New SolidBrush(textbrush), TAILLE_IMAGE - 16 - 12, TAILLE_IMAGE - 16 + 3)
+                        .DrawString(number.ToString, police7, brosseTexte, TAILLE_IMAGE - 16 - 12, TAILLE_IMAGE - 16 + 3)
                 End Select
             End With
             ' The result is copied out with Icone.ToBitmap, so it stays usable after bmp, gfx and
@@ -66,6 +69,10 @@ Partial Public Class mainForm
             AddIcon = Icone.ToBitmap
 
         Finally
+
+            brosseTexte.Dispose()
+            police8.Dispose()
+            police7.Dispose()
 
             ' GetHicon creates an icon handle that Icon.FromHandle does not own, so it has to be
             ' released with DestroyIcon. This step is skipped when running under Mono.
