@@ -30,6 +30,7 @@ Partial Public Class mainForm
 
         ' Sauvegarde de la BDD avant exportation
         Call EnregistrerBaseDeDonnees()
+        Dim exportReussi As Boolean = False
 
         Dim wnd As New AttenteWnd.AttenteWndFun
         Me.Enabled = False
@@ -53,6 +54,7 @@ Partial Public Class mainForm
 
             End Try
 
+            exportReussi = True
         Catch ex As Exception
             MsgBox(erreurCopieSauvegarde + vbNewLine + ex.Message.ToString, MsgBoxStyle.Critical)
         Finally
@@ -61,7 +63,7 @@ Partial Public Class mainForm
             Thread.Sleep(5000)
             wnd.Close()
 
-            MsgBox(toutesDonneesSauvSucces, MsgBoxStyle.Information, exportDonnees)
+            If exportReussi Then MsgBox(toutesDonneesSauvSucces, MsgBoxStyle.Information, exportDonnees)
             Me.Enabled = True
             Me.BringToFront()
         End Try
@@ -91,6 +93,7 @@ Partial Public Class mainForm
         wnd.Show(Me)
 
         Dim traditionalExtract As Boolean = False
+        Dim importReussi As Boolean = False
         Try
             ' Décompression des images 
             ' Décompression du fichier XML 
@@ -134,6 +137,7 @@ Partial Public Class mainForm
             Catch ex1 As Exception
             End Try
 
+            importReussi = True
         Catch ex As Exception
             MsgBox(erreurCopieSauvegardeVersRestauration + vbNewLine + ex.Message.ToString, MsgBoxStyle.Critical)
         Finally
@@ -160,7 +164,7 @@ Partial Public Class mainForm
             Thread.Sleep(2000)
             wnd.Close()
 
-            MsgBox(toutesDonneesRestSucces, MsgBoxStyle.Information, exportDonnees)
+            If importReussi Then MsgBox(toutesDonneesRestSucces, MsgBoxStyle.Information, exportDonnees)
             Me.Enabled = True
             Me.BringToFront()
         End Try
@@ -236,14 +240,14 @@ Partial Public Class mainForm
                 GetPageLogonLogoff("http://www.product-site.example/webservices/logon.php" + _
                                                   "?version=" + "DONATEUR" + _
                                                   "&productVersion=" + Application.ProductVersion + _
-                                                  "&env=" + env + _
-                                                  "&user=" + user)
+                                                  "&env=" + Uri.EscapeDataString(env) + _
+                                                  "&user=" + Uri.EscapeDataString(user))
             Else
                 GetPageLogonLogoff("http://www.product-site.example/webservices/logon.php" + _
                                                   "?version=" + "LIMITEE" + _
                                                   "&productVersion=" + Application.ProductVersion + _
-                                                  "&env=" + env + _
-                                                  "&user=" + user)
+                                                  "&env=" + Uri.EscapeDataString(env) + _
+                                                  "&user=" + Uri.EscapeDataString(user))
 
             End If
 
@@ -290,7 +294,7 @@ Partial Public Class mainForm
             frmClientListe.Dispose()
             frmClientListe = Nothing
         Else
-            frmClientListe.Close()
+            frmClientListe.Activate()
         End If
     End Sub
 
@@ -312,7 +316,7 @@ Partial Public Class mainForm
             frmAttributionListe.Dispose()
             frmAttributionListe = Nothing
         Else
-            frmAttributionListe.Close()
+            frmAttributionListe.Activate()
         End If
     End Sub
 
