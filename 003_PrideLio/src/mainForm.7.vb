@@ -198,6 +198,7 @@ Partial Public Class mainForm
                     ' for example "poissons\12.gif" for id 12 with a backslash separator. Readers
                     ' of this column must then treat it as a path, not as image bytes.
                     dr("photo") = System.Text.Encoding.ASCII.GetBytes(chemin + Path.DirectorySeparatorChar + dr(numId).ToString + ".gif")
+                    out.Dispose()
                 End If
                 out = Nothing
             End If
@@ -286,7 +287,7 @@ Partial Public Class mainForm
             FrmNourritureListe.Dispose()
             FrmNourritureListe = Nothing
         Else
-            FrmNourritureListe.Close()
+            FrmNourritureListe.Activate()
         End If
 
     End Sub
@@ -342,7 +343,7 @@ Partial Public Class mainForm
             FrmAxolotlListe.Dispose()
             FrmAxolotlListe = Nothing
         Else
-            FrmAxolotlListe.Close()
+            FrmAxolotlListe.Activate()
         End If
 
 
