@@ -8,8 +8,8 @@ Public Class PelroVio
         Me.Location = New Point(-10, -10)
         'On tente de fermer la maj toutes les 5 secondes si elle n'est pas encore fermée
         Dim processes As Process()
-        Dim start As TimeSpan = Now.TimeOfDay
-        Dim vEnd As TimeSpan = Now.TimeOfDay
+        Dim start As DateTime = DateTime.UtcNow
+        Dim vEnd As DateTime = DateTime.UtcNow
         ' Any exception here, such as a failed Kill, ends the wait silently and the update goes
         ' on.
         Try
@@ -17,7 +17,7 @@ Public Class PelroVio
             ' the first 5 seconds, which lets it exit by itself.
             Do
                 processes = Process.GetProcessesByName("DalmeNia")
-                vEnd = Now.TimeOfDay
+                vEnd = DateTime.UtcNow
                 If (vEnd - start).TotalSeconds > 5 Then
                     If processes.Length > 0 Then
                         ' Only the first match is killed on each pass; any others are caught on
