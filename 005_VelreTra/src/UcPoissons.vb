@@ -12,15 +12,12 @@ Public Class UcPoissons
 
     Public poissonsXmlArrayList As New ArrayList
     Public poissonsRechXmlArrayList As New ArrayList
-    Public urlList As List(Of String)
 
     Private lastIndex As Integer = 0
     Private imgThread As Thread
     Dim ImageStream As Stream
 
     Private nomSci As String = String.Empty
-    Private imageOK As Boolean = False
-    Private cptImage As Integer = 0
 
     Private img As Image = Nothing
     Public p As New Process
@@ -45,11 +42,10 @@ Public Class UcPoissons
     End Sub
 
     Public Sub SelectPoisson()
-        ' Cleared first and the previous image thread stopped, so a photo still loading for the
-        ' species selected before cannot replace the new one.
+        ' Cleared first. A photo still loading for the species selected before cannot replace the
+        ' new one: SetImage drops the pictures of an older thread, which ends on its own and
+        ' closes its download.
         nomSci = String.Empty
-        ' Arrêt du thread de recherche image
-        If imgThread IsNot Nothing Then imgThread.Abort()
 
         Dim element As Poisson
 
@@ -226,7 +222,7 @@ Public Class UcPoissons
                 Case "Tous"
                     ' Matching is a case-insensitive substring test. Empty search text matches
                     ' every species in the text criteria.
-                    If element.NomScientifique.ToLower.Contains(txtRecherchePoisson.Text.ToLower) OrElse element.Description.ToLower.Contains(txtRecherchePoisson.Text.ToLower) OrElse element.Comportement.ToLower.Contains(txtRecherchePoisson.Text.ToLower) OrElse element.Reproduction.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
+                    If element.NomScientifique.ToLower.Contains(txtRecherchePoisson.Text.ToLower) OrElse (element.Description IsNot Nothing AndAlso element.Description.ToLower.Contains(txtRecherchePoisson.Text.ToLower)) OrElse (element.Comportement IsNot Nothing AndAlso element.Comportement.ToLower.Contains(txtRecherchePoisson.Text.ToLower)) OrElse (element.Reproduction IsNot Nothing AndAlso element.Reproduction.ToLower.Contains(txtRecherchePoisson.Text.ToLower)) Then
                         'on applique la recherche sur le nom scientifique aussi quand on recherche par nom commun
                         'car tous les poissons ont un nom scientifique mais pas tous un nom commun
                         ReDim Preserve objTblTmp(cptList)
@@ -267,7 +263,7 @@ Public Class UcPoissons
                         cptList += 1
                     End If
                 Case "Description"
-                    If element.Description.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
+                    If element.Description IsNot Nothing AndAlso element.Description.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
                         Dim elem As New Poisson
@@ -276,7 +272,7 @@ Public Class UcPoissons
                         cptList += 1
                     End If
                 Case "Comportement"
-                    If element.Comportement.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
+                    If element.Comportement IsNot Nothing AndAlso element.Comportement.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
                         Dim elem As New Poisson
@@ -285,7 +281,7 @@ Public Class UcPoissons
                         cptList += 1
                     End If
                 Case "Reproduction"
-                    If element.Reproduction.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
+                    If element.Reproduction IsNot Nothing AndAlso element.Reproduction.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
                         Dim elem As New Poisson
@@ -311,8 +307,8 @@ Public Class UcPoissons
                     ' Dots become commas so the stored values parse with Convert.ToDecimal under a
                     ' comma-decimal culture. The converted text is written back into element.
                     ' Example: "22.5" becomes "22,5".
-                    element.TempMin = element.TempMin.Replace(".", ",")
-                    element.TempMax = element.TempMax.Replace(".", ",")
+                    If element.TempMin IsNot Nothing Then element.TempMin = element.TempMin.Replace(".", ",")
+                    If element.TempMax IsNot Nothing Then element.TempMax = element.TempMax.Replace(".", ",")
                     ' Keeps the species when the entered value lies within [TempMin, TempMax],
                     ' bounds included. Example: 25 with a range of 22 to 28 is kept. Search text
                     ' that is not numeric, including empty text, matches no species.
@@ -325,8 +321,8 @@ Public Class UcPoissons
                         cptList += 1
                     End If
                 Case "pH"
-                    element.PHMin = element.PHMin.Replace(".", ",")
-                    element.PHMax = element.PHMax.Replace(".", ",")
+                    If element.PHMin IsNot Nothing Then element.PHMin = element.PHMin.Replace(".", ",")
+                    If element.PHMax IsNot Nothing Then element.PHMax = element.PHMax.Replace(".", ",")
                     If element.PHMin IsNot Nothing AndAlso element.PHMax IsNot Nothing AndAlso IsNumeric(element.PHMin) AndAlso IsNumeric(element.PHMax) AndAlso IsNumeric(txtRecherchePoisson.Text) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) >= Convert.ToDecimal(element.PHMin) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) <= Convert.ToDecimal(element.PHMax) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
@@ -336,8 +332,8 @@ Public Class UcPoissons
                         cptList += 1
                     End If
                 Case "GH"
-                    element.GHMin = element.GHMin.Replace(".", ",")
-                    element.GHMax = element.GHMax.Replace(".", ",")
+                    If element.GHMin IsNot Nothing Then element.GHMin = element.GHMin.Replace(".", ",")
+                    If element.GHMax IsNot Nothing Then element.GHMax = element.GHMax.Replace(".", ",")
                     If element.GHMin IsNot Nothing AndAlso element.GHMax IsNot Nothing AndAlso IsNumeric(element.GHMin) AndAlso IsNumeric(element.GHMax) AndAlso IsNumeric(txtRecherchePoisson.Text) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) >= Convert.ToDecimal(element.GHMin) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) <= Convert.ToDecimal(element.GHMax) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
@@ -580,25 +576,22 @@ Public Class UcPoissons
 
         ' Same try-each-in-turn logic as RechercheImage, over bitmaps already decoded: the index
         ' equal to Count throws and shows "no photo".
-        imageOK = False
-        cptImage = 0
+        Dim imageOK As Boolean = False
+        Dim cptImage As Integer = 0
 
         If imgTab.Count = 0 Then
             'Pas d'image trouvée
-            SetImage(My.Resources.aucunePhoto)
+            SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.CenterImage)
         Else
             Do
                 Try
-                    PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                    SetImage(imgTab.Item(cptImage))
+                    SetImage(Thread.CurrentThread, imgTab.Item(cptImage), PictureBoxSizeMode.Zoom)
                     imageOK = True
                 Catch ex As Exception
                     If cptImage = imgTab.Count Then
-                        PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                        SetImage(My.Resources.aucunePhoto)
+                        SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.Zoom)
                     Else
-                        PictureBox.SizeMode = PictureBoxSizeMode.CenterImage
-                        SetImage(My.Resources.chargement)
+                        SetImage(Thread.CurrentThread, My.Resources.chargement, PictureBoxSizeMode.CenterImage)
                     End If
                     imageOK = False
                 End Try
@@ -612,16 +605,16 @@ Public Class UcPoissons
     ''' <summary>
     ''' Runs on imgThread, not on the UI thread. It reads the species name from nomSci, so
     ''' SelectPoisson must set that field before starting the thread. Every PictureBox.Image change
-    ''' goes through SetImage.
+    ''' goes through SetImage. Each selection runs its own thread, with its own list and counters.
     ''' </summary>
     Private Sub RechercheImage()
 
-        urlList = DalmeNia.FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
-        cptImage = 0
-        imageOK = False
+        Dim urlList As List(Of String) = DalmeNia.FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
+        Dim cptImage As Integer = 0
+        Dim imageOK As Boolean = False
 
         If urlList.Count = 0 Then
-            SetImage(My.Resources.aucunePhoto)
+            SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.CenterImage)
         Else
             ' Tries each address in turn and stops at the first that decodes as an image. The loop
             ' also runs once with cptImage equal to urlList.Count. That index is past the end, so
@@ -630,17 +623,15 @@ Public Class UcPoissons
             ' photo", and the loop ends at cptImage = 4.
             Do
                 Try
-                    img = Image.FromStream(FonctionsDalmeNia.GetFileInStream(urlList(cptImage), System.Text.Encoding.UTF8, 5000))
-                    PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                    SetImage(img)
+                    Using flux As Stream = FonctionsDalmeNia.GetFileInStream(urlList(cptImage), System.Text.Encoding.UTF8, 5000), photo As Image = Image.FromStream(flux)
+                        SetImage(Thread.CurrentThread, New Bitmap(photo), PictureBoxSizeMode.Zoom)
+                    End Using
                     imageOK = True
                 Catch ex As Exception
                     If cptImage = urlList.Count Then
-                        PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                        SetImage(My.Resources.aucunePhoto)
+                        SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.Zoom)
                     Else
-                        PictureBox.SizeMode = PictureBoxSizeMode.CenterImage
-                        SetImage(My.Resources.chargement)
+                        SetImage(Thread.CurrentThread, My.Resources.chargement, PictureBoxSizeMode.CenterImage)
                     End If
                     imageOK = False
                 End Try
@@ -654,18 +645,29 @@ Public Class UcPoissons
     ''' <summary>
     ''' Lets SetImage be marshalled to the UI thread.
     ''' </summary>
-    Public Delegate Sub SetImageCallback(ByVal img As Image)
+    Public Delegate Sub SetImageCallback(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
 
     ''' <summary>
     ''' When called from the image thread, this re-enters itself on the UI thread through Invoke and
-    ''' waits there until the picture is assigned.
+    ''' waits there until the picture is assigned. Only the thread of the current selection shows
+    ''' its image, and the image it replaces is disposed.
     ''' </summary>
-    Private Sub SetImage(ByVal img As Image)
+    Private Sub SetImage(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
         If Me.PictureBox.InvokeRequired Then
             Dim tmpCallback As New SetImageCallback(AddressOf SetImage)
-            Me.Invoke(tmpCallback, New Object() {img})
-        Else
+            Try
+                Me.Invoke(tmpCallback, New Object() {fil, img, mode})
+            Catch ex As InvalidOperationException When Not Me.IsHandleCreated
+                ' The window was closed while the image was loading.
+                img.Dispose()
+            End Try
+        ElseIf fil Is imgThread Then
+            Me.PictureBox.SizeMode = mode
             Me.PictureBox.Image = img
+            If Me.img IsNot Nothing Then Me.img.Dispose()
+            Me.img = img
+        Else
+            img.Dispose()
         End If
     End Sub
 
@@ -711,7 +713,7 @@ Public Class UcPoissons
         Me.ProgressBar1.Minimum = 0
         ' Value later runs from 0 to Count - 1, so this maximum makes the bar full on the last
         ' species.
-        Me.ProgressBar1.Maximum = Me.poissonsXmlArrayList.Count - 1
+        Me.ProgressBar1.Maximum = Math.Max(0, Me.poissonsXmlArrayList.Count - 1)
 
         Dim cptList As Integer = 0
         Dim objTblTmp() As Object = Nothing
@@ -839,6 +841,10 @@ Public Class UcPoissons
             txtAcidite.Text = String.Empty
             txtDurete.Text = String.Empty
             txtTaille.Text = String.Empty
+            LstPoissons.Items.Clear()
+            For Each elem As Poisson In poissonsXmlArrayList
+                LstPoissons.Items.Add(elem.NomScientifique)
+            Next
         ElseIf e.TabPage.Name = "TabPageMotCle" Then
             txtRecherchePoisson.Text = String.Empty
         End If
@@ -865,6 +871,7 @@ Public Class UcPoissons
         Try
             ' Opens the link with the system's default handler. Any failure shows a message
             ' instead of propagating.
+            If Me.p IsNot Nothing Then Me.p.Dispose()
             Me.p = Diagnostics.Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
