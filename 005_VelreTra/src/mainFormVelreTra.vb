@@ -149,6 +149,7 @@ Public Class mainFormVelreTra
                 tcOnglets.SelectedTab = TabPageInvertebresMarins
             Case Else
                 tcOnglets.SelectedTab = TabPagePoissons
+                TabControll_SelectedIndexChanged(Me, New System.EventArgs)
         End Select
 
         ' The download button is forced hidden at startup whatever the designer holds, so no
@@ -174,6 +175,7 @@ Public Class mainFormVelreTra
                 ' flags that the fish database was downloaded again. Otherwise the existing
                 ' control is reused as it is.
                 If ucPoissonsTab Is Nothing OrElse Download.listeBddPoissonsTelechargees Then
+                    If ucPoissonsTab IsNot Nothing Then ucPoissonsTab.Dispose()
                     ucPoissonsTab = New UcPoissons
                     ucPoissonsTab.cbxCriteresPoisson.SelectedItem = "Tous"
                     ' The file is read only while Poisson.listePoissonsChargees is False. If the
@@ -213,6 +215,7 @@ Public Class mainFormVelreTra
                 ' file only if the class flag says it is not loaded, dock the control, then clear
                 ' the download flag.
                 If ucPlantes Is Nothing OrElse Download.listeBddPlantesTelechargees Then
+                    If ucPlantes IsNot Nothing Then ucPlantes.Dispose()
                     ucPlantes = New ucPlantes
                     ucPlantes.cbxCriteresPlante.SelectedItem = "Tous"
                     If Plante.listePlantesChargees = False Then
@@ -233,6 +236,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucPlantes.PlantesXmlArrayList.Count.ToString & " plantes chargées à partir de la base de données"
             Case "Algues"
                 If ucAlgues Is Nothing OrElse Download.listeBddAlguesTelechargees Then
+                    If ucAlgues IsNot Nothing Then ucAlgues.Dispose()
                     ucAlgues = New ucAlgues
                     ucAlgues.cbxCriteresAlgue.SelectedItem = "Tous"
                     If Algue.listeAlguesChargees = False Then
@@ -253,6 +257,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucAlgues.AlguesXmlArrayList.Count.ToString & " algues chargées à partir de la base de données"
             Case "Clubs"
                 If ucClubs Is Nothing OrElse Download.listeBddClubsTelechargees Then
+                    If ucClubs IsNot Nothing Then ucClubs.Dispose()
                     ucClubs = New ucClubs
                     ucClubs.cbxCriteresClub.SelectedItem = "Tous"
                     If Club.listeClubsChargees = False Then
@@ -273,6 +278,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucClubs.ClubsXmlArrayList.Count.ToString & " clubs chargés à partir de la base de données"
             Case "Fabricants"
                 If ucFabricants Is Nothing OrElse Download.listeBddFabricantsTelechargees Then
+                    If ucFabricants IsNot Nothing Then ucFabricants.Dispose()
                     ucFabricants = New ucFabricants
                     ucFabricants.cbxCriteresFabricant.SelectedItem = "Tous"
                     If Fabricant.listeFabricantsChargees = False Then
@@ -293,6 +299,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucFabricants.FabricantsXmlArrayList.Count.ToString & " fabricants chargés à partir de la base de données"
             Case "Magasins"
                 If ucMagasins Is Nothing OrElse Download.listeBddMagasinsTelechargees Then
+                    If ucMagasins IsNot Nothing Then ucMagasins.Dispose()
                     ucMagasins = New ucMagasins
                     ucMagasins.cbxCriteresMagasin.SelectedItem = "Tous"
                     If Magasin.listeMagasinsChargees = False Then
@@ -313,6 +320,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucMagasins.MagasinsXmlArrayList.Count.ToString & " magasins chargés à partir de la base de données"
             Case "Crustacés"
                 If ucCrustaces Is Nothing OrElse Download.listeBddCrustacesTelechargees Then
+                    If ucCrustaces IsNot Nothing Then ucCrustaces.Dispose()
                     ucCrustaces = New ucCrustaces
                     ucCrustaces.cbxCriteresCrustace.SelectedItem = "Tous"
                     If Crustace.listeCrustacesChargees = False Then
@@ -333,6 +341,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucCrustaces.CrustacesXmlArrayList.Count.ToString & " crustacés chargés à partir de la base de données"
             Case "Escargots"
                 If ucEscargots Is Nothing OrElse Download.listeBddEscargotsTelechargees Then
+                    If ucEscargots IsNot Nothing Then ucEscargots.Dispose()
                     ucEscargots = New ucEscargots
                     ucEscargots.cbxCriteresEscargot.SelectedItem = "Tous"
                     If Escargot.listeEscargotsChargees = False Then
@@ -353,6 +362,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucEscargots.EscargotsXmlArrayList.Count.ToString & " escargots chargés à partir de la base de données"
             Case "Livres"
                 If ucLivres Is Nothing OrElse Download.listeBddLivresTelechargees Then
+                    If ucLivres IsNot Nothing Then ucLivres.Dispose()
                     ucLivres = New ucLivres
                     ucLivres.cbxCriteresLivre.SelectedItem = "Tous"
                     If Livre.listeLivresChargees = False Then
@@ -373,6 +383,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucLivres.LivresXmlArrayList.Count.ToString & " livres chargés à partir de la base de données"
             Case "Maladies"
                 If ucMaladies Is Nothing OrElse Download.listeBddMaladiesTelechargees Then
+                    If ucMaladies IsNot Nothing Then ucMaladies.Dispose()
                     ucMaladies = New ucMaladies
                     ucMaladies.cbxCriteresMaladie.SelectedItem = "Tous"
                     If Maladie.listeMaladiesChargees = False Then
@@ -393,6 +404,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucMaladies.MaladiesXmlArrayList.Count.ToString & " maladies chargées à partir de la base de données"
             Case "Produits"
                 If ucProduitsTab Is Nothing OrElse Download.listeBddProduitsTelechargees Then
+                    If ucProduitsTab IsNot Nothing Then ucProduitsTab.Dispose()
                     ucProduitsTab = New UcProduits
                     ucProduitsTab.cbxCriteresProduit.SelectedItem = "Tous"
                     If Produit.listeProduitsChargees = False Then
@@ -415,6 +427,7 @@ Public Class mainFormVelreTra
                 ' The Coraux and Invertebres download flags are named with "Telecharges" instead
                 ' of "Telechargees" and must be referenced that way.
                 If ucCoraux Is Nothing OrElse Download.listeBddCorauxTelecharges Then
+                    If ucCoraux IsNot Nothing Then ucCoraux.Dispose()
                     ucCoraux = New ucCoraux
                     ucCoraux.cbxCriteresCoraux.SelectedItem = "Tous"
                     If Coraux.listeCorauxChargees = False Then
@@ -435,6 +448,7 @@ Public Class mainFormVelreTra
                 tsLbl.Text = ucCoraux.CorauxXmlArrayList.Count.ToString & " coraux chargés à partir de la base de données"
             Case "Invertébrés marins"
                 If ucInvertebresTab Is Nothing OrElse Download.listeBddInvertebresTelecharges Then
+                    If ucInvertebresTab IsNot Nothing Then ucInvertebresTab.Dispose()
                     ucInvertebresTab = New UcInvertebres
                     ucInvertebresTab.cbxCriteresInvertebres.SelectedItem = "Tous"
                     If Invertebres.listeInvertebresChargees = False Then
