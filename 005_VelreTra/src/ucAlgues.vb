@@ -15,16 +15,13 @@ Public Class ucAlgues
 
     Public AlguesXmlArrayList As New ArrayList
     Public AlguesRechXmlArrayList As New ArrayList
-    Public Shared urlList As Generic.List(Of String)
 
-    Public Delegate Sub SetImageCallback(ByVal img As Image)
+    Public Delegate Sub SetImageCallback(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
     Private imgThread As Thread
     ''' <summary>
     ''' Set on the UI thread before the thread starts and read by RechercheImage.
     ''' </summary>
     Private nomSci As String = String.Empty
-    Private cptImage As Integer = 0
-    Private imageOK As Boolean = False
     Private ImageStream As Stream
     Private img As Image = Nothing
     Public p As New Process
@@ -58,8 +55,8 @@ Public Class ucAlgues
                     PictureBox.Image = My.Resources.chargement
                     PictureBox.Refresh()
                     nomSci = element.Nom
-                    ' Dropping the reference does not stop a thread already running, and that
-                    ' thread still calls SetImage.
+                    ' Dropping the reference does not stop a thread already running, but that
+                    ' thread no longer changes the picture.
                     imgThread = Nothing
                     imgThread = New Thread(AddressOf RechercheImage)
                     imgThread.Start()
@@ -350,6 +347,7 @@ Public Class ucAlgues
     ''' </summary>
     Private Sub RichText_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles richText.LinkClicked
         Try
+            If p IsNot Nothing Then p.Dispose()
             p = System.Diagnostics.Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -375,33 +373,32 @@ Public Class ucAlgues
 #Region "RechercheImage"
     ''' <summary>
     ''' Runs on the background thread. It takes the first page of image URLs for nomSci and tries
-    ''' them in order until one loads. An empty URL list shows the no-photo image.
+    ''' them in order until one loads. An empty URL list shows the no-photo image. Each selection
+    ''' runs its own thread, with its own list and counters.
     ''' </summary>
     Private Sub RechercheImage()
 
-        urlList = GetImagesFromGoogleParPage(nomSci, 1)
+        Dim urlList As Generic.List(Of String) = GetImagesFromGoogleParPage(nomSci, 1)
 
-        cptImage = 0
-        imageOK = False
+        Dim cptImage As Integer = 0
+        Dim imageOK As Boolean = False
 
         If (urlList.Count = 0) Then
-            SetImage(My.Resources.aucunePhoto)
+            SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.CenterImage)
             Return
         End If
 
         Do
             Try
-                img = Image.FromStream(GetFileInStream(urlList(cptImage), Encoding.UTF8, 5000))
-                PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                SetImage(img)
+                Using flux As Stream = GetFileInStream(urlList(cptImage), Encoding.UTF8, 5000), photo As Image = Image.FromStream(flux)
+                    SetImage(Thread.CurrentThread, New Bitmap(photo), PictureBoxSizeMode.Zoom)
+                End Using
                 imageOK = True
             Catch ex As Exception
                 If cptImage = urlList.Count Then
-                    PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                    SetImage(My.Resources.aucunePhoto)
+                    SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.Zoom)
                 Else
-                    PictureBox.SizeMode = PictureBoxSizeMode.CenterImage
-                    SetImage(My.Resources.chargement)
+                    SetImage(Thread.CurrentThread, My.Resources.chargement, PictureBoxSizeMode.CenterImage)
                 End If
 
                 imageOK = False
@@ -416,15 +413,26 @@ Public Class ucAlgues
 
     ''' <summary>
     ''' Called from the background thread; Invoke runs the assignment on the UI thread and waits for
-    ''' it.
+    ''' it. Only the thread of the current selection shows its image, and the image it replaces is
+    ''' disposed.
     ''' </summary>
-    Private Sub SetImage(ByVal img As Image)
+    Private Sub SetImage(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
 
         If Me.PictureBox.InvokeRequired Then
             Dim d As New SetImageCallback(AddressOf SetImage)
-            Me.Invoke(d, New Object() {img})
-        Else
+            Try
+                Me.Invoke(d, New Object() {fil, img, mode})
+            Catch ex As InvalidOperationException When Not Me.IsHandleCreated
+                ' The window was closed while the image was loading.
+                img.Dispose()
+            End Try
+        ElseIf fil Is imgThread Then
+            Me.PictureBox.SizeMode = mode
             Me.PictureBox.Image = img
+            If Me.img IsNot Nothing Then Me.img.Dispose()
+            Me.img = img
+        Else
+            img.Dispose()
         End If
 
     End Sub
