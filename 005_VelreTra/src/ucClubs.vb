@@ -320,7 +320,15 @@ Public Class ucClubs
         GraphicsUnit.Pixel _
         )
         Me.Richtext.SelectionColor = Drawing.Color.Blue
-        Me.Richtext.SelectionStart = 0
+        Me.Richtext.SelectionStart += Me.Richtext.SelectionLength
+        Me.Richtext.SelectionLength = 0
+        Me.Richtext.SelectionFont = New Font( _
+        "Microsoft Sans Serif", _
+        12, _
+        FontStyle.Regular, _
+        GraphicsUnit.Pixel _
+        )
+        Me.Richtext.SelectionColor = Drawing.Color.Black
         If Not element.Adresse1 Is Nothing Then
             Me.Richtext.AppendText(element.Adresse1)
         Else
@@ -340,7 +348,15 @@ Public Class ucClubs
         GraphicsUnit.Pixel _
         )
         Me.Richtext.SelectionColor = Drawing.Color.Blue
-        Me.Richtext.SelectionStart = 0
+        Me.Richtext.SelectionStart += Me.Richtext.SelectionLength
+        Me.Richtext.SelectionLength = 0
+        Me.Richtext.SelectionFont = New Font( _
+        "Microsoft Sans Serif", _
+        12, _
+        FontStyle.Regular, _
+        GraphicsUnit.Pixel _
+        )
+        Me.Richtext.SelectionColor = Drawing.Color.Black
         If Not element.Adresse2 Is Nothing Then
             Me.Richtext.AppendText(element.Adresse2)
         Else
@@ -589,6 +605,7 @@ Public Class ucClubs
         Try
             ' Any failure to start the handler is caught and shown as an error message, and the
             ' screen stays usable.
+            If p IsNot Nothing Then p.Dispose()
             p = System.Diagnostics.Process.Start(e.LinkText)
 
         Catch ex As Exception
