@@ -11,12 +11,9 @@ Imports System.Text
 Public Class ucCoraux
     Public CorauxXmlArrayList As New ArrayList
     Public CorauxRechXmlArrayList As New ArrayList
-    Public Shared urlList As List(Of String)
     Dim imgThread As Thread
     Dim ImageStream As Stream
     Dim nomSci As String = String.Empty
-    Dim imageOK As Boolean = False
-    Dim cptImage As Integer = 0
     Dim img As Image = Nothing
     Public p As New Process
 
@@ -185,29 +182,28 @@ Public Class ucCoraux
     End Sub
 
     Private Sub RechercheImage()
-        ' This runs on a worker thread. Only SetImage touches the picture box through Invoke.
-        urlList = GetImagesFromGoogleParPage(nomSci, 1)
-        cptImage = 0
-        imageOK = False
+        ' This runs on a worker thread, one per selection, with its own list and counters. Only
+        ' SetImage touches the picture box through Invoke.
+        Dim urlList As List(Of String) = GetImagesFromGoogleParPage(nomSci, 1)
+        Dim cptImage As Integer = 0
+        Dim imageOK As Boolean = False
         If urlList.Count = 0 Then
-            SetImage(My.Resources.aucunePhoto)
+            SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.CenterImage)
             Exit Sub
         End If
         Do
             Try
-                img = Image.FromStream(GetFileInStream(urlList(cptImage), Encoding.UTF8, 5000))
-                PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                SetImage(img)
+                Using flux As Stream = GetFileInStream(urlList(cptImage), Encoding.UTF8, 5000), photo As Image = Image.FromStream(flux)
+                    SetImage(Thread.CurrentThread, New Bitmap(photo), PictureBoxSizeMode.Zoom)
+                End Using
                 imageOK = True
             Catch ex As Exception
                 ' With 3 URLs, indexes 0 to 2 are tried. Index 3 has no URL, and its exception is
                 ' what shows the no-photo image. The loop then stops at 4.
                 If cptImage = urlList.Count Then
-                    PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                    SetImage(My.Resources.aucunePhoto)
+                    SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.Zoom)
                 Else
-                    PictureBox.SizeMode = PictureBoxSizeMode.CenterImage
-                    SetImage(My.Resources.chargement)
+                    SetImage(Thread.CurrentThread, My.Resources.chargement, PictureBoxSizeMode.CenterImage)
                 End If
                 imageOK = False
             End Try
@@ -216,16 +212,28 @@ Public Class ucCoraux
         Loop Until (cptImage > urlList.Count) OrElse imageOK = True
     End Sub
 
-    Public Delegate Sub SetImageCallback(ByVal img As Image)
+    Public Delegate Sub SetImageCallback(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
 
-    Private Sub SetImage(ByVal img As Image)
+    Private Sub SetImage(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
 
         ' Invoke runs the call on the UI thread and blocks the worker until the image is set.
+        ' Only the thread of the current selection shows its image, and the image it replaces is
+        ' disposed.
         If Me.PictureBox.InvokeRequired Then
             Dim d As New SetImageCallback(AddressOf SetImage)
-            Me.Invoke(d, New Object() {img})
-        Else
+            Try
+                Me.Invoke(d, New Object() {fil, img, mode})
+            Catch ex As InvalidOperationException When Not Me.IsHandleCreated
+                ' The window was closed while the image was loading.
+                img.Dispose()
+            End Try
+        ElseIf fil Is imgThread Then
+            Me.PictureBox.SizeMode = mode
             Me.PictureBox.Image = img
+            If Me.img IsNot Nothing Then Me.img.Dispose()
+            Me.img = img
+        Else
+            img.Dispose()
         End If
 
     End Sub
@@ -244,6 +252,7 @@ Public Class ucCoraux
         Try
             ' This opens the link with its default handler. A failure shows a message instead of
             ' propagating.
+            If p IsNot Nothing Then p.Dispose()
             p = Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
