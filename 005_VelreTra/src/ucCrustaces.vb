@@ -20,10 +20,6 @@ Public Class ucCrustaces
     ''' </summary>
     Public CrustacesRechXmlArrayList As New ArrayList()
 
-    ''' <summary>
-    ''' Shared, so every instance of this control reads and writes the same list of image addresses.
-    ''' </summary>
-    Public Shared urlList As List(Of String)
     Private imgThread As Thread
     ''' <summary>
     ''' Set on the UI thread just before the image thread starts, and read by RechercheImage on that
@@ -31,11 +27,8 @@ Public Class ucCrustaces
     ''' </summary>
     Private nomSci As String = String.Empty
 
-    'variables de gestion de téléchargement de l'image
-    Dim cptImage As Integer = 0
-    Dim imageOK As Boolean = False
     Private ImageStream As Stream
-    Public Delegate Sub SetImageCallback(ByVal img As Image)
+    Public Delegate Sub SetImageCallback(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
     Private img As Image = Nothing
     Public p As New Process
 
@@ -112,6 +105,7 @@ Public Class ucCrustaces
         Try
             ' The link text is handed to the shell, which opens it with the default handler. Any
             ' failure is reported to the user rather than thrown.
+            If p IsNot Nothing Then p.Dispose()
             p = Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -520,16 +514,16 @@ Public Class ucCrustaces
     ''' <remarks></remarks>
     Private Sub RechercheImage()
         'Recherche toutes les URL des images
-        urlList = FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
+        Dim urlList As List(Of String) = FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
 
         'Variables déclaration
-        cptImage = 0
-        imageOK = False
+        Dim cptImage As Integer = 0
+        Dim imageOK As Boolean = False
 
         ' No addresses found means nothing to try, so the no-photo image is shown and the thread
         ' ends.
         If urlList.Count = 0 Then
-            SetImage(My.Resources.aucunePhoto)
+            SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.CenterImage)
             Exit Sub
         End If
 
@@ -537,9 +531,9 @@ Public Class ucCrustaces
         Do
             Try
                 '### On stocke l'image correctement pour afficher dans le picturebox sans problème ###
-                img = Image.FromStream(FonctionsDalmeNia.GetFileInStream(urlList(cptImage), System.Text.Encoding.UTF8, 5000))
-                PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                SetImage(img)
+                Using flux As Stream = FonctionsDalmeNia.GetFileInStream(urlList(cptImage), System.Text.Encoding.UTF8, 5000), photo As Image = Image.FromStream(flux)
+                    SetImage(Thread.CurrentThread, New Bitmap(photo), PictureBoxSizeMode.Zoom)
+                End Using
                 imageOK = True
 
             Catch ex As Exception
@@ -547,12 +541,10 @@ Public Class ucCrustaces
                 ' 2 are tried, then index 3 throws, cptImage equals 3, and the no-photo image is
                 ' shown.
                 If cptImage = urlList.Count Then
-                    PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                    SetImage(My.Resources.aucunePhoto)
+                    SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.Zoom)
                 Else
                     ' While addresses remain, the loading picture is kept on screen.
-                    PictureBox.SizeMode = PictureBoxSizeMode.CenterImage
-                    SetImage(My.Resources.chargement)
+                    SetImage(Thread.CurrentThread, My.Resources.chargement, PictureBoxSizeMode.CenterImage)
                 End If
                 imageOK = False
             End Try
@@ -566,15 +558,26 @@ Public Class ucCrustaces
     ''' ceci évite qu'une exception soit lancée par cause de problèmes de thread
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub SetImage(ByVal img As Image)
+    Private Sub SetImage(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
         ' InvokeRequired compare l'ID du thread créateur avec l'ID du thread appelant 
         If Me.PictureBox.InvokeRequired Then
             ' Invoke runs SetImage again on the UI thread, where InvokeRequired is false, and
-            ' blocks this thread until the picture is set.
+            ' blocks this thread until the picture is set. Only the thread of the current
+            ' selection shows its image, and the image it replaces is disposed.
             Dim d As New SetImageCallback(AddressOf SetImage)
-            Me.Invoke(d, New Object() {img})
-        Else
+            Try
+                Me.Invoke(d, New Object() {fil, img, mode})
+            Catch ex As InvalidOperationException When Not Me.IsHandleCreated
+                ' The window was closed while the image was loading.
+                img.Dispose()
+            End Try
+        ElseIf fil Is imgThread Then
+            Me.PictureBox.SizeMode = mode
             Me.PictureBox.Image = img
+            If Me.img IsNot Nothing Then Me.img.Dispose()
+            Me.img = img
+        Else
+            img.Dispose()
         End If
     End Sub
 
