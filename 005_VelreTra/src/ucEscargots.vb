@@ -12,21 +12,15 @@ Public Class ucEscargots
     Public EscargotsXmlArrayList As New ArrayList
     Public EscargotsRechXmlArrayList As New ArrayList
 
-    ''' <summary>
-    ''' Shared, so every instance of this control uses the same URL list.
-    ''' </summary>
-    Public Shared urlList As List(Of String)
     Private imgThread As Thread
     Private nomSci As String = String.Empty
-    Private cptImage As Integer = 0
-    Private imageOK As Boolean = False
     Private ImageStream As Stream
     Private img As Image = Nothing
 
     ''' <summary>
     ''' Lets SetImage re-invoke itself on the UI thread.
     ''' </summary>
-    Public Delegate Sub SetImageCallback(ByVal img As Image)
+    Public Delegate Sub SetImageCallback(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
 
     Public p As New Process
 
@@ -401,6 +395,7 @@ Public Class ucEscargots
         Try
             ' Any link the text box detects is handed to the shell to open. Failure shows a
             ' message instead of throwing.
+            If p IsNot Nothing Then p.Dispose()
             p = System.Diagnostics.Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -422,35 +417,33 @@ Public Class ucEscargots
 
 
     ''' <summary>
-    ''' Runs on a worker thread and reads nomSci, which the caller sets before Start. It tries each
-    ''' URL in turn until one decodes as an image. A failed download or decode moves on to the next
-    ''' URL.
+    ''' Runs on a worker thread, one per selection, with its own list and counters, and reads
+    ''' nomSci, which the caller sets before Start. It tries each URL in turn until one decodes as
+    ''' an image. A failed download or decode moves on to the next URL.
     ''' </summary>
     Private Sub RechercheImage()
 
         ' Attention l'appel à Google peut planter!!!
-        urlList = FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
-        cptImage = 0
-        imageOK = False
+        Dim urlList As List(Of String) = FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
+        Dim cptImage As Integer = 0
+        Dim imageOK As Boolean = False
         ' No results at all: show the no-photo image straight away and skip the download loop.
         If urlList.Count = 0 Then
-            SetImage(My.Resources.aucunePhoto)
+            SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.CenterImage)
             Exit Sub
         End If
         Do
             Try
-                img = Drawing.Image.FromStream(FonctionsDalmeNia.GetFileInStream(urlList(cptImage), Encoding.UTF8, 5000))
-                PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                SetImage(img)
+                Using flux As Stream = FonctionsDalmeNia.GetFileInStream(urlList(cptImage), Encoding.UTF8, 5000), photo As Image = Drawing.Image.FromStream(flux)
+                    SetImage(Thread.CurrentThread, New Bitmap(photo), PictureBoxSizeMode.Zoom)
+                End Using
                 imageOK = True
             Catch ex As Exception
                 If cptImage = urlList.Count Then ' liste epuisée 
-                    PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                    SetImage(My.Resources.aucunePhoto)
+                    SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.Zoom)
                 Else
-                    PictureBox.SizeMode = PictureBoxSizeMode.CenterImage
                     ' More URLs remain, so the loading image stays up while the next one is tried.
-                    SetImage(My.Resources.chargement)
+                    SetImage(Thread.CurrentThread, My.Resources.chargement, PictureBoxSizeMode.CenterImage)
                 End If
                 imageOK = False
             End Try
@@ -461,16 +454,27 @@ Public Class ucEscargots
 
     End Sub
 
-    Private Sub SetImage(ByVal img As Image)
+    Private Sub SetImage(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
 
         ' SetImage is called from the worker thread, so the assignment has to go through Invoke
-        ' onto the UI thread.
+        ' onto the UI thread. Only the thread of the current selection shows its image, and the
+        ' image it replaces is disposed.
         If PictureBox.InvokeRequired Then
             Dim d As New SetImageCallback(AddressOf SetImage)
             ' Invoke blocks the worker until the UI thread has set the image.
-            Me.Invoke(d, New Object() {img})
-        Else
+            Try
+                Me.Invoke(d, New Object() {fil, img, mode})
+            Catch ex As InvalidOperationException When Not Me.IsHandleCreated
+                ' The window was closed while the image was loading.
+                img.Dispose()
+            End Try
+        ElseIf fil Is imgThread Then
+            PictureBox.SizeMode = mode
             PictureBox.Image = img
+            If Me.img IsNot Nothing Then Me.img.Dispose()
+            Me.img = img
+        Else
+            img.Dispose()
         End If
 
     End Sub
