@@ -14,18 +14,9 @@ Public Class ucMaladies
     ''' The diseases matching the current search, in the same order as the items of LstMaladies.
     ''' </summary>
     Public MaladiesRechXmlArrayList As New ArrayList
-    ''' <summary>
-    ''' Shared, so every instance and every search thread writes to this same list.
-    ''' </summary>
-    Public Shared urlList As List(Of String)
     Private imgThread As Thread
 
     Dim nomSci As String = String.Empty
-    ''' <summary>
-    ''' Reset at the start of each RechercheImage run.
-    ''' </summary>
-    Dim cptImage As Integer = 0
-    Dim imageOK As Boolean = False
     Private ImageStream As System.IO.Stream
     Private img As Image = Nothing
 
@@ -369,6 +360,7 @@ Public Class ucMaladies
         Try
             ' Opens the clicked link with the program registered for it; any launch failure only
             ' shows a message.
+            If p IsNot Nothing Then p.Dispose()
             p = Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -388,33 +380,31 @@ Public Class ucMaladies
 
     Private Sub RechercheImage()
         ' Only the first page of results is requested; an empty list shows the no-photo image and
-        ' ends the search.
-        urlList = FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
+        ' ends the search. Each selection runs its own thread, with its own list and counters.
+        Dim urlList As List(Of String) = FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
 
-        cptImage = 0
-        imageOK = False
+        Dim cptImage As Integer = 0
+        Dim imageOK As Boolean = False
 
         If urlList.Count = 0 Then
-            SetImage(My.Resources.aucunePhoto)
+            SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.CenterImage)
             Exit Sub
         End If
 
         Do
             Try
-                img = Image.FromStream(FonctionsDalmeNia.GetFileInStream(urlList(cptImage), System.Text.Encoding.UTF8, 5000))
-                PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                SetImage(img)
+                Using flux As System.IO.Stream = FonctionsDalmeNia.GetFileInStream(urlList(cptImage), System.Text.Encoding.UTF8, 5000), photo As Image = Image.FromStream(flux)
+                    SetImage(Thread.CurrentThread, New Bitmap(photo), PictureBoxSizeMode.Zoom)
+                End Using
                 imageOK = True
             Catch ex As Exception
                 ' The loop runs one step past the last URL; for 3 URLs, indices 0 to 2 are tried,
                 ' then index 3 throws and lands here with cptImage = 3, showing the no-photo
                 ' image.
                 If cptImage = urlList.Count Then
-                    PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                    SetImage(My.Resources.aucunePhoto)
+                    SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.Zoom)
                 Else
-                    PictureBox.SizeMode = PictureBoxSizeMode.CenterImage
-                    SetImage(My.Resources.chargement)
+                    SetImage(Thread.CurrentThread, My.Resources.chargement, PictureBoxSizeMode.CenterImage)
                 End If
                 imageOK = False
             End Try
@@ -426,19 +416,30 @@ Public Class ucMaladies
 
     End Sub
 
-    Delegate Sub SetImageCallback(ByVal [img] As Image)
+    Delegate Sub SetImageCallback(ByVal fil As Thread, ByVal [img] As Image, ByVal mode As PictureBoxSizeMode)
 
-    Private Sub SetImage(ByVal img As Image)
+    Private Sub SetImage(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
         ' InvokeRequired required compares the thread ID of the
         ' calling thread to the thread ID of the creating thread.
         ' If these threads are different, it returns true.
         If Me.PictureBox.InvokeRequired Then
             Dim d As New SetImageCallback(AddressOf SetImage)
             ' Invoke runs SetImage again on the UI thread and waits for it, so the worker only
-            ' goes on once the image is shown.
-            Me.Invoke(d, New Object() {img})
-        Else
+            ' goes on once the image is shown. Only the thread of the current selection shows its
+            ' image, and the image it replaces is disposed.
+            Try
+                Me.Invoke(d, New Object() {fil, img, mode})
+            Catch ex As InvalidOperationException When Not Me.IsHandleCreated
+                ' The window was closed while the image was loading.
+                img.Dispose()
+            End Try
+        ElseIf fil Is imgThread Then
+            Me.PictureBox.SizeMode = mode
             Me.PictureBox.Image = img
+            If Me.img IsNot Nothing Then Me.img.Dispose()
+            Me.img = img
+        Else
+            img.Dispose()
         End If
     End Sub
 
