@@ -191,9 +191,9 @@ Public Class ucNourritures
                 Case "Tous"
                     ' Empty search text matches every food. Nom is tested first, and OrElse stops
                     ' at the first match, so marque, type and espece are only read when the
-                    ' earlier fields do not match. Those fields must not be Nothing at that point,
-                    ' or ToLower throws.
-                    If ncfXmlArrayList.Nom.ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse ncfXmlArrayList.marque.ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse ncfXmlArrayList.type.ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse ncfXmlArrayList.espece.ToLower.Contains(txtRechercheNourriture.Text.ToLower) Then
+                    ' earlier fields do not match. A marque, type or espece that is Nothing is
+                    ' read as empty text.
+                    If ncfXmlArrayList.Nom.ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse If(ncfXmlArrayList.marque, String.Empty).ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse If(ncfXmlArrayList.type, String.Empty).ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse If(ncfXmlArrayList.espece, String.Empty).ToLower.Contains(txtRechercheNourriture.Text.ToLower) Then
                         'Construction du tableau respectant les critères de recherche
                         ReDim Preserve lstNourrituresFiltrees(i)
                         ' The list box only shows names. The food itself is found again by its
@@ -344,6 +344,7 @@ Public Class ucNourritures
         ' afterwards.
         Try
             ' Start the default application associated with the protocol contained in the link
+            If p IsNot Nothing Then p.Dispose()
             p = Process.Start(e.LinkText)
         Catch ex As Exception
             ' Any failure shows this same browser message, whatever the link was.
