@@ -18,27 +18,17 @@ Public Class ucPlantes
     ''' </summary>
     Public PlantesRechXmlArrayList As New ArrayList
 
-
-    ''' <summary>
-    ''' This field is Shared, so it holds the result of the latest search from any instance.
-    ''' </summary>
-    Public Shared urlList As List(Of String)
-
     Private imgThread As Thread
 
     Private ImageStream As Stream
 
     Private nomSci As String = String.Empty
 
-    Private imageOK As Boolean = False
-    Private cptImage As Integer = 0
-
-
     Private img As Image = Nothing
     ''' <summary>
     ''' Used to marshal SetImage onto the UI thread.
     ''' </summary>
-    Delegate Sub SetImageCallback(ByVal img As Image)
+    Delegate Sub SetImageCallback(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
 
 
     Public p As New Process
@@ -452,8 +442,8 @@ Public Class ucPlantes
                     ' with the current culture. This assumes a culture whose decimal separator is
                     ' a comma. For example, "6.5" becomes "6,5" and is read as 6.5 under such a
                     ' culture.
-                    tmpPlante.TempMin = tmpPlante.TempMin.Replace(".", ",")
-                    tmpPlante.TempMax = tmpPlante.TempMax.Replace(".", ",")
+                    If tmpPlante.TempMin IsNot Nothing Then tmpPlante.TempMin = tmpPlante.TempMin.Replace(".", ",")
+                    If tmpPlante.TempMax IsNot Nothing Then tmpPlante.TempMax = tmpPlante.TempMax.Replace(".", ",")
 
                     ' Both bounds are inclusive. A search of 22 matches a range of "22" to "28".
                     ' Search text that is not numeric, including empty text, matches no plant for
@@ -476,8 +466,8 @@ Public Class ucPlantes
 
                 Case "pH"
 
-                    tmpPlante.PHMin = tmpPlante.PHMin.Replace(".", ",")
-                    tmpPlante.PHMax = tmpPlante.PHMax.Replace(".", ",")
+                    If tmpPlante.PHMin IsNot Nothing Then tmpPlante.PHMin = tmpPlante.PHMin.Replace(".", ",")
+                    If tmpPlante.PHMax IsNot Nothing Then tmpPlante.PHMax = tmpPlante.PHMax.Replace(".", ",")
 
                     If tmpPlante.PHMin IsNot Nothing AndAlso tmpPlante.PHMax IsNot Nothing AndAlso
                         IsNumeric(tmpPlante.PHMin) AndAlso _
@@ -497,8 +487,8 @@ Public Class ucPlantes
 
                 Case "GH"
 
-                    tmpPlante.GHMin = tmpPlante.GHMin.Replace(".", ",")
-                    tmpPlante.GHMax = tmpPlante.GHMax.Replace(".", ",")
+                    If tmpPlante.GHMin IsNot Nothing Then tmpPlante.GHMin = tmpPlante.GHMin.Replace(".", ",")
+                    If tmpPlante.GHMax IsNot Nothing Then tmpPlante.GHMax = tmpPlante.GHMax.Replace(".", ",")
 
                     If tmpPlante.GHMin IsNot Nothing AndAlso tmpPlante.GHMax IsNot Nothing AndAlso
                         IsNumeric(tmpPlante.GHMin) AndAlso _
@@ -745,24 +735,25 @@ Public Class ucPlantes
     ''' <remarks></remarks>
     Private Sub RechercheImage()
 
-        ' This runs on the worker thread and uses only the first page of results for nomSci.
-        urlList = FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
+        ' This runs on the worker thread and uses only the first page of results for nomSci. Each
+        ' selection runs its own thread, with its own list and counters.
+        Dim urlList As List(Of String) = FonctionsDalmeNia.GetImagesFromGoogleParPage(nomSci, 1)
 
-        cptImage = 0
-        imageOK = False
+        Dim cptImage As Integer = 0
+        Dim imageOK As Boolean = False
 
         ' With no result, the no-photo image is shown directly and no download is tried.
         If urlList.Count = 0 Then
-            SetImage(My.Resources.aucunePhoto)
+            SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.CenterImage)
         Else
 
             Do
 
                 Try
 
-                    img = Image.FromStream(FonctionsDalmeNia.GetFileInStream(urlList(cptImage), System.Text.Encoding.UTF8, 5000))
-                    PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                    SetImage(img)
+                    Using flux As Stream = FonctionsDalmeNia.GetFileInStream(urlList(cptImage), System.Text.Encoding.UTF8, 5000), photo As Image = Image.FromStream(flux)
+                        SetImage(Thread.CurrentThread, New Bitmap(photo), PictureBoxSizeMode.Zoom)
+                    End Using
 
                     imageOK = True
 
@@ -771,13 +762,10 @@ Public Class ucPlantes
                     ' This branch is reached only on the extra pass past the last URL. Any earlier
                     ' failure keeps the loading image up while the next URL is tried.
                     If cptImage = urlList.Count Then
-                        PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                        SetImage(My.Resources.aucunePhoto)
+                        SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.Zoom)
 
                     Else
-                        PictureBox.SizeMode = PictureBoxSizeMode.CenterImage
-
-                        SetImage(My.Resources.chargement)
+                        SetImage(Thread.CurrentThread, My.Resources.chargement, PictureBoxSizeMode.CenterImage)
 
                     End If
 
@@ -801,14 +789,25 @@ Public Class ucPlantes
 
     ''' <summary>
     ''' This can be called from the worker thread. In that case Invoke hands the image to the UI
-    ''' thread and waits until it has been set.
+    ''' thread and waits until it has been set. Only the thread of the current selection shows its
+    ''' image, and the image it replaces is disposed.
     ''' </summary>
-    Private Sub SetImage(ByVal img As Image)
+    Private Sub SetImage(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
         If PictureBox.InvokeRequired Then
             Dim d As New SetImageCallback(AddressOf SetImage)
-            Me.Invoke(d, New Object() {img})
-        Else
+            Try
+                Me.Invoke(d, New Object() {fil, img, mode})
+            Catch ex As InvalidOperationException When Not Me.IsHandleCreated
+                ' The window was closed while the image was loading.
+                img.Dispose()
+            End Try
+        ElseIf fil Is imgThread Then
+            Me.PictureBox.SizeMode = mode
             Me.PictureBox.Image = img
+            If Me.img IsNot Nothing Then Me.img.Dispose()
+            Me.img = img
+        Else
+            img.Dispose()
         End If
     End Sub
 
@@ -856,7 +855,7 @@ Public Class ucPlantes
         Me.ProgressBar1.Visible = True
         Me.ProgressBar1.Minimum = 0
         ' The value is set to the loop index i, so the bar runs from 0 to Count - 1.
-        Me.ProgressBar1.Maximum = PlantesXmlArrayList.Count - 1
+        Me.ProgressBar1.Maximum = Math.Max(0, PlantesXmlArrayList.Count - 1)
 
         Dim cpt As Integer = 0
         Dim listPlante() As Object = Nothing
@@ -1013,6 +1012,10 @@ Public Class ucPlantes
             txtAcidite.Text = String.Empty
             txtDurete.Text = String.Empty
             txtTaille.Text = String.Empty
+            LstPlantes.Items.Clear()
+            For Each elem As Plante In PlantesXmlArrayList
+                LstPlantes.Items.Add(elem.NomScientifique)
+            Next
 
         ElseIf e.TabPage.Name = "TabPageMotCle" Then
 
@@ -1046,6 +1049,7 @@ Public Class ucPlantes
         Try
             ' The link text is handed to the shell, which opens it with the default handler, so a
             ' web address opens in the browser.
+            If p IsNot Nothing Then p.Dispose()
             p = Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
