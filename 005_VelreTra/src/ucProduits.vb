@@ -191,7 +191,10 @@ Public Class UcProduits
         richText.SelectionLength = Len("Catégorie :")
         richText.SelectionFont = New System.Drawing.Font("Microsoft Sans Serif", 14, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Pixel)
         richText.SelectionColor = Color.Blue
-        richText.SelectionStart = 0
+        richText.SelectionStart += richText.SelectionLength
+        richText.SelectionLength = 0
+        richText.SelectionFont = New System.Drawing.Font("Microsoft Sans Serif", 12, FontStyle.Regular, GraphicsUnit.Pixel)
+        richText.SelectionColor = Color.Black
         If element.Categorie IsNot Nothing Then
             richText.AppendText(element.Categorie)
         Else
@@ -248,6 +251,7 @@ Public Class UcProduits
     ''' </summary>
     Private Sub RichText_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles richText.LinkClicked
         Try
+            If p IsNot Nothing Then p.Dispose()
             p = System.Diagnostics.Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
