@@ -54,6 +54,7 @@ Public Class FrmDalmeNia
         Dim cheminComplet As String = CHEMIN_LOCAL_INSTALLATION & "\..\lstMaj.xml"
 
         xmlw = XmlWriter.Create(CHEMIN_LOCAL_INSTALLATION & "\..\lstMaj.xml")
+        Try
 
         xmlw.WriteStartElement("root")
         xmlw.WriteStartElement("versions")
@@ -95,7 +96,9 @@ Public Class FrmDalmeNia
         xmlw.WriteEndElement()
 
         xmlw.Flush()
-        xmlw.Close()
+        Finally
+            xmlw.Close()
+        End Try
     End Sub
 
     ' Process all files in the directory passed in, recurse on any directories  
@@ -286,6 +289,7 @@ Public Class FrmDalmeNia
         lblEtat.Text = "Mise à jour terminée... Redémarrage en cours..."
         Dim processRappels() As Process = Process.GetProcessesByName("TorroLor")
         Dim processes() As Process = Process.GetProcessesByName("PrideLio")
+        If flgErreur = False Then
         For Each _process As Process In processRappels
             Try
                 _process.Kill()
@@ -302,6 +306,7 @@ Public Class FrmDalmeNia
 
             End Try
         Next
+        End If
 
     End Sub
 
@@ -345,11 +350,12 @@ Public Class FrmDalmeNia
                 End If
             End If
 
-            If (Not FonctionsDalmeNia.IsMonoExec OrElse FonctionsDalmeNia.IsMonoExec AndAlso FonctionsDalmeNia.IsMonoWindows) AndAlso flgErreur = False Then
+            If (Not FonctionsDalmeNia.IsMonoExec OrElse FonctionsDalmeNia.IsMonoExec AndAlso FonctionsDalmeNia.IsMonoWindows) AndAlso flgErreur = False AndAlso nbFichierATelecharger > 0 Then
                 If File.Exists(My.Computer.FileSystem.SpecialDirectories.Temp & Path.DirectorySeparatorChar & "PrideLio_Setup.exe") Then
                     Try
                         ExecuteShell(My.Computer.FileSystem.SpecialDirectories.Temp & Path.DirectorySeparatorChar & "PrideLio_Setup.exe", "/SILENT /NOCANCEL /NORESTART /CLOSEAPPLICATIONS /RESTARTAPPLICATIONS")
                     Catch ex As Exception
+                        MsgBox("Le programme d'installation de la mise à jour n'a pas pu être lancé." & vbCrLf & "Veuillez réinstaller PrideLio." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Erreur technique")
                     End Try
                 End If
             Else
