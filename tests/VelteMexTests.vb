@@ -14,14 +14,14 @@ Public Class VelteMexTests
             calculatrice.DonneesChange()
             Assert.Equal(160, Resultat(calculatrice, "txtResVolumeBrut"), 6)
             Assert.Equal(136, Resultat(calculatrice, "txtResVolumeUtile"), 6)
-            Assert.Equal(125, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
+            Assert.Equal(75, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
             Assert.Equal(24, Resultat(calculatrice, "txtPoidsGravier"), 6)
             Assert.Equal(184.8, Resultat(calculatrice, "txtPoidsTotal"), 6)
 
-            ' Cocher "aquarium ouvert" recalcule : 140,8 W arrondis à 150, et 25 % de marge donnent 200.
+            ' Cocher "aquarium ouvert" recalcule : 69,12 W arrondis à 75, et 25 % de marge donnent 100.
             Champ(Of CheckBox)(calculatrice, "ckbAquaOuvert").Checked = True
-            Assert.Equal(150, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
-            Assert.Contains("une résistance de 200 Watts", Champ(Of TextBox)(calculatrice, "TextBoxResume").Text)
+            Assert.Equal(75, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
+            Assert.Contains("une résistance de 100 Watts", Champ(Of TextBox)(calculatrice, "TextBoxResume").Text)
 
             ' Un bac de 60 x 30 x 35 cm, saisi champ par champ.
             Champ(Of NumericUpDown)(calculatrice, "numLongueur").Value = 60
@@ -29,11 +29,11 @@ Public Class VelteMexTests
             Champ(Of NumericUpDown)(calculatrice, "numHauteur").Value = 35
             Assert.Equal(63, Resultat(calculatrice, "txtResVolumeBrut"), 6)
             Assert.Equal(53.55, Resultat(calculatrice, "txtResVolumeUtile"), 6)
-            Assert.Equal(100, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
+            Assert.Equal(50, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
             Assert.Equal(10.8, Resultat(calculatrice, "txtPoidsGravier"), 6)
             Assert.Equal(78.5, Resultat(calculatrice, "txtPoidsTotal"), 6)
             Champ(Of CheckBox)(calculatrice, "ckbAquaOuvert").Checked = False
-            Assert.Equal(75, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
+            Assert.Equal(50, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
         End Using
     End Sub
 
