@@ -34,6 +34,9 @@ Public Class VelteMexTests
             Assert.Equal(78.5, Resultat(calculatrice, "txtPoidsTotal"), 6)
             Champ(Of CheckBox)(calculatrice, "ckbAquaOuvert").Checked = False
             Assert.Equal(50, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
+            ' 25,056 W, à peine plus de 25, demandent le multiple de 25 au-dessus.
+            Champ(Of NumericUpDown)(calculatrice, "numHauteur").Value = 28
+            Assert.Equal(50, Resultat(calculatrice, "txtResPuissanceWatt"), 6)
         End Using
     End Sub
 
@@ -63,6 +66,7 @@ Public Class VelteMexTests
             Champ(Of NumericUpDown)(calculatrice, "numDGH").Value = 5
             Assert.Equal(8.925, CDbl(Champ(Of NumericUpDown)(calculatrice, "numFTH").Value), 3)
             Assert.Equal(89.25, CDbl(Champ(Of NumericUpDown)(calculatrice, "numPPMT").Value), 3)
+            Assert.Equal("Eau douce", Champ(Of Label)(calculatrice, "lblResumeDureteTotale").Text)
 
             ' ppm vers °TAC et °KH, avec le texte de la barre.
             Champ(Of NumericUpDown)(calculatrice, "numPPMC").Value = 100
