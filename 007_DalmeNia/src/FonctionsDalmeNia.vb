@@ -292,7 +292,7 @@ Public Class FonctionsDalmeNia
     <Obsolete("Utiliser la nouvelle méthode", True)>
     Public Shared Function GetImagesFromGoogle(search As String) As List(Of String)
         'récup page google
-        Dim page As String = "https://www.google.com/search?tbm=isch&q=" & search & "&surl=1"
+        Dim page As String = "https://www.google.com/search?tbm=isch&q=" & Uri.EscapeDataString(search) & "&surl=1"
         Dim lstImages As New List(Of String)()
         Application.DoEvents()
         Dim htmlgoogle As String = GetFile(page, System.Text.Encoding.[Default])
@@ -306,6 +306,7 @@ Public Class FonctionsDalmeNia
 
             If posDebut <> -1 Then
                 posFin = htmlgoogle.IndexOf(""" width=", posDebut)
+                If posFin = -1 Then Exit Do
 
                 image = String.Empty
                 image = htmlgoogle.Substring(posDebut, posFin - posDebut)
@@ -405,7 +406,7 @@ Public Class FonctionsDalmeNia
     'récupérer les images google
     Public Shared Function GetImagesFromGoogleParPage(search As String, index As Integer) As List(Of String)
         'récup page google
-        Dim page As String = "https://www.google.com/search?tbm=isch&start=" & index.ToString() & "&q=" & search & "&surl=1"
+        Dim page As String = "https://www.google.com/search?tbm=isch&start=" & index.ToString() & "&q=" & Uri.EscapeDataString(search) & "&surl=1"
         Dim lstImages As New List(Of String)()
         Dim htmlgoogle As String = GetFile(page, System.Text.Encoding.[Default])
         'traitement page html pour récupération des images
