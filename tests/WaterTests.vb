@@ -33,15 +33,17 @@ Public Class WaterTests
     <Fact>
     Public Sub LesSeuilsDuBacMarquentLaListeEtLHistorique()
         NouvelleBase()
-        Ajoute("ParametreEauSeuils", "numIdAqua", 1, "tempMin", 24, "tempMax", 28)
-        For Each analyse In {New Object() {1, 26D}, New Object() {2, 31D}}
-            Ajoute("ParametreEau", "numIdParametreEau", analyse(0), "numIdAqua", 1, "date", "1" & analyse(0).ToString & "/12/2026", "temp", analyse(1), "CO2", 0, "statut", "Actif")
+        Ajoute("ParametreEauSeuils", "numIdAqua", 1, "tempMin", 24, "tempMax", 28, "GHMin", 50, "GHMax", 150, "unitGH", "mg/L")
+        ' GH en TH face à des seuils en mg/L : 10 TH font 100 mg/L, 20 TH font 200 mg/L.
+        For Each analyse In {New Object() {1, 26D, 10D}, New Object() {2, 31D, 20D}}
+            Ajoute("ParametreEau", "numIdParametreEau", analyse(0), "numIdAqua", 1, "date", "1" & analyse(0).ToString & "/12/2026", "temp", analyse(1), "GH", analyse(2), "unitGH", "TH", "CO2", 0, "statut", "Actif")
         Next
 
         Dim liste As New FrmParametresEauListe With {.inputNumIdAqua = "1"}
         liste.Show()
         Dim grille = Champ(Of DataGridView)(liste, "dgvMesures")
         Dim couleurs = grille.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells("tempDataGridViewTextBoxColumn").Value.ToString, Function(r) r.Cells("tempDataGridViewTextBoxColumn").Style.ForeColor)
+        Dim couleursGH = grille.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells("GHDataGridViewTextBoxColumn").Value.ToString, Function(r) r.Cells("GHDataGridViewTextBoxColumn").Style.ForeColor)
         Dim graphique As New frmParametresEauGraphique With {.inputNumIdAqua = "1", .inputNomAqua = "Amazone"}
         graphique.Show()
         Dim courbes = Champ(Of ZedGraph.ZedGraphControl)(graphique, "ZedGraphControl1").GraphPane.CurveList
@@ -50,6 +52,8 @@ Public Class WaterTests
 
         Assert.Equal(Color.Red, couleurs("31"))
         Assert.NotEqual(Color.Red, couleurs("26"))
+        Assert.Equal(Color.Red, couleursGH("20"))
+        Assert.NotEqual(Color.Red, couleursGH("10"))
         ' L'historique de la température suit les deux mesures entre ses lignes de seuils.
         Assert.Equal({26.0, 31.0}, Enumerable.Range(0, 2).Select(Function(i) courbes("°C").Points(i).Y))
         Assert.Equal({24.0, 24.0}, Enumerable.Range(0, 2).Select(Function(i) courbes("Température min").Points(i).Y))
@@ -91,6 +95,29 @@ Public Class WaterTests
         Assert.True(Champ(Of NumericUpDown)(seuils, "txtDensiteMin").Visible)
         Assert.False(Champ(Of NumericUpDown)(seuils, "txtChloreMin").Visible)
         seuils.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LeGraphiqueDeCompatibiliteMetChaqueBarreSousSonEspece()
+        NouvelleBase()
+        Dim limites = mainForm.BddTemp1.Tables("lstPoissons")
+        Ajoute("Poisson", "numIdPoisson", 1, "nomSci", "Aaa sans", "numIdAqua", 1, "statut", "Actif")
+        Ajoute("Poisson", "numIdPoisson", 2, "nomSci", "Bbb avec", "numIdAqua", 1, "statut", "Actif")
+        Dim ligne = limites.NewRow()
+        ligne("nomSci") = "Bbb avec"
+        ligne("GHMin") = 5
+        ligne("GHMax") = 15
+        limites.Rows.Add(ligne)
+        ' Un GH mesuré de 17,848 TH vaut 10 °dGH, l'unité des fiches d'espèces.
+        Dim f As New frmParametresEauGraphiqueCompatibilite With {.inputNumIdAqua = "1", .inputPoissonsPlantes = "POISSONS", .inputGH = 17.848, .inputUnitGH = ConstantesCommunes.TH}
+        f.Show()
+        Dim courbes = Champ(Of ZedGraph.ZedGraphControl)(f, "ZedGraphControl1").GraphPane.CurveList
+        f.Close()
+        limites.Rows.Remove(ligne)
+
+        ' La barre de GH de la seconde espèce reste sous son nom, la troisième case de l'axe.
+        Assert.Equal({0.0, ZedGraph.PointPair.Missing, 5.0}, Enumerable.Range(0, courbes("GH").Points.Count).Select(Function(i) courbes("GH").Points(i).Y))
+        Assert.Equal(10.0, courbes("GH mesuré").Points(0).Y, 6)
     End Sub
 
     <Fact>
