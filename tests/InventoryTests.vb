@@ -360,6 +360,16 @@ Public Class InventoryTests
             Assert.Contains("AquaSud", File.ReadAllText(Path.Combine(journal, "mailFicheMagasin.php.log")))
             Assert.Single(Relu("Marque").Select("nom='Privee' and statut='Ajouté'"))
             Assert.Single(mainForm.Bdd1.Tables("Magasin").Select("nom='AquaSud'"))
+
+            ' A long record goes in pieces that, decoded and joined, give it back: past 6000 encoded
+            ' characters nothing is lost, and the cut at 2000 falls in no %XX sequence.
+            Dim envoisNourriture = Path.Combine(journal, "mailFicheNourriture.php.log")
+            For Each balises In {700, 1000}
+                Dim fiche = String.Concat(Enumerable.Repeat("<a>", balises))
+                File.Delete(envoisNourriture)
+                FonctionsPrideLio.EnvoiFiche(fiche, "nourriture", "3.24")
+                Assert.Equal(fiche, String.Concat(File.ReadAllLines(envoisNourriture).Select(Function(l) Uri.UnescapeDataString(l.Split("="c, "&"c)(1)))))
+            Next
         Finally
             web.Arreter()
         End Try
