@@ -134,6 +134,19 @@ Public Class ToolsTests
 
         Assert.Equal("Bac salon", mainForm.Bdd1.Tables("Aquarium").Select("numIdAqua=1")(0)("nom"))
         Assert.True(File.Exists(Path.Combine(ConstantesCommunes.CHEMIN_LOCAL_IMAGES, "1.gif")))
+
+        ' A file that is no backup: the restore fails, says so, and its wait window closes.
+        File.WriteAllText(ConstantesCommunes.CHEMIN_LOCAL_SAUVEGARDE & "00000000 notes", "pas une sauvegarde")
+        restauration = New FrmBackup With {.inputModeOuverture = ConstantesCommunes.MODE_RESTAURATION}
+        restauration.Show()
+        Champ(Of ListBox)(restauration, "lstSauvegardes").SelectedIndex = 0
+        Assert.Equal({"Restauration des données", "Restauration des données"}, EnAcceptantLesMessages(Sub() Champ(Of Button)(restauration, "btnRestaurer").PerformClick()))
+        restauration.Close()
+        Dim chrono = Stopwatch.StartNew()
+        Do While Application.OpenForms.OfType(Of AttenteWnd.FrmAttente)().Any() AndAlso chrono.ElapsedMilliseconds < 3000
+            Application.DoEvents()
+        Loop
+        Assert.Empty(Application.OpenForms.OfType(Of AttenteWnd.FrmAttente)())
     End Sub
 
     <Fact>
