@@ -179,8 +179,15 @@ Public Class ToolsTests
         Assert.Equal("Nombre de poissons : 0", Champ(Of Label)(recap, "lblNbPoissons").Text)
 
         Ajoute("Poisson", "numIdPoisson", 1, "numIdAqua", 1, "nomSci", "Paracheirodon innesi", "statut", "Actif")
+        ' Tasks due: the aquarium's own, not the one that follows it of a pump set in no aquarium.
+        Ajoute("Materiel", "numIdMat", 1, "numIdAqua", 0, "nom", "Pompe de réserve", "statut", "Actif")
+        Dim demain = FonctionsCommunes.DateToString(Date.Today.AddDays(1))
+        Ajoute("Entretien", "numIdEntretien", 1, "typeAquaMat", "A", "numIdAqua", 1, "type", "Nettoyage", "date", demain, "statut", "A faire")
+        Ajoute("Entretien", "numIdEntretien", 2, "typeAquaMat", "M", "numIdMat", 1, "numIdAqua", 0, "type", "Nettoyage", "date", demain, "statut", "A faire")
         recap.AfficheDetail()
         Assert.Equal("Nombre de poissons : 1", Champ(Of Label)(recap, "lblNbPoissons").Text)
+        Assert.Contains("Nettoyage", Champ(Of RichTextBox)(recap, "txtEntretiensVenir").Text)
+        Assert.DoesNotContain("Pompe de réserve", Champ(Of RichTextBox)(recap, "txtEntretiensVenir").Text)
 
         ' A note typed in the notepad is saved in blocNotes under the aquarium's id.
         Champ(Of Control)(recap, "UcBlocNotes").Controls.OfType(Of RichTextBox)().First().Text = "Penser au test NO3"
