@@ -376,6 +376,39 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub UnMagasinNoteEtModifiePartAvecSonNouveauNom()
+        Dim donnees = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim web = DalmeNiaTests.DemarrerServeur(donnees)
+        Try
+            ConstantesCommunes.ENVOI_DONNEES = "True"
+            Dim magasins = Ouvrir("frmMagasinListe")
+            Creer(magasins, "FrmMagasinDetail", "AquaNord", Sub(f) Champ(Of ComboBox)(f, "cbxNotePerso").SelectedItem = "8/10")
+            Selectionner(magasins, "AquaNord")
+            Quand("FrmMagasinDetail", Sub(f)
+                                          Champ(Of TextBox)(f, "txtNom").Text = "Plantes & Poissons"
+                                          EnregistrerLaFiche(f)
+                                      End Sub)
+            Cliquer(magasins, "tsBtnModifier")
+            Dim envois = Net.WebUtility.UrlDecode(File.ReadAllText(Path.Combine(donnees, "www.fiches-aquariophilie.example", "webservices", "mailFicheMagasin.php.log")))
+            Assert.Contains("de AquaNord", envois)
+            Assert.Contains("<Nom>Plantes &amp; Poissons</Nom>", envois)
+        Finally
+            web.Arreter()
+        End Try
+    End Sub
+
+    ' The age of a dead animal runs from its purchase to its death: 1 Feb to 29 Mar is 1 month 28 days.
+    <Theory>
+    <InlineData("frmPoissonListe", "Poisson")>
+    <InlineData("FrmAxolotlListe", "Axolotl")>
+    Public Sub LAgeDUnAnimalMortVaDeLAchatAuDeces(nomListe As String, table As String)
+        Dim numIdAqua = CreerAquarium("Bac", "Autre")
+        Ajoute(table, "numId" & table, 1, "numIdAqua", numIdAqua, "numIdMag", mainForm.Bdd1.Tables("Magasin").Rows(0)("numIdMag"), "nom", "Ancien", "statut", "Mort",
+               "dateAchat", FonctionsCommunes.DateToString(New Date(2021, 2, 1)), "dateDeces", FonctionsCommunes.DateToString(New Date(2021, 3, 29)))
+        Assert.Contains("0A 1M 28J", Lignes(Ouvrir(nomListe, numIdAqua)))
+    End Sub
+
+    <Fact>
     Public Sub UneNourritureModifieeGardeSaMarque()
         Dim marque = mainForm.Bdd1.Tables("Marque").Select("nom='Eheim'")(0)("numIdMarque")
         Dim liste = Ouvrir("FrmNourritureListe")
