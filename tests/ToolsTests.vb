@@ -68,6 +68,23 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub LElectriciteNeCompteQueLeMaterielEnServiceDansLaPeriode()
+        NouvelleBase()
+        ' 50 W for 10 h a day, in service since last year: the whole period, 364 days, at 0,13 a kWh.
+        Ajoute("Materiel", "numIdMat", 1, "numIdAqua", 1, "type", "Eclairage", "statut", "Actif", "consommation", "50", "dureeUtilisation", "10",
+               "dateUtilisation", FonctionsCommunes.DateToString(New Date(Date.Today.Year - 1, 6, 1)))
+        ' The same lamp put in service next year costs nothing this year.
+        Ajoute("Materiel", "numIdMat", 2, "numIdAqua", 1, "type", "Eclairage", "statut", "Actif", "consommation", "50", "dureeUtilisation", "10",
+               "dateUtilisation", FonctionsCommunes.DateToString(New Date(Date.Today.Year + 1, 2, 1)))
+
+        Dim budget As New FrmBudget With {.inputValeur = "1"}
+        budget.Show()
+        Dim texte = Champ(Of Label)(budget, "lblElecEclairage").Text
+        budget.Close()
+        Assert.StartsWith("Eclairage : 23,66 ", texte)
+    End Sub
+
+    <Fact>
     Public Sub LeMelangeDEauOsmoseeAtteintLeGHSouhaite()
         Dim calcul As New frmCalculEauOsmosee
         calcul.Show()
