@@ -354,7 +354,7 @@ Partial Public Class mainForm
             FrmBudget.Dispose()
             FrmBudget = Nothing
         Else
-            FrmBudget.Close()
+            FrmBudget.Activate()
         End If
     End Sub
 
@@ -379,7 +379,7 @@ Partial Public Class mainForm
             frmCalculEauOsmosee.Dispose()
             frmCalculEauOsmosee = Nothing
         Else
-            frmCalculEauOsmosee.Close()
+            frmCalculEauOsmosee.Activate()
         End If
     End Sub
 
@@ -404,7 +404,7 @@ Partial Public Class mainForm
             frmMaladie.Dispose()
             frmMaladie = Nothing
         Else
-            frmMaladie.Close()
+            frmMaladie.Activate()
         End If
     End Sub
     'inventaire des plantes aquariophiles
