@@ -175,6 +175,21 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub UnBacDeMerAvecDesCorauxNAvertitQuUneFoisDuChangementDeType()
+        Dim numIdAqua = CreerAquarium("Récif", "Eau de mer")
+        Ajoute("Coraux", "numIdCoraux", 1, "numIdAqua", CInt(numIdAqua), "numIdMag", 0, "nom", "Acropora", "statut", "Actif")
+        Dim liste = Ouvrir("frmAquaListe")
+        Selectionner(liste, "Récif")
+        Quand("FrmAquaDetail", Sub(f)
+                                   Champ(Of ComboBox)(f, "cbxTypeAqua").SelectedItem = "Autre"
+                                   Champ(Of NumericUpDown)(f, "txtPrixAqua").Value = 100
+                                   f.Close()
+                               End Sub)
+        Cliquer(liste, "tsBtnModifier")
+        Assert.Equal({"Coraux rattachés à l'aquarium"}, messages)
+    End Sub
+
+    <Fact>
     Public Sub PoissonsSupprimesEnNombreEtDateDeDeces()
         Dim numIdAqua = CreerAquarium("Bac", "Autre")
         Dim liste = Ouvrir("frmPoissonListe", numIdAqua)
@@ -228,6 +243,44 @@ Public Class InventoryTests
         Assert.DoesNotContain("Caulerpa", Lignes(liste))
         Assert.Equal(nano, Relu("Plante").Select("nom='Caulerpa'")(0)("numIdAqua").ToString())
         Assert.Equal("Eau de mer", mainForm.Bdd1.Tables("Aquarium").Select("numIdAqua=" & nano)(0)("type"))
+    End Sub
+
+    <Fact>
+    Public Sub LaRechercheArriereDUnePlanteVaJusquALaPremiereLigne()
+        ' Each reference plant whose names hold "er", from the last row up to row 0.
+        Dim attendues = mainForm.BddTemp1.Tables("lstPlantes").Rows.Cast(Of DataRow).Where(Function(r) r("nomSciCommun").ToString().ToLower().Contains("er")).Select(Function(r) r("nomSci").ToString()).Reverse().ToList()
+        Dim liste = Ouvrir("frmPlanteListe", CreerAquarium("Bac", "Autre"))
+        Dim trouvees As New List(Of String)
+        Quand("FrmPlanteDetail", Sub(f)
+                                     Champ(Of TextBox)(f, "txtNom").Text = "er"
+                                     For Each ligne In attendues
+                                         Champ(Of Button)(f, "btnRechercherNomSciPrecedent").PerformClick()
+                                         trouvees.Add(Champ(Of ComboBox)(f, "cbxNomSci").SelectedValue.ToString())
+                                     Next
+                                     f.Close()
+                                 End Sub)
+        Cliquer(liste, "tsBtnAjouter")
+        Assert.Equal(attendues, trouvees)
+        Assert.Empty(messages)
+    End Sub
+
+    <Fact>
+    Public Sub UnePlanteModifieeGardeSonAquariumSupprime()
+        Dim numIdAqua = CreerAquarium("Ancien", "Autre")
+        Dim liste = Ouvrir("frmPlanteListe", numIdAqua)
+        Quand("FrmPlanteDetail", Sub(f) RemplirEtEnregistrer(f, "Cabomba"))
+        Cliquer(liste, "tsBtnAjouter")
+        liste.Close()
+        ' The tank is deleted and the plant kept, then the plant is renamed from the list of all plants.
+        mainForm.Bdd1.Tables("Aquarium").Select("numIdAqua=" & numIdAqua)(0)("statut") = "Inactif"
+        liste = Ouvrir("frmPlanteListe")
+        Selectionner(liste, "Cabomba")
+        Quand("FrmPlanteDetail", Sub(f)
+                                     Champ(Of TextBox)(f, "txtNom").Text = "Cabomba rose"
+                                     EnregistrerLaFiche(f)
+                                 End Sub)
+        Cliquer(liste, "tsBtnModifier")
+        Assert.Equal(numIdAqua, Relu("Plante").Select("nom='Cabomba rose'")(0)("numIdAqua").ToString())
     End Sub
 
     <Fact>
