@@ -84,6 +84,41 @@ Public Class VelreTraTests
     End Sub
 
     <Fact>
+    Public Sub UnOngletDemandeSansPageOuvreLesPoissons()
+        Using f As New VelreTra.mainFormVelreTra With {.inputOnglet = VelreTra.mainFormVelreTra.InputType.Axolotls}
+            f.Show()
+            Assert.Equal(4, Champ(Of ListBox)(f, "LstPoissons").Items.Count)
+        End Using
+    End Sub
+
+    ' Quitter la recherche par paramètres vide ses critères : la liste redevient le catalogue que lit alors la sélection.
+    <Fact>
+    Public Sub QuitterLaRechercheParParametresMontreLaFicheChoisie()
+        Using poissons As New VelreTra.UcPoissons, plantes As New VelreTra.ucPlantes, f As New Form
+            f.Controls.AddRange({poissons, plantes})
+            f.Show()
+            Champ(Of ComboBox)(poissons, "cbxCriteresPoisson").SelectedItem = "Tous"
+            poissons.ChargerFichierPoissons()
+            Champ(Of TabControl)(poissons, "TabControl1").SelectedIndex = 1
+            Champ(Of TextBox)(poissons, "txtTaille").Text = "4"
+            poissons.AlimenterListePoissonsMultiCriteres()
+            Champ(Of TabControl)(poissons, "TabControl1").SelectedIndex = 0
+            Champ(Of ListBox)(poissons, "LstPoissons").SelectedItem = "Paracheirodon innesi"
+            poissons.SelectPoisson()
+            Assert.Contains("Characidae", Champ(Of RichTextBox)(poissons, "richText").Text)
+
+            Champ(Of ComboBox)(plantes, "cbxCriteresPlante").SelectedItem = "Tous"
+            plantes.ChargerFichierPlantes()
+            Champ(Of TabControl)(plantes, "TabControl1").SelectedIndex = 1
+            Champ(Of TextBox)(plantes, "txtTemp").Text = "15"
+            plantes.AlimenterListePlantesMultiCriteres()
+            Champ(Of TabControl)(plantes, "TabControl1").SelectedIndex = 0
+            Champ(Of ListBox)(plantes, "LstPlantes").SelectedItem = "Egeria densa"
+            Assert.StartsWith("Nom Scientifique : Egeria densa", Champ(Of RichTextBox)(plantes, "richText").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LeFiltreParTypeDInvertebreMontreLaFicheChoisie()
         Using uc As New VelreTra.UcInvertebres
             uc.ChargerFichierInvertebres()
