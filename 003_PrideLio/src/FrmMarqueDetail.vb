@@ -279,13 +279,21 @@ Public Class FrmMarqueDetail
                     ' The message is a header line, the mode followed by " de " and the old name,
                     ' a blank line, then the address fields as XML. The note, comment and
                     ' favourite are not included.
-                    FonctionsPrideLio.EnvoiFiche("FICHE marques V" & version & vbCrLf & inputModeOuverture & " de " & nom_old & vbCrLf + vbCrLf + "<fabricants><Nom>" + dr.Item("nom").ToString + "</Nom><Adresse1>" + dr.Item("adresse1").ToString + "</Adresse1><Adresse2>" + dr.Item("adresse2").ToString + "</Adresse2><CodePostal>" + dr.Item("codePostal").ToString + "</CodePostal><Ville>" + dr.Item("ville").ToString + "</Ville><Pays>" + dr.Item("pays").ToString + "</Pays><Telephone>" + dr.Item("telephone").ToString + "</Telephone><Fax>" + dr.Item("fax").ToString + "</Fax><URL>" + dr.Item("url").ToString + "</URL><Produits /><auteurAquabase /><urlAquabase /></fabricants>", "marque", version)
+                    FonctionsPrideLio.EnvoiFiche("FICHE marques V" & version & vbCrLf & inputModeOuverture & " de " & nom_old & vbCrLf + vbCrLf + "<fabricants><Nom>" + XmlTexte(dr.Item("nom")) + "</Nom><Adresse1>" + XmlTexte(dr.Item("adresse1")) + "</Adresse1><Adresse2>" + XmlTexte(dr.Item("adresse2")) + "</Adresse2><CodePostal>" + XmlTexte(dr.Item("codePostal")) + "</CodePostal><Ville>" + XmlTexte(dr.Item("ville")) + "</Ville><Pays>" + XmlTexte(dr.Item("pays")) + "</Pays><Telephone>" + XmlTexte(dr.Item("telephone")) + "</Telephone><Fax>" + XmlTexte(dr.Item("fax")) + "</Fax><URL>" + XmlTexte(dr.Item("url")) + "</URL><Produits /><auteurAquabase /><urlAquabase /></fabricants>", "marque", version)
                 End If
             End If
         Catch ex As Exception
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Escapes the two characters that would break the XML sent to the central base. Any other
+    ''' text goes as it is.
+    ''' </summary>
+    Private Function XmlTexte(ByVal valeur As Object) As String
+        Return valeur.ToString.Replace("&", "&amp;").Replace("<", "&lt;")
+    End Function
 
     ''' <summary>
     ''' A null column leaves its field unchanged. A null status becomes "Initial", and a null
