@@ -19,6 +19,9 @@ Public Class frmPlanteListe
     Private prevColIndex As Integer = -1
     Private prevSortDirection As ListSortDirection = ListSortDirection.Ascending
     Private sortedColumn As DataGridViewColumn
+    ' State icons loaded once and shared by every row of every reload.
+    Private ReadOnly imgServiceOK As Image = My.Resources.ServiceOK
+    Private ReadOnly imgServiceKO As Image = My.Resources.ServiceKO
 
     'variable publique pour le mode d'ouverture
     Public inputModeOuverture As String = String.Empty
@@ -178,6 +181,7 @@ Public Class frmPlanteListe
         Dim sortedColumnMemo As DataGridViewColumn = dgvPlante.GroupTemplate.Column
         ' When grouping is off, the column saved by Sort is used instead.
         If sortedColumnMemo Is Nothing And GROUPER_LISTES_PLANTES = False Then sortedColumnMemo = Me.sortedColumn
+        If sortedColumnMemo IsNot Nothing AndAlso sortedColumnMemo.Name = colEtatString.Name Then sortedColumnMemo = colEtat
         Dim sortDirection As ListSortDirection = dgvPlante.GroupTemplate.SortOrder
 
         Dim tablePlante As DataRow()
@@ -225,10 +229,10 @@ Public Class frmPlanteListe
             ' Any statut other than 'Actif' (here only 'Mort') gets the KO image. The Tag text
             ' fills colEtatString.
             If tablePlante(i).Item("statut").ToString = "Actif" Then
-                image = My.Resources.ServiceOK
+                image = imgServiceOK
                 image.Tag = "Vivant"
             Else
-                image = My.Resources.ServiceKO
+                image = imgServiceKO
                 image.Tag = "Mort/retiré"
             End If
 
@@ -433,7 +437,7 @@ Public Class frmPlanteListe
         Me.tsmiSupprimer.Enabled = tsBtnSupprimer.Enabled
     End Sub
     Private Sub TsBtnTransfert_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnTransfert.EnabledChanged
-        Me.tsmiTransferer.Enabled = tsBtnTransfert.Enabled
+        Me.tsmiTransferer.Enabled = tsBtnTransfert.Enabled AndAlso tsBtnTransfert.Available
     End Sub
     Private Sub TsBtnDupliquer_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnDupliquer.EnabledChanged
         Me.tsmiDupliquer.Enabled = tsBtnDupliquer.Enabled
