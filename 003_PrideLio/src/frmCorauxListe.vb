@@ -10,6 +10,9 @@ Public Class frmCorauxListe
     Private prevColIndex As Integer = -1 'http://www.cyberforum.ru/vb-net/thread1251256.html
     Private prevSortDirection As ListSortDirection = ListSortDirection.Ascending
     Private sortedColumn As DataGridViewColumn
+    ' State icons loaded once and shared by every row of every reload.
+    Private ReadOnly imgServiceOK As Image = My.Resources.ServiceOK
+    Private ReadOnly imgServiceKO As Image = My.Resources.ServiceKO
     Public inputModeOuverture As String = String.Empty
     Public inputNumIdAqua As String = String.Empty
     Private Sub FrmCorauxListe_HelpRequested(sender As Object, hlpevent As HelpEventArgs) Handles Me.HelpRequested
@@ -141,6 +144,7 @@ Public Class frmCorauxListe
         If groupByColumn Is Nothing AndAlso Not GROUPER_LISTES_CORAUX Then
             groupByColumn = sortedColumn
         End If
+        If groupByColumn IsNot Nothing AndAlso groupByColumn.Name = colEtatString.Name Then groupByColumn = colEtat
 
         Dim sortOrder = dgvCoraux.GroupTemplate.SortOrder
 
@@ -185,10 +189,10 @@ Public Class frmCorauxListe
 
             'on traite la donnée image à part avant d'insérer la ligne complete juste après
             If datarowCoraux(i)("statut").ToString = "Actif" Then
-                icone = My.Resources.ServiceOK
+                icone = imgServiceOK
                 icone.Tag = "Vivant"
             Else
-                icone = My.Resources.ServiceKO
+                icone = imgServiceKO
                 icone.Tag = "Mort/retiré"
             End If
             'maintenant tout le reste est traité pour ajout dans la dataTable
@@ -387,7 +391,7 @@ Public Class frmCorauxListe
     End Sub
 
     Private Sub TsBtnTransfert_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnTransfert.EnabledChanged
-        tsmiTransferer.Enabled = tsBtnTransfert.Enabled
+        tsmiTransferer.Enabled = tsBtnTransfert.Enabled AndAlso tsBtnTransfert.Available
     End Sub
 
     Private Sub TsBtnDupliquer_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnDupliquer.EnabledChanged
