@@ -12,6 +12,9 @@ Public Class frmCrustaceListe
     Private prevColIndex As Integer = -1
     Private prevSortDirection As ComponentModel.ListSortDirection = ComponentModel.ListSortDirection.Ascending
     Private sortedColumn As DataGridViewColumn ' Colonne de tri
+    ' State icons loaded once and shared by every row of every reload.
+    Private ReadOnly imgServiceOK As System.Drawing.Image = My.Resources.ServiceOK
+    Private ReadOnly imgServiceKO As System.Drawing.Image = My.Resources.ServiceKO
 
     Public inputModeOuverture As String = String.Empty 'Spécifie si l'utilisation du formulaire est en consultation, ajout ou modification
     ''' <summary>
@@ -155,6 +158,7 @@ Public Class frmCrustaceListe
         ' new rows.
         Dim colToSort As DataGridViewColumn = Me.dgvCrustace.GroupTemplate.Column
         If colToSort Is Nothing AndAlso Not ConstantesCommunes.GROUPER_LISTES_CRUSTACES Then colToSort = sortedColumn
+        If colToSort IsNot Nothing AndAlso colToSort.Name = Me.colEtatString.Name Then colToSort = Me.colEtat
         Dim senTri As ComponentModel.ListSortDirection = Me.dgvCrustace.GroupTemplate.SortOrder
         Dim row() As DataRow
         If inputNumIdAqua <> String.Empty Then
@@ -190,12 +194,12 @@ Public Class frmCrustaceListe
             nomMag = mainForm.Bdd1.Magasin.Select("numIdMag=" & row(i)("numIdMag").ToString)(0)("nom").ToString
             nomAqua = mainForm.Bdd1.Aquarium.Select("numIdAqua=" & row(i)("numIdAqua").ToString)(0)("nom").ToString
             If row(i)("statut").ToString = "Actif" Then 'Image d'icône dynamique en fonction du statut
-                imgAqua = My.Resources.ServiceOK   'dgv
+                imgAqua = imgServiceOK   'dgv
                 ' The Tag text also fills colEtatString, which is the sort key, group key and
                 ' tooltip of the state icon.
                 imgAqua.Tag = "Vivant"  'pour la mise en forme conditionnelle
             Else
-                imgAqua = My.Resources.ServiceKO
+                imgAqua = imgServiceKO
                 imgAqua.Tag = "Mort/retiré"  'pour la mise en forme conditionnelle
             End If
             ' Values go in the order of dgvCrustace.Columns: numIdCrustace, colEtat,
@@ -371,7 +375,7 @@ Public Class frmCrustaceListe
     End Sub
 
     Private Sub TsBtnTransfert_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnTransfert.EnabledChanged
-        Me.tsmiTransferer.Enabled = Me.tsBtnTransfert.Enabled
+        Me.tsmiTransferer.Enabled = Me.tsBtnTransfert.Enabled AndAlso Me.tsBtnTransfert.Available
     End Sub
 
     Private Sub TsBtnDupliquer_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnDupliquer.EnabledChanged
