@@ -13,6 +13,9 @@ Public Class frmInvertebreMarinListe
     Private prevColIndex As Integer = -1
     Private prevSortDirection As System.ComponentModel.ListSortDirection = ComponentModel.ListSortDirection.Ascending
     Private sortedColumn As DataGridViewColumn
+    ' State icons loaded once and shared by every row of every reload.
+    Private ReadOnly imgServiceOK As Image = My.Resources.ServiceOK
+    Private ReadOnly imgServiceKO As Image = My.Resources.ServiceKO
     Public inputModeOuverture As String = String.Empty
     Public inputNumIdAqua As String = String.Empty
 #End Region
@@ -176,6 +179,7 @@ Public Class frmInvertebreMarinListe
         If columnSort Is Nothing AndAlso Not GROUPER_LISTES_INVERTEBRES_MARINS Then
             columnSort = Me.sortedColumn
         End If
+        If columnSort IsNot Nothing AndAlso columnSort.Name = Me.colEtatString.Name Then columnSort = Me.colEtat
         Dim listSortDirection As ComponentModel.ListSortDirection = Me.dgvInvertebre.GroupTemplate.SortOrder
 
         'récupération des données :
@@ -214,10 +218,10 @@ Public Class frmInvertebreMarinListe
             aquarium = mainForm.Bdd1.Aquarium.Select("numIdAqua=" & rows(i).Item("numIdAqua").ToString())(0).Item("nom").ToString()
 
             If rows(i).Item("statut").ToString() = "Actif" Then
-                res = My.Resources.ServiceOK
+                res = imgServiceOK
                 res.Tag = "Vivant"
             Else
-                res = My.Resources.ServiceKO
+                res = imgServiceKO
                 res.Tag = "Mort/retiré"
             End If
             ' The values are positional and must follow the grid's column order from the designer,
@@ -403,7 +407,7 @@ Public Class frmInvertebreMarinListe
     End Sub
 
     Private Sub TsBtnTransfert_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnTransfert.EnabledChanged
-        Me.tsmiTransferer.Enabled = Me.tsBtnTransfert.Enabled
+        Me.tsmiTransferer.Enabled = Me.tsBtnTransfert.Enabled AndAlso Me.tsBtnTransfert.Available
     End Sub
 
     Private Sub TsBtnDupliquer_EnabledChanged(sender As Object, e As EventArgs) Handles tsBtnDupliquer.EnabledChanged
