@@ -8,6 +8,10 @@ Public Class frmMaterielListe
     Private prevColIndex As Integer = -1
     Private prevSortDirection As ListSortDirection = ListSortDirection.Ascending
     Private sortedColumn As DataGridViewColumn
+    ' State icons loaded once and shared by every row of every reload.
+    Private ReadOnly imgServiceKO As Image = My.Resources.ServiceKO
+    Private ReadOnly imgServiceStock As Image = My.Resources.ServiceStock
+    Private ReadOnly imgServiceOK As Image = My.Resources.ServiceOK
     Public inputModeOuverture As String = String.Empty
     ''' <summary>
     ''' An empty value lists the equipment of all aquariums.
@@ -154,6 +158,7 @@ Public Class frmMaterielListe
         If selectedColumn Is Nothing AndAlso Not ConstantesCommunes.GROUPER_LISTES_MATERIELS Then
             selectedColumn = sortedColumn
         End If
+        If selectedColumn IsNot Nothing AndAlso selectedColumn.Name = colEtatString.Name Then selectedColumn = colEtat
 
         Dim sortDirection = dgvMateriel.GroupTemplate.SortOrder
 
@@ -201,13 +206,13 @@ Public Class frmMaterielListe
             ' Any etat other than these two values is shown as "En service". The Tag text feeds
             ' colEtatString for sorting, grouping and the tooltip.
             If listMateriel(i)("etat").ToString = "Hors service" Then
-                mat = My.Resources.ServiceKO
+                mat = imgServiceKO
                 mat.Tag = "Hors service"
             ElseIf listMateriel(i)("etat").ToString = "En stock" Then
-                mat = My.Resources.ServiceStock
+                mat = imgServiceStock
                 mat.Tag = "En stock"
             Else
-                mat = My.Resources.ServiceOK
+                mat = imgServiceOK
                 mat.Tag = "En service"
             End If
 
