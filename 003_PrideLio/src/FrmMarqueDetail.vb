@@ -228,7 +228,7 @@ Public Class FrmMarqueDetail
                 If (Convert.IsDBNull(dr.Item("notePerso")) = True AndAlso cbxNotePerso.SelectedItem Is Nothing = False) OrElse (Convert.IsDBNull(dr.Item("notePerso")) = False AndAlso dr.Item("notePerso").ToString <> cbxNotePerso.SelectedItem.ToString) Then
                     dr.Item("statut") = "Noté/Commenté"
                 End If
-                If (Convert.IsDBNull(dr.Item("commentaire")) = True AndAlso cbxNotePerso.SelectedItem.ToString <> String.Empty) OrElse (Convert.IsDBNull(dr.Item("commentaire")) = False AndAlso (dr.Item("commentaire").ToString <> UcCommentaires.GetRtf OrElse dr.Item("commentaire").ToString <> UcCommentaires.GetText)) Then
+                If (Convert.IsDBNull(dr.Item("commentaire")) = True AndAlso cbxNotePerso.SelectedItem.ToString <> String.Empty) OrElse (Convert.IsDBNull(dr.Item("commentaire")) = False AndAlso (dr.Item("commentaire").ToString <> UcCommentaires.GetRtf AndAlso dr.Item("commentaire").ToString <> UcCommentaires.GetText)) Then
                     dr.Item("statut") = "Noté/Commenté"
                 End If
             End If
