@@ -3,6 +3,14 @@ Imports DalmeNia
 
 Partial Public Class FonctionsPrideLio
 
+    ''' <summary>
+    ''' Escapes the two characters that would break the XML of a record sent to the central base.
+    ''' Any other text goes as it is.
+    ''' </summary>
+    Public Shared Function XmlTexte(ByVal valeur As Object) As String
+        Return valeur.ToString.Replace("&", "&amp;").Replace("<", "&lt;")
+    End Function
+
     ''' <summary>Envoi d'une fiche par mail</summary>
     Public Shared Sub EnvoiFiche(ByVal XmlFiche As String, Optional ByVal type As String = "", Optional ByVal versionActuelle As String = "")
 

@@ -291,14 +291,6 @@ Public Class FrmMagasinDetail
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Escapes the two characters that would break the XML sent to the central base. Any other
-    ''' text goes as it is.
-    ''' </summary>
-    Private Function XmlTexte(ByVal valeur As Object) As String
-        Return valeur.ToString.Replace("&", "&amp;").Replace("<", "&lt;")
-    End Function
-
     Private Sub AlimChampsAvecDataRowMagasin(ByVal dr As DataRow)
         txtNom.Text = dr("nom").ToString
         If Not Convert.IsDBNull(dr("adresse1")) Then txtAdresse.Text = dr("adresse1").ToString

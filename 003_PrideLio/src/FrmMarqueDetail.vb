@@ -288,14 +288,6 @@ Public Class FrmMarqueDetail
     End Sub
 
     ''' <summary>
-    ''' Escapes the two characters that would break the XML sent to the central base. Any other
-    ''' text goes as it is.
-    ''' </summary>
-    Private Function XmlTexte(ByVal valeur As Object) As String
-        Return valeur.ToString.Replace("&", "&amp;").Replace("<", "&lt;")
-    End Function
-
-    ''' <summary>
     ''' A null column leaves its field unchanged. A null status becomes "Initial", and a null
     ''' favourite leaves favoris False with no star image.
     ''' </summary>

@@ -252,14 +252,6 @@ Public Class FrmNourritureDetail
     End Sub
 
     ''' <summary>
-    ''' Escapes the two characters that would break the XML sent to the server. Any other text
-    ''' goes as it is.
-    ''' </summary>
-    Private Function XmlTexte(ByVal valeur As Object) As String
-        Return valeur.ToString().Replace("&", "&amp;").Replace("<", "&lt;")
-    End Function
-
-    ''' <summary>
     ''' DBNull type, kind, note and comment leave the control unchanged. With a DBNull favourite
     ''' flag, favoris stays as it was and no star image is set.
     ''' </summary>
