@@ -7,21 +7,15 @@ Imports System.Threading
 
 Public Class UcInvertebres
     Private img As Image = Nothing
-    Public Delegate Sub SetImageCallback(ByVal img As Image)
+    Public Delegate Sub SetImageCallback(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
     Public p As New Process
 
     Public InvertebresXmlArrayList As New ArrayList
     Public InvertebresRechXmlArrayList As New ArrayList
 
-    ''' <summary>
-    ''' Shared, so every instance of this control uses the same list.
-    ''' </summary>
-    Public Shared urlList As List(Of String)
     Dim imgThread As Thread
     Dim ImageStream As Stream
     Dim nomSci As String = String.Empty
-    Dim imageOK As Boolean = False
-    Dim cptImage As Integer = 0
 
     Private Sub TxtRechercheInvertebres_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRechercheInvertebres.TextChanged
         AlimenterListeInvertebres()
@@ -236,11 +230,12 @@ Public Class UcInvertebres
     End Sub
 
     Private Sub RechercheImage()
-        urlList = GetImagesFromGoogleParPage(nomSci, 1)
-        cptImage = 0
-        imageOK = False
+        ' Each selection runs its own thread, with its own list and counters.
+        Dim urlList As List(Of String) = GetImagesFromGoogleParPage(nomSci, 1)
+        Dim cptImage As Integer = 0
+        Dim imageOK As Boolean = False
         If urlList.Count = 0 Then
-            SetImage(My.Resources.aucunePhoto)
+            SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.CenterImage)
             Exit Sub
         End If
         Do
@@ -249,36 +244,46 @@ Public Class UcInvertebres
             Try
                 ' Each URL is tried in turn. Any exception, from the download or from decoding the
                 ' image, moves on to the next one.
-                img = Image.FromStream(GetFileInStream(urlList.Item(cptImage), System.Text.Encoding.UTF8, 5000))
-                Me.PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                SetImage(img)
+                Using flux As Stream = GetFileInStream(urlList.Item(cptImage), System.Text.Encoding.UTF8, 5000), photo As Image = Image.FromStream(flux)
+                    SetImage(Thread.CurrentThread, New Bitmap(photo), PictureBoxSizeMode.Zoom)
+                End Using
                 imageOK = True
             Catch ex As Exception
                 ' The pass where cptImage equals urlList.Count reads past the end. Its exception
                 ' lands here and shows aucunePhoto. With 3 URLs, indices 0 to 2 are tried and the
                 ' fourth pass ends the search.
                 If cptImage = urlList.Count Then
-                    Me.PictureBox.SizeMode = PictureBoxSizeMode.Zoom
-                    SetImage(My.Resources.aucunePhoto)
+                    SetImage(Thread.CurrentThread, My.Resources.aucunePhoto, PictureBoxSizeMode.Zoom)
                 Else
-                    Me.PictureBox.SizeMode = PictureBoxSizeMode.CenterImage
-                    SetImage(My.Resources.chargement)
+                    SetImage(Thread.CurrentThread, My.Resources.chargement, PictureBoxSizeMode.CenterImage)
                 End If
-                Me.imageOK = False
+                imageOK = False
             End Try
             cptImage += 1
             Application.DoEvents()
-        Loop While cptImage <= urlList.Count AndAlso Me.imageOK = False
+        Loop While cptImage <= urlList.Count AndAlso imageOK = False
 
     End Sub
 
-    Private Sub SetImage(ByVal img As Image)
+    Private Sub SetImage(ByVal fil As Thread, ByVal img As Image, ByVal mode As PictureBoxSizeMode)
         If Me.PictureBox.InvokeRequired Then
             Dim MyD As New SetImageCallback(AddressOf SetImage)
-            ' Invoke runs SetImage again on the UI thread and waits for it to finish.
-            Me.Invoke(MyD, New Object() {img})
-        Else
+            ' Invoke runs SetImage again on the UI thread and waits for it to finish. Only the
+            ' thread of the current selection shows its image, and the image it replaces is
+            ' disposed.
+            Try
+                Me.Invoke(MyD, New Object() {fil, img, mode})
+            Catch ex As InvalidOperationException When Not Me.IsHandleCreated
+                ' The window was closed while the image was loading.
+                img.Dispose()
+            End Try
+        ElseIf fil Is imgThread Then
+            Me.PictureBox.SizeMode = mode
             Me.PictureBox.Image = img
+            If Me.img IsNot Nothing Then Me.img.Dispose()
+            Me.img = img
+        Else
+            img.Dispose()
         End If
     End Sub
 
@@ -295,6 +300,7 @@ Public Class UcInvertebres
     Private Sub RichText_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkClickedEventArgs) Handles richText.LinkClicked
         Try
             ' A failure to launch the browser only shows a message.
+            If p IsNot Nothing Then p.Dispose()
             p = System.Diagnostics.Process.Start(e.LinkText)
         Catch exc As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
