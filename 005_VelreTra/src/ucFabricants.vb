@@ -465,6 +465,7 @@ Public Class ucFabricants
             ' The link text is handed to Process.Start, which opens it with the handler registered
             ' for it, such as the default browser. Process.Start can return Nothing when an
             ' already running process takes the link, and p is replaced on every click.
+            If p IsNot Nothing Then p.Dispose()
             p = Process.Start(e.LinkText)
         Catch ex As Exception
             ' Any failure to start the handler only shows this message. The control stays usable.
