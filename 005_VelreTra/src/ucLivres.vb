@@ -361,6 +361,7 @@ Public Class ucLivres
         Try
             ' Starts the link text with its default handler. Any failure is reported in a message
             ' box rather than raised.
+            If p IsNot Nothing Then p.Dispose()
             p = Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
