@@ -408,6 +408,7 @@ Public Class ucMagasins
         Try
             ' Process.Start can return Nothing when an existing process handles the link, so p may
             ' be Nothing afterwards.
+            If p IsNot Nothing Then p.Dispose()
             p = Process.Start(e.LinkText)
         Catch ex As Exception
             MessageBox.Show("Erreur lors du lancement de votre navigateur internet...", "Erreur de lancement", MessageBoxButtons.OK, MessageBoxIcon.Error)
