@@ -175,6 +175,21 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub UnBacDeMerAvecDesCorauxNAvertitQuUneFoisDuChangementDeType()
+        Dim numIdAqua = CreerAquarium("Récif", "Eau de mer")
+        Ajoute("Coraux", "numIdCoraux", 1, "numIdAqua", CInt(numIdAqua), "numIdMag", 0, "nom", "Acropora", "statut", "Actif")
+        Dim liste = Ouvrir("frmAquaListe")
+        Selectionner(liste, "Récif")
+        Quand("FrmAquaDetail", Sub(f)
+                                   Champ(Of ComboBox)(f, "cbxTypeAqua").SelectedItem = "Autre"
+                                   Champ(Of NumericUpDown)(f, "txtPrixAqua").Value = 100
+                                   f.Close()
+                               End Sub)
+        Cliquer(liste, "tsBtnModifier")
+        Assert.Equal({"Coraux rattachés à l'aquarium"}, messages)
+    End Sub
+
+    <Fact>
     Public Sub PoissonsSupprimesEnNombreEtDateDeDeces()
         Dim numIdAqua = CreerAquarium("Bac", "Autre")
         Dim liste = Ouvrir("frmPoissonListe", numIdAqua)
@@ -228,6 +243,44 @@ Public Class InventoryTests
         Assert.DoesNotContain("Caulerpa", Lignes(liste))
         Assert.Equal(nano, Relu("Plante").Select("nom='Caulerpa'")(0)("numIdAqua").ToString())
         Assert.Equal("Eau de mer", mainForm.Bdd1.Tables("Aquarium").Select("numIdAqua=" & nano)(0)("type"))
+    End Sub
+
+    <Fact>
+    Public Sub LaRechercheArriereDUnePlanteVaJusquALaPremiereLigne()
+        ' Each reference plant whose names hold "er", from the last row up to row 0.
+        Dim attendues = mainForm.BddTemp1.Tables("lstPlantes").Rows.Cast(Of DataRow).Where(Function(r) r("nomSciCommun").ToString().ToLower().Contains("er")).Select(Function(r) r("nomSci").ToString()).Reverse().ToList()
+        Dim liste = Ouvrir("frmPlanteListe", CreerAquarium("Bac", "Autre"))
+        Dim trouvees As New List(Of String)
+        Quand("FrmPlanteDetail", Sub(f)
+                                     Champ(Of TextBox)(f, "txtNom").Text = "er"
+                                     For Each ligne In attendues
+                                         Champ(Of Button)(f, "btnRechercherNomSciPrecedent").PerformClick()
+                                         trouvees.Add(Champ(Of ComboBox)(f, "cbxNomSci").SelectedValue.ToString())
+                                     Next
+                                     f.Close()
+                                 End Sub)
+        Cliquer(liste, "tsBtnAjouter")
+        Assert.Equal(attendues, trouvees)
+        Assert.Empty(messages)
+    End Sub
+
+    <Fact>
+    Public Sub UnePlanteModifieeGardeSonAquariumSupprime()
+        Dim numIdAqua = CreerAquarium("Ancien", "Autre")
+        Dim liste = Ouvrir("frmPlanteListe", numIdAqua)
+        Quand("FrmPlanteDetail", Sub(f) RemplirEtEnregistrer(f, "Cabomba"))
+        Cliquer(liste, "tsBtnAjouter")
+        liste.Close()
+        ' The tank is deleted and the plant kept, then the plant is renamed from the list of all plants.
+        mainForm.Bdd1.Tables("Aquarium").Select("numIdAqua=" & numIdAqua)(0)("statut") = "Inactif"
+        liste = Ouvrir("frmPlanteListe")
+        Selectionner(liste, "Cabomba")
+        Quand("FrmPlanteDetail", Sub(f)
+                                     Champ(Of TextBox)(f, "txtNom").Text = "Cabomba rose"
+                                     EnregistrerLaFiche(f)
+                                 End Sub)
+        Cliquer(liste, "tsBtnModifier")
+        Assert.Equal(numIdAqua, Relu("Plante").Select("nom='Cabomba rose'")(0)("numIdAqua").ToString())
     End Sub
 
     <Fact>
@@ -360,9 +413,52 @@ Public Class InventoryTests
             Assert.Contains("AquaSud", File.ReadAllText(Path.Combine(journal, "mailFicheMagasin.php.log")))
             Assert.Single(Relu("Marque").Select("nom='Privee' and statut='Ajouté'"))
             Assert.Single(mainForm.Bdd1.Tables("Magasin").Select("nom='AquaSud'"))
+
+            ' A long record goes in pieces that, decoded and joined, give it back: past 6000 encoded
+            ' characters nothing is lost, and the cut at 2000 falls in no %XX sequence.
+            Dim envoisNourriture = Path.Combine(journal, "mailFicheNourriture.php.log")
+            For Each balises In {700, 1000}
+                Dim fiche = String.Concat(Enumerable.Repeat("<a>", balises))
+                File.Delete(envoisNourriture)
+                FonctionsPrideLio.EnvoiFiche(fiche, "nourriture", "3.24")
+                Assert.Equal(fiche, String.Concat(File.ReadAllLines(envoisNourriture).Select(Function(l) Uri.UnescapeDataString(l.Split("="c, "&"c)(1)))))
+            Next
         Finally
             web.Arreter()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnMagasinNoteEtModifiePartAvecSonNouveauNom()
+        Dim donnees = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim web = DalmeNiaTests.DemarrerServeur(donnees)
+        Try
+            ConstantesCommunes.ENVOI_DONNEES = "True"
+            Dim magasins = Ouvrir("frmMagasinListe")
+            Creer(magasins, "FrmMagasinDetail", "AquaNord", Sub(f) Champ(Of ComboBox)(f, "cbxNotePerso").SelectedItem = "8/10")
+            Selectionner(magasins, "AquaNord")
+            Quand("FrmMagasinDetail", Sub(f)
+                                          Champ(Of TextBox)(f, "txtNom").Text = "Plantes & Poissons"
+                                          EnregistrerLaFiche(f)
+                                      End Sub)
+            Cliquer(magasins, "tsBtnModifier")
+            Dim envois = Net.WebUtility.UrlDecode(File.ReadAllText(Path.Combine(donnees, "www.fiches-aquariophilie.example", "webservices", "mailFicheMagasin.php.log")))
+            Assert.Contains("de AquaNord", envois)
+            Assert.Contains("<Nom>Plantes &amp; Poissons</Nom>", envois)
+        Finally
+            web.Arreter()
+        End Try
+    End Sub
+
+    ' The age of a dead animal runs from its purchase to its death: 1 Feb to 29 Mar is 1 month 28 days.
+    <Theory>
+    <InlineData("frmPoissonListe", "Poisson")>
+    <InlineData("FrmAxolotlListe", "Axolotl")>
+    Public Sub LAgeDUnAnimalMortVaDeLAchatAuDeces(nomListe As String, table As String)
+        Dim numIdAqua = CreerAquarium("Bac", "Autre")
+        Ajoute(table, "numId" & table, 1, "numIdAqua", numIdAqua, "numIdMag", mainForm.Bdd1.Tables("Magasin").Rows(0)("numIdMag"), "nom", "Ancien", "statut", "Mort",
+               "dateAchat", FonctionsCommunes.DateToString(New Date(2021, 2, 1)), "dateDeces", FonctionsCommunes.DateToString(New Date(2021, 3, 29)))
+        Assert.Contains("0A 1M 28J", Lignes(Ouvrir(nomListe, numIdAqua)))
     End Sub
 
     <Fact>

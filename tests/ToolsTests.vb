@@ -68,6 +68,23 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub LElectriciteNeCompteQueLeMaterielEnServiceDansLaPeriode()
+        NouvelleBase()
+        ' 50 W for 10 h a day, in service since last year: the whole period, 364 days, at 0,13 a kWh.
+        Ajoute("Materiel", "numIdMat", 1, "numIdAqua", 1, "type", "Eclairage", "statut", "Actif", "consommation", "50", "dureeUtilisation", "10",
+               "dateUtilisation", FonctionsCommunes.DateToString(New Date(Date.Today.Year - 1, 6, 1)))
+        ' The same lamp put in service next year costs nothing this year.
+        Ajoute("Materiel", "numIdMat", 2, "numIdAqua", 1, "type", "Eclairage", "statut", "Actif", "consommation", "50", "dureeUtilisation", "10",
+               "dateUtilisation", FonctionsCommunes.DateToString(New Date(Date.Today.Year + 1, 2, 1)))
+
+        Dim budget As New FrmBudget With {.inputValeur = "1"}
+        budget.Show()
+        Dim texte = Champ(Of Label)(budget, "lblElecEclairage").Text
+        budget.Close()
+        Assert.StartsWith("Eclairage : 23,66 ", texte)
+    End Sub
+
+    <Fact>
     Public Sub LeMelangeDEauOsmoseeAtteintLeGHSouhaite()
         Dim calcul As New frmCalculEauOsmosee
         calcul.Show()
@@ -134,6 +151,19 @@ Public Class ToolsTests
 
         Assert.Equal("Bac salon", mainForm.Bdd1.Tables("Aquarium").Select("numIdAqua=1")(0)("nom"))
         Assert.True(File.Exists(Path.Combine(ConstantesCommunes.CHEMIN_LOCAL_IMAGES, "1.gif")))
+
+        ' A file that is no backup: the restore fails, says so, and its wait window closes.
+        File.WriteAllText(ConstantesCommunes.CHEMIN_LOCAL_SAUVEGARDE & "00000000 notes", "pas une sauvegarde")
+        restauration = New FrmBackup With {.inputModeOuverture = ConstantesCommunes.MODE_RESTAURATION}
+        restauration.Show()
+        Champ(Of ListBox)(restauration, "lstSauvegardes").SelectedIndex = 0
+        Assert.Equal({"Restauration des données", "Restauration des données"}, EnAcceptantLesMessages(Sub() Champ(Of Button)(restauration, "btnRestaurer").PerformClick()))
+        restauration.Close()
+        Dim chrono = Stopwatch.StartNew()
+        Do While Application.OpenForms.OfType(Of AttenteWnd.FrmAttente)().Any() AndAlso chrono.ElapsedMilliseconds < 3000
+            Application.DoEvents()
+        Loop
+        Assert.Empty(Application.OpenForms.OfType(Of AttenteWnd.FrmAttente)())
     End Sub
 
     <Fact>
@@ -166,8 +196,15 @@ Public Class ToolsTests
         Assert.Equal("Nombre de poissons : 0", Champ(Of Label)(recap, "lblNbPoissons").Text)
 
         Ajoute("Poisson", "numIdPoisson", 1, "numIdAqua", 1, "nomSci", "Paracheirodon innesi", "statut", "Actif")
+        ' Tasks due: the aquarium's own, not the one that follows it of a pump set in no aquarium.
+        Ajoute("Materiel", "numIdMat", 1, "numIdAqua", 0, "nom", "Pompe de réserve", "statut", "Actif")
+        Dim demain = FonctionsCommunes.DateToString(Date.Today.AddDays(1))
+        Ajoute("Entretien", "numIdEntretien", 1, "typeAquaMat", "A", "numIdAqua", 1, "type", "Nettoyage", "date", demain, "statut", "A faire")
+        Ajoute("Entretien", "numIdEntretien", 2, "typeAquaMat", "M", "numIdMat", 1, "numIdAqua", 0, "type", "Nettoyage", "date", demain, "statut", "A faire")
         recap.AfficheDetail()
         Assert.Equal("Nombre de poissons : 1", Champ(Of Label)(recap, "lblNbPoissons").Text)
+        Assert.Contains("Nettoyage", Champ(Of RichTextBox)(recap, "txtEntretiensVenir").Text)
+        Assert.DoesNotContain("Pompe de réserve", Champ(Of RichTextBox)(recap, "txtEntretiensVenir").Text)
 
         ' A note typed in the notepad is saved in blocNotes under the aquarium's id.
         Champ(Of Control)(recap, "UcBlocNotes").Controls.OfType(Of RichTextBox)().First().Text = "Penser au test NO3"
