@@ -104,7 +104,6 @@ Public Class UcInvertebres
         Dim i As Int32 = 0
         Dim temp() As Object = Nothing
         Dim j As Integer
-        Dim invert As Invertebres
 
         InvertebresRechXmlArrayList.Clear()
         For j = 0 To InvertebresXmlArrayList.Count - 1
@@ -118,9 +117,7 @@ Public Class UcInvertebres
                     If (element.nomSci.ToLower.Contains(txtRechercheInvertebres.Text.ToLower) OrElse element.nomCommun.ToLower.Contains(txtRechercheInvertebres.Text.ToLower) OrElse element.type.ToLower.Contains(txtRechercheInvertebres.Text.ToLower) OrElse element.url.ToLower.Contains(txtRechercheInvertebres.Text.ToLower)) Then
                         ReDim Preserve temp(i)
                         temp(i) = element.nomSci
-                        invert = New Invertebres
-                        invert = element
-                        InvertebresRechXmlArrayList.Add(invert)
+                        InvertebresRechXmlArrayList.Add(element)
                         i += 1
                     End If
                 Case Else
@@ -130,9 +127,7 @@ Public Class UcInvertebres
                         If element.type = cbxCriteresInvertebres.SelectedItem.ToString Then
                             ReDim Preserve temp(i)
                             temp(i) = element.nomSci
-                            invert = New Invertebres
-                            invert = element
-                            InvertebresRechXmlArrayList.Add(invert)
+                            InvertebresRechXmlArrayList.Add(element)
                             i += 1
                         End If
 

@@ -230,9 +230,7 @@ Public Class UcPoissons
                         ' Each match is added to objTblTmp and poissonsRechXmlArrayList at the
                         ' same position. List box entry i is therefore
                         ' poissonsRechXmlArrayList(i), which SelectPoisson relies on.
-                        Dim elem As New Poisson
-                        elem = element
-                        Me.poissonsRechXmlArrayList.Add(elem)
+                        Me.poissonsRechXmlArrayList.Add(element)
                         cptList += 1
                     Else
                         ' Common names are tested only when the other fields did not match, so a
@@ -242,9 +240,7 @@ Public Class UcPoissons
                                 If element.NomCommun(cpt2).ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
                                     ReDim Preserve objTblTmp(cptList)
                                     objTblTmp(cptList) = element.NomScientifique
-                                    Dim elem As New Poisson
-                                    elem = element
-                                    Me.poissonsRechXmlArrayList.Add(elem)
+                                    Me.poissonsRechXmlArrayList.Add(element)
                                     cptList += 1
                                     ' Stops at the first matching common name so that a species is
                                     ' not listed several times.
@@ -257,36 +253,28 @@ Public Class UcPoissons
                     If element.NomScientifique.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
-                        Dim elem As New Poisson
-                        elem = element
-                        Me.poissonsRechXmlArrayList.Add(elem)
+                        Me.poissonsRechXmlArrayList.Add(element)
                         cptList += 1
                     End If
                 Case "Description"
                     If element.Description IsNot Nothing AndAlso element.Description.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
-                        Dim elem As New Poisson
-                        elem = element
-                        Me.poissonsRechXmlArrayList.Add(elem)
+                        Me.poissonsRechXmlArrayList.Add(element)
                         cptList += 1
                     End If
                 Case "Comportement"
                     If element.Comportement IsNot Nothing AndAlso element.Comportement.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
-                        Dim elem As New Poisson
-                        elem = element
-                        Me.poissonsRechXmlArrayList.Add(elem)
+                        Me.poissonsRechXmlArrayList.Add(element)
                         cptList += 1
                     End If
                 Case "Reproduction"
                     If element.Reproduction IsNot Nothing AndAlso element.Reproduction.ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
-                        Dim elem As New Poisson
-                        elem = element
-                        Me.poissonsRechXmlArrayList.Add(elem)
+                        Me.poissonsRechXmlArrayList.Add(element)
                         cptList += 1
                     End If
                 Case "Nom Commun"
@@ -295,9 +283,7 @@ Public Class UcPoissons
                             If element.NomCommun(cpt2).ToLower.Contains(txtRecherchePoisson.Text.ToLower) Then
                                 ReDim Preserve objTblTmp(cptList)
                                 objTblTmp(cptList) = element.NomScientifique
-                                Dim elem As New Poisson
-                                elem = element
-                                Me.poissonsRechXmlArrayList.Add(elem)
+                                Me.poissonsRechXmlArrayList.Add(element)
                                 cptList += 1
                                 Exit For
                             End If
@@ -315,9 +301,7 @@ Public Class UcPoissons
                     If element.TempMin IsNot Nothing AndAlso element.TempMax IsNot Nothing AndAlso IsNumeric(element.TempMin) AndAlso IsNumeric(element.TempMax) AndAlso IsNumeric(txtRecherchePoisson.Text) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) >= Convert.ToDecimal(element.TempMin) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) <= Convert.ToDecimal(element.TempMax) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
-                        Dim elem As New Poisson
-                        elem = element
-                        Me.poissonsRechXmlArrayList.Add(elem)
+                        Me.poissonsRechXmlArrayList.Add(element)
                         cptList += 1
                     End If
                 Case "pH"
@@ -326,9 +310,7 @@ Public Class UcPoissons
                     If element.PHMin IsNot Nothing AndAlso element.PHMax IsNot Nothing AndAlso IsNumeric(element.PHMin) AndAlso IsNumeric(element.PHMax) AndAlso IsNumeric(txtRecherchePoisson.Text) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) >= Convert.ToDecimal(element.PHMin) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) <= Convert.ToDecimal(element.PHMax) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
-                        Dim elem As New Poisson
-                        elem = element
-                        Me.poissonsRechXmlArrayList.Add(elem)
+                        Me.poissonsRechXmlArrayList.Add(element)
                         cptList += 1
                     End If
                 Case "GH"
@@ -337,9 +319,7 @@ Public Class UcPoissons
                     If element.GHMin IsNot Nothing AndAlso element.GHMax IsNot Nothing AndAlso IsNumeric(element.GHMin) AndAlso IsNumeric(element.GHMax) AndAlso IsNumeric(txtRecherchePoisson.Text) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) >= Convert.ToDecimal(element.GHMin) AndAlso Convert.ToDecimal(txtRecherchePoisson.Text) <= Convert.ToDecimal(element.GHMax) Then
                         ReDim Preserve objTblTmp(cptList)
                         objTblTmp(cptList) = element.NomScientifique
-                        Dim elem As New Poisson
-                        elem = element
-                        Me.poissonsRechXmlArrayList.Add(elem)
+                        Me.poissonsRechXmlArrayList.Add(element)
                         cptList += 1
                     End If
             End Select
@@ -812,9 +792,7 @@ Public Class UcPoissons
             If found Then
                 ReDim Preserve objTblTmp(cptList)
                 objTblTmp(cptList) = element.NomScientifique
-                Dim elem As New Poisson
-                elem = element
-                Me.poissonsRechXmlArrayList.Add(elem)
+                Me.poissonsRechXmlArrayList.Add(element)
                 cptList += 1
             End If
 

@@ -181,9 +181,7 @@ Public Class ucAlgues
                         ' AlguesRechXmlArrayList.Count; three matches give slots 0 to 2.
                         ReDim Preserve tabAlgueTrouve(cpt2)
                         tabAlgueTrouve(cpt2) = element.Nom
-                        Dim nouvEl As New Algue
-                        nouvEl = element
-                        AlguesRechXmlArrayList.Add(nouvEl)
+                        AlguesRechXmlArrayList.Add(element)
                         cpt2 += 1
                     End If
                 Case "Nom"
@@ -192,9 +190,7 @@ Public Class ucAlgues
                     Else
                         ReDim Preserve tabAlgueTrouve(cpt2)
                         tabAlgueTrouve(cpt2) = element.Nom
-                        Dim nouvEl As New Algue
-                        nouvEl = element
-                        AlguesRechXmlArrayList.Add(nouvEl)
+                        AlguesRechXmlArrayList.Add(element)
                         cpt2 += 1
                     End If
                 Case "Cause"
@@ -203,9 +199,7 @@ Public Class ucAlgues
                     Else
                         ReDim Preserve tabAlgueTrouve(cpt2)
                         tabAlgueTrouve(cpt2) = element.Nom
-                        Dim nouvEl As New Algue
-                        nouvEl = element
-                        AlguesRechXmlArrayList.Add(nouvEl)
+                        AlguesRechXmlArrayList.Add(element)
                         cpt2 += 1
                     End If
                 Case "Description"
@@ -214,18 +208,14 @@ Public Class ucAlgues
                     Else
                         ReDim Preserve tabAlgueTrouve(cpt2)
                         tabAlgueTrouve(cpt2) = element.Nom
-                        Dim nouvEl As New Algue
-                        nouvEl = element
-                        AlguesRechXmlArrayList.Add(nouvEl)
+                        AlguesRechXmlArrayList.Add(element)
                         cpt2 += 1
                     End If
                 Case "Traitement"
                     If element.Traitement.ToLower.Contains(txtRechercheAlgue.Text.ToLower) = True Then
                         ReDim Preserve tabAlgueTrouve(cpt2)
                         tabAlgueTrouve(cpt2) = element.Nom
-                        Dim nouvEl As New Algue
-                        nouvEl = element
-                        AlguesRechXmlArrayList.Add(nouvEl)
+                        AlguesRechXmlArrayList.Add(element)
                         cpt2 += 1
                     End If
             End Select

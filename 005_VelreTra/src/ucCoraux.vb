@@ -109,27 +109,21 @@ Public Class ucCoraux
                         ' matches, which is why AddRange is guarded below.
                         ReDim Preserve tabList(cpt)
                         tabList(cpt) = element.nomSci
-                        Dim element1 As New Coraux
-                        element1 = element
-                        CorauxRechXmlArrayList.Add(element1)
+                        CorauxRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
                 Case "Nom Scientifique"
                     If element.nomSci.ToLower.Contains(txtRechercheCoraux.Text.ToLower) Then
                         ReDim Preserve tabList(cpt)
                         tabList(cpt) = element.nomSci
-                        Dim element2 As New Coraux
-                        element2 = element
-                        CorauxRechXmlArrayList.Add(element2)
+                        CorauxRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
                 Case "Url"
                     If element.url.ToLower.Contains(txtRechercheCoraux.Text.ToLower) Then
                         ReDim Preserve tabList(cpt)
                         tabList(cpt) = element.nomSci
-                        Dim element3 As New Coraux
-                        element3 = element
-                        CorauxRechXmlArrayList.Add(element3)
+                        CorauxRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
             End Select

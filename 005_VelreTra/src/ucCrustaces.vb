@@ -202,7 +202,6 @@ Public Class ucCrustaces
         'Variables déclaration
         Dim j As Integer = 0
         Dim EltstrTab() As Object = Nothing
-        Dim ctsIter As Crustace
 
         'Initialisation des variables
         CrustacesRechXmlArrayList.Clear()
@@ -229,54 +228,42 @@ Public Class ucCrustaces
                         ' matches.
                         ReDim Preserve EltstrTab(j)
                         EltstrTab(j) = eltCrusTmp.NomScientifique
-                        ctsIter = New Crustace
-                        ctsIter = eltCrusTmp
-                        CrustacesRechXmlArrayList.Add(ctsIter)
+                        CrustacesRechXmlArrayList.Add(eltCrusTmp)
                         j += 1
                     End If
                 Case "Nom Scientifique"
                     If eltCrusTmp.NomScientifique.ToLower().Contains(txtRechercheCrustace.Text.ToLower()) Then
                         ReDim Preserve EltstrTab(j)
                         EltstrTab(j) = eltCrusTmp.NomScientifique
-                        ctsIter = New Crustace
-                        ctsIter = eltCrusTmp
-                        CrustacesRechXmlArrayList.Add(ctsIter)
+                        CrustacesRechXmlArrayList.Add(eltCrusTmp)
                         j += 1
                     End If
                 Case "Origine"
                     If eltCrusTmp.Origine.ToLower().Contains(txtRechercheCrustace.Text.ToLower()) Then
                         ReDim Preserve EltstrTab(j)
                         EltstrTab(j) = eltCrusTmp.NomScientifique
-                        ctsIter = New Crustace
-                        ctsIter = eltCrusTmp
-                        CrustacesRechXmlArrayList.Add(ctsIter)
+                        CrustacesRechXmlArrayList.Add(eltCrusTmp)
                         j += 1
                     End If
                 Case "Alimentation"
                     If eltCrusTmp.Alimentation.ToLower().Contains(txtRechercheCrustace.Text.ToLower()) Then
                         ReDim Preserve EltstrTab(j)
                         EltstrTab(j) = eltCrusTmp.NomScientifique
-                        ctsIter = New Crustace
-                        ctsIter = eltCrusTmp
-                        CrustacesRechXmlArrayList.Add(ctsIter)
+                        CrustacesRechXmlArrayList.Add(eltCrusTmp)
                         j += 1
                     End If
                 Case "Reproduction"
                     If eltCrusTmp.Reproduction.ToLower().Contains(txtRechercheCrustace.Text.ToLower()) Then
                         ReDim Preserve EltstrTab(j)
                         EltstrTab(j) = eltCrusTmp.NomScientifique
-                        ctsIter = New Crustace
-                        ctsIter = eltCrusTmp
-                        CrustacesRechXmlArrayList.Add(ctsIter)
+                        CrustacesRechXmlArrayList.Add(eltCrusTmp)
                         j += 1
                     End If
                 Case "Utilité"
                     If eltCrusTmp.Utilite.ToLower().Contains(txtRechercheCrustace.Text.ToLower()) Then
                         ReDim Preserve EltstrTab(j)
                         EltstrTab(j) = eltCrusTmp.NomScientifique
-                        ctsIter = New Crustace
-                        ctsIter = eltCrusTmp
-                        CrustacesRechXmlArrayList.Add(ctsIter)
+                        CrustacesRechXmlArrayList.Add(eltCrusTmp)
                         j += 1
                     End If
                 Case "Particularité"
@@ -284,9 +271,7 @@ Public Class ucCrustaces
                     If eltCrusTmp.Particularite.ToLower().Contains(txtRechercheCrustace.Text.ToLower()) Then
                         ReDim Preserve EltstrTab(j)
                         EltstrTab(j) = eltCrusTmp.NomScientifique
-                        ctsIter = New Crustace
-                        ctsIter = eltCrusTmp
-                        CrustacesRechXmlArrayList.Add(ctsIter)
+                        CrustacesRechXmlArrayList.Add(eltCrusTmp)
                         j += 1
                     End If
             End Select

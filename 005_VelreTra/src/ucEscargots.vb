@@ -155,63 +155,49 @@ Public Class ucEscargots
                         ' matches, which is why the AddRange below is guarded.
                         ReDim Preserve resultatRech(cpt)
                         resultatRech(cpt) = (element.NomScientifique)
-                        Dim escargotTrouve As New Escargot()
-                        escargotTrouve = element
-                        EscargotsRechXmlArrayList.Add(escargotTrouve)
+                        EscargotsRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
                 Case "Nom Scientifique"
                     If element.NomScientifique.ToLower.Contains(txtRechercheEscargot.Text.ToLower) Then
                         ReDim Preserve resultatRech(cpt)
                         resultatRech(cpt) = (element.NomScientifique)
-                        Dim escargotTrouve As New Escargot()
-                        escargotTrouve = element
-                        EscargotsRechXmlArrayList.Add(escargotTrouve)
+                        EscargotsRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
                 Case "Origine"
                     If element.Origine.ToLower.Contains(txtRechercheEscargot.Text.ToLower) Then
                         ReDim Preserve resultatRech(cpt)
                         resultatRech(cpt) = (element.NomScientifique)
-                        Dim escargotTrouve As New Escargot()
-                        escargotTrouve = element
-                        EscargotsRechXmlArrayList.Add(escargotTrouve)
+                        EscargotsRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
                 Case "Respiration"
                     If element.Respiration.ToLower.Contains(txtRechercheEscargot.Text.ToLower) Then
                         ReDim Preserve resultatRech(cpt)
                         resultatRech(cpt) = (element.NomScientifique)
-                        Dim escargotTrouve As New Escargot()
-                        escargotTrouve = element
-                        EscargotsRechXmlArrayList.Add(escargotTrouve)
+                        EscargotsRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
                 Case "Reproduction"
                     If element.Reproduction.ToLower.Contains(txtRechercheEscargot.Text.ToLower) Then
                         ReDim Preserve resultatRech(cpt)
                         resultatRech(cpt) = (element.NomScientifique)
-                        Dim escargotTrouve As New Escargot()
-                        escargotTrouve = element
-                        EscargotsRechXmlArrayList.Add(escargotTrouve)
+                        EscargotsRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
                 Case "Utilité"
                     If element.Utilite.ToLower.Contains(txtRechercheEscargot.Text.ToLower) Then
                         ReDim Preserve resultatRech(cpt)
                         resultatRech(cpt) = (element.NomScientifique)
-                        Dim escargotTrouve As New Escargot()
-                        escargotTrouve = element
-                        EscargotsRechXmlArrayList.Add(escargotTrouve)
+                        EscargotsRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
                 Case "Particularité"
                     If element.Particularite.ToLower.Contains(txtRechercheEscargot.Text.ToLower) Then
                         ReDim Preserve resultatRech(cpt)
                         resultatRech(cpt) = (element.NomScientifique)
-                        Dim escargotTrouve As New Escargot()
-                        escargotTrouve = element
-                        EscargotsRechXmlArrayList.Add(escargotTrouve)
+                        EscargotsRechXmlArrayList.Add(element)
                         cpt += 1
                     End If
             End Select

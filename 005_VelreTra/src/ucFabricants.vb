@@ -190,9 +190,7 @@ Public Class ucFabricants
                         ' entry matches.
                         ReDim Preserve nomFabricant(cpt) 'Réserve une case dans le tableau nomFabricant
                         nomFabricant(cpt) = Element.Nom 'Copie le nom de l'element dans la case ouverte
-                        Dim newFab As New Fabricant
-                        newFab = Element
-                        FabricantsRechXmlArrayList.Add(newFab) 'Ajoute l'element dans la ArrayList de sauvegarde
+                        FabricantsRechXmlArrayList.Add(Element) 'Ajoute l'element dans la ArrayList de sauvegarde
                         cpt = cpt + 1  'incrémente la variable du nombre de case occupée
 
                     End If
@@ -201,9 +199,7 @@ Public Class ucFabricants
 
                         ReDim Preserve nomFabricant(cpt)
                         nomFabricant(cpt) = Element.Nom
-                        Dim newFab As New Fabricant
-                        newFab = Element
-                        FabricantsRechXmlArrayList.Add(newFab)
+                        FabricantsRechXmlArrayList.Add(Element)
                         cpt = cpt + 1
 
                     End If
@@ -213,9 +209,7 @@ Public Class ucFabricants
 
                         ReDim Preserve nomFabricant(cpt)
                         nomFabricant(cpt) = Element.Nom
-                        Dim newFab As New Fabricant
-                        newFab = Element
-                        FabricantsRechXmlArrayList.Add(newFab)
+                        FabricantsRechXmlArrayList.Add(Element)
                         cpt = cpt + 1
 
                     End If
@@ -225,9 +219,7 @@ Public Class ucFabricants
 
                         ReDim Preserve nomFabricant(cpt)
                         nomFabricant(cpt) = Element.Nom
-                        Dim newFab As New Fabricant
-                        newFab = Element
-                        FabricantsRechXmlArrayList.Add(newFab)
+                        FabricantsRechXmlArrayList.Add(Element)
                         cpt = cpt + 1
 
                     End If
@@ -237,9 +229,7 @@ Public Class ucFabricants
 
                         ReDim Preserve nomFabricant(cpt)
                         nomFabricant(cpt) = Element.Nom
-                        Dim newFab As New Fabricant
-                        newFab = Element
-                        FabricantsRechXmlArrayList.Add(newFab)
+                        FabricantsRechXmlArrayList.Add(Element)
                         cpt = cpt + 1
 
                     End If
@@ -249,9 +239,7 @@ Public Class ucFabricants
 
                         ReDim Preserve nomFabricant(cpt)
                         nomFabricant(cpt) = Element.Nom
-                        Dim newFab As New Fabricant
-                        newFab = Element
-                        FabricantsRechXmlArrayList.Add(newFab)
+                        FabricantsRechXmlArrayList.Add(Element)
                         cpt = cpt + 1
 
                     End If
@@ -261,9 +249,7 @@ Public Class ucFabricants
 
                         ReDim Preserve nomFabricant(cpt)
                         nomFabricant(cpt) = Element.Nom
-                        Dim newFab As New Fabricant
-                        newFab = Element
-                        FabricantsRechXmlArrayList.Add(newFab)
+                        FabricantsRechXmlArrayList.Add(Element)
                         cpt = cpt + 1
 
                     End If

@@ -150,11 +150,7 @@ Public Class ucLivres
                         'OUI --------------------
                         ReDim Preserve lstStr(j)
                         lstStr(j) = unLivre.Titre
-                        Dim unLivre2 As New Livre
-                        ' The entry added is the same Livre instance as in the full catalogue, not
-                        ' a copy.
-                        unLivre2 = unLivre
-                        LivresRechXmlArrayList.Add(unLivre2)
+                        LivresRechXmlArrayList.Add(unLivre)
                         j += 1
 
                     End If
@@ -164,9 +160,7 @@ Public Class ucLivres
                         'OUI --------------------
                         ReDim Preserve lstStr(j)
                         lstStr(j) = unLivre.Titre
-                        Dim unLivre2 As New Livre
-                        unLivre2 = unLivre
-                        LivresRechXmlArrayList.Add(unLivre2)
+                        LivresRechXmlArrayList.Add(unLivre)
                         j += 1
                     End If
 
@@ -176,9 +170,7 @@ Public Class ucLivres
                         ReDim Preserve lstStr(j)
                         ' The list always shows the title, even when matching on another field.
                         lstStr(j) = unLivre.Titre
-                        Dim unLivre2 As New Livre
-                        unLivre2 = unLivre
-                        LivresRechXmlArrayList.Add(unLivre2)
+                        LivresRechXmlArrayList.Add(unLivre)
                         j += 1
                     End If
 
@@ -187,9 +179,7 @@ Public Class ucLivres
                         'OUI --------------------
                         ReDim Preserve lstStr(j)
                         lstStr(j) = unLivre.Titre
-                        Dim unLivre2 As New Livre
-                        unLivre2 = unLivre
-                        LivresRechXmlArrayList.Add(unLivre2)
+                        LivresRechXmlArrayList.Add(unLivre)
                         j += 1
                     End If
 
@@ -198,9 +188,7 @@ Public Class ucLivres
                         'OUI --------------------
                         ReDim Preserve lstStr(j)
                         lstStr(j) = unLivre.Titre
-                        Dim unLivre2 As New Livre
-                        unLivre2 = unLivre
-                        LivresRechXmlArrayList.Add(unLivre2)
+                        LivresRechXmlArrayList.Add(unLivre)
                         j += 1
                     End If
 
@@ -209,9 +197,7 @@ Public Class ucLivres
                         'OUI --------------------
                         ReDim Preserve lstStr(j)
                         lstStr(j) = unLivre.Titre
-                        Dim unLivre2 As New Livre
-                        unLivre2 = unLivre
-                        LivresRechXmlArrayList.Add(unLivre2)
+                        LivresRechXmlArrayList.Add(unLivre)
                         j += 1
                     End If
 
@@ -220,9 +206,7 @@ Public Class ucLivres
                         'OUI --------------------
                         ReDim Preserve lstStr(j)
                         lstStr(j) = unLivre.Titre
-                        Dim unLivre2 As New Livre
-                        unLivre2 = unLivre
-                        LivresRechXmlArrayList.Add(unLivre2)
+                        LivresRechXmlArrayList.Add(unLivre)
 
                         j += 1
 

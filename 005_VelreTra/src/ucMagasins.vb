@@ -132,9 +132,7 @@ Public Class ucMagasins
                         ' matches, which is why the list is only filled when it is not Nothing.
                         ReDim Preserve ObjetArray(compteurElement)
                         ObjetArray(compteurElement) = element.Nom
-                        Dim tmpElement As New Magasin
-                        tmpElement = element
-                        MagasinsRechXmlArrayList.Add(tmpElement)
+                        MagasinsRechXmlArrayList.Add(element)
                         compteurElement += 1
                     End If
 
@@ -143,9 +141,7 @@ Public Class ucMagasins
 
                         ReDim Preserve ObjetArray(compteurElement)
                         ObjetArray(compteurElement) = element.Nom
-                        Dim tmpElement As New Magasin
-                        tmpElement = element
-                        MagasinsRechXmlArrayList.Add(tmpElement)
+                        MagasinsRechXmlArrayList.Add(element)
                         compteurElement += 1
                     End If
                 Case "Adresse1"
@@ -153,9 +149,7 @@ Public Class ucMagasins
 
                         ReDim Preserve ObjetArray(compteurElement)
                         ObjetArray(compteurElement) = element.Nom
-                        Dim tmpElement As New Magasin
-                        tmpElement = element
-                        MagasinsRechXmlArrayList.Add(tmpElement)
+                        MagasinsRechXmlArrayList.Add(element)
                         compteurElement += 1
                     End If
                 Case "Adresse2"
@@ -163,9 +157,7 @@ Public Class ucMagasins
 
                         ReDim Preserve ObjetArray(compteurElement)
                         ObjetArray(compteurElement) = element.Nom
-                        Dim tmpElement As New Magasin
-                        tmpElement = element
-                        MagasinsRechXmlArrayList.Add(tmpElement)
+                        MagasinsRechXmlArrayList.Add(element)
                         compteurElement += 1
                     End If
                 Case "Ville"
@@ -173,9 +165,7 @@ Public Class ucMagasins
 
                         ReDim Preserve ObjetArray(compteurElement)
                         ObjetArray(compteurElement) = element.Nom
-                        Dim tmpElement As New Magasin
-                        tmpElement = element
-                        MagasinsRechXmlArrayList.Add(tmpElement)
+                        MagasinsRechXmlArrayList.Add(element)
                         compteurElement += 1
                     End If
                 Case "Pays"
@@ -183,9 +173,7 @@ Public Class ucMagasins
 
                         ReDim Preserve ObjetArray(compteurElement)
                         ObjetArray(compteurElement) = element.Nom
-                        Dim tmpElement As New Magasin
-                        tmpElement = element
-                        MagasinsRechXmlArrayList.Add(tmpElement)
+                        MagasinsRechXmlArrayList.Add(element)
                         compteurElement += 1
                     End If
                 Case "VPC"
@@ -193,9 +181,7 @@ Public Class ucMagasins
 
                         ReDim Preserve ObjetArray(compteurElement)
                         ObjetArray(compteurElement) = element.Nom
-                        Dim tmpElement As New Magasin
-                        tmpElement = element
-                        MagasinsRechXmlArrayList.Add(tmpElement)
+                        MagasinsRechXmlArrayList.Add(element)
                         compteurElement += 1
                     End If
             End Select

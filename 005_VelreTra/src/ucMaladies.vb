@@ -177,9 +177,7 @@ Public Class ucMaladies
                         ' which the check before AddRange relies on.
                         ReDim Preserve maladieAjAr(0 To compteur)
                         maladieAjAr(compteur) = maladieCourante.Nom
-                        Dim mal As New Maladie
-                        mal = maladieCourante
-                        MaladiesRechXmlArrayList.Add(mal)
+                        MaladiesRechXmlArrayList.Add(maladieCourante)
                         compteur = compteur + 1
                     End If
 
@@ -187,9 +185,7 @@ Public Class ucMaladies
                     If maladieCourante.Nom.ToLower.Contains(txtRechercheMaladie.Text.ToLower) Then
                         ReDim Preserve maladieAjAr(0 To compteur)
                         maladieAjAr(compteur) = maladieCourante.Nom
-                        Dim mal As New Maladie
-                        mal = maladieCourante
-                        MaladiesRechXmlArrayList.Add(mal)
+                        MaladiesRechXmlArrayList.Add(maladieCourante)
                         compteur = compteur + 1
                     End If
 
@@ -197,9 +193,7 @@ Public Class ucMaladies
                     If maladieCourante.Cause.ToLower.Contains(txtRechercheMaladie.Text.ToLower) Then
                         ReDim Preserve maladieAjAr(0 To compteur)
                         maladieAjAr(compteur) = maladieCourante.Nom
-                        Dim mal As New Maladie
-                        mal = maladieCourante
-                        MaladiesRechXmlArrayList.Add(mal)
+                        MaladiesRechXmlArrayList.Add(maladieCourante)
                         compteur = compteur + 1
                     End If
 
@@ -207,9 +201,7 @@ Public Class ucMaladies
                     If maladieCourante.Symptome.ToLower.Contains(txtRechercheMaladie.Text.ToLower) Then
                         ReDim Preserve maladieAjAr(0 To compteur)
                         maladieAjAr(compteur) = maladieCourante.Nom
-                        Dim mal As New Maladie
-                        mal = maladieCourante
-                        MaladiesRechXmlArrayList.Add(mal)
+                        MaladiesRechXmlArrayList.Add(maladieCourante)
                         compteur = compteur + 1
                     End If
 
@@ -217,9 +209,7 @@ Public Class ucMaladies
                     If maladieCourante.Effet.ToLower.Contains(txtRechercheMaladie.Text.ToLower) Then
                         ReDim Preserve maladieAjAr(0 To compteur)
                         maladieAjAr(compteur) = maladieCourante.Nom
-                        Dim mal As New Maladie
-                        mal = maladieCourante
-                        MaladiesRechXmlArrayList.Add(mal)
+                        MaladiesRechXmlArrayList.Add(maladieCourante)
                         compteur = compteur + 1
                     End If
 
@@ -227,9 +217,7 @@ Public Class ucMaladies
                     If maladieCourante.Traitement.ToLower.Contains(txtRechercheMaladie.Text.ToLower) Then
                         ReDim Preserve maladieAjAr(0 To compteur)
                         maladieAjAr(compteur) = maladieCourante.Nom
-                        Dim mal As New Maladie
-                        mal = maladieCourante
-                        MaladiesRechXmlArrayList.Add(mal)
+                        MaladiesRechXmlArrayList.Add(maladieCourante)
                         compteur = compteur + 1
                     End If
             End Select

@@ -199,12 +199,8 @@ Public Class ucNourritures
                         ' The list box only shows names. The food itself is found again by its
                         ' index in NourrituresRechXmlArrayList.
                         lstNourrituresFiltrees(i) = ncfXmlArrayList.Nom
-                        Dim ncf As New Nourriture
-                        ' The new Nourriture is replaced at once. The entry stored is the same
-                        ' object held in NourrituresXmlArrayList, not a copy.
-                        ncf = ncfXmlArrayList
                         'Ajout  de l'Nourriture dans la liste des recherches
-                        NourrituresRechXmlArrayList.Add(ncf)
+                        NourrituresRechXmlArrayList.Add(ncfXmlArrayList)
                         i += 1
 
                     End If
@@ -214,10 +210,8 @@ Public Class ucNourritures
                         'Construction du tableau respectant les critères de recherche
                         ReDim Preserve lstNourrituresFiltrees(i)
                         lstNourrituresFiltrees(i) = ncfXmlArrayList.Nom
-                        Dim ncf As New Nourriture
-                        ncf = ncfXmlArrayList
                         'Ajout  de l'Nourriture dans la liste des recherches
-                        NourrituresRechXmlArrayList.Add(ncf)
+                        NourrituresRechXmlArrayList.Add(ncfXmlArrayList)
                         i += 1
 
                     End If

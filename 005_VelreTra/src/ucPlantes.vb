@@ -278,9 +278,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
                         cpt += 1
 
                     ElseIf tmpPlante.NomCommun Is Nothing Then
@@ -295,9 +293,7 @@ Public Class ucPlantes
                                 'ajout du critere
                                 ReDim Preserve listPlante(cpt)
                                 listPlante(cpt) = tmpPlante.NomScientifique
-                                Dim tmpPlanteADD As New Plante
-                                tmpPlanteADD = tmpPlante
-                                PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                                PlantesRechXmlArrayList.Add(tmpPlante)
                                 cpt += 1
                                 Exit For
                             End If
@@ -313,9 +309,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
                         cpt += 1
 
                     End If
@@ -329,9 +323,7 @@ Public Class ucPlantes
                                 'ajout du critere
                                 ReDim Preserve listPlante(cpt)
                                 listPlante(cpt) = tmpPlante.NomScientifique
-                                Dim tmpPlanteADD As New Plante
-                                tmpPlanteADD = tmpPlante
-                                PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                                PlantesRechXmlArrayList.Add(tmpPlante)
 
                                 cpt += 1
                                 Exit For
@@ -346,9 +338,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
 
                         cpt += 1
                     End If
@@ -358,9 +348,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
 
                         cpt += 1
                     End If
@@ -370,9 +358,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
 
                         cpt += 1
                     End If
@@ -382,9 +368,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
 
                         cpt += 1
                     End If
@@ -394,9 +378,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
 
                         cpt += 1
                     End If
@@ -406,9 +388,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
 
                         cpt += 1
                     End If
@@ -418,9 +398,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
 
                         cpt += 1
                     End If
@@ -430,9 +408,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
 
                         cpt += 1
                     End If
@@ -458,9 +434,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
                         cpt += 1
                     End If
 
@@ -479,9 +453,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
                         cpt += 1
                     End If
 
@@ -500,9 +472,7 @@ Public Class ucPlantes
                         'ajout du critere
                         ReDim Preserve listPlante(cpt)
                         listPlante(cpt) = tmpPlante.NomScientifique
-                        Dim tmpPlanteADD As New Plante
-                        tmpPlanteADD = tmpPlante
-                        PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                        PlantesRechXmlArrayList.Add(tmpPlante)
                         cpt += 1
                     End If
 
@@ -977,9 +947,7 @@ Public Class ucPlantes
                 ' free index.
                 ReDim Preserve listPlante(cpt)
                 listPlante(cpt) = tmpPlante.NomScientifique
-                Dim tmpPlanteADD As New Plante
-                tmpPlanteADD = tmpPlante
-                PlantesRechXmlArrayList.Add(tmpPlanteADD)
+                PlantesRechXmlArrayList.Add(tmpPlante)
                 cpt += 1
 
             End If

@@ -105,9 +105,7 @@ Public Class UcProduits
                         ' matches, which leaves the list empty.
                         ReDim Preserve mots(i)
                         mots(i) = pdt.Nom
-                        Dim produitRech As New Produit
-                        produitRech = pdt
-                        ProduitsRechXmlArrayList.Add(produitRech)
+                        ProduitsRechXmlArrayList.Add(pdt)
                         i += 1
                     End If
 
@@ -115,9 +113,7 @@ Public Class UcProduits
                     If pdt.Nom.ToLower().Contains(txtRechercheProduit.Text.ToLower()) Then
                         ReDim Preserve mots(i)
                         mots(i) = pdt.Nom
-                        Dim produitRech As New Produit
-                        produitRech = pdt
-                        ProduitsRechXmlArrayList.Add(produitRech)
+                        ProduitsRechXmlArrayList.Add(pdt)
                         i += 1
                     End If
 
@@ -125,9 +121,7 @@ Public Class UcProduits
                     If pdt.Fabricant.ToLower().Contains(txtRechercheProduit.Text.ToLower()) Then
                         ReDim Preserve mots(i)
                         mots(i) = pdt.Nom
-                        Dim produitRech As New Produit
-                        produitRech = pdt
-                        ProduitsRechXmlArrayList.Add(produitRech)
+                        ProduitsRechXmlArrayList.Add(pdt)
                         i += 1
                     End If
 
@@ -135,9 +129,7 @@ Public Class UcProduits
                     If pdt.Categorie.ToLower().Contains(txtRechercheProduit.Text.ToLower()) Then
                         ReDim Preserve mots(i)
                         mots(i) = pdt.Nom
-                        Dim produitRech As New Produit
-                        produitRech = pdt
-                        ProduitsRechXmlArrayList.Add(produitRech)
+                        ProduitsRechXmlArrayList.Add(pdt)
                         i += 1
                     End If
 
@@ -145,9 +137,7 @@ Public Class UcProduits
                     If pdt.Description.ToLower().Contains(txtRechercheProduit.Text.ToLower()) Then
                         ReDim Preserve mots(i)
                         mots(i) = pdt.Nom
-                        Dim produitRech As New Produit
-                        produitRech = pdt
-                        ProduitsRechXmlArrayList.Add(produitRech)
+                        ProduitsRechXmlArrayList.Add(pdt)
                         i += 1
                     End If
 
