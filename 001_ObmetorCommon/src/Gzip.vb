@@ -130,7 +130,6 @@ Public Class Gzip
 
             compressed.Close()
             compressed = Nothing
-            Destination = String.Empty
             Destination = Encoding.GetEncoding(1252).GetString(decompresse.GetBuffer(), 0, CInt(decompresse.Length))
             Return True
 

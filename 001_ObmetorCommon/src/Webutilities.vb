@@ -98,7 +98,6 @@ Public Class WebUtilities
 
                 EndIndex = html.IndexOf(Chr(34) & " width=", firstIndex)
                 If EndIndex = -1 Then Exit While
-                imageToAdd = String.Empty
                 imageToAdd = html.Substring(firstIndex, EndIndex - firstIndex)
 
                 imageUrls.Add("http://" + imageToAdd.Substring(imageToAdd.LastIndexOf(":") + 1, imageToAdd.Length - imageToAdd.LastIndexOf(":") - 1))
@@ -138,7 +137,6 @@ Public Class WebUtilities
 
                 EndIndex = html.IndexOf(Chr(34) & " width=", firstIndex)
                 If EndIndex = -1 Then Exit While
-                imageToAdd = String.Empty
                 imageToAdd = html.Substring(firstIndex, EndIndex - firstIndex)
 
                 imageUrls.Add("http://" + imageToAdd.Substring(imageToAdd.LastIndexOf(":") + 1, imageToAdd.Length - imageToAdd.LastIndexOf(":") - 1))

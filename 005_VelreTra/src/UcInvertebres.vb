@@ -41,7 +41,6 @@ Public Class UcInvertebres
                     ' nomSci must be set before Start, because RechercheImage reads it from this
                     ' field.
                     nomSci = invert.nomSci
-                    imgThread = Nothing
                     imgThread = New Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If
@@ -55,7 +54,6 @@ Public Class UcInvertebres
                     PictureBox.Image = My.Resources.chargement
                     PictureBox.Refresh()
                     nomSci = invert.nomSci
-                    imgThread = Nothing
                     imgThread = New Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If

@@ -64,7 +64,6 @@ Public Class UcPoissons
                     nomSci = element.NomScientifique
 
                     ' Démarrage du Thread de recherche image
-                    imgThread = Nothing
                     imgThread = New System.Threading.Thread(AddressOf Me.RechercheImage)
                     imgThread.SetApartmentState(ApartmentState.STA)
                     imgThread.Start()
@@ -102,7 +101,6 @@ Public Class UcPoissons
                     nomSci = element.NomScientifique
 
                     ' Démarrage du Thread de recherche image
-                    imgThread = Nothing
                     imgThread = New System.Threading.Thread(AddressOf Me.RechercheImage)
                     imgThread.SetApartmentState(ApartmentState.STA)
                     imgThread.Start()

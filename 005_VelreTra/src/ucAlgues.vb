@@ -57,7 +57,6 @@ Public Class ucAlgues
                     nomSci = element.Nom
                     ' Dropping the reference does not stop a thread already running, but that
                     ' thread no longer changes the picture.
-                    imgThread = Nothing
                     imgThread = New Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If
@@ -79,7 +78,6 @@ Public Class ucAlgues
                     PictureBox.Image = My.Resources.chargement
                     PictureBox.Refresh()
                     nomSci = element.Nom
-                    imgThread = Nothing
                     imgThread = New Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If

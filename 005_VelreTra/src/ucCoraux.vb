@@ -38,7 +38,6 @@ Public Class ucCoraux
                     PictureBox.Refresh()
                     ' The worker thread reads nomSci, so it must be set before Start.
                     Me.nomSci = element.nomSci
-                    imgThread = Nothing
                     imgThread = New Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If
@@ -54,7 +53,6 @@ Public Class ucCoraux
                     PictureBox.Image = My.Resources.Resources.chargement
                     PictureBox.Refresh()
                     Me.nomSci = element.nomSci
-                    imgThread = Nothing
                     imgThread = New Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If

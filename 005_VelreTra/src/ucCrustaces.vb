@@ -70,7 +70,6 @@ Public Class ucCrustaces
                     nomSci = EltCrustace.NomScientifique
                     ' A new thread is started for every selection. nomSci must be set before
                     ' Start, since the thread reads it.
-                    imgThread = Nothing
                     imgThread = New Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If
@@ -88,7 +87,6 @@ Public Class ucCrustaces
                     PictureBox.Image = My.Resources.chargement
                     PictureBox.Refresh()
                     nomSci = EltCrustace.NomScientifique
-                    imgThread = Nothing
                     imgThread = New Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If

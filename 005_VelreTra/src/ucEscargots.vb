@@ -53,7 +53,6 @@ Public Class ucEscargots
                     PictureBox.Refresh()
                     ' The worker reads nomSci, so it must be assigned before Start.
                     nomSci = element.NomScientifique
-                    imgThread = Nothing
                     imgThread = New Thread(New ThreadStart(AddressOf RechercheImage))
                     imgThread.Start()
                 End If
@@ -72,7 +71,6 @@ Public Class ucEscargots
                     PictureBox.Image = My.Resources.chargement
                     PictureBox.Refresh()
                     nomSci = element.NomScientifique
-                    imgThread = Nothing
                     imgThread = New Thread(New ThreadStart(AddressOf RechercheImage))
                     imgThread.Start()
                 End If

@@ -51,7 +51,6 @@ Public Class ucMaladies
 
                     'recherche d'une image
                     nomSci = "poisson" & " " & maladieChoisie.Nom
-                    imgThread = Nothing
                     imgThread = New System.Threading.Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If
@@ -75,7 +74,6 @@ Public Class ucMaladies
 
                     'recherche d'une image
                     nomSci = "poisson" & " " & maladieChoisie.Nom
-                    imgThread = Nothing
                     imgThread = New System.Threading.Thread(AddressOf RechercheImage)
                     imgThread.Start()
                 End If

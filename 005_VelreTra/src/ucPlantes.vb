@@ -125,7 +125,6 @@ Public Class ucPlantes
 
 
                 nomSci = tmpPlante.NomScientifique
-                imgThread = Nothing
                 imgThread = New Thread(New ThreadStart(AddressOf RechercheImage))
                 imgThread.Start()
 

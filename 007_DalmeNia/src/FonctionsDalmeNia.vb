@@ -308,7 +308,6 @@ Public Class FonctionsDalmeNia
                 posFin = htmlgoogle.IndexOf(""" width=", posDebut)
                 If posFin = -1 Then Exit Do
 
-                image = String.Empty
                 image = htmlgoogle.Substring(posDebut, posFin - posDebut)
                 lstImages.Add("http://" + image.Substring(image.LastIndexOf(":") + 1, image.Length - image.LastIndexOf(":") - 1))
                 Application.DoEvents()
@@ -440,7 +439,6 @@ Public Class FonctionsDalmeNia
                     End If
 
                     If posFin <> -1 Then
-                        image = String.Empty
                         image = htmlgoogle.Substring(posDebut, posFin - posDebut)
                         lstImages.Add(image)
                     End If
