@@ -73,11 +73,11 @@ Public Class MainForm
                 ' room temperature) factor applies to the whole sum. With the default
                 ' 100×40×40 tank at 26/20 °C: (80 + 32 + 80) × 0.36 = 69.12, which
                 ' Plafond turns into 75.
-                Me.txtResPuissanceWatt.Text = Plafond(((((Me.numLongueur.Value / 10) * (Me.numHauteur.Value / 10) * 2) + ((Me.numLargeur.Value / 10) * (Me.numHauteur.Value / 10) * 2)) + (((Me.numLongueur.Value / 10) * (Me.numLargeur.Value / 10) * 2))) * 0.06 * (CDec(Me.numTempAqua.Value) - CDec(Me.numTempPiece.Value)), 25)
+                Me.txtResPuissanceWatt.Text = Plafond(((((Me.numLongueur.Value / 10) * (Me.numHauteur.Value / 10) * 2) + ((Me.numLargeur.Value / 10) * (Me.numHauteur.Value / 10) * 2)) + (((Me.numLongueur.Value / 10) * (Me.numLargeur.Value / 10) * 2))) * 0.06 * (Me.numTempAqua.Value - Me.numTempPiece.Value), 25)
             Else
                 ' With a lid and the same defaults: (80 + 32 × 2) × 0.36 = 51.84, rounded up to
                 ' 75.
-                Me.txtResPuissanceWatt.Text = Plafond(((((Me.numLongueur.Value / 10) * (Me.numLargeur.Value / 10) * 2)) + (((Me.numLargeur.Value / 10) * (Me.numHauteur.Value / 10) * 2) * 2)) * 0.06 * (CDec(Me.numTempAqua.Value) - CDec(Me.numTempPiece.Value)), 25)
+                Me.txtResPuissanceWatt.Text = Plafond(((((Me.numLongueur.Value / 10) * (Me.numLargeur.Value / 10) * 2)) + (((Me.numLargeur.Value / 10) * (Me.numHauteur.Value / 10) * 2) * 2)) * 0.06 * (Me.numTempAqua.Value - Me.numTempPiece.Value), 25)
             End If
 
 
@@ -85,7 +85,7 @@ Public Class MainForm
             Me.txtPoidsGravier.Text = (((Me.numLongueur.Value * Me.numLargeur.Value * Me.numHauteurGravier.Value) / 1000) * 1.5).ToString
 
             'POIDS TOTAL (Densité du verre = 2.5)
-            Me.txtPoidsTotal.Text = ((((Me.numLongueur.Value / 100 * Me.numLargeur.Value / 100) + ((2 * Me.numLargeur.Value) / 100 * Me.numHauteur.Value / 100) + ((2 * Me.numLongueur.Value) / 100 * Me.numHauteur.Value / 100)) * 2.5 * CDec(Me.numEpaisseurVerre.Value)) + CDec(Me.numPoidsDeco.Value) + CDbl(Me.txtPoidsGravier.Text) + CDbl(Me.txtResVolumeUtile.Text)).ToString
+            Me.txtPoidsTotal.Text = ((((Me.numLongueur.Value / 100 * Me.numLargeur.Value / 100) + ((2 * Me.numLargeur.Value) / 100 * Me.numHauteur.Value / 100) + ((2 * Me.numLongueur.Value) / 100 * Me.numHauteur.Value / 100)) * 2.5 * Me.numEpaisseurVerre.Value) + Me.numPoidsDeco.Value + CDbl(Me.txtPoidsGravier.Text) + CDbl(Me.txtResVolumeUtile.Text)).ToString
 
 
         Catch ex As Exception
@@ -112,7 +112,7 @@ Public Class MainForm
 
         ' The 25 % margin is added to the already rounded minimum and then rounded up again:
         ' 150 W becomes 187.5, shown as 200.
-        Me.TextBoxResume.Text &= "Pour ce qui est de la résistance chauffante, il faudra acheter une résistance d'au moins " & Me.txtResPuissanceWatt.Text & " Watts mais il est toujours bon de rajouter 25% de marge, ce qui donnerait une résistance de " & Plafond(((PuissanceReel * 125) / 100), 25).ToString & " Watts. (le nombre de Watts des résistances étant toujours un multiple de 25)"
+        Me.TextBoxResume.Text &= "Pour ce qui est de la résistance chauffante, il faudra acheter une résistance d'au moins " & Me.txtResPuissanceWatt.Text & " Watts mais il est toujours bon de rajouter 25% de marge, ce qui donnerait une résistance de " & Plafond(((PuissanceReel * 125) / 100), 25) & " Watts. (le nombre de Watts des résistances étant toujours un multiple de 25)"
     End Sub
 
 #End Region

@@ -151,13 +151,13 @@ Public Class UcInvertebres
         ' and underlined.
         richText.SelectionLength = Len("Nom Scientifique :")
         ' GraphicsUnit.Pixel makes 14 a pixel size, not points.
-        richText.SelectionFont = New Font("Microsoft Sans Serif", 14, CType(System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.FontStyle), CType(GraphicsUnit.Pixel, System.Drawing.GraphicsUnit))
+        richText.SelectionFont = New Font("Microsoft Sans Serif", 14, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Pixel)
         richText.SelectionColor = Color.Blue
         ' Moves the selection past the label before switching to the 12-pixel regular black style
         ' for the value.
         richText.SelectionStart += richText.SelectionLength
         richText.SelectionLength = 0
-        richText.SelectionFont = New Font("Microsoft Sans Serif", 12, CType(System.Drawing.FontStyle.Regular, System.Drawing.FontStyle), CType(GraphicsUnit.Pixel, System.Drawing.GraphicsUnit))
+        richText.SelectionFont = New Font("Microsoft Sans Serif", 12, FontStyle.Regular, GraphicsUnit.Pixel)
         richText.SelectionColor = Color.Black
         If element.nomSci IsNot Nothing Then
             Me.richText.AppendText(element.nomSci)
@@ -171,11 +171,11 @@ Public Class UcInvertebres
         Me.richText.AppendText("Nom Commun : ")
         richText.SelectionStart = richText.Find("Nom Commun : ")
         richText.SelectionLength = Len("Nom Commun :")
-        richText.SelectionFont = New Font("Microsoft Sans Serif", 14, CType(System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.FontStyle), CType(GraphicsUnit.Pixel, System.Drawing.GraphicsUnit))
+        richText.SelectionFont = New Font("Microsoft Sans Serif", 14, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Pixel)
         richText.SelectionColor = Color.Blue
         richText.SelectionStart += richText.SelectionLength
         richText.SelectionLength = 0
-        richText.SelectionFont = New Font("Microsoft Sans Serif", 12, CType(System.Drawing.FontStyle.Regular, System.Drawing.FontStyle), CType(GraphicsUnit.Pixel, System.Drawing.GraphicsUnit))
+        richText.SelectionFont = New Font("Microsoft Sans Serif", 12, FontStyle.Regular, GraphicsUnit.Pixel)
         richText.SelectionColor = Color.Black
         If element.nomCommun IsNot Nothing Then
             Me.richText.AppendText(element.nomCommun)
@@ -188,11 +188,11 @@ Public Class UcInvertebres
         Me.richText.AppendText("Type : ")
         richText.SelectionStart = richText.Find("Type : ")
         richText.SelectionLength = Len("Type :")
-        richText.SelectionFont = New Font("Microsoft Sans Serif", 14, CType(System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.FontStyle), CType(GraphicsUnit.Pixel, System.Drawing.GraphicsUnit))
+        richText.SelectionFont = New Font("Microsoft Sans Serif", 14, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Pixel)
         richText.SelectionColor = Color.Blue
         richText.SelectionStart += richText.SelectionLength
         richText.SelectionLength = 0
-        richText.SelectionFont = New Font("Microsoft Sans Serif", 12, CType(System.Drawing.FontStyle.Regular, System.Drawing.FontStyle), CType(GraphicsUnit.Pixel, System.Drawing.GraphicsUnit))
+        richText.SelectionFont = New Font("Microsoft Sans Serif", 12, FontStyle.Regular, GraphicsUnit.Pixel)
         richText.SelectionColor = Color.Black
         If element.type IsNot Nothing Then
             Me.richText.AppendText(element.type)

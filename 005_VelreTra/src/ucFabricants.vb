@@ -170,7 +170,7 @@ Public Class ucFabricants
             ' A criterion must be selected in the combo box before this runs, because SelectedItem
             ' is read without a check. The case labels must match the designer items exactly: Nom,
             ' Adresse1, Adresse2, Ville, Pays, Produits and Tous.
-            Select Case CType(cbxCriteresFabricant.SelectedItem.ToString, String) 'Controle l'utilisation du modele de tri
+            Select Case cbxCriteresFabricant.SelectedItem.ToString 'Controle l'utilisation du modele de tri
                 ' "Tous" also searches CodePostal, Telephone, Fax and URL. None of these has its
                 ' own entry in the combo box.
                 Case "Tous"  'Recherche depuis  Tous les champs
