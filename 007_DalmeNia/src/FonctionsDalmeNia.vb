@@ -26,7 +26,7 @@ Public Class FonctionsDalmeNia
             End Using
         End Using
     End Function
-    Public Shared Function VerifyMd3Hash(hash1 As String, hash2 As String) As Boolean
+    Public Shared Function VerifyMd5Hash(hash1 As String, hash2 As String) As Boolean
         ' Create a StringComparer an compare the hashes.
         Dim comparer As StringComparer = StringComparer.OrdinalIgnoreCase
 
@@ -101,7 +101,7 @@ Public Class FonctionsDalmeNia
                         argument = "TOUT" OrElse argument = String.Empty Then
 
                         If File.Exists(chemin_installation & Path.DirectorySeparatorChar & nomFichier) Then
-                            If Not FonctionsDalmeNia.VerifyMd3Hash(GetMd5Hash(chemin_installation + Path.DirectorySeparatorChar + nomFichier), md5Fichier) Then
+                            If Not FonctionsDalmeNia.VerifyMd5Hash(GetMd5Hash(chemin_installation + Path.DirectorySeparatorChar + nomFichier), md5Fichier) Then
                                 lstFichierATelecharger.Add(nomFichier)
                                 If demarrage Then
                                     Exit For
@@ -215,7 +215,7 @@ Public Class FonctionsDalmeNia
                         argument = "TOUT" OrElse argument = String.Empty Then
 
                         If File.Exists(chemin_installation & Path.DirectorySeparatorChar & nomFichier) Then
-                            If Not FonctionsDalmeNia.VerifyMd3Hash(GetMd5Hash(chemin_installation + Path.DirectorySeparatorChar + nomFichier), md5Fichier) Then
+                            If Not FonctionsDalmeNia.VerifyMd5Hash(GetMd5Hash(chemin_installation + Path.DirectorySeparatorChar + nomFichier), md5Fichier) Then
                                 lstFichierATelecharger.Add(nomFichier)
                                 If demarrage Then
                                     Exit For
