@@ -63,24 +63,24 @@ Public Class ucCoraux
     End Sub
 
     Public Sub ChargerFichierCoraux()
-        Dim munixml As New XmlDocument
+        Dim xmlDoc As New XmlDocument
         ' An empty string means the resource could not be read. The list is then left as it was.
         Dim xmlLoad As String = Database.ChargerRessouce(ConstantesCommunes.FICHIER_DATABASE, "Obmetor.Database.Coraux.xml.gzip")
         If xmlLoad <> String.Empty Then
-            munixml.LoadXml(xmlLoad)
-            Dim Listes As XmlNodeList = munixml.GetElementsByTagName("coraux")
+            xmlDoc.LoadXml(xmlLoad)
+            Dim Listes As XmlNodeList = xmlDoc.GetElementsByTagName("coraux")
             Dim element As New Coraux
             ' Each "coraux" node becomes one element. Child names match ignoring case, and unknown
             ' children are ignored.
             For Each Liste As XmlNode In Listes
-                Dim listeproduit As XmlNodeList = Liste.ChildNodes
+                Dim champs As XmlNodeList = Liste.ChildNodes
                 element = New Coraux
-                For Each produit As XmlNode In listeproduit
-                    Select Case produit.Name.ToLower
+                For Each champ As XmlNode In champs
+                    Select Case champ.Name.ToLower
                         Case "nomsci"
-                            element.nomSci = produit.InnerText
+                            element.nomSci = champ.InnerText
                         Case "url"
-                            element.url = produit.InnerText
+                            element.url = champ.InnerText
                     End Select
                 Next
                 ' The list is never cleared here, so a second call appends every entry again.

@@ -183,7 +183,7 @@ Public Class ucNourritures
         'Charger la liste lstNourritureRechNomArrayList à partir de l'rrayList lstNourritureXmlArrayList
         For intLine As Integer = 0 To NourrituresXmlArrayList.Count - 1
             'Récupèrer l'Nourriture  dans l'lstNourritureXmlArrayList 
-            Dim ncfXmlArrayList = CType(NourrituresXmlArrayList(intLine), Nourriture)
+            Dim element = CType(NourrituresXmlArrayList(intLine), Nourriture)
 
             'Test sur le critère d'Nourriture
             Select Case cbxCriteresNourriture.SelectedItem.ToString
@@ -193,25 +193,25 @@ Public Class ucNourritures
                     ' at the first match, so marque, type and espece are only read when the
                     ' earlier fields do not match. A marque, type or espece that is Nothing is
                     ' read as empty text.
-                    If ncfXmlArrayList.Nom.ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse If(ncfXmlArrayList.marque, String.Empty).ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse If(ncfXmlArrayList.type, String.Empty).ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse If(ncfXmlArrayList.espece, String.Empty).ToLower.Contains(txtRechercheNourriture.Text.ToLower) Then
+                    If element.Nom.ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse If(element.marque, String.Empty).ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse If(element.type, String.Empty).ToLower.Contains(txtRechercheNourriture.Text.ToLower) OrElse If(element.espece, String.Empty).ToLower.Contains(txtRechercheNourriture.Text.ToLower) Then
                         'Construction du tableau respectant les critères de recherche
                         ReDim Preserve lstNourrituresFiltrees(i)
                         ' The list box only shows names. The food itself is found again by its
                         ' index in NourrituresRechXmlArrayList.
-                        lstNourrituresFiltrees(i) = ncfXmlArrayList.Nom
+                        lstNourrituresFiltrees(i) = element.Nom
                         'Ajout  de l'Nourriture dans la liste des recherches
-                        NourrituresRechXmlArrayList.Add(ncfXmlArrayList)
+                        NourrituresRechXmlArrayList.Add(element)
                         i += 1
 
                     End If
                 Case "Nom"
 
-                    If ncfXmlArrayList.Nom.ToLower.Contains(txtRechercheNourriture.Text.ToLower) Then
+                    If element.Nom.ToLower.Contains(txtRechercheNourriture.Text.ToLower) Then
                         'Construction du tableau respectant les critères de recherche
                         ReDim Preserve lstNourrituresFiltrees(i)
-                        lstNourrituresFiltrees(i) = ncfXmlArrayList.Nom
+                        lstNourrituresFiltrees(i) = element.Nom
                         'Ajout  de l'Nourriture dans la liste des recherches
-                        NourrituresRechXmlArrayList.Add(ncfXmlArrayList)
+                        NourrituresRechXmlArrayList.Add(element)
                         i += 1
 
                     End If
