@@ -34,7 +34,6 @@ Public Class FrmProduitListe
         FonctionsCommunes.ExecuteShellWiki("Produits", String.Empty)
     End Sub
 
-    ' #30 - 2.3
     Private Sub FrmProduitListe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If inputNumIdAqua <> String.Empty Then
             ' inputNumIdAqua is spliced unquoted into the filter, so it must be numeric and match
@@ -48,7 +47,6 @@ Public Class FrmProduitListe
 #End Region
 
 #Region "Bouton ou menu de la Toolbar"
-    ' #30 - 2
     Private Sub TsBtnQuitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBtnQuitter.Click
         Me.Close()
     End Sub
@@ -80,14 +78,12 @@ Public Class FrmProduitListe
 
     End Sub
 
-    ' #30 - 3.2.1.1
     Private Sub DgvProduitCellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvProduit.CellDoubleClick
         ' Header cells have index -1 and are excluded. Nothing is passed as EventArgs, so
         ' TsBtnModifier_Click must not use e.
         If e.ColumnIndex <> -1 AndAlso e.RowIndex <> -1 Then TsBtnModifier_Click(dgvProduit, Nothing)
     End Sub
 
-    ' #30 - 3.2.1.1
     Private Sub DgvProduit_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvProduit.CellClick
         'si l'utilisateur clique en dehors des lignes de données ou entetes
         If e.RowIndex < 0 AndAlso e.ColumnIndex >= 0 Then
@@ -163,7 +159,6 @@ Public Class FrmProduitListe
 
     End Sub
 
-    ' #30 - 2.1
     Private Sub TsBtnAjouter_Click(sender As Object, e As EventArgs) Handles tsBtnAjouter.Click
 
         FrmProduitDetail.Close()
@@ -309,7 +304,6 @@ Public Class FrmProduitListe
         DgvProduit_SelectionChanged(dgvProduit, New EventArgs)
     End Sub
 
-    ' #30 - 3.1.2
     Private Sub DgvProduit_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dgvProduit.CellFormatting
         If dgvProduit.Columns(e.ColumnIndex).Name = colEtat.Name AndAlso e.Value IsNot Nothing Then
             Dim cell As DataGridViewCell = Me.dgvProduit.Rows(e.RowIndex).Cells(e.ColumnIndex)
@@ -324,7 +318,6 @@ Public Class FrmProduitListe
 
     Private Sub DgvProduit_SelectionChanged(sender As Object, e As EventArgs) Handles dgvProduit.SelectionChanged
 
-        '#30 - 3.4
         If Me.dgvProduit.SelectedRows().Count > 1 Then
             tsBtnModifier.Enabled = False
             tsBtnDupliquer.Enabled = False
@@ -382,7 +375,6 @@ Public Class FrmProduitListe
 
     End Sub
 
-    '#30
     Public Sub RefreshData(objet As Object) Implements IFormBase.RefreshData
 
         Dim aqua() As DataRow
