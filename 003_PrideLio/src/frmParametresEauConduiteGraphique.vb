@@ -90,10 +90,10 @@ Public Class frmParametresEauConduiteGraphique
             End If
 
             'KH
-            Dim vartemp6 As String = String.Empty
-            Dim vartemp7 As String = String.Empty
+            Dim uniteKH As String = String.Empty
+            Dim texteKH As String = String.Empty
             ' Unlike GH, the KH value is read whatever the state of its checkbox. Only adding the
-            ' point depends on CheckBoxKH, and vartemp6 and vartemp7 set here are read by the CO2
+            ' point depends on CheckBoxKH, and uniteKH and texteKH set here are read by the CO2
             ' block.
             If (Not IsDBNull(drparametreEau(i).Item("KHStatut")) AndAlso drparametreEau(i).Item("KHStatut").ToString = "Actif") OrElse IsDBNull(drparametreEau(i).Item("KHStatut")) Then
                 If Not IsDBNull(drparametreEau(i).Item("KH")) Then
@@ -102,21 +102,21 @@ Public Class frmParametresEauConduiteGraphique
                     If Not IsDBNull(drparametreEau(i).Item("unitKH")) Then
                         If drparametreEau(i).Item("unitKH").ToString = DKH Then
                             KH = CDbl(drparametreEau(i).Item("KH"))
-                            vartemp7 = drparametreEau(i).Item("KH").ToString
+                            texteKH = drparametreEau(i).Item("KH").ToString
                         ElseIf drparametreEau(i).Item("unitKH").ToString = MGL Then
                             KH = CDbl(drparametreEau(i).Item("KH")) / 17.85714
-                            vartemp7 = (CDbl(drparametreEau(i).Item("KH")) / 17.85714).ToString
+                            texteKH = (CDbl(drparametreEau(i).Item("KH")) / 17.85714).ToString
                         Else
                             KH = CDbl(drparametreEau(i).Item("KH")) / 1.7848
-                            vartemp7 = (CDbl(drparametreEau(i).Item("KH")) / 1.7848).ToString
+                            texteKH = (CDbl(drparametreEau(i).Item("KH")) / 1.7848).ToString
                         End If
-                        vartemp6 = drparametreEau(i).Item("unitKH").ToString
+                        uniteKH = drparametreEau(i).Item("unitKH").ToString
                     Else
                         KH = CDbl(drparametreEau(i).Item("KH"))
-                        vartemp7 = drparametreEau(i).Item("KH").ToString
+                        texteKH = drparametreEau(i).Item("KH").ToString
                         ' A missing unit is recorded as DKH so the CO2 block treats the value as
                         ' degrees.
-                        vartemp6 = DKH
+                        uniteKH = DKH
                     End If
                     If CheckBoxKH.Checked Then
                         list8.Add(New PointPair(date1, KH))
@@ -125,15 +125,15 @@ Public Class frmParametresEauConduiteGraphique
             End If
 
             'PH
-            Dim vartemp5 As String = String.Empty
-            ' pH is also read regardless of its checkbox, and the text is kept in vartemp5 for the
-            ' CO2 block. Because vartemp5 is declared inside the loop, it is empty whenever this
+            Dim textePH As String = String.Empty
+            ' pH is also read regardless of its checkbox, and the text is kept in textePH for the
+            ' CO2 block. Because textePH is declared inside the loop, it is empty whenever this
             ' row has no usable pH.
             If (Not IsDBNull(drparametreEau(i).Item("PHStatut")) AndAlso drparametreEau(i).Item("PHStatut").ToString = "Actif") OrElse IsDBNull(drparametreEau(i).Item("PHStatut")) Then
                 If Not IsDBNull(drparametreEau(i).Item("PH")) Then
                     ' pH has no unit column and is plotted as stored.
                     pho = CDbl(drparametreEau(i).Item("PH"))
-                    vartemp5 = drparametreEau(i).Item("PH").ToString
+                    textePH = drparametreEau(i).Item("PH").ToString
                     If CheckBoxPH.Checked Then
                         list11.Add(New PointPair(date1, pho))
                     End If
@@ -150,17 +150,17 @@ Public Class frmParametresEauConduiteGraphique
             End If
 
             If CheckBoxCO2.Checked Then
-                Dim str04 As String = String.Empty
+                Dim texteCO2 As String = String.Empty
                 If ((Not IsDBNull(drparametreEau(i).Item("CO2Statut"))) AndAlso (drparametreEau(i).Item("CO2Statut").ToString = "Actif")) OrElse IsDBNull(drparametreEau(i).Item("CO2Statut")) Then
                     If IsDBNull(drparametreEau(i).Item("CO2")) OrElse CDbl(drparametreEau(i).Item("CO2").ToString) = 0 Then
-                        If vartemp5 <> String.Empty AndAlso CDbl(vartemp5) <> 0 Then
-                            If vartemp7 <> String.Empty AndAlso CDbl(vartemp7) <> 0 Then
-                                If vartemp6 = DKH Then
-                                    str04 = (3 * CDbl(vartemp7) * (10 ^ (7 - CDbl(vartemp5)))).ToString("F")
-                                ElseIf vartemp6 = MGL Then
-                                    str04 = (3 * (CDbl(vartemp7) / 17.85714) * (10 ^ (7 - CDbl(vartemp5)))).ToString("F")
+                        If textePH <> String.Empty AndAlso CDbl(textePH) <> 0 Then
+                            If texteKH <> String.Empty AndAlso CDbl(texteKH) <> 0 Then
+                                If uniteKH = DKH Then
+                                    texteCO2 = (3 * CDbl(texteKH) * (10 ^ (7 - CDbl(textePH)))).ToString("F")
+                                ElseIf uniteKH = MGL Then
+                                    texteCO2 = (3 * (CDbl(texteKH) / 17.85714) * (10 ^ (7 - CDbl(textePH)))).ToString("F")
                                 Else
-                                    str04 = (3 * (CDbl(vartemp7) / 1.7848) * (10 ^ (7 - CDbl(vartemp5)))).ToString("F")
+                                    texteCO2 = (3 * (CDbl(texteKH) / 1.7848) * (10 ^ (7 - CDbl(textePH)))).ToString("F")
                                 End If
                             End If
                         End If
@@ -168,18 +168,18 @@ Public Class frmParametresEauConduiteGraphique
                         drparametreEau(i).Item("CO2").ToString()
                     End If
                 Else
-                    If vartemp5 <> String.Empty AndAlso CDbl(vartemp5) <> 0 Then
-                        If vartemp7 <> String.Empty AndAlso CDbl(vartemp7) <> 0 Then
-                            If vartemp6 = DKH Then
-                                str04 = (3 * CDbl(vartemp7) * (10 ^ (7 - CDbl(vartemp5)))).ToString("F")
-                            ElseIf vartemp6 = MGL Then
-                                str04 = (3 * (CDbl(vartemp7) / 17.85714) * (10 ^ (7 - CDbl(vartemp5)))).ToString("F")
+                    If textePH <> String.Empty AndAlso CDbl(textePH) <> 0 Then
+                        If texteKH <> String.Empty AndAlso CDbl(texteKH) <> 0 Then
+                            If uniteKH = DKH Then
+                                texteCO2 = (3 * CDbl(texteKH) * (10 ^ (7 - CDbl(textePH)))).ToString("F")
+                            ElseIf uniteKH = MGL Then
+                                texteCO2 = (3 * (CDbl(texteKH) / 17.85714) * (10 ^ (7 - CDbl(textePH)))).ToString("F")
                             Else
-                                str04 = (3 * (CDbl(vartemp7) / 1.7848) * (10 ^ (7 - CDbl(vartemp5)))).ToString("F")
+                                texteCO2 = (3 * (CDbl(texteKH) / 1.7848) * (10 ^ (7 - CDbl(textePH)))).ToString("F")
                             End If
                         End If
                     Else
-                        str04 = String.Empty
+                        texteCO2 = String.Empty
                     End If
                 End If
 
