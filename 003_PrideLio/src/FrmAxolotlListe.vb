@@ -534,17 +534,17 @@ Public Class FrmAxolotlListe
     ' Calcul Age
     Private Function CalculAge(date1 As String, date2 As String) As String
         ' determine age
-        Dim DtDth As DateTime = Nothing
-        Dim DtAch As DateTime = Nothing
+        Dim dateDebut As DateTime = Nothing
+        Dim dateFin As DateTime = Nothing
         ' The second argument is the death/removal date. When it is empty, the age runs up to the
         ' current date.
         If date2 = String.Empty Then
-            DtAch = DateTime.Now 'Si pas de date de mort (encore vivant!), l'age doir être calculé a partir de la date du jour...
+            dateFin = DateTime.Now 'Si pas de date de mort (encore vivant!), l'age doir être calculé a partir de la date du jour...
         Else
-            DtAch = StringToDate(date2)
+            dateFin = StringToDate(date2)
         End If
-        DtDth = StringToDate(date1)
-        Dim Ddiff As Long() = DateDiffAnneeMoisJour(DtDth, DtAch)
+        dateDebut = StringToDate(date1)
+        Dim Ddiff As Long() = DateDiffAnneeMoisJour(dateDebut, dateFin)
         ' The format "xA yM zJ" is what the "age_xAxMxJ" comparer in Sort is expected to parse.
         Return Ddiff(0) & "A " & Ddiff(1) & "M " & Ddiff(2) & "J"
     End Function
