@@ -66,7 +66,7 @@ Public Class FrmBudget
 
         Dim datAchat As Date = Nothing
         Dim totalPrix As Decimal = 0
-        Dim tmoPrixTotal As Decimal = 0
+        Dim nombreAquariums As Decimal = 0
         ' The id is concatenated into the Select filter, so SelectedValue must be the numeric
         ' numIdAqua set as ValueMember.
         Dim ligne() As DataRow = mainForm.Bdd1.Aquarium.Select("numIdAqua=" & cbxAquarium.SelectedValue.ToString & " AND (statut ='Actif' or statut='Mort')")
@@ -84,7 +84,7 @@ Public Class FrmBudget
                         ' The count is incremented before prix is converted. A row whose prix
                         ' fails CDec is still counted, but nothing is added to the total because
                         ' the Catch discards the error.
-                        tmoPrixTotal = tmoPrixTotal + 1
+                        nombreAquariums = nombreAquariums + 1
                         totalPrix = totalPrix + CDec(ligne(index).Item("prix"))
                     Catch ex As Exception
 
@@ -94,11 +94,11 @@ Public Class FrmBudget
 
         Next
         ' The count comes first, then the unrounded sum of prix.
-        lblAqua.Text = tmoPrixTotal & " Aquarium : " & totalPrix.ToString & " " & DEVISE
+        lblAqua.Text = nombreAquariums & " Aquarium : " & totalPrix.ToString & " " & DEVISE
 
         'Poissons
         Dim totalPrixPoissons As Decimal = 0
-        Dim tmoPrixTotalPoissons As Decimal = 0
+        Dim nombrePoissons As Decimal = 0
         ligne = mainForm.Bdd1.Poisson.Select("numIdAqua=" & cbxAquarium.SelectedValue.ToString & " AND (statut ='Actif' or statut='Mort')")
 
         For index = 0 To ligne.Length - 1
@@ -107,7 +107,7 @@ Public Class FrmBudget
                 datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                 If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                     Try
-                        tmoPrixTotalPoissons = tmoPrixTotalPoissons + 1
+                        nombrePoissons = nombrePoissons + 1
                         totalPrixPoissons = totalPrixPoissons + CDec(ligne(index).Item("prix"))
                     Catch ex As Exception
 
@@ -116,11 +116,11 @@ Public Class FrmBudget
             End If
 
         Next
-        lblPoissons.Text = tmoPrixTotalPoissons & " Poisson(s) : " & totalPrixPoissons.ToString & " " & DEVISE
+        lblPoissons.Text = nombrePoissons & " Poisson(s) : " & totalPrixPoissons.ToString & " " & DEVISE
 
         'Plantes
         Dim totalPrixPlantes As Decimal = 0
-        Dim tmoPrixTotalPlantes As Decimal = 0
+        Dim nombrePlantes As Decimal = 0
         ligne = mainForm.Bdd1.Plante.Select("numIdAqua=" & cbxAquarium.SelectedValue.ToString & " AND (statut ='Actif' or statut='Mort')")
 
         For index = 0 To ligne.Length - 1
@@ -129,7 +129,7 @@ Public Class FrmBudget
                 datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                 If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                     Try
-                        tmoPrixTotalPlantes = tmoPrixTotalPlantes + 1
+                        nombrePlantes = nombrePlantes + 1
                         totalPrixPlantes = totalPrixPlantes + CDec(ligne(index).Item("prix"))
                     Catch ex As Exception
 
@@ -138,11 +138,11 @@ Public Class FrmBudget
             End If
 
         Next
-        lblPlantes.Text = tmoPrixTotalPlantes & " Plante(s) : " & totalPrixPlantes.ToString & " " & DEVISE
+        lblPlantes.Text = nombrePlantes & " Plante(s) : " & totalPrixPlantes.ToString & " " & DEVISE
 
         'Décorations
         Dim totalPrixDecorations As Decimal = 0
-        Dim tmoPrixTotalDecorations As Decimal = 0
+        Dim nombreDecorations As Decimal = 0
         ligne = mainForm.Bdd1.Decoration.Select("numIdAqua=" & cbxAquarium.SelectedValue.ToString & " AND (statut ='Actif' or statut='Mort')")
 
         For index = 0 To ligne.Length - 1
@@ -151,7 +151,7 @@ Public Class FrmBudget
                 datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                 If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                     Try
-                        tmoPrixTotalDecorations = tmoPrixTotalDecorations + 1
+                        nombreDecorations = nombreDecorations + 1
                         totalPrixDecorations = totalPrixDecorations + CDec(ligne(index).Item("prix"))
                     Catch ex As Exception
 
@@ -160,11 +160,11 @@ Public Class FrmBudget
             End If
 
         Next
-        lblDecorations.Text = tmoPrixTotalDecorations & " Décoration(s) : " & totalPrixDecorations.ToString & " " & DEVISE
+        lblDecorations.Text = nombreDecorations & " Décoration(s) : " & totalPrixDecorations.ToString & " " & DEVISE
 
         'Crustacés
         Dim totalPrixCrustaces As Decimal = 0
-        Dim tmoPrixTotalCrustaces As Decimal = 0
+        Dim nombreCrustaces As Decimal = 0
         ligne = mainForm.Bdd1.Crustace.Select("numIdAqua=" & cbxAquarium.SelectedValue.ToString & " AND (statut ='Actif' or statut='Mort')")
 
         For index = 0 To ligne.Length - 1
@@ -173,7 +173,7 @@ Public Class FrmBudget
                 datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                 If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                     Try
-                        tmoPrixTotalCrustaces = tmoPrixTotalCrustaces + 1
+                        nombreCrustaces = nombreCrustaces + 1
                         totalPrixCrustaces = totalPrixCrustaces + CDec(ligne(index).Item("prix"))
                     Catch ex As Exception
 
@@ -182,11 +182,11 @@ Public Class FrmBudget
             End If
 
         Next
-        lblCrustaces.Text = tmoPrixTotalCrustaces & " Crustacé(s) : " & totalPrixCrustaces.ToString & " " & DEVISE
+        lblCrustaces.Text = nombreCrustaces & " Crustacé(s) : " & totalPrixCrustaces.ToString & " " & DEVISE
 
         'Escargots
         Dim totalPrixEscargots As Decimal = 0
-        Dim tmoPrixTotalEscargots As Decimal = 0
+        Dim nombreEscargots As Decimal = 0
         ligne = mainForm.Bdd1.Escargot.Select("numIdAqua=" & cbxAquarium.SelectedValue.ToString & " AND (statut ='Actif' or statut='Mort')")
 
         For index = 0 To ligne.Length - 1
@@ -195,7 +195,7 @@ Public Class FrmBudget
                 datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                 If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                     Try
-                        tmoPrixTotalEscargots = tmoPrixTotalEscargots + 1
+                        nombreEscargots = nombreEscargots + 1
                         totalPrixEscargots = totalPrixEscargots + CDec(ligne(index).Item("prix"))
                     Catch ex As Exception
 
@@ -204,14 +204,14 @@ Public Class FrmBudget
             End If
 
         Next
-        lblEscargots.Text = tmoPrixTotalEscargots & " Escargot(s) : " & totalPrixEscargots.ToString & " " & DEVISE
+        lblEscargots.Text = nombreEscargots & " Escargot(s) : " & totalPrixEscargots.ToString & " " & DEVISE
 
         'Coraux
         Dim totalPrixAxolotl As Decimal = 0
         Dim totalPrixCoraux As Decimal = 0
-        Dim tmoPrixTotalCoraux As Decimal = 0
+        Dim nombreCoraux As Decimal = 0
         Dim totalPrixInvertebres As Decimal = 0
-        Dim tmoPrixTotalInvertebres As Decimal = 0
+        Dim nombreInvertebres As Decimal = 0
         ' A seawater aquarium shows corals and marine invertebrates. A freshwater one shows
         ' axolotls in the same label.
         If FonctionsPrideLio.AquaEauDeMer(cbxAquarium.SelectedValue.ToString) Then
@@ -223,7 +223,7 @@ Public Class FrmBudget
                     datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                     If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                         Try
-                            tmoPrixTotalCoraux = tmoPrixTotalCoraux + 1
+                            nombreCoraux = nombreCoraux + 1
                             totalPrixCoraux = totalPrixCoraux + CDec(ligne(index).Item("prix"))
                         Catch ex As Exception
 
@@ -234,10 +234,10 @@ Public Class FrmBudget
             Next
             ' The plural "Coraux" is used only for a count above 1. A count of 0 or 1 shows
             ' "Corail".
-            If tmoPrixTotalCoraux > 1 Then
-                lblCoraux.Text = tmoPrixTotalCoraux & " Coraux : " & totalPrixCoraux.ToString & " " & DEVISE
+            If nombreCoraux > 1 Then
+                lblCoraux.Text = nombreCoraux & " Coraux : " & totalPrixCoraux.ToString & " " & DEVISE
             Else
-                lblCoraux.Text = tmoPrixTotalCoraux & " Corail : " & totalPrixCoraux.ToString & " " & DEVISE
+                lblCoraux.Text = nombreCoraux & " Corail : " & totalPrixCoraux.ToString & " " & DEVISE
             End If
             lblCoraux.Visible = True
 
@@ -249,7 +249,7 @@ Public Class FrmBudget
                     datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                     If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                         Try
-                            tmoPrixTotalInvertebres = tmoPrixTotalInvertebres + 1
+                            nombreInvertebres = nombreInvertebres + 1
                             totalPrixInvertebres = totalPrixInvertebres + CDec(ligne(index).Item("prix"))
                         Catch ex As Exception
 
@@ -258,14 +258,14 @@ Public Class FrmBudget
                 End If
 
             Next
-            lblInvertebresMarins.Text = tmoPrixTotalInvertebres & " Invertébré(s) marin(s) : " & totalPrixInvertebres.ToString & " " & DEVISE
+            lblInvertebresMarins.Text = nombreInvertebres & " Invertébré(s) marin(s) : " & totalPrixInvertebres.ToString & " " & DEVISE
             lblInvertebresMarins.Visible = True
         Else 'eau douce
             ' The invertebrates row at y 202 is hidden in freshwater. The material and product
             ' labels below move up one 25-pixel row to take its place.
             lblInvertebresMarins.Visible = False
 
-            Dim tmoPrixTotalAxolotl As Decimal = 0
+            Dim nombreAxolotl As Decimal = 0
             ligne = mainForm.Bdd1.Axolotl.Select("numIdAqua=" & cbxAquarium.SelectedValue.ToString & " AND (statut ='Actif' or statut='Mort')")
 
             For index = 0 To ligne.Length - 1
@@ -274,7 +274,7 @@ Public Class FrmBudget
                     datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                     If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                         Try
-                            tmoPrixTotalAxolotl = tmoPrixTotalAxolotl + 1
+                            nombreAxolotl = nombreAxolotl + 1
                             totalPrixAxolotl = totalPrixAxolotl + CDec(ligne(index).Item("prix"))
                         Catch ex As Exception
 
@@ -285,13 +285,13 @@ Public Class FrmBudget
             Next
             ' In freshwater, lblCoraux is reused for the axolotl line, and its Visible flag is
             ' left unchanged.
-            lblCoraux.Text = tmoPrixTotalAxolotl & " Axolotl(s) : " & totalPrixAxolotl.ToString & " " & DEVISE
+            lblCoraux.Text = nombreAxolotl & " Axolotl(s) : " & totalPrixAxolotl.ToString & " " & DEVISE
 
         End If
 
         'Materiel
         Dim totalPrixMateriel As Decimal = 0
-        Dim tmoPrixTotalMateriel As Decimal = 0
+        Dim nombreMateriel As Decimal = 0
         ligne = mainForm.Bdd1.Materiel.Select("numIdAqua=" & cbxAquarium.SelectedValue.ToString & " AND (statut ='Actif' or statut='Mort')")
 
         For index = 0 To ligne.Length - 1
@@ -300,7 +300,7 @@ Public Class FrmBudget
                 datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                 If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                     Try
-                        tmoPrixTotalMateriel = tmoPrixTotalMateriel + 1
+                        nombreMateriel = nombreMateriel + 1
                         totalPrixMateriel = totalPrixMateriel + CDec(ligne(index).Item("prix"))
                     Catch ex As Exception
 
@@ -309,7 +309,7 @@ Public Class FrmBudget
             End If
 
         Next
-        lblMateriel.Text = tmoPrixTotalMateriel & " Matériel(s) : " & totalPrixMateriel.ToString & " " & DEVISE
+        lblMateriel.Text = nombreMateriel & " Matériel(s) : " & totalPrixMateriel.ToString & " " & DEVISE
         If FonctionsPrideLio.AquaEauDeMer(cbxAquarium.SelectedValue.ToString) Then
             ' 227 in seawater and 202 in freshwater keep the 25-pixel spacing used by the other
             ' labels.
@@ -320,7 +320,7 @@ Public Class FrmBudget
 
         'Produits
         Dim totalPrixProduits As Decimal = 0
-        Dim tmoPrixTotalProduits As Decimal = 0
+        Dim nombreProduits As Decimal = 0
         ligne = mainForm.Bdd1.Produit.Select("numIdAqua=" & cbxAquarium.SelectedValue.ToString & " AND (statut ='Actif' or statut='Mort')")
 
         For index = 0 To ligne.Length - 1
@@ -329,7 +329,7 @@ Public Class FrmBudget
                 datAchat = FonctionsCommunes.StringToDate(ligne(index).Item("dateAchat").ToString)
                 If datAchat >= dtpDebut.Value AndAlso datAchat <= dtpFin.Value Then
                     Try
-                        tmoPrixTotalProduits = tmoPrixTotalProduits + 1
+                        nombreProduits = nombreProduits + 1
                         totalPrixProduits = totalPrixProduits + CDec(ligne(index).Item("prix"))
                     Catch ex As Exception
 
@@ -338,7 +338,7 @@ Public Class FrmBudget
             End If
 
         Next
-        lblProduits.Text = tmoPrixTotalProduits & " Produit(s) : " & totalPrixProduits.ToString & " " & DEVISE
+        lblProduits.Text = nombreProduits & " Produit(s) : " & totalPrixProduits.ToString & " " & DEVISE
         If FonctionsPrideLio.AquaEauDeMer(cbxAquarium.SelectedValue.ToString) Then
             ' Stays one row below lblMateriel in both layouts: 252 after 227, and 227 after 202.
             lblProduits.Location = New Point(22, 252)
