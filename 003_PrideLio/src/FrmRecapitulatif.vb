@@ -841,10 +841,10 @@ Public Class FrmRecapitulatif
                 lblPO4.Text = "PO4 : " + drParametreEau(0).Item("PO4").ToString + " " + UNIT_AUTRES
 
                 'affichage de la conductivité
-                Dim dransAqua As String = mainForm.Bdd1.Aquarium.Select("numIdAqua=" + inputValeur)(0).Item("type").ToString
+                Dim typeAqua As String = mainForm.Bdd1.Aquarium.Select("numIdAqua=" + inputValeur)(0).Item("type").ToString
                 ' Seawater is recognised by comparing the stored type with the French form of the
                 ' seawater resource. Conductivity is then in mS/cm, otherwise in µS/cm.
-                If dransAqua = FonctionsPrideLio.TypeAquaEnFrancais(My.Resources.aquaEauDeMer) Then
+                If typeAqua = FonctionsPrideLio.TypeAquaEnFrancais(My.Resources.aquaEauDeMer) Then
                     lblCalciumConductivite.Text = "Conductivité : " + drParametreEau(0).Item("Conductivite").ToString + " mS/cm"
                 Else
                     lblCalciumConductivite.Text = "Conductivité : " + drParametreEau(0).Item("Conductivite").ToString + " µS/cm"
@@ -855,7 +855,7 @@ Public Class FrmRecapitulatif
                 ' Seawater tanks reuse the copper and conductivity labels for density and calcium,
                 ' overwriting the texts set just above. Alkalinity and salinity are shown only for
                 ' seawater.
-                If dransAqua = FonctionsPrideLio.TypeAquaEnFrancais(My.Resources.aquaEauDeMer) Then
+                If typeAqua = FonctionsPrideLio.TypeAquaEnFrancais(My.Resources.aquaEauDeMer) Then
                     lblAlcalin.Visible = True
                     lblSalinite.Visible = True
                     If Not IsDBNull(drParametreEau(0).Item("Densite")) Then
