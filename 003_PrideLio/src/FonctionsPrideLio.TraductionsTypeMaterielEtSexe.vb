@@ -58,7 +58,7 @@ Partial Public Class FonctionsPrideLio
         Dim sAimantES As String = rm.GetString("typeMaterielAimant", Obmetor.Common.ConstantesCommunes.CULTURE_SPANISH)
         Dim sRaclette As String = rm.GetString("typeMaterielRaclette", Obmetor.Common.ConstantesCommunes.CULTURE_FRENCH)
         Dim sRacletteEN As String = rm.GetString("typeMaterielRaclette", Obmetor.Common.ConstantesCommunes.CULTURE_ENGLISH)
-        Dim sRacletteEP As String = rm.GetString("typeMaterielRaclette", Obmetor.Common.ConstantesCommunes.CULTURE_PORTUGUESE)
+        Dim sRaclettePT As String = rm.GetString("typeMaterielRaclette", Obmetor.Common.ConstantesCommunes.CULTURE_PORTUGUESE)
         Dim sRacletteES As String = rm.GetString("typeMaterielRaclette", Obmetor.Common.ConstantesCommunes.CULTURE_SPANISH)
         Dim sReacteurCalcaire As String = rm.GetString("typeMaterielReacteurCalcaire", Obmetor.Common.ConstantesCommunes.CULTURE_FRENCH)
         Dim sReacteurCalcaireEN As String = rm.GetString("typeMaterielReacteurCalcaire", Obmetor.Common.ConstantesCommunes.CULTURE_ENGLISH)
@@ -121,7 +121,7 @@ Partial Public Class FonctionsPrideLio
             Case sPompeDoseuse.ToLower, sPompeDoseuseEN.ToLower, sPompeDoseuseES.ToLower, sPompeDoseusePT.ToLower : Return sPompeDoseuse
             Case sResistance.ToLower, sResistanceEN.ToLower, sResistanceES.ToLower, sResistancePT.ToLower : Return sResistance
             Case sAimant.ToLower, sAimantEN.ToLower, sAimantES.ToLower, sAimantPT.ToLower : Return sAimant
-            Case sRaclette.ToLower, sRacletteEN.ToLower, sRacletteES.ToLower, sRacletteEP.ToLower : Return sRaclette
+            Case sRaclette.ToLower, sRacletteEN.ToLower, sRacletteES.ToLower, sRaclettePT.ToLower : Return sRaclette
             Case sReacteurCalcaire.ToLower, sReacteurCalcaireEN.ToLower, sReacteurCalcaireES.ToLower, sReacteurCalcairePT.ToLower : Return sReacteurCalcaire
             Case sMateriauReproduction.ToLower, sMateriauReproductionEN.ToLower, sMateriauReproductionES.ToLower, sMateriauReproductionPT.ToLower : Return sMateriauReproduction
             Case sTestDeLeau.ToLower, sTestDeLeauEN.ToLower, sTestDeLeauES.ToLower, sTestDeLeauPT.ToLower : Return sTestDeLeau
