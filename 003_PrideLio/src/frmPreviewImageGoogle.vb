@@ -102,13 +102,13 @@ Public Class frmPreviewImageGoogle : Inherits PrideLio.Presentation.FormBase : I
         lblPage.Text = String.Format(My.Resources.page, noPage.ToString)
 
     End Sub
-    Private Sub OpenReadImg(ByVal i2 As Object)
+    Private Sub OpenReadImg(ByVal argument As Object)
 
         ' The argument is {slot index, index into urlList}, packed into an array because
         ' ParameterizedThreadStart takes a single Object.
-        Dim filtrerType As Integer() = DirectCast(i2, Integer())
-        Dim i As Integer = filtrerType(0)
-        Dim cpt As Integer = filtrerType(1)
+        Dim emplacementEtUrl As Integer() = DirectCast(argument, Integer())
+        Dim i As Integer = emplacementEtUrl(0)
+        Dim cpt As Integer = emplacementEtUrl(1)
         Dim img As Image = Nothing
 
         Try
@@ -207,12 +207,12 @@ Public Class frmPreviewImageGoogle : Inherits PrideLio.Presentation.FormBase : I
                         Application.DoEvents()
 
                         TabReadImgThread.Add(New Thread(New ParameterizedThreadStart(AddressOf OpenReadImg)))
-                        Dim filtrerType(1) As Integer
-                        filtrerType(0) = iiimg
-                        filtrerType(1) = cptImage
+                        Dim emplacementEtUrl(1) As Integer
+                        emplacementEtUrl(0) = iiimg
+                        emplacementEtUrl(1) = cptImage
                         ' The list index equals the slot index only because exactly one thread is
                         ' added per successful pass. Clear() above resets the list for each page.
-                        TabReadImgThread(iiimg).Start(filtrerType)
+                        TabReadImgThread(iiimg).Start(emplacementEtUrl)
 
                         'On n'est pas sûr de le récupérer tout de suite c'est à chacun des threads à le récupérer ou à s'arrêter
                         imageOK = True
