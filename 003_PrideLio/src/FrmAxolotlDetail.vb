@@ -221,7 +221,6 @@ Public Class FrmAxolotlDetail
             For index = 0 To CInt(txtQuantite.Value - 1)
 
                 ' Créer l'objet
-                dr = Nothing
                 dr = mainForm.Bdd1.Axolotl.NewRow
 
                 ' Enregistre l'objet dans la base de donnée

@@ -174,7 +174,6 @@ Public Class FrmParametresEauConduiteDetail
 
         If inputModeOuverture = ConstantesCommunes.MODE_CREATION OrElse inputModeOuverture = ConstantesCommunes.MODE_DUPLICATION Then
             Dim dt As DataRow
-            dt = Nothing
             dt = mainForm.Bdd1.ParametreEauConduite.NewRow()
 
             'Alimentation des champs avec le DataRow reçu

@@ -207,7 +207,6 @@ Partial Public Class FrmPoissonDetail
             ' One new row per unit of quantity: a quantity of 3 runs i = 0, 1, 2 and adds three
             ' identical fish. Quantity is at least 1 in the designer.
             For i = 0 To CInt(txtQuantite.Value - 1)
-                lDataRow = Nothing
                 lDataRow = mainForm.Bdd1.Poisson.NewRow
                 AlimDataRowAvecChamps(lDataRow)
 

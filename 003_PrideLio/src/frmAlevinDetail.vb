@@ -200,7 +200,6 @@ Public Class frmAlevinDetail
             ' One row is added per unit of txtQuantite, all with the same field values; 3 gives
             ' three identical alevins. The minimum of 1 guarantees at least one row.
             For i = 0 To txtQuantite.Value - 1
-                dr = Nothing
                 dr = mainForm.Bdd1.Alevin.NewRow
                 AlimDataRowAvecChamps(dr)
                 Try

@@ -228,7 +228,6 @@ Public Class frmCorauxDetail
             ' Quantity 3 adds three identical rows, i = 0 to 2. The quantity control's minimum of
             ' 1 guarantees at least one row.
             For i As Integer = 0 To CInt(txtQuantite.Value - 1)
-                dr = Nothing
                 dr = mainForm.Bdd1.Coraux.NewRow
                 AlimDataRowAvecChamps(dr)
                 ' A failed Add is reported and the loop goes on with the remaining copies.

@@ -193,7 +193,6 @@ Public Class frmEscargotDetail
             ' This creates txtQuantite.Value rows. For example, 3 gives i = 0..2, three rows. The
             ' control's minimum of 1 guarantees at least one.
             For i = 0 To CInt(txtQuantite.Value - 1) Step 1
-                dr = Nothing
                 dr = mainForm.Bdd1.Escargot.NewRow
                 AlimDataRowAvecChamps(dr)
                 Try

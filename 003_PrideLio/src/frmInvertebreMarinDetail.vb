@@ -215,7 +215,6 @@ Public Class frmInvertebreMarinDetail : Implements Presentation.IFormBase
             ' One row per unit of quantity, e.g. quantity 3 adds three separate rows. The designer
             ' sets the quantity minimum to 1, so at least one row is added.
             For x As Integer = 0 To CInt(txtQuantite.Value - 1)
-                dr = Nothing
                 dr = mainForm.Bdd1.Invertebre.NewRow
                 AlimDataRowAvecChamps(dr)
                 Try

@@ -346,7 +346,6 @@ Public Class frmPreviewImageGoogle : Inherits PrideLio.Presentation.FormBase : I
         noPage += 1
         lblPage.Text = String.Format(My.Resources.page, noPage.ToString)
 
-        imgThread = Nothing
         imgThread = New Threading.Thread(New ParameterizedThreadStart(AddressOf RechercheImage))
         imgThread.Start(MAX_PHOTO * (noPage - 1))
 
@@ -383,7 +382,6 @@ Public Class frmPreviewImageGoogle : Inherits PrideLio.Presentation.FormBase : I
         noPage += -1
         lblPage.Text = String.Format(My.Resources.page, noPage.ToString)
 
-        imgThread = Nothing
         imgThread = New Threading.Thread(New ParameterizedThreadStart(AddressOf RechercheImage))
         imgThread.Start(MAX_PHOTO * (noPage - 1))
 
@@ -412,7 +410,6 @@ Public Class frmPreviewImageGoogle : Inherits PrideLio.Presentation.FormBase : I
         btnRechercherNomSciPrecedent.Enabled = False
         btnRechercherNomSciSuivant.Enabled = False
 
-        imgThread = Nothing
         imgThread = New Threading.Thread(New ParameterizedThreadStart(AddressOf RechercheImage))
         ' The first page always starts at offset 0. noPage is still 1 here, so the previous button
         ' stays disabled.
