@@ -300,8 +300,7 @@ Public Class FrmAxolotlDetail
     Public Sub CreerAxolotl(numIdAlevin As Integer)
 
         Dim drAlevin = FonctionsCommunes.LectureDonnees(mainForm.Bdd1.Alevin, "numIdAlevin", numIdAlevin.ToString())
-        Dim drAxolotl As DataRow = Nothing
-        drAxolotl = mainForm.Bdd1.Axolotl.NewRow
+        Dim drAxolotl As DataRow = mainForm.Bdd1.Axolotl.NewRow
 
         drAxolotl("numIdMag") = 0
         drAxolotl("numIdAqua") = drAlevin("numIdAqua")
@@ -319,11 +318,9 @@ Public Class FrmAxolotlDetail
         End If
         commentaire &= My.Resources.alevinReproduction
         commentaire &= ControlChars.CrLf & String.Format(My.Resources.alevinAxolotlNeLe, FonctionsCommunes.SetDate(drAlevin("dateNaissance").ToString, ConstantesCommunes.CURRENT_CULTURE_UI))
-        Dim pere As String = String.Empty
-        pere = mainForm.Bdd1.Axolotl.Select("numIdAxolotl=" & drAlevin("numIdMale").ToString)(0)("nom").ToString
+        Dim pere As String = mainForm.Bdd1.Axolotl.Select("numIdAxolotl=" & drAlevin("numIdMale").ToString)(0)("nom").ToString
         commentaire &= ControlChars.CrLf & String.Format(My.Resources.alevinPere, pere)
-        Dim mere As String = String.Empty
-        mere = mainForm.Bdd1.Axolotl.Select("numIdAxolotl=" & drAlevin("numIdFemelle").ToString)(0)("nom").ToString
+        Dim mere As String = mainForm.Bdd1.Axolotl.Select("numIdAxolotl=" & drAlevin("numIdFemelle").ToString)(0)("nom").ToString
         commentaire &= ControlChars.CrLf & String.Format(My.Resources.alevinMere, mere)
         drAxolotl("commentaire") = commentaire
 

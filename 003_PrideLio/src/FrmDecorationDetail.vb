@@ -164,8 +164,7 @@ Public Class FrmDecorationDetail
                 ' three identical rows, each with its own photo file named after that row's
                 ' numIdDecoration.
                 For i As Integer = 0 To txtQuantite.Value - 1
-                    Dim drNew As DataRow = Nothing
-                    drNew = mainForm.Bdd1.Decoration.NewRow
+                    Dim drNew As DataRow = mainForm.Bdd1.Decoration.NewRow
                     AlimDataRowAvecChamps(drNew)
                     Try
                         mainForm.Bdd1.Decoration.Rows.Add(drNew)

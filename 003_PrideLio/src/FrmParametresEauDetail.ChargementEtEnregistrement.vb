@@ -137,8 +137,7 @@ Partial Class FrmParametresEauDetail
 
         If inputModeOuverture = ConstantesCommunes.MODE_CREATION OrElse inputModeOuverture = ConstantesCommunes.MODE_DUPLICATION Then
             'Ajout du DataRow nouveau dans la table Paramètre Eau
-            Dim drAjout As DataRow = Nothing
-            drAjout = mainForm.Bdd1.ParametreEau.NewRow()
+            Dim drAjout As DataRow = mainForm.Bdd1.ParametreEau.NewRow()
             AlimDataRowAvecChamps(drAjout)
             ' NewRow has already assigned the key column, so the new key can be read before the
             ' row is added to the table.

@@ -167,8 +167,7 @@ Partial Public Class FrmParametresEauSeuils
             ' Only the first row matching the tank is ever updated; with no match a new row is
             ' added.
             If dataRows.Length = 0 Then '   Aq pas encore dans la table => insertion
-                Dim ligne As DataRow = Nothing
-                ligne = mainForm.Bdd1.ParametreEauSeuils.NewRow
+                Dim ligne As DataRow = mainForm.Bdd1.ParametreEauSeuils.NewRow
                 Call AlimDataRowAvecChamps(ligne)
                 Try
                     Call mainForm.Bdd1.ParametreEauSeuils.Rows.Add(ligne)

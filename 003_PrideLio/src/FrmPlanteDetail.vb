@@ -240,8 +240,7 @@ Public Class FrmPlanteDetail
         If inputModeOuverture = ConstantesCommunes.MODE_CREATION OrElse inputModeOuverture = ConstantesCommunes.MODE_DUPLICATION Then
             'Enregistrement de toutes les données
             For i = 0 To CInt(txtQuantite.Value - 1)
-                Dim dr As DataRow = Nothing
-                dr = mainForm.Bdd1.Plante.NewRow()
+                Dim dr As DataRow = mainForm.Bdd1.Plante.NewRow()
                 ' The photo file name is taken from numIdPlante as it stands on the new row,
                 ' before Rows.Add.
                 AlimDataRowAvecChamps(dr)

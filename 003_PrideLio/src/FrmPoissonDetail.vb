@@ -273,8 +273,7 @@ Partial Public Class FrmPoissonDetail
     Public Sub CreerPoisson(numIdAlevin As Integer)
         Dim rowPere As DataRow = FonctionsCommunes.LectureDonnees(mainForm.Bdd1.Alevin, "numIdAlevin", numIdAlevin.ToString)
 
-        Dim lDataRow As DataRow = Nothing
-        lDataRow = mainForm.Bdd1.Poisson.NewRow
+        Dim lDataRow As DataRow = mainForm.Bdd1.Poisson.NewRow
 
         lDataRow("numIdMag") = 0
         lDataRow("numIdAqua") = rowPere("numIdAqua")
@@ -301,8 +300,7 @@ Partial Public Class FrmPoissonDetail
 
         commentaire &= ControlChars.CrLf & String.Format(My.Resources.alevinPere, nomPere)
 
-        Dim nomMere As String = String.Empty
-        nomMere = mainForm.Bdd1.Poisson.Select("numIdPoisson=" & rowPere("numIdFemelle").ToString)(0)("nom").ToString
+        Dim nomMere As String = mainForm.Bdd1.Poisson.Select("numIdPoisson=" & rowPere("numIdFemelle").ToString)(0)("nom").ToString
 
         commentaire &= ControlChars.CrLf & String.Format(My.Resources.alevinMere, nomMere)
         lDataRow("commentaire") = commentaire

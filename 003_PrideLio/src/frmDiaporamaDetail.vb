@@ -125,8 +125,7 @@ Public Class frmDiaporamaDetail
         ' Duplication adds a new row built from the loaded fields; the source row is not touched.
         If inputModeOuverture = MODE_CREATION OrElse inputModeOuverture = MODE_DUPLICATION Then
 
-            Dim dr As DataRow = Nothing
-            dr = mainForm.Bdd1.DiaporamaAqua.NewRow
+            Dim dr As DataRow = mainForm.Bdd1.DiaporamaAqua.NewRow
 
             AlimDataRowAvecChamps(dr)
             Try

@@ -223,8 +223,7 @@ Partial Public Class frmReproductionDetail
             traductionFemelle = FonctionsPrideLio.IndetermineeTraduction(mainForm.Bdd1.Poisson.Select("numIdPoisson=" & cbxFemelle.SelectedValue.ToString)(0).Item("nom").ToString)
         End If
 
-        Dim commentaire As String = String.Empty
-        commentaire = String.Format(My.Resources.alevinIssuReproduction, traductionMale, traductionFemelle)
+        Dim commentaire As String = String.Format(My.Resources.alevinIssuReproduction, traductionMale, traductionFemelle)
 
         myDataRow.Item("commentaire") = commentaire
         myDataRow.Item("statut") = "Actif"
