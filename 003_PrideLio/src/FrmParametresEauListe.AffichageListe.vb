@@ -40,7 +40,6 @@ Partial Public Class FrmParametresEauListe
             ' other type, including unknown ones, gets the freshwater column set.
             If (typeAqua = FonctionsPrideLio.TypeAquaEnFrancais(My.Resources.aquaEauDeMer)) Then
                 colChlore.Visible = False
-                colChlore.Visible = False
                 colPotassium.Visible = False
                 ' These sea-water columns are switched on together. Columns not set in either
                 ' branch, such as copper, conductivity and silicate, keep the visibility set in
