@@ -126,7 +126,7 @@ Partial Public Class FrmParametresEauListe : Inherits Presentation.FormBase : Im
 
     Private Sub BtnGraphique_Click(sender As Object, e As EventArgs) Handles btnGraphique.Click
         frmParametresEauGraphique.Close()
-        frmParametresEauGraphique.inputNomAqua = cbxAquarium.Text.ToString
+        frmParametresEauGraphique.inputNomAqua = cbxAquarium.Text
         frmParametresEauGraphique.inputNumIdAqua = cbxAquarium.SelectedValue.ToString
         frmParametresEauGraphique.ShowDialog()
         frmParametresEauGraphique.Dispose()
@@ -189,7 +189,7 @@ Partial Public Class FrmParametresEauListe : Inherits Presentation.FormBase : Im
 
     Private Sub PoissonsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PoissonsToolStripMenuItem.Click
         frmParametresEauGraphiqueCompatibilite.Close()
-        frmParametresEauGraphiqueCompatibilite.inputNomAqua = cbxAquarium.Text.ToString
+        frmParametresEauGraphiqueCompatibilite.inputNomAqua = cbxAquarium.Text
         frmParametresEauGraphiqueCompatibilite.inputNumIdAqua = cbxAquarium.SelectedValue.ToString
         ' This handler and PlantesToolStripMenuItem_Click differ only in this mode string; keep
         ' the two in step.
@@ -226,7 +226,7 @@ Partial Public Class FrmParametresEauListe : Inherits Presentation.FormBase : Im
 
     Private Sub PlantesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlantesToolStripMenuItem.Click
         frmParametresEauGraphiqueCompatibilite.Close()
-        frmParametresEauGraphiqueCompatibilite.inputNomAqua = cbxAquarium.Text.ToString
+        frmParametresEauGraphiqueCompatibilite.inputNomAqua = cbxAquarium.Text
         frmParametresEauGraphiqueCompatibilite.inputNumIdAqua = cbxAquarium.SelectedValue.ToString
         frmParametresEauGraphiqueCompatibilite.inputPoissonsPlantes = "PLANTES"
         ' Same reads and fallbacks as the fish handler: 0 for a missing value, DGH for a missing
@@ -259,7 +259,7 @@ Partial Public Class FrmParametresEauListe : Inherits Presentation.FormBase : Im
 
     Private Sub BtnSeuils_Click(sender As Object, e As EventArgs) Handles btnSeuils.Click
         FrmParametresEauSeuils.Close()
-        FrmParametresEauSeuils.inputNomAqua = cbxAquarium.Text.ToString
+        FrmParametresEauSeuils.inputNomAqua = cbxAquarium.Text
         FrmParametresEauSeuils.inputNumIdAqua = cbxAquarium.SelectedValue.ToString
         FrmParametresEauSeuils.ShowDialog()
         AfficheListeParametreEau()

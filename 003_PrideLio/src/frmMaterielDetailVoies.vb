@@ -313,7 +313,7 @@ Public Class frmMaterielDetailVoies
             SetStatus(CType(cbxNumVoie, Control), StatusType.Modif)
             ' Filling the fields fires the product and spinner handlers, which set donneesSaved
             ' back to False. The flag must be set after this call, not before.
-            AlimChampsAvecDataRow(CType(dr(0), DataRow))
+            AlimChampsAvecDataRow(dr(0))
 
             If cbxProduit.SelectedValue IsNot Nothing Then
                 donneesSaved = True
