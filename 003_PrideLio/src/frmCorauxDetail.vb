@@ -337,8 +337,8 @@ Public Class frmCorauxDetail
             dr("position") = FonctionsPrideLio.PositionCorauxEnFrancais(cbxPosition.SelectedItem.ToString)
         End If
 
-        dr("taille") = CDec(txtTaille.Value)
-        dr("prix") = CDec(txtPrix.Value)
+        dr("taille") = txtTaille.Value
+        dr("prix") = txtPrix.Value
 
         ' Dates are stored as strings and read back with StringToDate, so the two formats must
         ' match.
