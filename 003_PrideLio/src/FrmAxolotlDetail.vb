@@ -517,10 +517,7 @@ Public Class FrmAxolotlDetail
 
         If ofdPhoto.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             Try
-                Dim texteSauvegardeImage As Image
-                Using imageFichier As Image = Image.FromFile(ofdPhoto.FileName)
-                    texteSauvegardeImage = New Bitmap(imageFichier)
-                End Using
+                Dim texteSauvegardeImage As Image = FonctionsCommunes.FromFile(ofdPhoto.FileName)
                 texteSauvegardeImage.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
                 Dim ancienneImage As Image = btnPhoto.BackgroundImage
                 btnPhoto.BackgroundImage = texteSauvegardeImage

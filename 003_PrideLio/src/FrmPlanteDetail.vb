@@ -543,12 +543,8 @@ Public Class FrmPlanteDetail
 
         If ofdPhoto.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Try
-                ' Image.FromFile keeps the file open for as long as the image lives, so a copy is
-                ' kept and the file is released.
-                Dim img As System.Drawing.Image
-                Using src As System.Drawing.Image = System.Drawing.Image.FromFile(ofdPhoto.FileName)
-                    img = New Bitmap(src)
-                End Using
+                ' FonctionsCommunes.FromFile reads the file into memory, so the file is not kept open.
+                Dim img As System.Drawing.Image = FonctionsCommunes.FromFile(ofdPhoto.FileName)
 
                 img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
                 Dim ancienneImage As System.Drawing.Image = btnPhoto.BackgroundImage

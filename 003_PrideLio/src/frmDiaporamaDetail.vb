@@ -324,10 +324,7 @@ Public Class frmDiaporamaDetail
         ofdPhoto.FileName = String.Empty
         If ofdPhoto.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                Dim img As Image
-                Using fichier As Image = Image.FromFile(ofdPhoto.FileName)
-                    img = New Bitmap(fichier)
-                End Using
+                Dim img As Image = FonctionsCommunes.FromFile(ofdPhoto.FileName)
                 img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
                 If btnPhoto.BackgroundImage IsNot Nothing Then btnPhoto.BackgroundImage.Dispose()
                 btnPhoto.BackgroundImage = img
@@ -337,9 +334,7 @@ Public Class frmDiaporamaDetail
                 UcCommentaires.SetRtf(IO.Path.GetFileNameWithoutExtension(ofdPhoto.FileName))
             Catch ex As Exception
                 Try
-                    Using fichier As Image = Image.FromFile(ofdPhoto.FileName)
-                        btnPhoto.BackgroundImage = New Bitmap(fichier)
-                    End Using
+                    btnPhoto.BackgroundImage = FonctionsCommunes.FromFile(ofdPhoto.FileName)
                     ToolTip.SetToolTip(btnPhoto, btnPhoto.Text)
                     btnPhoto.Text = String.Empty
                 Catch ex1 As Exception

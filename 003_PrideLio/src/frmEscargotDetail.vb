@@ -464,10 +464,7 @@ Public Class frmEscargotDetail
         If ofdPhoto.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
                 'Je vérifie qu'ici on a une image : si pas le cas, je testerai une exception
-                Dim img As Image
-                Using fichier As Image = Image.FromFile(ofdPhoto.FileName)
-                    img = New Bitmap(fichier)
-                End Using
+                Dim img As Image = FonctionsCommunes.FromFile(ofdPhoto.FileName)
                 img.GetThumbnailImage(btnPhoto.Width, btnPhoto.Height, Nothing, Nothing).Dispose()
 
                 If Not btnPhoto.BackgroundImage Is Nothing Then btnPhoto.BackgroundImage.Dispose()
