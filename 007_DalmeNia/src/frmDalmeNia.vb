@@ -24,7 +24,7 @@ Public Class FrmDalmeNia
 
     Dim CHEMIN_LOCAL_INSTALLATION As String = Application.StartupPath
     Const CHEMIN_SERVEUR_FICHIER_XML_MAJ As String = "http://updates.example/pridelio/PrideLio/lstMaj.xml"
-    Const CHEMIN_SERVEUR_MAJ As String = "http://updates.example/pridelio/PrideLio/Maj/"
+    Const CHEMIN_SERVEUR_MAJ As String = "https://updates.example/pridelio/PrideLio/Maj/"
     Dim CHEMIN_LOCAL_BDD_XML As String = Application.StartupPath & Path.DirectorySeparatorChar & "bdd.xml"
 #End Region
 
@@ -252,7 +252,7 @@ Public Class FrmDalmeNia
                 flgAnnullation = False
                 Me.btnMaj.Text = "&Annuler"
 
-                Dim uriFile As Uri = New Uri("http://updates.example/pridelio/PrideLio/" & fichierDL)
+                Dim uriFile As Uri = New Uri("https://updates.example/pridelio/PrideLio/" & fichierDL)
                 progressBarFichier.Value = 0
 
                 lblFichierEnCours.Text = fichierDL
