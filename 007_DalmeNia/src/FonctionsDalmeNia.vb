@@ -347,8 +347,8 @@ Public Class FonctionsDalmeNia
             If ex.IndexOf(";base64,") <> -1 Then
                 Dim imageBytes As Byte() = Convert.FromBase64String(ex.Substring(ex.IndexOf(";base64,") + 8, ex.IndexOf("""", ex.IndexOf(";base64,") + 8) - (ex.IndexOf(";base64,") + 8)).Replace(vbCr & vbLf, String.Empty).Replace(" ", String.Empty))
                 Dim img As Bitmap
-                Using ms = New IO.MemoryStream(imageBytes)
-                    img = CType(Bitmap.FromStream(ms), Bitmap)
+                Using ms = New IO.MemoryStream(imageBytes), source As Image = Bitmap.FromStream(ms)
+                    img = New Bitmap(source)
                 End Using
                 lstImages.Add(img)
             End If
