@@ -270,17 +270,17 @@ Partial Public Class mainForm
     Private Sub AfficherMiseAJourObligatoire(ByVal nouvelleVersion As String, ByVal desactivationVersion As String, ByVal rappelMajVersion As String)
         SetThreadCulture(LANGUE)
         If desactivationVersion <> String.Empty AndAlso Application.ProductVersion <> String.Empty Then
-            ' The version strings are compared as text, and a version equal to
+            ' The versions are compared part by part, and a version equal to
             ' desactivationVersion is blocked as well. The process is killed right after the
             ' message box closes.
-            If Application.ProductVersion <= desactivationVersion Then
+            If New Version(Application.ProductVersion) <= New Version(desactivationVersion) Then
                 MsgBox("Vous n'avez pas mis à jour PrideLio depuis trop longtemps. Je me vois dans l'obligation de fermer l'application." & ControlChars.CrLf & "Veuillez mettre à jour PrideLio en passant par le menu démarrer puis 'PrideLio' puis 'Mise à jour PrideLio' pour continuer à l'utiliser.", MsgBoxStyle.Critical, "Mise à jour du logiciel non effectuée")
                 System.Diagnostics.Process.GetCurrentProcess.Kill()
                 Application.Exit()
             End If
         End If
         If (rappelMajVersion <> String.Empty) AndAlso ((Application.ProductVersion <> String.Empty)) Then
-            If Application.ProductVersion <= rappelMajVersion Then
+            If New Version(Application.ProductVersion) <= New Version(rappelMajVersion) Then
                 MsgBox("Veuillez mettre votre version d'PrideLio à jour afin de profiter des améliorations et des corrections de bugs.", MsgBoxStyle.Exclamation, "Mise à jour du logiciel")
                 CentreDeMisesAJourToolStripMenuItem.PerformClick()
             End If
