@@ -234,6 +234,11 @@ Public Class MainFormTests
                     DirectCast(fiche.Controls.Find("btnEnregistrer", True)(0), Button).PerformClick()
                 End Sub)
             Assert.Equal("en-US", Threading.Thread.CurrentThread.CurrentUICulture.Name)
+            ' L'icône de la zone de notification reste, avec le menu reconstruit, celui dont les éléments répondent.
+            Dim membre = Function(nom As String) GetType(PrideLio.mainForm).GetProperty(nom, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(principale.Fenetre)
+            Assert.Same(membre("ContextMenuSystemTray"), DirectCast(membre("NotifyIcon"), NotifyIcon).ContextMenuStrip)
+            ' Sous Mono hors Windows, fermer quitte : Cacher reste absent du menu reconstruit.
+            Assert.False(principale.Element("CacherMainToolStripMenuItem").Available)
             Assert.True(principale.Fenetre.IsMdiContainer)
             Assert.Equal(1, principale.Onglets.Count)
         Finally

@@ -124,8 +124,10 @@ Partial Public Class mainForm
 
                 SetThreadCulture(langue)
 
-                ' Disposing components also disposes the tray icon created in the constructor.
+                ' The tray icon created in the constructor is taken out of components, so that
+                ' disposing them keeps it; it is given the rebuilt tray menu below.
                 If components IsNot Nothing Then
+                    components.Remove(NotifyIcon)
                     components.Dispose()
                 End If
 
@@ -136,6 +138,17 @@ Partial Public Class mainForm
                 ' container again with a new one.
                 Me.IsMdiContainer = False
                 InitializeComponent()
+                If NotifyIcon IsNot Nothing Then
+                    components.Add(NotifyIcon)
+                    NotifyIcon.ContextMenuStrip = ContextMenuSystemTray
+                End If
+                ' As in the constructor, hiding and showing the window is not offered on Mono outside Windows.
+                If IsMonoExec() AndAlso IsMonoWindows() = False Then
+                    CacherMainToolStripMenuItem.Visible = False
+                    CacherToolStripMenuItem.Visible = False
+                    AfficherToolStripMenuItem.Visible = False
+                    ToolStripMenuItemSeparateur1.Visible = False
+                End If
                 FonctionsPrideLio.ChargeBdd(False)
                 RefreshPro()
                 RefreshBarreDeStatut()
